@@ -1,0 +1,4 @@
+Partial Public Class ds_PlaceSelect
+    Partial Public Class tblSprPlaceDataTable
+    End Class
+End Class

@@ -1,0 +1,5 @@
+Imports Computers_Keeper.ds_ShowSeleDeviceSecond
+
+
+Partial Class ds_ShowSeleDeviceSecond
+End Class

@@ -1,0 +1,5 @@
+Partial Class ds_SprModel
+    Partial Class tblSprCorpDataTable
+
+    End Class
+End Class

@@ -1,0 +1,6 @@
+Partial Class ds_frmTree
+    Partial Class tblSprFirmDataTable
+
+    End Class
+
+End Class

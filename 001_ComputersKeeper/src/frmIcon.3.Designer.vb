@@ -1,0 +1,4 @@
+Partial Class frmIcon
+    Inherits parent
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmIcon
+    Inherits Computers_Keeper.parent
+
+End Class

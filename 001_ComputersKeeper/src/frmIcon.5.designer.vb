@@ -1,0 +1,4 @@
+Partial Public Class frmIcon
+    Inherits Computers_Keeper.parent
+
+End Class

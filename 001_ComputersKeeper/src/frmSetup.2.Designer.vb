@@ -1,0 +1,4 @@
+Partial Class frmSetup
+    Inherits Computers_Keeper.parent
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmSetup
+    Inherits parent
+
+End Class
