@@ -287,7 +287,7 @@ OK_OO:                          Next
                     xlApp.Visible = True
                     ' Excel is left visible and running for the user, and only this process's
                     ' reference is released.
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                    ReleaseComObject(xlApp)
                     xlApp = Nothing
                     System.GC.Collect()
                 Else

@@ -314,7 +314,7 @@ Partial Module Module_main
                     ' after the COM reference is released.
                     ExcelApp.Visible = True
 
-                    Runtime.InteropServices.Marshal.ReleaseComObject(ExcelApp)
+                    ReleaseComObject(ExcelApp)
                     ExcelApp = Nothing
                     GC.Collect()
 

@@ -1,22 +1,18 @@
 Module Module_main
     Public PSprCmb As System.Windows.Forms.ComboBox
-    Public PEnableSprSele As Boolean
-
-    Public PSprKod As String
-    Public PSprName As String
-    Public Setup_Dir As String
+    Public Setup_Dir As String = Application.StartupPath
     Public S_Con As String
 
     Public PRadioValue As String
     Public PDatePeriod1 As String
     Public PDatePeriod2 As String
     Public PQuantityDay As Integer
-    Public Lang As String
-    Public r As String
+    Public Lang As String = "1"
+    Public r As String = ".cfk"
     Public TypeOfVersion As String
     Public S_Con1 As String
     Public SprNameTable As String
-    Public EmptyString As String
+    Public EmptyString As String = ""
 
 
     Public Sub set_perN(ByRef d1 As DateTimePicker, ByRef d2 As DateTimePicker)

@@ -537,7 +537,7 @@ Partial Module Module_main
                     ' Excel stays running and visible with the filled workbook. Only this
                     ' process's reference is released.
                     oServiceManager.Visible = True
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oServiceManager)
+                    ReleaseComObject(oServiceManager)
                     oServiceManager = Nothing
                     GC.Collect()
                 Else

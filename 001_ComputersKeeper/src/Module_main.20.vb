@@ -116,7 +116,7 @@ Partial Module Module_main
                 If ToExcel Then
                     ' Only the reference is released and Quit is never called. Excel was made
                     ' visible, so it stays open with the template for the user.
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oInvDoc)
+                    ReleaseComObject(oInvDoc)
                     oInvDoc = Nothing
                     GC.Collect()
                 Else

@@ -31,6 +31,7 @@ Partial Module Module_main
         user_fio = User_Name1
 
         'извлечение имени текущего пользовтеля
+        If User_Name1.IndexOf("\") < 0 Then User_Name1 = Environment.UserDomainName & "\" & User_Name1
         User_Name2 = User_Name1.Substring(0, User_Name1.IndexOf("\"))
         User_Name2 = User_Name2.ToUpper
         s_n1 = Trim(User_Name1.Substring(User_Name1.IndexOf("\") + 1))
@@ -42,7 +43,7 @@ Partial Module Module_main
 
         'получение каталога приложения
         reg_key = Path.Combine(App_Dir, Manufacturer)
-        reg_key = Path.Combine(App_Dir, Product)
+        reg_key = Path.Combine(reg_key, Product)
 
         'получение текущего каталога программы
         Cur_Dir = Directory.GetCurrentDirectory()

@@ -52,8 +52,6 @@ Partial Module Module_main
     ''' </summary>
     Public billDate As String
     Public StrKodGr As String
-    Public s_where2 As String
-    Public s_where3 As String
     Public showQ As Double
     ''' <summary>
     ''' MenuItem is the classic MainMenu and ContextMenu item type, not ToolStripMenuItem.
@@ -66,7 +64,6 @@ Partial Module Module_main
     ''' SprK and SprIt each take their own type.
     ''' </summary>
     Public SprT, SprN, SprTxtN As String, SprC As Boolean, SprLsv As ListView, SprK As String, SprIt As ListViewItem
-    Public PUs2 As String
 
 
     ''' <summary>
@@ -78,7 +75,6 @@ Partial Module Module_main
     ''' These are binary floating point. For example, 0.1 + 0.2 gives 0.30000000000000004, so
     ''' amounts held here should be rounded before display or equality tests.
     ''' </summary>
-    Public ShowPrice3 As Double
 
     ''' <summary>
     ''' The same rounding applies to P_ONP, P_OA and P_ONDS. P_OCountry is a String.
@@ -92,8 +88,6 @@ Partial Module Module_main
     Public strTypeName As String
     Public strNameModel As String
 
-    Public eckb2 As Boolean
-    Public eckb3 As Boolean
     ''' <summary>
     ''' d_Char and d1_Char are String, not Char, so each may hold several characters or none.
     ''' </summary>
@@ -109,192 +103,192 @@ Partial Module Module_main
     Public PDatePost As Date, PDatePlacing As Date
 
 
-    Public MyName As String
-    Public MySection As String
-    Public MySectionP As String
+    Public MyName As String = "Computers Keeper"
+    Public MySection As String = "Settings"
+    Public MySectionP As String = "Forms"
     Public Cur_Dir As String
     Public Cfk_dir As String
     Public Log_Dir As String
-    Public Manufacturer As String
-    Public Product As String
-    Public App_Dir As String, name_Data As String
-    Public Log_Name As String
-    Public name1 As String
-    Public name2 As String
-    Public name3 As String
-    Public name4 As String
-    Public name5 As String
-    Public name6 As String
-    Public name7 As String
-    Public name8 As String
-    Public name9 As String
-    Public name10 As String
-    Public name11 As String
-    Public name12 As String
-    Public name13 As String
-    Public name14 As String
-    Public name15 As String
-    Public name16 As String
-    Public name17 As String
-    Public name18 As String
-    Public name19 As String
-    Public name20 As String
-    Public name21 As String
-    Public name22 As String
-    Public name23 As String
-    Public name24 As String
-    Public name25 As String
-    Public name26 As String
-    Public name27 As String
-    Public name28 As String
-    Public name29 As String
-    Public name30 As String
-    Public name31 As String
-    Public name32 As String
-    Public name33 As String
-    Public name34 As String
-    Public name35 As String
-    Public name36 As String
-    Public name37 As String
-    Public name38 As String
-    Public name39 As String
-    Public name40 As String
-    Public name41 As String
-    Public name42 As String
-    Public name43 As String
-    Public name44 As String
-    Public name45 As String
-    Public name46 As String
-    Public name47 As String
-    Public name48 As String
-    Public name49 As String
-    Public name50 As String
-    Public name51 As String
-    Public name52 As String
-    Public name53 As String
-    Public name54 As String
-    Public name55 As String
-    Public name56 As String
-    Public name57 As String
-    Public name58 As String
-    Public name59 As String
-    Public name60 As String
-    Public name61 As String
-    Public name62 As String
-    Public name63 As String
-    Public name64 As String
-    Public name65 As String
-    Public name66 As String
-    Public name67 As String
-    Public name68 As String
-    Public name69 As String
-    Public name70 As String
-    Public name71 As String
-    Public name72 As String
-    Public name73 As String
-    Public name74 As String
-    Public name75 As String
-    Public name76 As String
-    Public name77 As String
-    Public name78 As String
-    Public name79 As String
-    Public name80 As String
-    Public name81 As String
-    Public name82 As String
-    Public name83 As String
-    Public name84 As String
-    Public name85 As String
-    Public name86 As String
-    Public name87 As String
-    Public name88 As String
-    Public name89 As String
-    Public name90 As String
-    Public name91 As String
-    Public name92 As String
-    Public name93 As String
-    Public name94 As String
-    Public name95 As String
-    Public name96 As String
-    Public name97 As String
-    Public name98 As String
-    Public name99 As String
-    Public name100 As String
-    Public name101 As String
-    Public name102 As String
-    Public name103 As String
-    Public name104 As String
-    Public name105 As String
-    Public name106 As String
-    Public name107 As String
-    Public name108 As String
-    Public name109 As String
-    Public name110 As String
-    Public name111 As String
-    Public name112 As String
-    Public name113 As String
-    Public name114 As String
-    Public name115 As String
-    Public name116 As String
-    Public name117 As String
+    Public Manufacturer As String = "Keepers"
+    Public Product As String = "Computers Keeper"
+    Public App_Dir As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), name_Data As String = "Computers Keeper.mdb"
+    Public Log_Name As String = "scan.log"
+    Public name1 As String = "name1"
+    Public name2 As String = "name2"
+    Public name3 As String = "name3"
+    Public name4 As String = "name4"
+    Public name5 As String = "name5"
+    Public name6 As String = "name6"
+    Public name7 As String = "name7"
+    Public name8 As String = "name8"
+    Public name9 As String = "name9"
+    Public name10 As String = "name10"
+    Public name11 As String = "name11"
+    Public name12 As String = "name12"
+    Public name13 As String = "name13"
+    Public name14 As String = "name14"
+    Public name15 As String = "name15"
+    Public name16 As String = "name16"
+    Public name17 As String = "name17"
+    Public name18 As String = "name18"
+    Public name19 As String = "XLT"
+    Public name20 As String = "UserXLT"
+    Public name21 As String = "Color"
+    Public name22 As String = "name22"
+    Public name23 As String = "name23"
+    Public name24 As String = "name24"
+    Public name25 As String = "name25"
+    Public name26 As String = "name26"
+    Public name27 As String = "name27"
+    Public name28 As String = "name28"
+    Public name29 As String = "name29"
+    Public name30 As String = "name30"
+    Public name31 As String = "name31"
+    Public name32 As String = "name32"
+    Public name33 As String = "name33"
+    Public name34 As String = "name34"
+    Public name35 As String = "name35"
+    Public name36 As String = "Pictures"
+    Public name37 As String = "name37"
+    Public name38 As String = "name38"
+    Public name39 As String = "name39"
+    Public name40 As String = "name40"
+    Public name41 As String = "name41"
+    Public name42 As String = "name42"
+    Public name43 As String = "name43"
+    Public name44 As String = "name44"
+    Public name45 As String = "name45"
+    Public name46 As String = "name46"
+    Public name47 As String = "name47"
+    Public name48 As String = "name48"
+    Public name49 As String = "name49"
+    Public name50 As String = "name50"
+    Public name51 As String = "name51"
+    Public name52 As String = "name52"
+    Public name53 As String = "name53"
+    Public name54 As String = "name54"
+    Public name55 As String = "name55"
+    Public name56 As String = "name56"
+    Public name57 As String = "name57"
+    Public name58 As String = "name58"
+    Public name59 As String = "name59"
+    Public name60 As String = "name60"
+    Public name61 As String = "name61"
+    Public name62 As String = "name62"
+    Public name63 As String = "name63"
+    Public name64 As String = "name64"
+    Public name65 As String = "name65"
+    Public name66 As String = "name66"
+    Public name67 As String = "ImageDevices"
+    Public name68 As String = "ImageOutlay"
+    Public name69 As String = "name69"
+    Public name70 As String = "name70"
+    Public name71 As String = "name71"
+    Public name72 As String = "name72"
+    Public name73 As String = "name73"
+    Public name74 As String = "name74"
+    Public name75 As String = "name75"
+    Public name76 As String = "name76"
+    Public name77 As String = "name77"
+    Public name78 As String = "name78"
+    Public name79 As String = "name79"
+    Public name80 As String = "name80"
+    Public name81 As String = "name81"
+    Public name82 As String = "name82"
+    Public name83 As String = "name83"
+    Public name84 As String = "name84"
+    Public name85 As String = "name85"
+    Public name86 As String = "name86"
+    Public name87 As String = "name87"
+    Public name88 As String = "name88"
+    Public name89 As String = "name89"
+    Public name90 As String = "name90"
+    Public name91 As String = "name91"
+    Public name92 As String = "name92"
+    Public name93 As String = "name93"
+    Public name94 As String = "name94"
+    Public name95 As String = "name95"
+    Public name96 As String = "name96"
+    Public name97 As String = "name97"
+    Public name98 As String = "name98"
+    Public name99 As String = "name99"
+    Public name100 As String = "name100"
+    Public name101 As String = "name101"
+    Public name102 As String = "name102"
+    Public name103 As String = "name103"
+    Public name104 As String = "name104"
+    Public name105 As String = "name105"
+    Public name106 As String = "name106"
+    Public name107 As String = "name107"
+    Public name108 As String = "name108"
+    Public name109 As String = "name109"
+    Public name110 As String = "name110"
+    Public name111 As String = "name111"
+    Public name112 As String = "name112"
+    Public name113 As String = "name113"
+    Public name114 As String = "name114"
+    Public name115 As String = "name115"
+    Public name116 As String = "name116"
+    Public name117 As String = "name117"
     ''' <summary>
     ''' Numbering jumps from name117 to name120, and later from name171 to name297. A reference to
     ''' any number in between does not compile.
     ''' </summary>
-    Public name120 As String
-    Public name121 As String
-    Public name122 As String
-    Public name123 As String
-    Public name124 As String
-    Public name125 As String
-    Public name126 As String
-    Public name127 As String
-    Public name128 As String
-    Public name129 As String
-    Public name130 As String
-    Public name131 As String
-    Public name132 As String
-    Public name133 As String
-    Public name134 As String
-    Public name135 As String
-    Public name136 As String
-    Public name137 As String
-    Public name138 As String
-    Public name139 As String
-    Public name140 As String
-    Public name141 As String
-    Public name142 As String
-    Public name143 As String
-    Public name144 As String
-    Public name145 As String
-    Public name146 As String
-    Public name147 As String
-    Public name148 As String
-    Public name149 As String
-    Public name150 As String
-    Public name151 As String
-    Public name152 As String
-    Public name153 As String
-    Public name154 As String
-    Public name155 As String
-    Public name156 As String
-    Public name157 As String
-    Public name158 As String
-    Public name159 As String
-    Public name160 As String
-    Public name161 As String
-    Public name162 As String
-    Public name163 As String
-    Public name164 As String
-    Public name165 As String
-    Public name166 As String
-    Public name167 As String
-    Public name168 As String
-    Public name169 As String
-    Public name170 As String
-    Public name171 As String
-    Public name297 As String
-    Public name298 As String
-    Public name299 As String
+    Public name120 As String = "name120"
+    Public name121 As String = "name121"
+    Public name122 As String = "name122"
+    Public name123 As String = "name123"
+    Public name124 As String = "name124"
+    Public name125 As String = "name125"
+    Public name126 As String = "name126"
+    Public name127 As String = "name127"
+    Public name128 As String = "name128"
+    Public name129 As String = "name129"
+    Public name130 As String = "name130"
+    Public name131 As String = "name131"
+    Public name132 As String = "name132"
+    Public name133 As String = "name133"
+    Public name134 As String = "name134"
+    Public name135 As String = "name135"
+    Public name136 As String = "name136"
+    Public name137 As String = "name137"
+    Public name138 As String = "name138"
+    Public name139 As String = "name139"
+    Public name140 As String = "name140"
+    Public name141 As String = "name141"
+    Public name142 As String = "name142"
+    Public name143 As String = "name143"
+    Public name144 As String = "name144"
+    Public name145 As String = "name145"
+    Public name146 As String = "name146"
+    Public name147 As String = "name147"
+    Public name148 As String = "name148"
+    Public name149 As String = "name149"
+    Public name150 As String = "name150"
+    Public name151 As String = "name151"
+    Public name152 As String = "name152"
+    Public name153 As String = "name153"
+    Public name154 As String = "name154"
+    Public name155 As String = "name155"
+    Public name156 As String = "name156"
+    Public name157 As String = "name157"
+    Public name158 As String = "name158"
+    Public name159 As String = "name159"
+    Public name160 As String = "name160"
+    Public name161 As String = "name161"
+    Public name162 As String = "name162"
+    Public name163 As String = "name163"
+    Public name164 As String = "name164"
+    Public name165 As String = "name165"
+    Public name166 As String = "name166"
+    Public name167 As String = "name167"
+    Public name168 As String = "name168"
+    Public name169 As String = "name169"
+    Public name170 As String = "name170"
+    Public name171 As String = "name171"
+    Public name297 As String = "name297"
+    Public name298 As String = "name298"
+    Public name299 As String = "name299"
 
     Public PcIPFix As Boolean
 
@@ -392,7 +386,7 @@ Partial Module Module_main
     Public l_CNet2 As Boolean
     Public L_CMerge1 As Boolean
     Public L_CMerge2 As Boolean
-    Public Err_User As String
+    Public Err_User As String = "User"
     Public s_err1 As String
     Public s_err2 As String
     Public s_err3 As String
@@ -440,26 +434,26 @@ Partial Module Module_main
 
     Public ThreadMerge As Threading.Thread
     Public ThreadImport As Threading.Thread
-    Public ProgID As String
+    Public ProgID As String = "Configuration Keeper"
     ''' <summary>
     ''' add_S, add_S1 and add_S2 are all String under the shared As clause. add_B below is declared
     ''' on its own line.
     ''' </summary>
-    Public add_S, add_S1, add_S2 As String
-    Public add_B As String
-    Public c_Sect As String
+    Public add_S As String = " = ", add_S1 As String = "[", add_S2 As String = "]"
+    Public add_B As String = "---------------"
+    Public c_Sect As String = "Changes"
     Public n_Comp As String
-    Public sccc1 As String
-    Public sccc2 As String
-    Public sccc3 As String
-    Public sccc4 As String
-    Public sccc5 As String
-    Public sccc6 As String
+    Public sccc1 As String = "ANSI"
+    Public sccc2 As String = "UTF-8"
+    Public sccc3 As String = "UTF-7"
+    Public sccc4 As String = "ASCII"
+    Public sccc5 As String = "Unicode"
+    Public sccc6 As String = "Excel"
     Public PEnableShow As Boolean
     Public PEnableMod As Boolean
     Public PEnableDele As Boolean
 
-    Public Str_Name_Adm As String, Str_Name_AdmUs As String, UsName As String
+    Public Str_Name_Adm As String = "Администраторы", Str_Name_AdmUs As String, UsName As String
     Public KodUs As String, KodAdm As String
     Public PAdm As String, PUs As String, KodGr As String, NameGr As String
     Public empty_Dev As String
@@ -474,8 +468,8 @@ Partial Module Module_main
     Public DataBaseName As String, UserName As String, PassWord As String, bNt As Boolean
     Public D_Calendar As Date, B_Calendar As Boolean
 
-    Public Arr_Table(,) As String
-    Public Arr_TableInfo(,) As String
+    Public Arr_Table(26, 1) As String
+    Public Arr_TableInfo(174, 66) As String
 
 
     ''' <summary>
@@ -673,19 +667,19 @@ Partial Module Module_main
     Public MeStatus_EnableSheme As Boolean, MeStatus_ForeColor As Color, MeStatus_Font As Font
     Public MeStatus_BackColor1 As Color, MeStatus_BackColor2 As Color, MeStatus_TypeFill As String
 
-    Public s_Add As String
-    Public NameFileLoadSheme As String, DefaultNameFileLoadSheme As String
+    Public s_Add As String = "System.Windows.Forms."
+    Public NameFileLoadSheme As String, DefaultNameFileLoadSheme As String = "Standard.col"
 
-    Public SEnter As String, BEnter As Boolean
-    Public SExit As String, BExit As Boolean
-    Public SEnterMenu As String, BEnterMenu As Boolean
-    Public SExitMenu As String, BExitMenu As Boolean
-    Public SEnterForm As String, BEnterForm As Boolean
-    Public SExitForm As String, BExitForm As Boolean
-    Public SRead As String, BRead As Boolean
-    Public SMod As String, BMod As Boolean, BModF As Boolean
-    Public SAdd As String, BAdd As Boolean, BAddF As Boolean
-    Public SDele As String, BDele As Boolean, BDeleF As Boolean
+    Public SEnter As String = "Вход в программу", BEnter As Boolean
+    Public SExit As String = "Выход из программы", BExit As Boolean
+    Public SEnterMenu As String = "Вход в меню", BEnterMenu As Boolean
+    Public SExitMenu As String = "Выход из меню", BExitMenu As Boolean
+    Public SEnterForm As String = "Открытие формы", BEnterForm As Boolean
+    Public SExitForm As String = "Закрытие формы", BExitForm As Boolean
+    Public SRead As String = "Чтение", BRead As Boolean
+    Public SMod As String = "Изменение", BMod As Boolean, BModF As Boolean
+    Public SAdd As String = "Добавление", BAdd As Boolean, BAddF As Boolean
+    Public SDele As String = "Удаление", BDele As Boolean, BDeleF As Boolean
     Public SprKod As String
     Public JobSQL As Boolean
     Public GlobRead As Boolean, GlobDel As Boolean, GlobAdd As Boolean, GlobMod As Boolean
@@ -738,7 +732,7 @@ Partial Module Module_main
     ''' Both are Nothing until set. VB's = operator treats Nothing and "" as equal, but
     ''' String.Equals does not.
     ''' </summary>
-    Public ErrorEmptyString As String
+    Public ErrorEmptyString As String = " "
 
     Public User_Pictures As String
 

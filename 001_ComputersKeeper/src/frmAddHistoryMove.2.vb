@@ -143,7 +143,7 @@ Partial Public Class frmAddHistoryMove
                 ' set on newrow must appear here.
                 sdaSQLHistory = New SqlDataAdapter("SELECT fldKodMove, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldDatePlacing, fldKodState, fldFioPlacing, fldKodPlacing, fldKodDevice, fldOperator, fldNote, fldTypeMove, fldKodDevice1 FROM tblHistoryMove", odc1)
                 cb4 = New SqlCommandBuilder(sdaSQLHistory)
-                update_table(Ds_AddHistoryMove1, sdaSQLHistory, "tblHistoryMove", "fldKodMove", newrow, 1)
+                update_table((Ds_AddHistoryMove1), sdaSQLHistory, "tblHistoryMove", "fldKodMove", newrow, 1)
             End If
         End If
         ' The form always closes here, whether or not a history row was written, because add()

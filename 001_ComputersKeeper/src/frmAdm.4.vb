@@ -9,8 +9,6 @@ Partial Public Class frmAdm
 
 #Region " Объявление "
 
-    Dim mySelectedNode1 As TreeNode
-    Dim mySelectedNode2 As TreeNode
 
 #End Region
 #Region " Пользователи и группы работы с АРМ "

@@ -584,7 +584,6 @@ Partial Public Class frmAdm
 
 #Region "Dr Drp"
     'для перетаскивания таблиц
-    Dim mySelectedNode3 As TreeNode
     Private Sub trv4_MouseDown(ByVal sender As Object, _
                                ByVal e As System.Windows.Forms.MouseEventArgs) Handles trv4.MouseDown
 
@@ -597,7 +596,6 @@ Partial Public Class frmAdm
         End If
     End Sub
 
-    Dim mySelectedNode4 As TreeNode
     Private Sub trv5_MouseDown(ByVal sender As Object, _
                                ByVal e As System.Windows.Forms.MouseEventArgs) Handles trv5.MouseDown
         ' Same as trv4_MouseDown, for the group's table list.

@@ -4,11 +4,6 @@ Imports System.Data.SqlClient
 Partial Public Class frmAdm
     Inherits parent
 
-    Private da5 As OleDbDataAdapter
-    Private da6 As OleDbDataAdapter
-    Private daSQL5 As SqlDataAdapter
-    Private daSQL6 As SqlDataAdapter
-    Private myselectednode5 As TreeNode
 
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click

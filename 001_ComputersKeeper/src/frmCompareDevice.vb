@@ -929,7 +929,7 @@ Public Class frmCompareDevice
 
                         If ds.Tables("tblDevice").Rows.Count > 0 Then
                             dr1 = ds.Tables("tblDevice").Rows(0)
-                            mdd.KodDevice() = dr1("fldKodDevice")
+                            mdd.KodDevice = dr1("fldKodDevice")
                             mdd.SetString(dr1)
                             iml.Images.Add(ImgProg.Images(CType(t1, MytreeNode).ImageIndex))
                             mdd.ImageIndex() = iml.Images.Count - 1

@@ -4,14 +4,6 @@ Imports System.Data.SqlClient
 Partial Public Class frmMerge
     Inherits parent
 
-    ''' <summary>
-    ''' Doubles single quotes so the value can sit inside a '...' literal. The result goes both into
-    ''' SQL text and into DataTable.Select filters, which share that escaping rule. Example: O'Neil
-    ''' becomes O''Neil.
-    ''' </summary>
-    Private Shared Function QuoteValue(ByVal value As Object) As String
-        Return Convert.ToString(value).Replace("'", "''")
-    End Function
 
     ''' <summary>
     ''' Merges table nT of the local database (S_Con for Jet, S_Con1 for SQL Server) with the copy

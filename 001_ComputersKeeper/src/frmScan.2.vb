@@ -10,7 +10,6 @@ Partial Public Class frmScan
     ''' Limits for the name arrays. Names beyond them are still counted in i_Comp but are not
     ''' stored, so they never reach the tree.
     ''' </summary>
-    Const m_Arr_Comp As Integer = 50000, m_Arr_Dom As Integer = 200
 
     Private Sub init_comp()
         clearIml1()

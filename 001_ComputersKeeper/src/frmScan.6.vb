@@ -13,11 +13,6 @@ Partial Public Class frmScan
 #Region "Declaration"
 
 
-    Public sm_d5 As String, sm_d9 As String, sm_d10 As String, sm_d11 As String, _
-        sm_d12 As String
-
-    Public All As Boolean, C_ArrD_i As Integer, C_Arr_i As Integer, _
-        C_Arr_j As Integer
 
 #End Region
     ''' <summary>

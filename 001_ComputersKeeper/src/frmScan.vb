@@ -255,22 +255,10 @@ Partial Public Class frmScan
     Public s_strim1 As String = "Не найден"
     Public s_strim2 As String = "Найден"
     Public Event Complete As CompleteEventHandler
-    ''' <summary>
-    ''' Visual Basic allows an event to be declared before its delegate type. Handlers for Complete
-    ''' and Complete3 take only sender and e.
-    ''' </summary>
-    Public Delegate Sub CompleteEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public kk As Integer = 0
     Public Event Complete1 As Complete1EventHandler
-    ''' <summary>
-    ''' Complete1 passes one extra Char and Complete2 one extra Integer. Handlers attached to these
-    ''' events must take that extra parameter.
-    ''' </summary>
-    Public Delegate Sub Complete1EventHandler(ByVal sender As Object, ByVal e As EventArgs, ByVal a As Char)
     Public Event Complete2 As Complete2EventHandler
-    Public Delegate Sub Complete2EventHandler(ByVal sender As Object, ByVal e As EventArgs, ByVal b As Integer)
     Public Event Complete3 As Complete3EventHandler
-    Public Delegate Sub Complete3EventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Private Const m_Arr_Comp As Integer = 50000
     Private Const m_Arr_Dom As Integer = 200
     ''' <summary>

@@ -14,14 +14,6 @@ Partial Public Class frmShowLicense : Inherits parent
     Friend WithEvents txtBillNom As System.Windows.Forms.TextBox
     Friend WithEvents cmbAdd As System.Windows.Forms.ComboBox
 
-    ''' <summary>
-    ''' Each array holds record codes in the same order as the items of its combo box. A selected
-    ''' index therefore maps straight to a code, and adding a combo item without its code breaks
-    ''' every save.
-    ''' </summary>
-    Private arrFirm1() As String, arrCorp() As String, arrSupp() As String, arrLiquidate() As String, _
-       arrPayer() As String, arrType() As String, arrState() As String, arrAdd() As String, _
-       arrPlacing() As String
     Private daL As System.Data.OleDb.OleDbDataAdapter, daSQLL As System.Data.SqlClient.SqlDataAdapter
     ''' <summary>
     ''' ArrGlF1(3) enables saving and ArrGlF1(1) enables deleting throughout this form.

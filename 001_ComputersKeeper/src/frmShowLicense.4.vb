@@ -5,8 +5,6 @@ Partial Public Class frmShowLicense
     Inherits Computers_Keeper.parent
     Dim daLic As OleDbDataAdapter, daP As OleDbDataAdapter, daPr As OleDbDataAdapter
     Dim daSQLLic As SqlDataAdapter, daSQLP As SqlDataAdapter, daSQLPr As SqlDataAdapter
-    Dim d_x1F As String
-    Dim d_x2F As String
 
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         Dim enT As Boolean = False

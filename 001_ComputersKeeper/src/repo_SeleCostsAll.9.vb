@@ -324,7 +324,7 @@ Partial Public Class repo_SeleCostsAll
                     exlApp.ActiveWorkbook.Save()
                     ' Only this reference is released, so Excel stays open and visible for the
                     ' user.
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(exlApp)
+                    ReleaseComObject(exlApp)
                     exlApp = Nothing
                     GC.Collect()
                 Else

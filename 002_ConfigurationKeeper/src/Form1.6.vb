@@ -109,6 +109,8 @@ Partial Public Class Form1
                     fill(s1)
                 End If
             End While
+            ' No header follows the last record of the file, so it is written out here.
+            prov()
         Else
             MsgBox(s3, MsgBoxStyle.Exclamation, s2)
         End If

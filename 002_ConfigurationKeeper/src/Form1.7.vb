@@ -548,25 +548,22 @@ Partial Public Class Form1
 
             Case "Patch"
                 Select Case Name_Par
-                    ' File both starts a patch record and fills slot 1. Select Case takes the
-                    ' first matching Case, so a File line always ends here.
-                    Case "File"
+                    ' Description, the first line of a patch in the file, starts a patch record
+                    ' and fills slot 0.
+                    Case "Description"
                         If k_NameOld <> k_Name Then
                             add_item(s_Item, l_patch)
                             k_NameOld = k_Name
                         End If
-                        s_Item(1) = Value_Par
+                        s_Item(0) = Value_Par
 
                         k_Name = k_Name + 1
 
-                    ' Description goes into slot 0 but arrives after File, so it belongs to the
-                    ' record that File started.
-                    Case "Description" : s_Item(0) = Value_Par
-                    Case "File" : s_Item(2) = Value_Par
-                    Case "PatchSize" : s_Item(3) = Value_Par
-                    Case "Product" : s_Item(4) = Value_Par
-                    Case "ProductCode" : s_Item(5) = Value_Par
-                    Case "SettingID" : s_Item(6) = Value_Par
+                    Case "File" : s_Item(1) = Value_Par
+                    Case "PatchSize" : s_Item(2) = Value_Par
+                    Case "Product" : s_Item(3) = Value_Par
+                    Case "ProductCode" : s_Item(4) = Value_Par
+                    Case "SettingID" : s_Item(5) = Value_Par
                 End Select
 
         End Select

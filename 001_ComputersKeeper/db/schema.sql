@@ -1,0 +1,1362 @@
+-- SQLite schema of "Computers Keeper.mdb", the Jet database of ComputersKeeper, which the
+-- System.Data.OleDb stand-in (stubs/OleDb) opens. The build makes the file from this script.
+-- Declared types give the .NET types Jet gave: VARCHAR -> String, DOUBLE -> Double, INT -> Int32,
+-- BOOLEAN -> Boolean, DATETIME -> Date (text 'yyyy-MM-dd HH:mm:ss'), BLOB -> Byte().
+-- Text compares without regard to case: NOCASE, which the stand-in replaces with a collation that
+-- knows every alphabet; codes (fldKod...) stay binary. Dates the code keeps as ToShortDateString
+-- text (fldDatePlacing, fldBillDate, ...) are VARCHAR, as in the Jet file. A Yes/No column holds
+-- 0 or 1 and, as in Jet, never Null (a Null written becomes 0). tblOrder.fldk is the autonumber.
+
+CREATE TABLE "tblActiveUsers" (
+  "fldKodActiveUsers" VARCHAR(20) PRIMARY KEY,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblAddNet" (
+  "fldKodAddNet" VARCHAR(20) PRIMARY KEY,
+  "fldKodPlace" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldIp" VARCHAR(255) COLLATE NOCASE,
+  "fldM" VARCHAR(255) COLLATE NOCASE,
+  "fldSh" VARCHAR(255) COLLATE NOCASE,
+  "fldDns1" VARCHAR(255) COLLATE NOCASE,
+  "fldDns2" VARCHAR(255) COLLATE NOCASE,
+  "fldPar" VARCHAR(255) COLLATE NOCASE,
+  "fldMac" VARCHAR(255) COLLATE NOCASE,
+  "fldDopI" VARCHAR(255) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblAddPeople" (
+  "fldKodAddPeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblAddPlace" (
+  "fldKodAddPlace" VARCHAR(20) PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblArrivalOutlay" (
+  "fldKodArrivalOutlay" VARCHAR(20) PRIMARY KEY,
+  "fldKodTypeOutlay" VARCHAR(20),
+  "fldKodModelOutlay" VARCHAR(20),
+  "fldKodSupplier" VARCHAR(20),
+  "fldBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldPayNom" VARCHAR(255) COLLATE NOCASE,
+  "fldPayDate" VARCHAR(255) COLLATE NOCASE,
+  "fldWayBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldWayBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldPrice" DOUBLE,
+  "fldKodEdizm" VARCHAR(20),
+  "fldQuantity" DOUBLE,
+  "fldSum" DOUBLE,
+  "fldDate" DATETIME,
+  "fldKodDepot" VARCHAR(20),
+  "fldOperator" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(255) COLLATE NOCASE,
+  "fldRest" DOUBLE,
+  "fldCourseU" DOUBLE,
+  "fldPriceU" DOUBLE,
+  "fldKodPayer" VARCHAR(20),
+  "fldKodAdd" VARCHAR(20),
+  "fldKOName" VARCHAR(255) COLLATE NOCASE,
+  "fldKONDog" VARCHAR(255) COLLATE NOCASE,
+  "fldKODateDog" DATETIME,
+  "fldKONP" DOUBLE,
+  "fldKOA" DOUBLE,
+  "fldKONDS" DOUBLE,
+  "fldKOCountry" VARCHAR(255) COLLATE NOCASE,
+  "fldKONGtd" VARCHAR(255) COLLATE NOCASE,
+  "fldKOBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldKOBillDate" DATETIME,
+  "fldKONote" VARCHAR(255) COLLATE NOCASE,
+  "fldPrice2" DOUBLE,
+  "fldPrice3" DOUBLE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblCertificate" (
+  "fldKod" VARCHAR(20) PRIMARY KEY,
+  "fldBasis" VARCHAR(80) COLLATE NOCASE,
+  "fldBillDate" VARCHAR(10) COLLATE NOCASE,
+  "fldBillNom" VARCHAR(20) COLLATE NOCASE,
+  "fldCompletion" VARCHAR(200) COLLATE NOCASE,
+  "fldConclusion" VARCHAR(200) COLLATE NOCASE,
+  "fldCondition" VARCHAR(200) COLLATE NOCASE,
+  "fldDocumentation" VARCHAR(200) COLLATE NOCASE,
+  "fldDolDir" VARCHAR(50) COLLATE NOCASE,
+  "fldDw" VARCHAR(100) COLLATE NOCASE,
+  "fldFio1" VARCHAR(60) COLLATE NOCASE,
+  "fldFio2" VARCHAR(60) COLLATE NOCASE,
+  "fldFio3" VARCHAR(60) COLLATE NOCASE,
+  "fldFio4" VARCHAR(60) COLLATE NOCASE,
+  "fldFio5" VARCHAR(60) COLLATE NOCASE,
+  "fldFio6" VARCHAR(60) COLLATE NOCASE,
+  "fldFio7" VARCHAR(60) COLLATE NOCASE,
+  "fldGw" VARCHAR(100) COLLATE NOCASE,
+  "fldHar" VARCHAR(200) COLLATE NOCASE,
+  "fldIn" VARCHAR(50) COLLATE NOCASE,
+  "fldKom1" VARCHAR(60) COLLATE NOCASE,
+  "fldKom2" VARCHAR(60) COLLATE NOCASE,
+  "fldKom3" VARCHAR(60) COLLATE NOCASE,
+  "fldKom4" VARCHAR(60) COLLATE NOCASE,
+  "fldKom5" VARCHAR(60) COLLATE NOCASE,
+  "fldKom6" VARCHAR(60) COLLATE NOCASE,
+  "fldName" VARCHAR(200) COLLATE NOCASE,
+  "fldName1" VARCHAR(200) COLLATE NOCASE,
+  "fldNameOrg" VARCHAR(30) COLLATE NOCASE,
+  "fldNom" VARCHAR(200) COLLATE NOCASE,
+  "fldOf" VARCHAR(10) COLLATE NOCASE,
+  "fldOrder" VARCHAR(40) COLLATE NOCASE,
+  "fldPass" VARCHAR(80) COLLATE NOCASE,
+  "fldRash" VARCHAR(80) COLLATE NOCASE,
+  "fldShop" VARCHAR(80) COLLATE NOCASE,
+  "fldSn" VARCHAR(40) COLLATE NOCASE,
+  "fldSupp" VARCHAR(160) COLLATE NOCASE,
+  "fldTest" VARCHAR(200) COLLATE NOCASE,
+  "fldTime" VARCHAR(40) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblCertificate1" (
+  "fldK" VARCHAR(20) PRIMARY KEY,
+  "fldAdr1" VARCHAR(50) COLLATE NOCASE,
+  "fldAdr2" VARCHAR(50) COLLATE NOCASE,
+  "fldBank11" VARCHAR(50) COLLATE NOCASE,
+  "fldBank12" VARCHAR(60) COLLATE NOCASE,
+  "fldBank21" VARCHAR(50) COLLATE NOCASE,
+  "fldBank22" VARCHAR(60) COLLATE NOCASE,
+  "fldC1" VARCHAR(40) COLLATE NOCASE,
+  "fldC2" VARCHAR(40) COLLATE NOCASE,
+  "fldDol1" VARCHAR(30) COLLATE NOCASE,
+  "fldDol2" VARCHAR(30) COLLATE NOCASE,
+  "fldDol3" VARCHAR(30) COLLATE NOCASE,
+  "fldDol4" VARCHAR(30) COLLATE NOCASE,
+  "fldDol5" VARCHAR(30) COLLATE NOCASE,
+  "fldDolDir" VARCHAR(40) COLLATE NOCASE,
+  "fldDolDir1" VARCHAR(40) COLLATE NOCASE,
+  "fldDor" VARCHAR(20) COLLATE NOCASE,
+  "fldDp" VARCHAR(20) COLLATE NOCASE,
+  "fldFio1" VARCHAR(40) COLLATE NOCASE,
+  "fldFio2" VARCHAR(40) COLLATE NOCASE,
+  "fldFio3" VARCHAR(40) COLLATE NOCASE,
+  "fldFio4" VARCHAR(40) COLLATE NOCASE,
+  "fldFio5" VARCHAR(40) COLLATE NOCASE,
+  "fldFio6" VARCHAR(40) COLLATE NOCASE,
+  "fldHar1" VARCHAR(50) COLLATE NOCASE,
+  "fldHar2" VARCHAR(20) COLLATE NOCASE,
+  "fldIn" VARCHAR(40) COLLATE NOCASE,
+  "fldM" VARCHAR(40) COLLATE NOCASE,
+  "fldN1" VARCHAR(50) COLLATE NOCASE,
+  "fldN2" VARCHAR(60) COLLATE NOCASE,
+  "fldNameOrg1" VARCHAR(40) COLLATE NOCASE,
+  "fldNameOrg2" VARCHAR(40) COLLATE NOCASE,
+  "fldNp" VARCHAR(20) COLLATE NOCASE,
+  "fldOkfo" VARCHAR(12) COLLATE NOCASE,
+  "fldOsn1" VARCHAR(40) COLLATE NOCASE,
+  "fldOsn2" VARCHAR(60) COLLATE NOCASE,
+  "fldPrice" VARCHAR(25) COLLATE NOCASE,
+  "fldRash" VARCHAR(40) COLLATE NOCASE,
+  "fldRash1" VARCHAR(40) COLLATE NOCASE,
+  "fldSn" VARCHAR(40) COLLATE NOCASE,
+  "fldTd" VARCHAR(40) COLLATE NOCASE,
+  "fldTel1" VARCHAR(20) COLLATE NOCASE,
+  "fldTel2" VARCHAR(20) COLLATE NOCASE,
+  "fldTu" VARCHAR(50) COLLATE NOCASE,
+  "fldY" VARCHAR(15) COLLATE NOCASE,
+  "fldZ1" VARCHAR(50) COLLATE NOCASE,
+  "fldZ2" VARCHAR(60) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblCfk" (
+  "fldKodCfk" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldF" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldNoGr" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldCoding" VARCHAR(255) COLLATE NOCASE,
+  "fldRasd1" VARCHAR(255) COLLATE NOCASE,
+  "fldColumnRasd1" DOUBLE
+);
+CREATE TABLE "tblCfkEvent" (
+  "fldKodCfkE" VARCHAR(20) PRIMARY KEY,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldF" VARCHAR(255) COLLATE NOCASE,
+  "fldRasd1" VARCHAR(255) COLLATE NOCASE,
+  "fldCoding" VARCHAR(255) COLLATE NOCASE
+);
+CREATE TABLE "tblDemand" (
+  "fldK" VARCHAR(20) PRIMARY KEY,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblDevice" (
+  "fldKodDevice" VARCHAR(20) PRIMARY KEY,
+  "fldBillDate" VARCHAR(20) COLLATE NOCASE,
+  "fldBillNom" VARCHAR(30) COLLATE NOCASE,
+  "fldDatePlacing" VARCHAR(20) COLLATE NOCASE,
+  "fldDatePost" DATETIME,
+  "fldFioPlacing" VARCHAR(30) COLLATE NOCASE,
+  "fldGarDate" VARCHAR(20) COLLATE NOCASE,
+  "fldGarNom" VARCHAR(30) COLLATE NOCASE,
+  "fldGarPeriod" VARCHAR(20) COLLATE NOCASE,
+  "fldGarTo" VARCHAR(20) COLLATE NOCASE,
+  "fldHistoryMove" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldHistoryProf" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldInvNom" VARCHAR(40) COLLATE NOCASE,
+  "fldKodDepot" VARCHAR(20),
+  "fldKodDevice1" VARCHAR(20),
+  "fldKodDeviceOld" VARCHAR(20),
+  "fldKodDriver" VARCHAR(20),
+  "fldKodLiquidate" VARCHAR(20),
+  "fldKodModel" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldKodPlacing" VARCHAR(20),
+  "fldKodState" VARCHAR(20),
+  "fldKodSupplier" VARCHAR(20),
+  "fldKodType" VARCHAR(20),
+  "fldKompl" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldLiquidate" VARCHAR(20) COLLATE NOCASE,
+  "fldMakeDate" VARCHAR(20) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldPayDate" VARCHAR(20) COLLATE NOCASE,
+  "fldPayNom" VARCHAR(30) COLLATE NOCASE,
+  "fldPrice" DOUBLE,
+  "fldProf" VARCHAR(30) COLLATE NOCASE,
+  "fldRas" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldSerNom" VARCHAR(40) COLLATE NOCASE,
+  "fldWayBillDate" VARCHAR(20) COLLATE NOCASE,
+  "fldWayBillNom" VARCHAR(30) COLLATE NOCASE,
+  "fldCourseU" DOUBLE,
+  "fldKodAdd" VARCHAR(20),
+  "fldKodPayer" VARCHAR(20),
+  "fldPriceU" DOUBLE,
+  "fldKodMol" VARCHAR(20),
+  "fldKodServicePeople" VARCHAR(20),
+  "fldDateInput" DATETIME,
+  "fldServiceLife" DOUBLE,
+  "fldOKFO" VARCHAR(255) COLLATE NOCASE,
+  "fldPasport" VARCHAR(255) COLLATE NOCASE,
+  "fldAmortization" DOUBLE,
+  "fldPrice2" DOUBLE,
+  "fldPrice3" DOUBLE,
+  "fldIzn" DOUBLE,
+  "fldKodFirm" VARCHAR(20),
+  "fldKodShop" VARCHAR(20),
+  "fldKodSite" VARCHAR(20),
+  "fldOName" VARCHAR(255) COLLATE NOCASE,
+  "fldONDog" VARCHAR(255) COLLATE NOCASE,
+  "fldODateDog" DATETIME,
+  "fldONP" DOUBLE,
+  "fldOA" DOUBLE,
+  "fldONDS" DOUBLE,
+  "fldOCountry" VARCHAR(255) COLLATE NOCASE,
+  "fldONGtd" VARCHAR(255) COLLATE NOCASE,
+  "fldOBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldOBillDate" DATETIME,
+  "fldONote" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblDeviceMolPeople" (
+  "fldKodDeviceMolPeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodMol" VARCHAR(20),
+  "fldKodDevice" VARCHAR(20),
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblDeviceServicePeople" (
+  "fldKodDeviceServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodServicePeople" VARCHAR(20),
+  "fldKodDevice" VARCHAR(20),
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblDocuments" (
+  "fldKodDocuments" VARCHAR(20) PRIMARY KEY,
+  "fldKodDocument" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldSerDoc" VARCHAR(255) COLLATE NOCASE,
+  "fldNDoc" VARCHAR(255) COLLATE NOCASE,
+  "fldNVDoc" VARCHAR(255) COLLATE NOCASE,
+  "fldDateVDoc" VARCHAR(20) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblDomain" (
+  "fldKodDomain" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(30) COLLATE NOCASE,
+  "fldAdmName" VARCHAR(30) COLLATE NOCASE,
+  "fldContr" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblEdizm" (
+  "fldKodEdizm" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(30) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblEvent" (
+  "fldKodEvent" VARCHAR(20) PRIMARY KEY,
+  "fldGr" VARCHAR(255) COLLATE NOCASE,
+  "fldKodCfkE" VARCHAR(20),
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldPar" VARCHAR(255) COLLATE NOCASE,
+  "fldRazd" VARCHAR(255) COLLATE NOCASE,
+  "fldT" VARCHAR(255) COLLATE NOCASE,
+  "fldV" VARCHAR(255) COLLATE NOCASE,
+  "fldImage" BLOB,
+  "fldAct" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
+);
+CREATE TABLE "tblFamily" (
+  "fldKodFamily" VARCHAR(20) PRIMARY KEY,
+  "fldDate" VARCHAR(20) COLLATE NOCASE,
+  "fldKodRelation" VARCHAR(20),
+  "fldNameF" VARCHAR(255) COLLATE NOCASE,
+  "fldNoteF" VARCHAR(250) COLLATE NOCASE,
+  "fldKodPeople" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblFiles" (
+  "fldKodFiles" VARCHAR(20) PRIMARY KEY,
+  "fldChecked" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldPatch" VARCHAR(255) COLLATE NOCASE,
+  "fldNameSQL" VARCHAR(255) COLLATE NOCASE,
+  "fldNameUser" VARCHAR(255) COLLATE NOCASE,
+  "fldPass" VARCHAR(255) COLLATE NOCASE,
+  "fldDataBase" VARCHAR(255) COLLATE NOCASE,
+  "fldNT" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
+);
+CREATE TABLE "tblGrDepot" (
+  "fldKodGrDepot" VARCHAR(20) PRIMARY KEY,
+  "fldKodGr" VARCHAR(20),
+  "fldKodDepot" VARCHAR(20)
+);
+CREATE TABLE "tblGrFirm" (
+  "fldKodGrFirm" VARCHAR(20) PRIMARY KEY,
+  "fldKodGr" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20)
+);
+CREATE TABLE "tblGrMenu" (
+  "fldKodGrMenu" VARCHAR(20) PRIMARY KEY,
+  "fldKodGr" VARCHAR(20),
+  "fldItemE" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldItemName" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblGrTables" (
+  "fldKodGrTables" VARCHAR(20) PRIMARY KEY,
+  "fldKodGr" VARCHAR(20),
+  "fldItemName" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldItemRead" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldItemDel" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldItemAdd" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldItemMod" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldItemE" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
+);
+CREATE TABLE "tblGrUsers" (
+  "fldKodGr" VARCHAR(20) PRIMARY KEY,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldGrName" VARCHAR(255) COLLATE NOCASE
+);
+CREATE TABLE "tblHistoryMove" (
+  "fldKodMove" VARCHAR(20) PRIMARY KEY,
+  "fldDatePlacing" VARCHAR(20) COLLATE NOCASE,
+  "fldFioPlacing" VARCHAR(30) COLLATE NOCASE,
+  "fldKodDepot" VARCHAR(20),
+  "fldKodDevice" VARCHAR(20),
+  "fldKodDevice1" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldKodPlacing" VARCHAR(20),
+  "fldKodShop" VARCHAR(20),
+  "fldKodSite" VARCHAR(20),
+  "fldKodState" VARCHAR(20),
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldTypeMove" INT,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblHistoryService" (
+  "fldKodHistory" VARCHAR(20) PRIMARY KEY,
+  "fldKodDevice" VARCHAR(20),
+  "fldD1" DATETIME,
+  "fldD2" DATETIME,
+  "fldHar" VARCHAR(250) COLLATE NOCASE,
+  "fldKodService" VARCHAR(20),
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKodPlan" VARCHAR(20),
+  "fldOperator1" VARCHAR(255) COLLATE NOCASE,
+  "fldPrice" DOUBLE,
+  "fldPay1" DOUBLE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblHistoryServicePeople" (
+  "fldKodHistoryServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodHistory" VARCHAR(20),
+  "fldKodServicePeople" VARCHAR(20),
+  "fldPay" DOUBLE,
+  "fldCheck" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblHoliday" (
+  "fldKodHoliday" VARCHAR(20) PRIMARY KEY,
+  "fldDate1" VARCHAR(20) COLLATE NOCASE,
+  "fldDate2" VARCHAR(20) COLLATE NOCASE,
+  "fldKodTypeHoliday" VARCHAR(20),
+  "fldNoteH" VARCHAR(250) COLLATE NOCASE,
+  "fldKodPeople" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblImportDevProg" (
+  "fldKodImportDevProg" VARCHAR(20) PRIMARY KEY,
+  "fldDev" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldImp" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldNameTypeI" VARCHAR(255) COLLATE NOCASE,
+  "fldNameModelI" VARCHAR(255) COLLATE NOCASE,
+  "fldSerNomI" VARCHAR(255) COLLATE NOCASE,
+  "fldNameProgI" VARCHAR(255) COLLATE NOCASE,
+  "fldKodImportMag" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldIcoTypeI" BLOB
+);
+CREATE TABLE "tblImportGr" (
+  "fldKodGr" VARCHAR(20) PRIMARY KEY,
+  "fldKodCfk" VARCHAR(20),
+  "fldGr" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKodGr1" VARCHAR(20),
+  "fldNameGr" VARCHAR(255) COLLATE NOCASE,
+  "fldPgr" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldColumnGr" DOUBLE,
+  "fldIcoGr" BLOB
+);
+CREATE TABLE "tblImportMag" (
+  "fldKodImportMag" VARCHAR(20) PRIMARY KEY,
+  "fldKodMgEvent" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldMgMessage" VARCHAR(255) COLLATE NOCASE,
+  "fldDo" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblImportPar" (
+  "fldKodPar" VARCHAR(20) PRIMARY KEY,
+  "fldKodGr" VARCHAR(20),
+  "fldTip" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldT" VARCHAR(255) COLLATE NOCASE,
+  "fldT1" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldDT" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldEndString" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldPar" VARCHAR(255) COLLATE NOCASE,
+  "fldColumnPar" DOUBLE,
+  "fldDefault" VARCHAR(255) COLLATE NOCASE,
+  "fldRazd" VARCHAR(255) COLLATE NOCASE,
+  "fldColumn" DOUBLE,
+  "fldK" VARCHAR(20) COLLATE NOCASE,
+  "fldAdd" VARCHAR(255) COLLATE NOCASE,
+  "fldAddColumn" DOUBLE,
+  "fldRemove" VARCHAR(255) COLLATE NOCASE
+);
+CREATE TABLE "tblIP" (
+  "fldKodIP" VARCHAR(20) PRIMARY KEY,
+  "fldNameIP" VARCHAR(255) COLLATE NOCASE,
+  "fldIP" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldIP1" VARCHAR(255) COLLATE NOCASE,
+  "fldIP2" VARCHAR(255) COLLATE NOCASE,
+  "fldIP3" VARCHAR(255) COLLATE NOCASE,
+  "fldIP4" VARCHAR(255) COLLATE NOCASE,
+  "fldIP5" VARCHAR(255) COLLATE NOCASE,
+  "fldIP6" VARCHAR(255) COLLATE NOCASE,
+  "fldIP7" VARCHAR(255) COLLATE NOCASE,
+  "fldIP8" VARCHAR(255) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblLicense" (
+  "fldKodLicense" VARCHAR(20) PRIMARY KEY,
+  "fldKeyL" VARCHAR(255) COLLATE NOCASE,
+  "fldNameL" VARCHAR(255) COLLATE NOCASE,
+  "fldDateLicense" DATETIME,
+  "fldKodFirm" VARCHAR(20),
+  "fldSum" DOUBLE,
+  "fldSum1" DOUBLE,
+  "fldNLicense" VARCHAR(255) COLLATE NOCASE,
+  "fldInvNom" VARCHAR(255) COLLATE NOCASE,
+  "fldKodMol" VARCHAR(20),
+  "fldCurVer" VARCHAR(255) COLLATE NOCASE,
+  "fldBuyVer" VARCHAR(255) COLLATE NOCASE,
+  "fldQ" DOUBLE,
+  "fldQUsers" DOUBLE,
+  "fldKodCorp" VARCHAR(20),
+  "fldDateKey" DATETIME,
+  "fldDateR" DATETIME,
+  "fldAct" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldHasp" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldBindHard" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOName" VARCHAR(255) COLLATE NOCASE,
+  "fldONDog" VARCHAR(255) COLLATE NOCASE,
+  "fldODateDog" DATETIME,
+  "fldKodSupplier" VARCHAR(20),
+  "fldBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldPayNom" VARCHAR(255) COLLATE NOCASE,
+  "fldPayDate" VARCHAR(255) COLLATE NOCASE,
+  "fldWayBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldWayBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldOBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldOBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldDatePlacing" DATETIME,
+  "fldLiquidate" VARCHAR(255) COLLATE NOCASE,
+  "fldKodPlacing" VARCHAR(20),
+  "fldKodState" VARCHAR(20),
+  "fldKodLiquidate" VARCHAR(20),
+  "fldNameP" VARCHAR(255) COLLATE NOCASE,
+  "fldKodTypeProgram" VARCHAR(20),
+  "fldCourseU" DOUBLE,
+  "fldSumU" DOUBLE,
+  "fldKodAdd" VARCHAR(20),
+  "fldRest" DOUBLE,
+  "fldKodFirm1" VARCHAR(20),
+  "fldKodProgramm" VARCHAR(20),
+  "fldUser" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblMagazine" (
+  "fldKodMagazine" VARCHAR(20) PRIMARY KEY,
+  "fldEvent" VARCHAR(255) COLLATE NOCASE,
+  "fldObject" VARCHAR(255) COLLATE NOCASE,
+  "fldAddition" VARCHAR(255) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblMerge" (
+  "fldKodMerge" VARCHAR(20) PRIMARY KEY,
+  "fldChange" DATETIME,
+  "fldTypeRec" VARCHAR(255) COLLATE NOCASE,
+  "fldMessage" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblModel" (
+  "fldKodQModel" VARCHAR(20) PRIMARY KEY,
+  "fldKodQuery" VARCHAR(20),
+  "fldKodType" VARCHAR(20),
+  "fldKod100" VARCHAR(20),
+  "fldCapacity1" VARCHAR(255) COLLATE NOCASE,
+  "fldCapacity2" VARCHAR(255) COLLATE NOCASE
+);
+CREATE TABLE "tblModelOutlay" (
+  "fldKodModelOutlay" VARCHAR(20) PRIMARY KEY,
+  "fldNameModelOutlay" VARCHAR(50) COLLATE NOCASE,
+  "fldKodTypeOutlay" VARCHAR(20),
+  "fldKodCorp" VARCHAR(20),
+  "fldOperator" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(255) COLLATE NOCASE,
+  "fldKodEdizm" VARCHAR(20),
+  "fldIcoModelOutlay" BLOB,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldNFile" VARCHAR(255) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblMotionOutlay" (
+  "fldKodMotion" VARCHAR(20) PRIMARY KEY,
+  "fldKodDevice" VARCHAR(20),
+  "fldDateMotion" DATETIME,
+  "fldKodArrivalOutlay" VARCHAR(20),
+  "fldKodDepot" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldQMotion" DOUBLE,
+  "fldSMotion" DOUBLE,
+  "fldPrice2" DOUBLE,
+  "fldPrice3" DOUBLE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblOrder" (
+  "fldk" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "fldD1" VARCHAR(255) COLLATE NOCASE,
+  "fldD2" VARCHAR(255) COLLATE NOCASE,
+  "fldDate" VARCHAR(255) COLLATE NOCASE,
+  "fldDepot" VARCHAR(255) COLLATE NOCASE,
+  "fldEdizm" VARCHAR(255) COLLATE NOCASE,
+  "fldFirm" VARCHAR(255) COLLATE NOCASE,
+  "fldKodForm" VARCHAR(20),
+  "fldN" VARCHAR(255) COLLATE NOCASE,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldPost1" VARCHAR(255) COLLATE NOCASE,
+  "fldPost2" VARCHAR(255) COLLATE NOCASE,
+  "fldQ" VARCHAR(255) COLLATE NOCASE,
+  "fldQ1" VARCHAR(255) COLLATE NOCASE,
+  "fldR1" VARCHAR(255) COLLATE NOCASE,
+  "fldR2" VARCHAR(255) COLLATE NOCASE,
+  "fldS" DOUBLE,
+  "fldSite" VARCHAR(255) COLLATE NOCASE,
+  "fldSupp" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(255) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblPeopleServicePeople" (
+  "fldKodPeopleServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20),
+  "fldKodServicePeople" VARCHAR(20),
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblPlaceServicePeople" (
+  "fldKodPlaceServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodPlace" VARCHAR(20),
+  "fldKodServicePeople" VARCHAR(20),
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblPlanService" (
+  "fldKodPlan" VARCHAR(20) PRIMARY KEY,
+  "fldD1" DATETIME,
+  "fldD2" DATETIME,
+  "fldHar" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldPrice" DOUBLE,
+  "fldOperator1" VARCHAR(255) COLLATE NOCASE,
+  "fldPay1" DOUBLE,
+  "fldKodService" VARCHAR(20),
+  "fldKodDevice" VARCHAR(20),
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblPlanServicePeople" (
+  "fldKodPlanServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldPay" DOUBLE,
+  "fldCheck" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldKodPlan" VARCHAR(20),
+  "fldKodServicePeople" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblProgramms" (
+  "fldKodProg" VARCHAR(20) PRIMARY KEY,
+  "fldDateSetup" DATETIME,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKodPlace" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldKodProgramm" VARCHAR(20),
+  "fldInvNom" VARCHAR(255) COLLATE NOCASE,
+  "fldPrice" DOUBLE,
+  "fldPrice1" DOUBLE,
+  "fldKodSupplier" VARCHAR(20),
+  "fldKodMol" VARCHAR(20),
+  "fldBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldCourseU" DOUBLE,
+  "fldPriceU" DOUBLE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblQuery" (
+  "fldKodQuery" VARCHAR(20) PRIMARY KEY,
+  "fldNameQuery" VARCHAR(255) COLLATE NOCASE,
+  "fldAnd" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblRecycleDevice" (
+  "fldKodDevice" VARCHAR(20) PRIMARY KEY,
+  "fldChange" DATETIME,
+  "fldBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldCourseU" VARCHAR(255) COLLATE NOCASE,
+  "fldDatePlacing" VARCHAR(20) COLLATE NOCASE,
+  "fldDatePost" VARCHAR(20) COLLATE NOCASE,
+  "fldFioPlacing" VARCHAR(255) COLLATE NOCASE,
+  "fldGarDate" VARCHAR(255) COLLATE NOCASE,
+  "fldGarNom" VARCHAR(255) COLLATE NOCASE,
+  "fldGarPeriod" VARCHAR(255) COLLATE NOCASE,
+  "fldGarTo" VARCHAR(255) COLLATE NOCASE,
+  "fldHistoryMove" VARCHAR(255) COLLATE NOCASE,
+  "fldHistoryProf" VARCHAR(255) COLLATE NOCASE,
+  "fldInvNom" VARCHAR(255) COLLATE NOCASE,
+  "fldKodAdd" VARCHAR(20),
+  "fldKodDepot" VARCHAR(20),
+  "fldKodDevice1" VARCHAR(20),
+  "fldKodDeviceOld" VARCHAR(20),
+  "fldKodDriver" VARCHAR(20),
+  "fldKodLiquidate" VARCHAR(20),
+  "fldKodModel" VARCHAR(20),
+  "fldKodPayer" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldKodPlacing" VARCHAR(20),
+  "fldKodState" VARCHAR(20),
+  "fldKodSupplier" VARCHAR(20),
+  "fldKodType" VARCHAR(20),
+  "fldKompl" VARCHAR(255) COLLATE NOCASE,
+  "fldMakeDate" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldPayDate" VARCHAR(255) COLLATE NOCASE,
+  "fldPayNom" VARCHAR(255) COLLATE NOCASE,
+  "fldPrice" VARCHAR(255) COLLATE NOCASE,
+  "fldPriceU" VARCHAR(255) COLLATE NOCASE,
+  "fldProf" VARCHAR(255) COLLATE NOCASE,
+  "fldRas" VARCHAR(255) COLLATE NOCASE,
+  "fldSerNom" VARCHAR(255) COLLATE NOCASE,
+  "fldWayBillDate" VARCHAR(255) COLLATE NOCASE,
+  "fldWayBillNom" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKodFirm" VARCHAR(20),
+  "fldLiquidate" VARCHAR(255) COLLATE NOCASE
+);
+CREATE TABLE "tblSetting" (
+  "fldS" VARCHAR(20) PRIMARY KEY
+);
+CREATE TABLE "tblSite" (
+  "fldKodSite" VARCHAR(20) PRIMARY KEY,
+  "fldKodShop" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20),
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKodBoss" VARCHAR(20),
+  "fldEmail" VARCHAR(20) COLLATE NOCASE,
+  "fldPhone" VARCHAR(30) COLLATE NOCASE,
+  "fldAdr" VARCHAR(50) COLLATE NOCASE,
+  "fldNameSite" VARCHAR(30) COLLATE NOCASE,
+  "fldIconSite" BLOB,
+  "fldFax" VARCHAR(255) COLLATE NOCASE,
+  "fldUAdr" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldNFile1" VARCHAR(255) COLLATE NOCASE,
+  "fldNFile2" VARCHAR(255) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprCorp" (
+  "fldKodCorp" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldWww" VARCHAR(40) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprDepot" (
+  "fldKodDepot" VARCHAR(20) PRIMARY KEY,
+  "fldAdr" VARCHAR(50) COLLATE NOCASE,
+  "fldFio" VARCHAR(30) COLLATE NOCASE,
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldNameDepot" VARCHAR(40) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprDocuments" (
+  "fldKodDocument" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprDop" (
+  "fldKodAdd" VARCHAR(20) PRIMARY KEY,
+  "fldNameDop" VARCHAR(30) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprDriver" (
+  "fldKodDriver" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprEducation" (
+  "fldKodEducation" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprFamilyStatus" (
+  "fldKodFamilyStatus" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprFirm" (
+  "fldKodFirm" VARCHAR(30) PRIMARY KEY,
+  "fldAdr" VARCHAR(50) COLLATE NOCASE,
+  "fldEmail" VARCHAR(20) COLLATE NOCASE,
+  "fldName" VARCHAR(50) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldPhone" VARCHAR(20) COLLATE NOCASE,
+  "fldNameFirm" VARCHAR(50) COLLATE NOCASE,
+  "fldIconFirm" BLOB,
+  "fldKodBoss" VARCHAR(20),
+  "fldFax" VARCHAR(255) COLLATE NOCASE,
+  "fldRegDate" DATETIME,
+  "fldUAdr" VARCHAR(255) COLLATE NOCASE,
+  "fldINN" VARCHAR(255) COLLATE NOCASE,
+  "fldOKPO" VARCHAR(255) COLLATE NOCASE,
+  "fldOKOHX" VARCHAR(255) COLLATE NOCASE,
+  "fldKPP" VARCHAR(255) COLLATE NOCASE,
+  "fldCount" DOUBLE,
+  "fldBank" VARCHAR(255) COLLATE NOCASE,
+  "fldRS" VARCHAR(255) COLLATE NOCASE,
+  "fldBik" VARCHAR(255) COLLATE NOCASE,
+  "fldKS" VARCHAR(255) COLLATE NOCASE,
+  "fldBux" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldNFile1" VARCHAR(255) COLLATE NOCASE,
+  "fldNFile2" VARCHAR(255) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprLiquidate" (
+  "fldKodLiquidate" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprModel" (
+  "fldKodModel" VARCHAR(20) PRIMARY KEY,
+  "fldKodCorp" VARCHAR(20),
+  "fldKodType" VARCHAR(20),
+  "fldNameModel" VARCHAR(70) COLLATE NOCASE,
+  "fldOperator" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(255) COLLATE NOCASE,
+  "fldKodEdizm" VARCHAR(20),
+  "fldCapacity" DOUBLE,
+  "fldKompl" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldIcoModel" BLOB,
+  "fldCheck1" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldNFile" VARCHAR(255) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprMolPeople" (
+  "fldKodMol" VARCHAR(20) PRIMARY KEY,
+  "fldDop" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKodPeople" VARCHAR(20),
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprNation" (
+  "fldKodNation" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprNationality" (
+  "fldKodNationality" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprPeople" (
+  "fldKodPeople" VARCHAR(20) PRIMARY KEY,
+  "fldAdr" VARCHAR(50) COLLATE NOCASE,
+  "fldDol" VARCHAR(40) COLLATE NOCASE,
+  "fldFio" VARCHAR(40) COLLATE NOCASE,
+  "fldIco" BLOB,
+  "fldKodDomain" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20),
+  "fldKodShop" VARCHAR(20),
+  "fldKodSite" VARCHAR(20),
+  "fldNetName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldPhone" VARCHAR(30) COLLATE NOCASE,
+  "fldTn" VARCHAR(6) COLLATE NOCASE,
+  "fldDateUv" VARCHAR(20) COLLATE NOCASE,
+  "fldSerP" VARCHAR(255) COLLATE NOCASE,
+  "fldNP" VARCHAR(255) COLLATE NOCASE,
+  "fldNv" VARCHAR(255) COLLATE NOCASE,
+  "fldDateV" VARCHAR(20) COLLATE NOCASE,
+  "fldInnS" VARCHAR(255) COLLATE NOCASE,
+  "fldOm" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldSm" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldDm" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldSot" VARCHAR(255) COLLATE NOCASE,
+  "fldPad" VARCHAR(255) COLLATE NOCASE,
+  "fldFaxS" VARCHAR(255) COLLATE NOCASE,
+  "fldEMailS" VARCHAR(255) COLLATE NOCASE,
+  "fldAddNetName" VARCHAR(255) COLLATE NOCASE,
+  "fldE" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldKodNation" VARCHAR(20),
+  "fldDateBirth" VARCHAR(20) COLLATE NOCASE,
+  "fldSex" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldInternet" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldLocalEMail" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldPublicEMail" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldPlaceRegistr" VARCHAR(255) COLLATE NOCASE,
+  "fldPlaceResiden" VARCHAR(255) COLLATE NOCASE,
+  "fldKodNationality" VARCHAR(20),
+  "fldKodFamilyStatus" VARCHAR(20),
+  "fldKodEducation" VARCHAR(20),
+  "fldNFileI" VARCHAR(255) COLLATE NOCASE,
+  "fldLock" VARCHAR(255) COLLATE NOCASE,
+  "fldR" VARCHAR(255) COLLATE NOCASE,
+  "fldNPrik" VARCHAR(255) COLLATE NOCASE,
+  "fldDatePrik" VARCHAR(20) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldNFile1" VARCHAR(255) COLLATE NOCASE,
+  "fldNFile2" VARCHAR(255) COLLATE NOCASE,
+  "fldNFile" VARCHAR(255) COLLATE NOCASE,
+  "fldDatePr" VARCHAR(20) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprPlace" (
+  "fldKodPlace" VARCHAR(20) PRIMARY KEY,
+  "fldAdr" VARCHAR(40) COLLATE NOCASE,
+  "fldHar" VARCHAR(40) COLLATE NOCASE,
+  "fldIconPlace" BLOB,
+  "fldKodDomain" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20),
+  "fldKodShop" VARCHAR(20),
+  "fldKodSite" VARCHAR(20),
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNetName" VARCHAR(30) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldNamePlace" VARCHAR(40) COLLATE NOCASE,
+  "fldAddNetName" VARCHAR(255) COLLATE NOCASE,
+  "fldPhoneP" VARCHAR(255) COLLATE NOCASE,
+  "fldEmailP" VARCHAR(255) COLLATE NOCASE,
+  "fldFaxP" VARCHAR(255) COLLATE NOCASE,
+  "fldE" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldInternet" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldLocalEMail" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldPublicEMail" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldNFileI" VARCHAR(255) COLLATE NOCASE,
+  "fldPhone" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldNFile1" VARCHAR(255) COLLATE NOCASE,
+  "fldNFile2" VARCHAR(255) COLLATE NOCASE,
+  "fldNFile" VARCHAR(255) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprPlacing" (
+  "fldKodPlacing" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprPost" (
+  "fldKodPost" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprProgramms" (
+  "fldKodProgramm" VARCHAR(20) PRIMARY KEY,
+  "fldCorp" VARCHAR(150) COLLATE NOCASE,
+  "fldKey" VARCHAR(150) COLLATE NOCASE,
+  "fldNameProg" VARCHAR(150) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKodTypeProgram" VARCHAR(20),
+  "fldKodCorp" VARCHAR(20),
+  "fldKodLicense" VARCHAR(20),
+  "fldNameL" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprRelation" (
+  "fldKodRelation" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprService" (
+  "fldKodService" VARCHAR(20) PRIMARY KEY,
+  "fldNameService" VARCHAR(150) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprServicePeople" (
+  "fldKodServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldDop" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKodPeople" VARCHAR(20),
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprShop" (
+  "fldKodShop" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(30) COLLATE NOCASE,
+  "fldAdr" VARCHAR(50) COLLATE NOCASE,
+  "fldPhone" VARCHAR(30) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldEmail" VARCHAR(20) COLLATE NOCASE,
+  "fldKodFirm" VARCHAR(20),
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldNameShop" VARCHAR(30) COLLATE NOCASE,
+  "fldIcoShop" BLOB,
+  "fldKodBoss" VARCHAR(20),
+  "Fax" VARCHAR(255) COLLATE NOCASE,
+  "fldUAdr" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldNFile1" VARCHAR(255) COLLATE NOCASE,
+  "fldNFile2" VARCHAR(255) COLLATE NOCASE,
+  "fldFax" VARCHAR(255) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblSprState" (
+  "fldKodState" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldNameState" VARCHAR(40) COLLATE NOCASE,
+  "fldR" DOUBLE,
+  "fldG" DOUBLE,
+  "fldB" DOUBLE,
+  "fldColor" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprSupplier" (
+  "fldKodSupplier" VARCHAR(20) PRIMARY KEY,
+  "fldAdr" VARCHAR(50) COLLATE NOCASE,
+  "fldName" VARCHAR(40) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldPhone" VARCHAR(40) COLLATE NOCASE,
+  "fldUAdr" VARCHAR(255) COLLATE NOCASE,
+  "fldInn" VARCHAR(255) COLLATE NOCASE,
+  "fldOKNX" VARCHAR(255) COLLATE NOCASE,
+  "fldOkpo" VARCHAR(255) COLLATE NOCASE,
+  "fldKpp" VARCHAR(255) COLLATE NOCASE,
+  "fldBank" VARCHAR(255) COLLATE NOCASE,
+  "fldBik" VARCHAR(255) COLLATE NOCASE,
+  "fldRs" VARCHAR(255) COLLATE NOCASE,
+  "fldKs" VARCHAR(255) COLLATE NOCASE,
+  "fldEMailSu" VARCHAR(255) COLLATE NOCASE,
+  "fldBux" VARCHAR(255) COLLATE NOCASE,
+  "fldKodBoss" VARCHAR(20),
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprType" (
+  "fldKodType" VARCHAR(20) PRIMARY KEY,
+  "fldIcoType" BLOB,
+  "fldNameType" VARCHAR(70) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldNote" VARCHAR(255) COLLATE NOCASE,
+  "fldCheck1" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblSprTypeHoliday" (
+  "fldKodTypeHoliday" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblSprTypeTraining" (
+  "fldKodTypeTraining" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
+);
+CREATE TABLE "tblTraining" (
+  "fldKodTraining" VARCHAR(20) PRIMARY KEY,
+  "fldDate1" VARCHAR(20) COLLATE NOCASE,
+  "fldDate2" VARCHAR(20) COLLATE NOCASE,
+  "fldKodTypeTraining" VARCHAR(20),
+  "fldNoteT" VARCHAR(250) COLLATE NOCASE,
+  "fldKodPeople" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblTypeOutlay" (
+  "fldKodTypeOutlay" VARCHAR(20) PRIMARY KEY,
+  "fldNameTypeOutlay" VARCHAR(50) COLLATE NOCASE,
+  "fldOperator" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(255) COLLATE NOCASE,
+  "fldIcoTypeOutlay" BLOB,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20),
+  "fldChange" DATETIME
+);
+CREATE TABLE "tblTypeProgram" (
+  "fldKodTypeProgram" VARCHAR(20) PRIMARY KEY,
+  "fldName" VARCHAR(255) COLLATE NOCASE,
+  "fldNote" VARCHAR(250) COLLATE NOCASE
+);
+CREATE TABLE "tblUsers" (
+  "fldKodUsers" VARCHAR(20) PRIMARY KEY,
+  "fldKodGr" VARCHAR(20),
+  "fldUsName" VARCHAR(255) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldDisabled" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldShow" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldMod" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldDele" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "fldFio" VARCHAR(255) COLLATE NOCASE,
+  "fldProf" VARCHAR(255) COLLATE NOCASE,
+  "fldP" VARCHAR(255) COLLATE NOCASE,
+  "fldDomUsName" VARCHAR(255) COLLATE NOCASE,
+  "fldUseDomName" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
+);
+CREATE TABLE "tblUsersPeople" (
+  "fldKodUsersPeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20),
+  "fldKodUsers" VARCHAR(20)
+);
+CREATE TABLE "tblWorkBook" (
+  "fldKodWorkBook" VARCHAR(20) PRIMARY KEY,
+  "fldDate1" VARCHAR(20) COLLATE NOCASE,
+  "fldDate2" VARCHAR(20) COLLATE NOCASE,
+  "fldKodPost" VARCHAR(20),
+  "fldCompany" VARCHAR(255) COLLATE NOCASE,
+  "fldNoteW" VARCHAR(250) COLLATE NOCASE,
+  "fldKodPeople" VARCHAR(20),
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE,
+  "fldKod100" VARCHAR(20),
+  "fldKod200" VARCHAR(20)
+);
+CREATE TABLE "tblDeactivating" (
+  "fldK" VARCHAR(20) PRIMARY KEY,
+  "fldNameOrg" VARCHAR(255) COLLATE NOCASE,
+  "fldNp" VARCHAR(255) COLLATE NOCASE,
+  "fldDolDir" VARCHAR(255) COLLATE NOCASE,
+  "fldRash" VARCHAR(255) COLLATE NOCASE,
+  "fldOsn" VARCHAR(255) COLLATE NOCASE,
+  "fldMol" VARCHAR(255) COLLATE NOCASE,
+  "fldReason" VARCHAR(255) COLLATE NOCASE,
+  "fldN1" VARCHAR(255) COLLATE NOCASE,
+  "fldN2" VARCHAR(255) COLLATE NOCASE,
+  "fldN3" VARCHAR(255) COLLATE NOCASE,
+  "fldN4" VARCHAR(255) COLLATE NOCASE,
+  "fldInv1" VARCHAR(255) COLLATE NOCASE,
+  "fldInv2" VARCHAR(255) COLLATE NOCASE,
+  "fldInv3" VARCHAR(255) COLLATE NOCASE,
+  "fldInv4" VARCHAR(255) COLLATE NOCASE,
+  "fldSn1" VARCHAR(255) COLLATE NOCASE,
+  "fldSn2" VARCHAR(255) COLLATE NOCASE,
+  "fldSn3" VARCHAR(255) COLLATE NOCASE,
+  "fldSn4" VARCHAR(255) COLLATE NOCASE,
+  "fldCost1" VARCHAR(255) COLLATE NOCASE,
+  "fldCost2" VARCHAR(255) COLLATE NOCASE,
+  "fldCost3" VARCHAR(255) COLLATE NOCASE,
+  "fldCost4" VARCHAR(255) COLLATE NOCASE,
+  "fldZ1" VARCHAR(255) COLLATE NOCASE,
+  "fldZ2" VARCHAR(255) COLLATE NOCASE,
+  "fldD" VARCHAR(255) COLLATE NOCASE,
+  "fldDol" VARCHAR(255) COLLATE NOCASE,
+  "fldFio" VARCHAR(255) COLLATE NOCASE,
+  "fldDol1" VARCHAR(255) COLLATE NOCASE,
+  "fldFio1" VARCHAR(255) COLLATE NOCASE,
+  "fldDol2" VARCHAR(255) COLLATE NOCASE,
+  "fldFio2" VARCHAR(255) COLLATE NOCASE,
+  "fldDol3" VARCHAR(255) COLLATE NOCASE,
+  "fldFio3" VARCHAR(255) COLLATE NOCASE
+);
+CREATE TABLE "tblMenu" (
+  "fldKodMenu" VARCHAR(20) PRIMARY KEY
+);
+CREATE VIEW "tblSprPeopleS" AS SELECT * FROM "tblSprPeople";
+
+-- Rows a new database holds: the administrator group (its name is the program's Str_Name_Adm) and
+-- its user "Администратор" with an empty password (fldP ' ', as frmAdm writes it), one placeholder
+-- row in each directory that frmClear refills after clearing (names = EmptyString, ""): among them
+-- the first depot that Sub main takes as PDepotDeviceDelete, and the first firm with a blank icon.
+INSERT INTO "tblGrUsers" ("fldKodGr", "fldGrName", "fldUser") VALUES ('1', 'Администраторы', '');
+INSERT INTO "tblUsers" ("fldKodUsers", "fldKodGr", "fldUsName", "fldFio", "fldProf", "fldP", "fldDomUsName", "fldUseDomName", "fldUser", "fldDisabled", "fldShow", "fldMod", "fldDele")
+  VALUES ('1', '1', 'Администратор', 'Администратор', ' ', ' ', '', 0, '', 0, 1, 1, 1);
+INSERT INTO "tblSetting" ("fldS") VALUES ('1');
+INSERT INTO "tblDomain" ("fldKodDomain", "fldName", "fldAdmName", "fldContr", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblEdizm" ("fldKodEdizm", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprDop" ("fldKodAdd", "fldNameDop", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprCorp" ("fldKodCorp", "fldName", "fldWww", "fldNote", "fldOperator", "fldUser") VALUES ('1', '', ' ', '', '', '');
+INSERT INTO "tblSprDepot" ("fldKodDepot", "fldName", "fldAdr", "fldFio", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprDriver" ("fldKodDriver", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprLiquidate" ("fldKodLiquidate", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprPlacing" ("fldKodPlacing", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprProgramms" ("fldKodProgramm", "fldNameProg", "fldCorp", "fldKey", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprService" ("fldKodService", "fldNameService", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprState" ("fldKodState", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprSupplier" ("fldKodSupplier", "fldName", "fldAdr", "fldUAdr", "fldPhone", "fldNote", "fldInn", "fldOKNX", "fldOkpo", "fldKpp", "fldBank", "fldBik", "fldRs", "fldKs", "fldEMailSu", "fldBux", "fldKodBoss", "fldOperator", "fldUser", "fldChange")
+  VALUES ('1', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprFirm" ("fldKodFirm", "fldName", "fldNote", "fldAdr", "fldUAdr", "fldEmail", "fldPhone", "fldKodBoss", "fldFax", "fldRegDate", "fldINN", "fldOKPO", "fldOKOHX", "fldKPP", "fldCount", "fldBank", "fldRS", "fldBik", "fldKS", "fldBux", "fldNFile1", "fldNFile2", "fldIconFirm", "fldOperator", "fldUser", "fldChange")
+  VALUES ('1', '', '', '', '', '', '', '', '', '2015-11-24 00:00:00', '', '', '', '', 0, '', '', '', '', '', '', '', X'89504e470d0a1a0a0000000d494844520000001000000010080200000090916836000000144944415478da63f84f226018d530aa61f86a0000afadfd1f6de8a0ca0000000049454e44ae426082', '', '', '2015-11-24 00:00:00');
+

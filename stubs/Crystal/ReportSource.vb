@@ -1,0 +1,18 @@
+' Stand-in for the Crystal Reports cache contract (CrystalDecisions.ReportSource) that the Cachedrp_*
+' report wrappers implement.
+
+Namespace Global.CrystalDecisions.ReportSource
+
+    Public Interface ICachedReport
+        Property IsCacheable() As Boolean
+        Property ShareDBLogonInfo() As Boolean
+        Property CacheTimeOut() As TimeSpan
+        Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String
+    End Interface
+
+    Public NotInheritable Class CachedReportConstants
+        Public Shared ReadOnly DEFAULT_TIMEOUT As TimeSpan = TimeSpan.FromMinutes(10)
+    End Class
+
+End Namespace

@@ -1,0 +1,14 @@
+' Points the program's globals at a fresh copy of the database the build makes, as Sub main does on a first start.
+Module TestDb
+    Sub Fresh()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+        Dim d As String = Path.Combine(Path.GetTempPath(), "ck" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(d)
+        File.Copy(Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_ComputersKeeper/src/bin/Debug/net48", name_Data)), Path.Combine(d, name_Data))
+        Cur_Dir = d
+        TypeOfVersion = "0"
+        user_fio = "tester"
+        UsName = "Администратор"
+        set_Con()
+    End Sub
+End Module
