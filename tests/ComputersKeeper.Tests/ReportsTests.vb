@@ -1,0 +1,250 @@
+' The Печать jobs: each filter form, given a period (through frmPeriod) and its choices, opens its
+' report window, whose viewer lists the rows computed from a database holding one of each kind.
+<Collection("db")>
+Public Class ReportsTests
+
+    Private Shared ReadOnly March1 As New Date(2024, 3, 1), March31 As New Date(2024, 3, 31)
+    Private Shared ReadOnly Jan1 As New Date(2020, 1, 1), Jan31 As New Date(2020, 1, 31)
+
+    ' A firm with a shop, site, workplace and employee, a depot, and one printer at each of the three
+    ' (received 05.03.2024, installed 15.03.2024); a move, a service, a program and goods received
+    ' and issued in March 2024.
+    Private Shared Sub Seed()
+        TestDb.Fresh()
+        ' The icon the lists of types and models keep with each entry.
+        Dim ico As New MemoryStream
+        Using b As New Drawing.Bitmap(16, 16)
+            b.Save(ico, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim x As String = "X'" & BitConverter.ToString(ico.ToArray).Replace("-", "") & "'"
+        For Each s As String In {
+            "insert into tblSprFirm (fldKodFirm, fldName, fldIconFirm) values ('F1', 'Альфа', " & x & ")",
+            "insert into tblSprShop (fldKodShop, fldName, fldKodFirm, fldIcoShop) values ('S1', 'Цех', 'F1', " & x & ")",
+            "insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm, fldIconSite) values ('T1', 'Участок', 'S1', 'F1', " & x & ")",
+            "insert into tblSprPlace (fldKodPlace, fldName, fldNetName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldKodDomain, fldHar, fldAdr, fldIconPlace) values ('P1', 'Бухгалтерия', 'PC1', 'F1', 'S1', 'T1', 'E1', '1', '', '', " & x & ")",
+            "insert into tblSprPeople (fldKodPeople, fldFio, fldDol, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain, fldNetName, fldAdr, fldPhone, fldIco) values ('E1', 'Иванов', 'Инженер', 'F1', 'S1', 'T1', 'P1', '1', '', '', '', " & x & ")",
+            "insert into tblSprServicePeople (fldKodServicePeople, fldKodPeople) values ('SP1', 'E1')",
+            "insert into tblPlaceServicePeople (fldKodPlaceServicePeople, fldKodPlace, fldKodServicePeople) values ('PS1', 'P1', 'SP1')",
+            "insert into tblPeopleServicePeople (fldKodPeopleServicePeople, fldKodPeople, fldKodServicePeople) values ('ES1', 'E1', 'SP1')",
+            "insert into tblSprDepot (fldKodDepot, fldName, fldAdr, fldFio) values ('D1', 'Склад', '', '')",
+            "insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('TY1', 'Принтер', " & x & ")",
+            "insert into tblSprModel (fldKodModel, fldNameModel, fldKodType, fldKodCorp, fldKodEdizm, fldIcoModel) values ('M1', 'LaserJet', 'TY1', '1', '1', " & x & ")",
+            "insert into tblSprSupplier (fldKodSupplier, fldName) values ('SU1', 'Поставщик')",
+            "insert into tblSprService (fldKodService, fldNameService) values ('SV1', 'Заправка')",
+            "insert into tblSprProgramms (fldKodProgramm, fldNameProg, fldCorp) values ('PR1', 'Офис', 'Корп')",
+            "insert into tblProgramms (fldKodProg, fldKodProgramm, fldKodPlace, fldKodPeople, fldDateSetup) values ('PG1', 'PR1', 'P1', 'xxx', '2024-03-12 00:00:00')",
+            "insert into tblTypeOutlay (fldKodTypeOutlay, fldNameTypeOutlay, fldIcoTypeOutlay) values ('TO1', 'Картриджи', " & x & ")",
+            "insert into tblModelOutlay (fldKodModelOutlay, fldNameModelOutlay, fldKodTypeOutlay, fldKodCorp, fldKodEdizm, fldIcoModelOutlay) values ('MO1', 'CE285A', 'TO1', '1', '1', " & x & ")",
+            "insert into tblArrivalOutlay (fldKodArrivalOutlay, fldKodTypeOutlay, fldKodModelOutlay, fldKodSupplier, fldBillNom, fldBillDate, fldPrice, fldKodEdizm, fldQuantity, fldSum, fldDate, fldKodDepot, fldRest, fldKodPayer, fldKodAdd, fldPayNom, fldPayDate, fldWayBillNom, fldWayBillDate, fldCourseU, fldPriceU, fldNote) values ('A1', 'TO1', 'MO1', 'SU1', 'B-20', '06.03.2024', 500, '1', 4, 2000, '2024-03-06 00:00:00', 'D1', 3, 'F1', '1', 'P-2', '06.03.2024', 'W-2', '06.03.2024', 1, 500, '')",
+            "insert into tblMotionOutlay (fldKodMotion, fldKodArrivalOutlay, fldDateMotion, fldKodPlace, fldKodPeople, fldKodDepot, fldKodDevice, fldQMotion, fldSMotion, fldNote, fldOperator) values ('MT1', 'A1', '2024-03-21 00:00:00', 'P1', 'xxx', 'xxx', 'xxx', 1, 500, '', 'tester')",
+            "insert into tblHistoryMove (fldKodMove, fldKodDevice, fldKodDevice1, fldDatePlacing, fldKodPlace, fldKodPeople, fldKodDepot, fldKodFirm, fldKodShop, fldKodSite, fldKodPlacing, fldKodState, fldTypeMove) values ('H1', 'DV1', 'xxx', '15.03.2024', 'P1', 'xxx', 'xxx', 'F1', 'S1', 'T1', '1', '1', 0)",
+            "insert into tblHistoryService (fldKodHistory, fldKodDevice, fldD1, fldD2, fldKodService, fldHar, fldOperator, fldOperator1, fldNote) values ('HS1', 'DV1', '2024-03-20 00:00:00', '2024-03-20 00:00:00', 'SV1', 'Заправлен', 'tester', 'Петров', '')"}
+            tblCommand(s)
+        Next
+        For Each d As String() In {New String() {"DV1", "P1", "xxx", "xxx", "SN1"}, New String() {"DV2", "xxx", "E1", "xxx", "SN2"}, New String() {"DV3", "xxx", "xxx", "D1", "SN3"}}
+            tblCommand("insert into tblDevice (fldKodDevice, fldKodPlace, fldKodPeople, fldKodDepot, fldSerNom, fldInvNom, fldKodDevice1, fldKodType, fldKodModel, fldKodState, fldKodSupplier, fldKodPlacing, fldKodLiquidate, fldKodDriver, fldDatePost, fldDatePlacing, fldBillNom, fldBillDate, fldPrice, fldKodPayer, fldKodAdd, fldKodFirm, fldKodShop, fldKodSite, fldPayDate, fldPayNom, fldWayBillDate, fldWayBillNom, fldCourseU, fldPriceU, fldFioPlacing, fldNote) " &
+                       "values ('" & d(0) & "', '" & d(1) & "', '" & d(2) & "', '" & d(3) & "', '" & d(4) & "', 'I" & d(4) & "', 'xxx', 'TY1', 'M1', '1', 'SU1', '1', '1', '1', '2024-03-05 00:00:00', '15.03.2024', 'B-17', '05.03.2024', 1000, 'F1', '1', 'F1', 'S1', 'T1', '05.03.2024', 'P-1', '05.03.2024', 'W-1', 1, 1000, '', '')")
+        Next
+    End Sub
+
+    ' Shows the filter form, picks the period through frmPeriod (with its period button), lets choose
+    ' set the lists, presses Button1 and returns the viewer's text of the report window that opened
+    ' (or "" when none did). Message boxes met on the way are closed and kept in Said.
+    Private Said As New List(Of String)
+
+    Private Function Report(ByVal filter As Form, ByVal viewer As String, ByVal period As String, ByVal d1 As Date, ByVal d2 As Date, Optional ByVal choose As Action(Of Form) = Nothing, Optional ByVal run As String = "Button1") As String
+        Said.Clear()
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                    If f.GetType.Name = "frmPeriod" Then Click(f, "Button1")
+                                    If f.GetType.Name = "frmShowSele" Then f.Close()
+                                    If f.GetType.Name.Contains("MessageBox") Then Said.Add(f.Text & ": " & Convert.ToString(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))) : f.Close()
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            If filter Is Nothing Then
+                filter = CType(Activator.CreateInstance(GetType(Module_main).Assembly.GetType("Computers_Keeper." & viewer)), Form)
+                filter.Show()
+                Application.DoEvents()
+                GoTo done
+            End If
+            filter.Show()
+            If period IsNot Nothing Then
+                d_x1Per = d1 : d_x2Per = d2
+                Click(filter, period)
+            End If
+            If choose IsNot Nothing Then choose(filter)
+            Click(filter, run)
+done:
+            Application.DoEvents()
+        Finally
+            tm.Stop()
+        End Try
+        Dim text As String = ""
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+            If f.GetType.Name = viewer Then
+                Dim rv As Control() = f.Controls.Find("rv1", True)
+                text = If(rv.Length > 0, rv(0).Controls(0).Text, String.Join(vbLf, f.Controls.Find("lsv", True).Cast(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" | ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text)))))
+            End If
+            If f IsNot filter Or viewer <> "" Then f.Close()
+        Next
+        filter.Close()
+        Return text
+    End Function
+
+    ' A period with nothing in it gives no report: the filter form says so instead.
+    Private Sub NothingShown(ByVal text As String)
+        Assert.Equal("", text)
+        Assert.Single(Said)
+    End Sub
+
+    Private Shared Sub Click(ByVal f As Form, ByVal button As String)
+        CType(f.Controls.Find(button, True)(0), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub InstallationsOfThePeriodAreListedByPlaceEmployeeAndDepot()
+        Seed()
+        ' Depots are left out unless chosen: "Все" (all) is the first item.
+        Dim depots As Action(Of Form) = Sub(f) CType(f.Controls.Find("cmb_depot", True)(0), ComboBox).SelectedItem = "Все"
+        Dim t As String = Report(New repo_SeleDeviceUst, "repo_deviceUst", "Button6", March1, March31, depots)
+        Assert.Contains("d_x1_r = 01.03.2024", t)
+        Assert.Contains("[tblDevice] 3", t)
+        Assert.Contains("P1 | SN1 | ISN1 | B-17 | 05.03.2024 | 1000 | 15.03.2024", t)
+        Assert.Contains("| Иванов |", t) : Assert.Contains("| Склад |", t)
+        NothingShown(Report(New repo_SeleDeviceUst, "repo_deviceUst", "Button6", Jan1, Jan31, depots))
+    End Sub
+
+    ' Opened from Печать once frmShowPlace/frmShowPeople has set the code.
+    <Fact>
+    Public Sub WorkplaceAndEmployeeReportsListTheirOwnDevices()
+        Seed()
+        strKodPlace = "P1" : strKodPeople = "E1"
+        Dim t As String = Report(Nothing, "repo_place", Nothing, Nothing, Nothing)
+        Assert.Contains("p_fio = Иванов", t)
+        Assert.Contains("[tblDevice] 1" & vbLf & "fldNameType", t)
+        Assert.Contains("Принтер | LaserJet | DV1 | P1", t)
+        t = Report(Nothing, "repo_people", Nothing, Nothing, Nothing)
+        Assert.Contains("[tblDevice] 1" & vbLf & "fldNameType", t)
+        Assert.Contains("Иванов | Инженер | DV2", t)
+    End Sub
+
+    <Fact>
+    Public Sub ProgramsSetUpInThePeriod()
+        Seed()
+        Dim t As String = Report(New repo_seleProgramms, "repo_programms", "Button4", March1, March31)
+        Assert.Contains("[tblProgramms] 1", t)
+        Assert.Contains("Альфа | Цех | Участок | Бухгалтерия | PC1 |", t)
+        Assert.Contains("Офис | Корп", t)
+        NothingShown(Report(New repo_seleProgramms, "repo_programms", "Button4", Jan1, Jan31))
+    End Sub
+
+    <Fact>
+    Public Sub ServiceOfThePeriod()
+        Seed()
+        Dim place As Action(Of Form) = Sub(f) CType(f.Controls.Find("cmb_place", True)(0), ComboBox).SelectedItem = "Бухгалтерия"
+        Dim t As String = Report(New repo_SeleService, "repo_service", "Button4", March1, March31, place)
+        Assert.Contains("[tblSprService] 1", t)
+        Assert.Contains("SV1 | Петров |  | Заправлен | Принтер | Заправка", t)
+        NothingShown(Report(New repo_SeleService, "repo_service", "Button4", Jan1, Jan31))
+    End Sub
+
+    <Fact>
+    Public Sub GoodsReceivedAndIssued()
+        Seed()
+        Dim t As String = Report(New repo_seleOutlay, "repo_outlay", "Button6", March1, March31)
+        Assert.Contains("[tblArrivalOutlay] 1", t)
+        Assert.Contains("Картриджи | CE285A | B-20 | 06.03.2024", t)
+        Assert.Contains("| 500 | 4 | 2000 |", t)
+        NothingShown(Report(New repo_seleOutlay, "repo_outlay", "Button6", Jan1, Jan31))
+    End Sub
+
+    <Fact>
+    Public Sub GoodsIssuedInThePeriod()
+        Seed()
+        Dim t As String = Report(New repo_SeleOutlayRas, "repo_OutlayRas", "Button4", March1, March31)
+        Assert.Contains("[tblMotionOutlay] 1", t)
+        Assert.Contains("| P1 | xxx | xxx | xxx | 1 |", t)
+        Assert.Contains("CE285A", t)
+        NothingShown(Report(New repo_SeleOutlayRas, "repo_OutlayRas", "Button4", Jan1, Jan31))
+    End Sub
+
+    ' Also fills the typed DataSets ds_repo_deviceAll (count and sum per bill and model) and
+    ' ds_repo_deviceAllAll (the devices, subreport "device").
+    <Fact>
+    Public Sub DevicesReceived()
+        Seed()
+        Dim t As String = Report(New repo_SeleDeviceAll, "repo_deviceAll", "Button6", March1, March31)
+        Assert.Contains("[tblDevice] 1" & vbLf & "fldNameModel | fldNameType | kol | fldBillNom | fldBillDate | fldName | fldPrice" & vbLf &
+                        "LaserJet | Принтер | 3 | B-17 | 05.03.2024 | Поставщик | 3000", t)
+        Assert.Contains("[tblDevice] 3", t.Substring(t.IndexOf(vbLf & "device" & vbLf)))
+        NothingShown(Report(New repo_SeleDeviceAll, "repo_deviceAll", "Button6", Jan1, Jan31))
+    End Sub
+
+    <Fact>
+    Public Sub DevicesAvailable()
+        Seed()
+        Dim t As String = Report(New repo_SeleDeviceInv, "repo_deviceInv", Nothing, Nothing, Nothing)
+        Assert.Contains("[tblDevice] 3", t)
+        Assert.Contains("| Склад |", t)
+    End Sub
+
+    <Fact>
+    Public Sub DeviceMoves()
+        Seed()
+        Dim t As String = Report(New repo_SeleMove, "repo_move", "Button6", March1, March31)
+        Assert.Contains("[tblHistoryMove] 1" & vbLf, t)
+        Assert.Contains("15.03.2024 |  |  |  | Альфа | Цех | Участок |   | Бухгалтерия |", t)
+        NothingShown(Report(New repo_SeleMove, "repo_move", "Button6", Jan1, Jan31))
+    End Sub
+
+    <Fact>
+    Public Sub DeviceCosts()
+        Seed()
+        ' Its receipt period is chosen with its own pickers.
+        Dim pick As Func(Of Date, Date, Action(Of Form)) = Function(d1, d2) Sub(f)
+                                                                              Dim a As DateTimePicker = f.Controls.Find("d_x1", True)(0), b As DateTimePicker = f.Controls.Find("d_x2", True)(0)
+                                                                              a.Value = d1 : a.Checked = True : b.Value = d2
+                                                                          End Sub
+        Dim t As String = Report(New repo_SeleCosts, "repo_Costs", Nothing, Nothing, Nothing, pick(March1, March31))
+        Assert.Contains("Принтер ( LaserJet ) | SN1 | ISN1 | 05.03.2024 | Альфа | 1000 | 1 | 1000 | Альфа-Цех-Участок", t)
+        NothingShown(Report(New repo_SeleCosts, "repo_Costs", Nothing, Nothing, Nothing, pick(Jan1, Jan31)))
+    End Sub
+
+    <Fact>
+    Public Sub GoodsCosts()
+        Seed()
+        ' Button8 picks the receipt period, Button6 the issue period.
+        Dim issued As Action(Of Form) = Sub(f) Click(f, "Button6")
+        Dim t As String = Report(New repo_SeleCostsOutlay, "repo_CostsOutlay", "Button8", March1, March31, issued)
+        Assert.Equal("Картриджи ( CE285A ) | 06.03.2024 | 21.03.2024 | Альфа | 500 | 1 | 500 | Альфа-Цех-Участок | Бухгалтерия |  |  | ", t)
+        NothingShown(Report(New repo_SeleCostsOutlay, "repo_CostsOutlay", "Button8", Jan1, Jan31, issued))
+    End Sub
+
+    ' frmShowDevice sets the device, then shows repo_SeleDevice.
+    <Fact>
+    Public Sub DeviceCard()
+        Seed()
+        strKodDevice = "DV1"
+        Dim t As String = Report(New repo_SeleDevice, "repo_harDevice", Nothing, Nothing, Nothing)
+        Assert.Contains("Принтер | LaserJet | Поставщик", t)
+        Assert.Contains("[tblHistoryMove] 1" & vbLf, t)
+        Assert.Contains("H1 | xxx | P1 |", t)
+    End Sub
+
+    ' The preview (Button12) of the workplaces and employees a technician serves, with their devices.
+    <Fact>
+    Public Sub ServicedEquipmentList()
+        Seed()
+        Dim firm As Action(Of Form) = Sub(f)
+                                          Click(f, "Button3")
+                                          CType(f.Controls.Find("trv1", True)(0), TreeView).Nodes.Cast(Of TreeNode).First(Function(n) n.Text.Contains("Альфа")).Checked = True
+                                      End Sub
+        Report(New repo_SeleList, "", Nothing, Nothing, Nothing, firm, "Button12")
+        Assert.Equal({"Бухгалтерия", "Иванов"}, PdsQ.Tables("tblSprPeople").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("fldName"))).OrderBy(Function(n) n))
+        Assert.Equal({"SN1", "SN2"}, PdsQ.Tables("tblDevice1").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("fldSerNom"))).OrderBy(Function(n) n))
+    End Sub
+
+End Class
