@@ -47,9 +47,10 @@ Public Class ReportsTests
         Next
     End Sub
 
-    ' Shows the filter form, picks the period through frmPeriod (with its period button), lets choose
-    ' set the lists, presses Button1 and returns the viewer's text of the report window that opened
-    ' (or "" when none did). Message boxes met on the way are closed and kept in Said.
+    ' Shows the filter form (or, given none, the report window itself), picks the period through
+    ' frmPeriod with its period button, lets choose set the lists, presses run and returns the text of
+    ' the viewer (or of the list) of the report window that opened, "" when none did. Message boxes
+    ' met on the way are closed and kept in Said.
     Private Said As New List(Of String)
 
     Private Function Report(ByVal filter As Form, ByVal viewer As String, ByVal period As String, ByVal d1 As Date, ByVal d2 As Date, Optional ByVal choose As Action(Of Form) = Nothing, Optional ByVal run As String = "Button1") As String
@@ -64,20 +65,14 @@ Public Class ReportsTests
                             End Sub
         tm.Start()
         Try
-            If filter Is Nothing Then
-                filter = CType(Activator.CreateInstance(GetType(Module_main).Assembly.GetType("Computers_Keeper." & viewer)), Form)
-                filter.Show()
-                Application.DoEvents()
-                GoTo done
-            End If
+            If filter Is Nothing Then filter = CType(Activator.CreateInstance(GetType(Module_main).Assembly.GetType("Computers_Keeper." & viewer)), Form)
             filter.Show()
             If period IsNot Nothing Then
                 d_x1Per = d1 : d_x2Per = d2
                 Click(filter, period)
             End If
             If choose IsNot Nothing Then choose(filter)
-            Click(filter, run)
-done:
+            If filter.GetType.Name <> viewer Then Click(filter, run)
             Application.DoEvents()
         Finally
             tm.Stop()
@@ -86,11 +81,10 @@ done:
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
             If f.GetType.Name = viewer Then
                 Dim rv As Control() = f.Controls.Find("rv1", True)
-                text = If(rv.Length > 0, rv(0).Controls(0).Text, String.Join(vbLf, f.Controls.Find("lsv", True).Cast(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" | ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text)))))
+                text = If(rv.Length > 0, rv(0).Controls(0).Text, String.Join(vbLf, f.Controls.Find("lsv", True).Cast(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" | ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text)))))
             End If
-            If f IsNot filter Or viewer <> "" Then f.Close()
+            f.Close()
         Next
-        filter.Close()
         Return text
     End Function
 
