@@ -183,6 +183,10 @@ Public Class ReportsTests
         Dim t As String = Report(New repo_SeleDeviceInv, "repo_deviceInv", Nothing, Nothing, Nothing)
         Assert.Contains("[tblDevice] 3", t)
         Assert.Contains("| Склад |", t)
+        ' The second depot item ("Не включать в запрос") leaves depots out.
+        t = Report(New repo_SeleDeviceInv, "repo_deviceInv", Nothing, Nothing, Nothing, Sub(f) CType(f.Controls.Find("cmb_depot", True)(0), ComboBox).SelectedIndex = 1)
+        Assert.Contains("[tblDevice] 2", t)
+        Assert.DoesNotContain("SN3", t)
     End Sub
 
     <Fact>
