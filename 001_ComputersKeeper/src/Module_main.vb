@@ -414,10 +414,7 @@ Partial Module Module_main
     Public pass As String
     Public Kod_Form As String
     Public Kod_Motion As String
-    ''' <summary>
-    ''' This stays Nothing until a ReDim, and indexing it before then throws NullReferenceException.
-    ''' </summary>
-    Public Arr_Motion() As String
+    Public Arr_Motion(200000) As String
     Public K_Motion As Integer
     Public Kod_S As String
     Public d_Def As Date

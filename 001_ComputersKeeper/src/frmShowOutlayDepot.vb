@@ -226,7 +226,7 @@ Public Class frmShowOutlayDepot
             Else
                 da2.SelectCommand.Parameters("fldDateMotion").Value = d_Def
             End If
-            da2.SelectCommand.Parameters("fldDateMotion1").Value = txt_d_x2.Value.ToShortDateString
+            da2.SelectCommand.Parameters("fldDateMotion1").Value = CDate(txt_d_x2.Value.ToShortDateString)
             ' The bounds actually used are published in d_x1/d_x2.
             d_x1 = da2.SelectCommand.Parameters("fldDateMotion").Value
             d_x2 = da2.SelectCommand.Parameters("fldDateMotion1").Value
@@ -254,12 +254,12 @@ Public Class frmShowOutlayDepot
             daSQL2.SelectCommand.CommandText = s_SQL
         End If
 
-        ' A single matching row is enough to open the report as a child of this form's owner and
+        ' A single matching row is enough to open the report as a child of the main window and
         ' close this form.
         If ds.Tables("tblMotionOutlay").Rows.Count > 0 Then
             strKodDepot = strKodDepotF
             Dim frm As New frmOutlayDepot
-            frm.MdiParent = Me.Owner
+            frm.MdiParent = MainF
             frm.Show()
             Me.Close()
         Else
