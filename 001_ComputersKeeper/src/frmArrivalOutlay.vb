@@ -135,12 +135,12 @@ Public Class frmArrivalOutlay
         txt_OName.Text = EmptyString
         txt_ONDog.Text = EmptyString
         txt_ODateDog.Value = Today.ToShortDateString
-        txt_ONP.Text = CStr(0)
-        txt_OA.Text = CStr(0)
-        txt_ONDS.Text = CStr(0)
+        txt_ONP.Text = CStr(P_ONP)
+        txt_OA.Text = CStr(P_OA)
+        txt_ONDS.Text = CStr(P_ONDS)
         txt_Price2.Text = CStr(0)
         txt_Price3.Text = CStr(0)
-        txt_OCountry.Text = EmptyString
+        txt_OCountry.Text = P_OCountry
         txt_ONGtd.Text = EmptyString
         txt_OBillNom.Text = EmptyString
         txt_OBillDate.Value = Today.ToShortDateString

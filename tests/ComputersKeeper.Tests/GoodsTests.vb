@@ -27,7 +27,9 @@ Public Class GoodsTests
             "insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('DT', 'Принтер', " & Ico & ")",
             "insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldIcoModel) values ('DM', 'DT', 'LaserJet', " & Ico & ")",
             "update tblSprState set fldR=0, fldG=0, fldB=0, fldColor=0",
-            "insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodState, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice1, fldRas) values ('DV', 'DT', 'DM', '1', 'D1', 'xxx', 'xxx', 'xxx', 1)"}
+            "insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodState, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice1, fldRas) values ('DV', 'DT', 'DM', '1', 'D1', 'xxx', 'xxx', 'xxx', 1)",
+            "insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodState, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice1, fldRas) values ('DW', 'DT', 'DM', '1', 'xxx', 'xxx', 'W1', 'xxx', 1)",
+            "insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodState, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice1, fldRas) values ('DP', 'DT', 'DM', '1', 'xxx', 'P1', 'xxx', 'xxx', 1)"}
             tblCommand(s)
         Next
         mdi = New Form With {.IsMdiContainer = True}
@@ -80,11 +82,11 @@ Public Class GoodsTests
     End Function
 
     ' A batch of a kind already received and put somewhere (depot, workplace, employee or device), as the card leaves it.
-    Private Sub Batch(ByVal kod As String, ByVal typ As String, ByVal q As Integer, ByVal depot As String, ByVal place As String, ByVal people As String, ByVal device As String)
-        Dim a As String = ("A" & kod).PadRight(20, "0"c)
-        kod = kod.PadRight(20, "0"c)
+    Private Sub Batch(ByVal kod As String, ByVal typ As String, ByVal q As Integer, ByVal depot As String, ByVal place As String, ByVal people As String, ByVal device As String, Optional ByVal n As Integer = 20)
+        Dim a As String = ("A" & kod).PadRight(n, "0"c)
+        kod = kod.PadRight(n, "0"c)
         Dim d As String = Today.ToString("yyyy-MM-dd") & " 00:00:00"
-        tblCommand("insert into tblArrivalOutlay (fldKodArrivalOutlay, fldKodTypeOutlay, fldKodModelOutlay, fldKodSupplier, fldKodEdizm, fldKodPayer, fldKodAdd, fldQuantity, fldRest, fldPrice, fldSum, fldDate) values ('" & a & "', 'T" & typ & "', 'M" & typ & "', 'S1', 'E1', '1', '1', " & q & ", 0, 100, " & q * 100 & ", '" & d & "')")
+        tblCommand("insert into tblArrivalOutlay (fldKodArrivalOutlay, fldKodTypeOutlay, fldKodModelOutlay, fldKodSupplier, fldKodEdizm, fldKodPayer, fldKodAdd, fldQuantity, fldRest, fldPrice, fldSum, fldDate, fldBillNom, fldBillDate, fldWayBillNom, fldWayBillDate, fldPayNom, fldPayDate, fldNote, fldCourseU, fldPriceU) values ('" & a & "', 'T" & typ & "', 'M" & typ & "', 'S1', 'E1', '1', '1', " & q & ", 0, 100, " & q * 100 & ", '" & d & "', '', '', '', '', '', '', '', 0, 0)")
         tblCommand("insert into tblMotionOutlay (fldKodMotion, fldKodArrivalOutlay, fldDateMotion, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice, fldQMotion, fldSMotion, fldPrice2, fldPrice3, fldUser) values ('" & kod & "', '" & a & "', '" & d & "', '" & depot & "', '" & place & "', '" & people & "', '" & device & "', " & q & ", 0, 0, 0, 'Администратор')")
     End Sub
 
@@ -276,6 +278,98 @@ Public Class GoodsTests
         Assert.Null(failed)
         Assert.Equal("6", mdi.MdiChildren.OfType(Of frmOutlayDepot).Single.lsv1.Items(0).SubItems(4).Text)
         card.Close()
+    End Sub
+
+    ' A batch all handed over has no rest to hand over again, and its quantity may not drop below what was handed.
+    <Fact>
+    Public Sub RestNeverGoesBelowZero()
+        Seed()
+        Batch("R", "1", 10, "D1", "xxx", "xxx", "xxx")
+        d_x1 = "" : d_x2 = CStr(Today) : s_where = ""
+        Dim fa As New frmArrivalOutlay
+        fa.Show()
+        Dim msg As Func(Of String) = OnMessage()
+        fa.itemDepot.PerformClick()
+        Assert.Equal("Остаток в картотеке нулевой.", msg())
+        msg = OnMessage()
+        fa.txtQuantity.Text = "8"
+        fa.btnSave.PerformClick()
+        Assert.Equal("Количество не может быть меньше 10", msg())
+        Assert.Equal("10/0", Q("select fldQuantity from tblArrivalOutlay") & "/" & Q("select fldRest from tblArrivalOutlay"))
+        Assert.Equal("1", Q("select count(*) from tblMotionOutlay"))
+        Assert.Null(failed)
+        fa.Close()
+    End Sub
+
+    ' Each move from a depot writes a motion row for the place, the employee's device or the workplace's device and
+    ' lowers the batch it came from; the last move takes the whole rest and rewrites the row. The key is 19
+    ' characters long, as the keys the program makes often are.
+    <Fact>
+    Public Sub AMoveWritesTheMotionAndLowersTheSourceBatch()
+        Seed()
+        Batch("K", "1", 10, "D1", "xxx", "xxx", "xxx", 19)
+        Dim kod As String = "K".PadRight(19, "0"c)
+        d_x1 = CStr(Today.AddDays(-1)) : d_x2 = CStr(Today) : s_where = "" : strKodDepot = "xxx"
+        Dim fo As New frmOutlayDepot
+        fo.Show()
+        fo.lsv1.Items(0).Selected = True
+        For Each mv In {New With {.Q = "3", .Left = "7"}, New With {.Q = "2", .Left = "5"}, New With {.Q = "5", .Left = ""}}
+            Dim q As String = mv.Q
+            OnOpen(Of frmMove)(Sub(m)
+                                   m.txtQ.Text = q
+                                   Select Case q
+                                       Case "3"
+                                           OnOpen(Of frmShowPlace)(Sub(p)
+                                                                       Pick(p.trv1, Function(n) CType(n, MTr).KodPlace = "P1")
+                                                                       p.MenuItem1.PerformClick()
+                                                                   End Sub)
+                                           m.Place.PerformClick()
+                                       Case "2"
+                                           OnOpen(Of frmShowDevicePeople)(Sub(d)
+                                                                              Pick(d.trv2, Function(n) CType(n, MTr).KodPeople = "W1")
+                                                                              Pick(d.trv3, Function(n) n.Tag = "DW")
+                                                                              d.MenuItem1.PerformClick()
+                                                                          End Sub)
+                                           m.devicePeople.PerformClick()
+                                       Case Else
+                                           OnOpen(Of frmShowDivicePlace)(Sub(d)
+                                                                             Pick(d.trv2, Function(n) CType(n, MTr).KodPlace = "P1")
+                                                                             Pick(d.trv3, Function(n) n.Tag = "DP")
+                                                                             d.MenuItem1.PerformClick()
+                                                                         End Sub)
+                                           m.devicePlace.PerformClick()
+                                   End Select
+                               End Sub)
+            fo.ItemMove.PerformClick()
+            Assert.Null(failed)
+            Assert.Equal(mv.Left, If(fo.lsv1.Items.Count > 0, fo.lsv1.Items(0).SubItems(4).Text, ""))
+        Next
+        Assert.Equal("3", Q("select fldQMotion from tblMotionOutlay where fldKodPlace='P1'"))
+        Assert.Equal("2", Q("select fldQMotion from tblMotionOutlay where fldKodDevice='DW'"))
+        Assert.Equal("5", Q("select fldQMotion from tblMotionOutlay where fldKodMotion='" & kod & "' and fldKodDevice='DP' and fldKodDepot='xxx'"))
+        fo.Close()
+    End Sub
+
+    ' The card takes the VAT rate from the settings; the price is the sum (with VAT) over the quantity, and the goods
+    ' issued list shows quantity times price.
+    <Fact>
+    Public Sub SumsWithVatFromTheSettings()
+        Seed()
+        P_ONDS = 20 : P_ONP = 0 : P_OA = 0 : P_OCountry = "РФ"
+        d_x1 = "" : d_x2 = CStr(Today) : s_where = ""
+        Dim fa As New frmArrivalOutlay
+        fa.Show()
+        fa.txtType.Tag = "T1" : fa.txtType.Text = "Картриджи" : fa.txtModel.Tag = "M1" : fa.txtModel.Text = "HP 12A"
+        fa.txtQuantity.Text = "3" : fa.txtSum.Text = "100"
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fa.txtSum, {EventArgs.Empty})
+        fa.btnAdd.PerformClick()
+        fa.Close()
+        Assert.Equal("20/100/33,333", Q("select fldKONDS from tblArrivalOutlay") & "/" & Q("select fldSum from tblArrivalOutlay") & "/" & Q("select fldPrice from tblArrivalOutlay"))
+        tblCommand("insert into tblMotionOutlay (fldKodMotion, fldKodArrivalOutlay, fldDateMotion, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice, fldQMotion) select 'X', fldKodArrivalOutlay, fldDate, 'xxx', 'P1', 'xxx', 'xxx', 3 from tblArrivalOutlay")
+        d_x1 = CStr(Today.AddDays(-1)) : d_x2 = CStr(Today) : s_where = ""
+        Dim fo As New frmShowOutlay
+        Assert.Equal("100", fo.lsv1.Items(0).SubItems(4).Text)
+        fo.Dispose()
     End Sub
 
 End Class
