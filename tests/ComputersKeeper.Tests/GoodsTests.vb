@@ -1,10 +1,12 @@
 ' Goods: arrivals (Картотека поступлений), stock in depots (На складе), goods issued and their moves.
 <Collection("db")>
 Public Class GoodsTests
+    Implements IDisposable
 
     Private Const Ico As String = "X'89504e470d0a1a0a0000000d494844520000001000000010080200000090916836000000144944415478da63f84f226018d530aa61f86a0000afadfd1f6de8a0ca0000000049454e44ae426082'"
     Private mdi As Form
     Private failed As Exception
+    Private guard As Timer
 
     ' A depot, a supplier, a workplace, an employee, a device and two kinds of goods, rows a card would add.
     Private Sub Seed()
@@ -37,14 +39,20 @@ Public Class GoodsTests
         MainF = mdi
         mdi.Show()
         ' A message nobody waits for is closed after a while and fails the test instead of hanging it.
-        Dim tm As New Timer With {.Interval = 3000}
-        AddHandler tm.Tick, Sub()
-                                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToArray
-                                    If failed Is Nothing Then failed = New Exception(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                    f.Close()
-                                Next
-                            End Sub
-        tm.Start()
+        guard = New Timer With {.Interval = 3000}
+        AddHandler guard.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToArray
+                                       If failed Is Nothing Then failed = New Exception(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                       f.Close()
+                                   Next
+                               End Sub
+        guard.Start()
+    End Sub
+
+    ' The main window and the lists left in it close while their window menu is still this test's.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        guard.Stop()
+        mdi.Close()
     End Sub
 
     ' Runs act on the first shown form of type T once it opens (a dialog the code under test shows).
