@@ -73,8 +73,8 @@ Public Class frmShowOutlay
             ' first and the to-date second, matching the order of the ? markers.
             sdaMotion.SelectCommand.Parameters.AddWithValue("fldDateMotion", Today())
             sdaMotion.SelectCommand.Parameters.AddWithValue("fldDateMotion1", Today())
-            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion").Value = d_x1
-            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion1").Value = d_x2
+            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion").Value = CDate(d_x1)
+            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion1").Value = CDate(d_x2)
             sdaMotion.Fill(ds_ShowOutlay1, "tblMotionOutlay")
 
         End If
@@ -156,7 +156,7 @@ Public Class frmShowOutlay
                     lsv1.SelectedItems(1).Selected = False
                 Next
             End If
-            strKodArrivalOutlay = Mid(lsv1.SelectedItems(0).Tag, 1, 20)
+            strKodArrivalOutlay = Trim(Mid(lsv1.SelectedItems(0).Tag, 1, 20))
             Dim F As New frmShowArrivalOutlay1
             F.ShowDialog(Me)
         End If
@@ -206,7 +206,7 @@ Public Class frmShowOutlay
 
             Next
             showQ = Q
-            strKodMotion = Mid(lsv1.SelectedItems(0).Tag, 21, 20)
+            strKodMotion = Trim(Mid(lsv1.SelectedItems(0).Tag, 21, 20))
             s = Mid(lsv1.SelectedItems(0).Tag, 1, 20)
             ' If the movement record no longer exists, the row is only removed from the list and
             ' the move dialog does not open.
