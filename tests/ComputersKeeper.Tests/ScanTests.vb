@@ -1,0 +1,71 @@
+' Сетевой проводник NT and the jobs that read its .cfk files, over the three computers in data/scan (PC1 and PC2 in
+' WORKGROUP, PC3 in OFFICE) served by the WMI and WinNT: stand-ins.
+<Collection("db")>
+Public Class ScanTests
+
+    Private wmi As String
+
+    ' As Sub main: the database, the .cfk and log folders, the IP mode setting; the network is a copy of data/scan.
+    Private Sub Fresh()
+        TestDb.Fresh()
+        wmi = Path.Combine(Cur_Dir, "wmi")
+        Directory.CreateDirectory(wmi)
+        For Each f As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../data/scan"))
+            File.Copy(f, Path.Combine(wmi, Path.GetFileName(f)))
+        Next
+        Environment.SetEnvironmentVariable("CK_WMI_DIR", wmi)
+        Cfk_dir = Path.Combine(Cur_Dir, "cfk")
+        Log_Dir = Cur_Dir
+        Directory.CreateDirectory(Cfk_dir)
+        PcIPFix = False
+        SaveSetting(MyName, MySection, name162, "False")
+        SaveSetting(MyName, MySection, name5, "False")
+    End Sub
+
+    ' The scan runs on worker threads and reports through BeginInvoke: pump the message loop until done.
+    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
+        Dim t As Date = Now.AddSeconds(30)
+        While Not done() AndAlso Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(done(), "timed out")
+    End Sub
+
+    ' Opens Сетевой проводник NT and waits for the network list.
+    Private Function OpenScan() As frmScan
+        Dim f As New frmScan
+        f.Show()
+        WaitFor(Function() f.Button1.Enabled)
+        Return f
+    End Function
+
+    Private Sub ScanAll(ByVal f As frmScan)
+        f.Button1.PerformClick()
+        WaitFor(Function() f.Button1.Enabled AndAlso Not f.Button3.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ScanOfTheNetworkWritesCfkFilesAndASecondScanAppendsTheChanges()
+        Fresh()
+        Dim f As frmScan = OpenScan()
+        Assert.Equal({"OFFICE", "WORKGROUP"}, f.viewPC.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).OrderBy(Function(n) n).ToArray)
+        ScanAll(f)
+        Dim s As String = File.ReadAllText(Path.Combine(Cfk_dir, "PC1.cfk"))
+        Assert.StartsWith(ProgID, s)
+        Assert.Contains("---------------[DiskDrive]", s)
+        Assert.Contains("Size = 476941", s)
+        Assert.Contains("IPAddress = 127.0.0.2", s)
+        Assert.DoesNotContain("[" & c_Sect & "]", s)
+        Assert.True(File.Exists(Path.Combine(Cfk_dir, "PC3.cfk")))
+        File.WriteAllText(Path.Combine(wmi, "PC1.wmi"), File.ReadAllText(Path.Combine(wmi, "PC1.wmi")).Replace("Acme HDD", "Acme SSD").Replace("Browser", "Editor"))
+        ScanAll(f)
+        s = File.ReadAllText(Path.Combine(Cfk_dir, "PC1.cfk"))
+        Assert.Contains("[" & c_Sect & "]", s)
+        Assert.Contains("Не найден дисковод Acme HDD", s)
+        Assert.Contains("Установлена программа Editor", s)
+        Assert.Contains("Сканирование сети завершено", File.ReadAllText(Path.Combine(Log_Dir, Log_Name)))
+        f.Close()
+    End Sub
+
+End Class
