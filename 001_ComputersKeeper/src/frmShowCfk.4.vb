@@ -268,6 +268,7 @@ Partial Public Class frmShowCfk
                     fill(S)
                 End If
             End While
+            prov()
         Else
             ' When ProgID is missing from the first line, nothing further is read and only the s3
             ' warning appears.

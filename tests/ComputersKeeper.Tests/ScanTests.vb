@@ -68,4 +68,52 @@ Public Class ScanTests
         f.Close()
     End Sub
 
+    ' Runs act while a timer answers the modal windows it opens: each tick hands the open forms to onForm.
+    Private Shared Sub Modal(ByVal act As Action, ByVal onForm As Action(Of Form))
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub() Array.ForEach(Application.OpenForms.Cast(Of Form).ToArray, onForm)
+        tm.Start()
+        act()
+        tm.Stop()
+    End Sub
+
+    ' Computer view (Button4) of a scanned computer.
+    <Fact>
+    Public Sub ViewerFillsItsTabs()
+        Fresh()
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        f.viewPC.SelectedNode = f.viewPC.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "WORKGROUP").Nodes(0)
+        Dim v As frmShowCfk = Nothing
+        Modal(AddressOf f.Button4.PerformClick, Sub(o)
+                                                    If TypeOf o Is frmShowCfk Then v = o : o.Close()
+                                                End Sub)
+        Assert.Equal("PC1", v.t_name.Text)
+        Assert.Equal("127.0.0.2", v.g_ip.Text)
+        Assert.Equal("Acme HDD", v.l_Drive.Items(0).Text)
+        Assert.Equal({"Office", "Browser"}, v.l_prod.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
+        f.Close()
+    End Sub
+
+    ' Изменения конфигурации: the change of a second scan, for all computers (menu) and for one (the viewer's button).
+    <Fact>
+    Public Sub ChangesListFindsTheChange()
+        Fresh()
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        File.WriteAllText(Path.Combine(wmi, "PC2.wmi"), File.ReadAllText(Path.Combine(wmi, "PC2.wmi")).Replace("Browser", "Editor"))
+        ScanAll(f)
+        f.Close()
+        For Each nc As String In {"", "PC2"}
+            n_Comp = nc
+            Dim c As New frmShowChanges
+            c.Show()
+            c.d_X1.Value = Today.AddDays(-1) : c.d_X1.Checked = True
+            c.Button1.PerformClick()
+            Assert.Equal({"PC2: Product : Удалена программа Browser версия 2.0 Web", "PC2: Product : Установлена программа Editor версия 2.0 Web"},
+                         c.lsw1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text & ": " & i.SubItems(3).Text).ToArray)
+            c.Close()
+        Next
+    End Sub
+
 End Class
