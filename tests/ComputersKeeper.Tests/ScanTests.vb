@@ -116,4 +116,34 @@ Public Class ScanTests
         Next
     End Sub
 
+    ' A section header line as the scanner writes it.
+    Private Shared Function Header(ByVal section As String) As String
+        Return (add_B & add_S1 & section & add_S2).PadRight(80, "-"c)
+    End Function
+
+    ' Настройка поиска событий: a .cfk file type and an event rule (DiskDrive Model contains SSD); Поиск событий/данных finds it.
+    <Fact>
+    Public Sub EventRuleFindsItsValue()
+        Fresh()
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        f.Close()
+        Dim s As New frmSetEvent
+        s.Show()
+        s.btnAdd.PerformClick()
+        s.tName.Text = "Конфигурации" : s.tf.Text = "cfk" : s.tRasd1.Text = add_B & add_S1
+        s.btnOk.PerformClick()
+        s.btn_Add.PerformClick()
+        s.lsv2.Items(0).Selected = True
+        s.t_Name.Text = "Диск SSD" : s.t_Gr.Text = Header("DiskDrive") : s.t_Par.Text = "Model" : s.t_Razd.Text = "=" : s.t_T.Text = "=" : s.t_V.Text = "SSD"
+        s.btn_OK.PerformClick()
+        s.lsv2.Items(0).Checked = True
+        s.Close()
+        Dim k As New frmSeekEvent
+        k.Show()
+        k.Button1.PerformClick()
+        Assert.Equal({"Диск SSD|PC3.cfk|Acme SSD"}, k.lsv1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(2).Text.Trim).ToArray)
+        k.Close()
+    End Sub
+
 End Class
