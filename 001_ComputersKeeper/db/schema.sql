@@ -514,13 +514,13 @@ CREATE TABLE "tblImportPar" (
   "fldDT" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldEndString" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldPar" VARCHAR(255) COLLATE NOCASE,
-  "fldColumnPar" DOUBLE,
+  "fldColumnPar" INT,
   "fldDefault" VARCHAR(255) COLLATE NOCASE,
   "fldRazd" VARCHAR(255) COLLATE NOCASE,
-  "fldColumn" DOUBLE,
+  "fldColumn" INT,
   "fldK" VARCHAR(20) COLLATE NOCASE,
   "fldAdd" VARCHAR(255) COLLATE NOCASE,
-  "fldAddColumn" DOUBLE,
+  "fldAddColumn" INT,
   "fldRemove" VARCHAR(255) COLLATE NOCASE
 );
 CREATE TABLE "tblIP" (
@@ -1354,7 +1354,7 @@ INSERT INTO "tblSprLiquidate" ("fldKodLiquidate", "fldName", "fldNote", "fldOper
 INSERT INTO "tblSprPlacing" ("fldKodPlacing", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprProgramms" ("fldKodProgramm", "fldNameProg", "fldCorp", "fldKey", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprService" ("fldKodService", "fldNameService", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
-INSERT INTO "tblSprState" ("fldKodState", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblSprState" ("fldKodState", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange", "fldR", "fldG", "fldB") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00', 0, 0, 0);
 INSERT INTO "tblSprSupplier" ("fldKodSupplier", "fldName", "fldAdr", "fldUAdr", "fldPhone", "fldNote", "fldInn", "fldOKNX", "fldOkpo", "fldKpp", "fldBank", "fldBik", "fldRs", "fldKs", "fldEMailSu", "fldBux", "fldKodBoss", "fldOperator", "fldUser", "fldChange")
   VALUES ('1', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprFirm" ("fldKodFirm", "fldName", "fldNote", "fldAdr", "fldUAdr", "fldEmail", "fldPhone", "fldKodBoss", "fldFax", "fldRegDate", "fldINN", "fldOKPO", "fldOKOHX", "fldKPP", "fldCount", "fldBank", "fldRS", "fldBik", "fldKS", "fldBux", "fldNFile1", "fldNFile2", "fldIconFirm", "fldOperator", "fldUser", "fldChange")

@@ -92,6 +92,7 @@ Public Class ScanTests
         Assert.Equal("127.0.0.2", v.g_ip.Text)
         Assert.Equal("Acme HDD", v.l_Drive.Items(0).Text)
         Assert.Equal({"Office", "Browser"}, v.l_prod.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
+        Assert.Equal({"explorer.exe", "shell.exe"}, v.l_proc.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
         f.Close()
     End Sub
 
@@ -144,6 +145,44 @@ Public Class ScanTests
         k.Button1.PerformClick()
         Assert.Equal({"Диск SSD|PC3.cfk|Acme SSD"}, k.lsv1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(2).Text.Trim).ToArray)
         k.Close()
+    End Sub
+
+    ' Настройка импорта данных (frmCfk): the .cfk format, a disk group (type by default, model from "Model") and a program group;
+    ' Общий импорт (frmImportMag) then adds the scanned disk and programs to the workplace whose file is PC1.cfk.
+    <Fact>
+    Public Sub ImportAddsScannedDevicesAndProgramsToAWorkplace()
+        Fresh()
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        f.Close()
+        tblCommand("insert into tblSprShop (fldKodShop, fldKodFirm, fldName) values ('T1', '1', 'Цех')")
+        tblCommand("insert into tblSite (fldKodSite, fldKodShop, fldKodFirm, fldNameSite) values ('T1', 'T1', '1', 'Участок')")
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldKodFirm, fldKodShop, fldKodSite, fldName, fldE, fldNFileI) values ('T1', '1', 'T1', 'T1', 'Место 1', 1, 'PC1.cfk')")
+        Dim c As New frmCfk
+        c.Show()
+        c.t_Name.Text = "Конфигурация" : c.t_Rasd1.Text = add_B & add_S1 : c.t_F.Text = "cfk"
+        c.Button1.PerformClick()
+        For Each g In {({"Диски", "DiskDrive", "Model"}), ({"Программы", "Product", "Name"})}
+            c.t_nameGr.Text = g(0) : c.t_Gr.Text = Header(g(1)) : c.ckProg.Checked = g(1) = "Product"
+            c.Button3.PerformClick()
+            c.cmb2.SelectedIndex = If(c.ckProg.Checked, 5, 1) : c.txt_par.Text = g(2) : c.txt_razd.Text = "="
+            c.Button7.PerformClick()
+        Next
+        c.trv2.SelectedNode = c.trv2.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Диски")
+        c.cmb2.SelectedIndex = 0 : c.txt_par.Text = " " : c.txt_default.Text = "Жёсткий диск" : c.txt_razd.Text = " "
+        c.Button7.PerformClick()
+        c.Close()
+        Dim m As New frmImportMag
+        m.Show()
+        For Each b In {m.CheckBox1, m.CheckBox3, m.CheckBox4, m.CheckBox15, m.CheckBox8, m.CheckBox9, m.CheckBox7}
+            b.Checked = True
+        Next
+        m.Button1.PerformClick()
+        WaitFor(Function() m.Button1.Enabled)
+        Assert.Equal("Жёсткий диск ( Acme HDD )", tblCommand1("select fldNameType || ' ( ' || trim(fldNameModel) || ' )' from tblDevice, tblSprType, tblSprModel where tblDevice.fldKodPlace='T1' and tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel"))
+        Assert.Equal("Browser|Office", tblCommand1("select group_concat(trim(fldNameProg), '|') from (select fldNameProg from tblProgramms, tblSprProgramms where tblProgramms.fldKodPlace='T1' and tblProgramms.fldKodProgramm=tblSprProgramms.fldKodProgramm order by fldNameProg)"))
+        Assert.NotEqual("", tblCommand1("select fldKodImportMag from tblImportMag where fldKodPlace='T1'"))
+        m.Close()
     End Sub
 
 End Class
