@@ -181,8 +181,86 @@ Public Class ScanTests
         WaitFor(Function() m.Button1.Enabled)
         Assert.Equal("Жёсткий диск ( Acme HDD )", tblCommand1("select fldNameType || ' ( ' || trim(fldNameModel) || ' )' from tblDevice, tblSprType, tblSprModel where tblDevice.fldKodPlace='T1' and tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel"))
         Assert.Equal("Browser|Office", tblCommand1("select group_concat(trim(fldNameProg), '|') from (select fldNameProg from tblProgramms, tblSprProgramms where tblProgramms.fldKodPlace='T1' and tblProgramms.fldKodProgramm=tblSprProgramms.fldKodProgramm order by fldNameProg)"))
-        Assert.NotEqual("", tblCommand1("select fldKodImportMag from tblImportMag where fldKodPlace='T1'"))
+        ' The journal row "Не найдены устройства" shows what was not found (frmShowDevProg).
+        m.lsv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(4).Text.StartsWith("Не найдены устройства")).Selected = True
+        Dim d As String() = Nothing
+        Modal(AddressOf m.MenuItem2.PerformClick, Sub(o)
+                                                      If TypeOf o Is frmShowDevProg Then d = CType(o, frmShowDevProg).trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray : o.Close()
+                                                  End Sub)
+        Assert.Equal({"Жёсткий диск ( Acme HDD )  сер.№ ?"}, d)
         m.Close()
+    End Sub
+
+    ' Answers the program's question (MsgBox) with OK.
+    Private Shared Sub Ok(ByVal o As Form)
+        If o.GetType.Name = "MessageBoxForm" Then o.DialogResult = DialogResult.OK
+    End Sub
+
+    ' One computer (Button2), deleting its .cfk (Button5) and a stopped network scan (Button3).
+    <Fact>
+    Public Sub ScanOneComputerDeleteItsFileAndStop()
+        Fresh()
+        Dim f As frmScan = OpenScan()
+        f.viewPC.SelectedNode = f.viewPC.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "OFFICE").Nodes(0)
+        f.Button2.PerformClick()
+        WaitFor(Function() f.Button2.Enabled)
+        Assert.Equal({"PC3.cfk"}, Directory.GetFiles(Cfk_dir).Select(Function(x) Path.GetFileName(x)).ToArray)
+        Assert.True(f.Button5.Enabled)
+        Modal(AddressOf f.Button5.PerformClick, AddressOf Ok)
+        Assert.Empty(Directory.GetFiles(Cfk_dir))
+        Assert.False(f.Button5.Enabled)
+        f.Button1.PerformClick()
+        f.Button3.PerformClick()
+        WaitFor(Function() f.Button1.Enabled)
+        Assert.Empty(Directory.GetFiles(Cfk_dir))
+        Assert.Contains("Отмена операции сканирования", File.ReadAllText(Path.Combine(Log_Dir, Log_Name)))
+        f.Close()
+    End Sub
+
+    ' IP mode: a range of this machine's addresses added, renamed and deleted in tblIP through the form; the scan
+    ' reaches 127.0.0.5 (its WMI file) and reports 127.0.0.6 unreachable.
+    <Fact>
+    Public Sub IpRangeIsKeptAndScanned()
+        Fresh()
+        File.Copy(Path.Combine(wmi, "PC3.wmi"), Path.Combine(wmi, "127.0.0.5.wmi"))
+        Dim f As frmScan = OpenScan()
+        f.checkIPFix.Checked = True
+        f.txtNameIP.Text = "Диапазон"
+        For Each t In {f.txtIP1, f.txtIP5} : t.Text = "127" : Next
+        For Each t In {f.txtIP2, f.txtIP3, f.txtIP6, f.txtIP7} : t.Text = "0" : Next
+        f.txtIP4.Text = "5" : f.txtIP8.Text = "6"
+        f.Button6.PerformClick()
+        f.txtNameIP.Text = "Локальные"
+        Modal(AddressOf f.Button7.PerformClick, AddressOf Ok)
+        Assert.Equal("Локальные|127.0.0.5|127.0.0.6", tblCommand1("select fldNameIP || '|' || fldIP1 || '.' || fldIP2 || '.' || fldIP3 || '.' || fldIP4 || '|' || fldIP5 || '.' || fldIP6 || '.' || fldIP7 || '.' || fldIP8 from tblIP"))
+        ScanAll(f)
+        Assert.Equal({"127.0.0.5", "127.0.0.6"}, f.viewPC.Nodes(0).Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray)
+        Assert.Equal({"127.0.0.5.cfk"}, Directory.GetFiles(Cfk_dir).Select(Function(x) Path.GetFileName(x)).ToArray)
+        Assert.Contains("Ошибка подключения к 127.0.0.6", File.ReadAllText(Path.Combine(Log_Dir, Log_Name)))
+        f.lsv1.Items(0).Selected = True
+        Modal(AddressOf f.Button8.PerformClick, AddressOf Ok)
+        Assert.Equal(0, f.lsv1.Items.Count)
+        Assert.Null(tblCommand1("select fldKodIP from tblIP"))
+        f.Close()
+        Assert.True(CBool(GetSetting(MyName, MySection, name162)))
+    End Sub
+
+    ' Auto-rescan: the switch and the hours are kept for the next opening, and a timer tick after that many hours scans.
+    <Fact>
+    Public Sub AutoRescanSettingsAreKeptAndStartTheScan()
+        Fresh()
+        Dim f As frmScan = OpenScan()
+        f.CheckBox1.Checked = True
+        f.nup1.Value = 6
+        f.nup2.Value = 3
+        f.Close()
+        SaveSetting(MyName, MySection, name4, Now.AddHours(-7).ToString)
+        f = OpenScan()
+        Assert.True(f.CheckBox1.Checked AndAlso f.nup1.Enabled)
+        Assert.Equal({6D, 3D}, {f.nup1.Value, f.nup2.Value})
+        f.Timer1.Interval = 100
+        WaitFor(Function() Directory.GetFiles(Cfk_dir).Length = 3 AndAlso f.Button1.Enabled)
+        f.Close()
     End Sub
 
 End Class
