@@ -611,7 +611,12 @@ CREATE TABLE "tblModel" (
   "fldKodType" VARCHAR(20),
   "fldKod100" VARCHAR(20),
   "fldCapacity1" VARCHAR(255) COLLATE NOCASE,
-  "fldCapacity2" VARCHAR(255) COLLATE NOCASE
+  "fldCapacity2" VARCHAR(255) COLLATE NOCASE,
+  "fldKodModel" VARCHAR(20),
+  "fldNote" VARCHAR(255) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblModelOutlay" (
   "fldKodModelOutlay" VARCHAR(20) PRIMARY KEY,
