@@ -502,7 +502,7 @@ m1:
             ' Only a file whose name equals name_Data exactly is accepted. The one in Cur_Dir is
             ' the working database and is refused.
             If str.Substring(str.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) = name_Data Then
-                If str <> Cur_Dir & "\" & name_Data Then
+                If str <> Cur_Dir & IO.Path.DirectorySeparatorChar & name_Data Then
                     For Each node As mFiles In trv1.Nodes
                         ' Duplicates are found by trimmed path. The comparison is case-sensitive.
                         If node.Patch.Trim = str.Trim Then

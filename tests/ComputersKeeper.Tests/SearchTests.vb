@@ -12,14 +12,13 @@ Public Class SearchTests
     ' Closes each message box (noting its text) and hands each awaited window, found by type name or caption, to its action.
     Private Sub Tm_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tm.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-            File.AppendAllText("/tmp/searchlog.txt", f.GetType.Name & " " & f.Text & vbLf)
             If f.GetType.Name = "MessageBoxForm" Then
                 Dim fi As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Msgs.Add(If(fi Is Nothing, f.Text, CStr(fi.GetValue(f))))
                 f.Close()
             Else
                 Dim p = Pending.FirstOrDefault(Function(x) x.Key = f.GetType.Name OrElse x.Key = f.Text)
-                If p.Value IsNot Nothing Then Pending.Remove(p) : Try : p.Value.Invoke(f) : Catch ex As Exception : File.AppendAllText("/tmp/searchlog.txt", ex.ToString) : End Try
+                If p.Value IsNot Nothing Then Pending.Remove(p) : p.Value.Invoke(f)
             End If
         Next
     End Sub
@@ -210,14 +209,20 @@ Public Class SearchTests
         ' Started with no database ticked, the merge only notes that there is nothing to merge.
         f.Button5.PerformClick()
         Assert.Equal("Нет баз для объединения", tblCommand1("select fldMessage from tblMerge where fldTypeRec='003'"))
+        ' The working database is refused as a source.
+        OnOpen("Укажите путь к файлу Computers Keeper.mdb", Sub(d) Pick(d, Path.Combine(work, name_Data)))
+        f.Button1.PerformClick()
+        Wait(Function() Msgs.Count > 0)
+        Assert.Equal({"Нельзя выбирать рабочую базу."}, Msgs.ToArray)
         OnOpen("Укажите путь к файлу Computers Keeper.mdb", Sub(d) Pick(d, Path.Combine(branch, name_Data)))
         f.Button1.PerformClick()
-        f.trv1.SelectedNode = f.trv1.Nodes(0)
+        f.trv1.SelectedNode = f.trv1.Nodes.Cast(Of TreeNode).Single
         f.trv1.Nodes(0).Checked = True
         f.Button5.PerformClick()
         Wait(Function() f.Button5.Enabled)
-        Assert.Equal("", tblCommand1("select fldMessage from tblMerge where fldTypeRec='004'"))
+        Assert.Null(tblCommand1("select fldMessage from tblMerge where fldTypeRec='004'"))
         Assert.Equal("Штуки,Метр,Грамм,Литр", Units())
+        Assert.Equal("5", tblCommand1("select count(*) from tblEdizm"))
         Cur_Dir = branch : set_Con()
         Assert.Equal("Штуки,Метр,Грамм,Литр", Units())
         Cur_Dir = work : set_Con()
