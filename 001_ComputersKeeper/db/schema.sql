@@ -1365,6 +1365,11 @@ INSERT INTO "tblSprSupplier" ("fldKodSupplier", "fldName", "fldAdr", "fldUAdr", 
 INSERT INTO "tblSprFirm" ("fldKodFirm", "fldName", "fldNote", "fldAdr", "fldUAdr", "fldEmail", "fldPhone", "fldKodBoss", "fldFax", "fldRegDate", "fldINN", "fldOKPO", "fldOKOHX", "fldKPP", "fldCount", "fldBank", "fldRS", "fldBik", "fldKS", "fldBux", "fldNFile1", "fldNFile2", "fldIconFirm", "fldOperator", "fldUser", "fldChange")
   VALUES ('1', '', '', '', '', '', '', '', '', '2015-11-24 00:00:00', '', '', '', '', 0, '', '', '', '', '', '', '', X'89504e470d0a1a0a0000000d494844520000001000000010080200000090916836000000144944415478da63f84f226018d530aa61f86a0000afadfd1f6de8a0ca0000000049454e44ae426082', '', '', '2015-11-24 00:00:00');
 
+-- A new person takes the first entry of these lists (frmSprPeopleNew); the staff search joins them.
+INSERT INTO "tblSprNation" ("fldKodNation", "fldName", "fldNote", "fldKod100", "fldKod200", "fldChange", "fldUser", "fldOperator") VALUES ('1', '', '', '1', '1', '2015-11-24 00:00:00', '', '');
+INSERT INTO "tblSprEducation" ("fldKodEducation", "fldName", "fldNote", "fldKod100", "fldKod200", "fldChange", "fldUser", "fldOperator") VALUES ('1', '', '', '1', '1', '2015-11-24 00:00:00', '', '');
+INSERT INTO "tblSprNationality" ("fldKodNationality", "fldName", "fldNote", "fldKod100", "fldKod200", "fldChange", "fldUser", "fldOperator") VALUES ('1', '', '', '1', '1', '2015-11-24 00:00:00', '', '');
+INSERT INTO "tblSprFamilyStatus" ("fldKodFamilyStatus", "fldName", "fldNote", "fldKod100", "fldKod200", "fldChange", "fldUser", "fldOperator") VALUES ('1', '', '', '1', '1', '2015-11-24 00:00:00', '', '');
 -- Every row the program makes carries fldKod100/fldKod200 (add_tmp); frmMerge matches rows on them with the key.
 UPDATE "tblDomain" SET "fldKod100" = '1', "fldKod200" = '1';
 UPDATE "tblEdizm" SET "fldKod100" = '1', "fldKod200" = '1';

@@ -53,15 +53,13 @@ Public Class SearchTests
         Return "insert into " & t & " (" & cols & ", " & ico & ") select " & vals & ", fldIconFirm from tblSprFirm where fldKodFirm='1'"
     End Function
 
-    ' One shop and site under the first firm, with the directory rows a person's card points to.
+    ' One shop and site under the first firm.
     Private Shared Sub Org()
         tblCommand(Icon("tblSprShop", "fldKodShop, fldKodFirm, fldName", "'s1', '1', 'Бухгалтерия'", "fldIcoShop"))
         tblCommand(Icon("tblSite", "fldKodSite, fldKodShop, fldKodFirm, fldNameSite", "'t1', 's1', '1', 'Комната 5'", "fldIconSite"))
-        For Each d As String In "tblSprEducation=fldKodEducation|tblSprNation=fldKodNation|tblSprFamilyStatus=fldKodFamilyStatus|tblSprNationality=fldKodNationality".Split("|"c)
-            tblCommand("insert into " & d.Split("="c)(0) & " (" & d.Split("="c)(1) & ", fldName) values ('1', '')")
-        Next
     End Sub
 
+    ' A person as frmSprPeopleNew adds one: the first entry of each list.
     Private Shared Sub Person(ByVal kod As String, ByVal fio As String)
         tblCommand(Icon("tblSprPeople", "fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldFio, fldDol, fldKodEducation, fldKodNation, fldKodFamilyStatus, fldKodNationality", _
                         "'" & kod & "', '1', 's1', 't1', '" & fio & "', 'Бухгалтер', '1', '1', '1', '1'", "fldIco"))
