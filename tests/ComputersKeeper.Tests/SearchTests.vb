@@ -18,7 +18,7 @@ Public Class SearchTests
                 f.Close()
             Else
                 Dim p = Pending.FirstOrDefault(Function(x) x.Key = f.GetType.Name OrElse x.Key = f.Text)
-                If p.Value IsNot Nothing Then Pending.Remove(p) : p.Value.Invoke(f)
+                If p.Value IsNot Nothing Then Pending.Remove(p) : f.BeginInvoke(p.Value, f)
             End If
         Next
     End Sub
@@ -231,6 +231,24 @@ Public Class SearchTests
     End Sub
 
     <Fact>
+    Public Sub SqlServerSourceAsksForItsServerAndAddsNothingWhenCancelled()
+        TestDb.Fresh()
+        Dim m As Form = Mdi()
+        Dim f As New frmMerge With {.MdiParent = m}
+        f.Show()
+        OnOpen("frmSetSQL", Sub(d)
+                                Dim q As frmSetSQL = CType(d, frmSetSQL)
+                                q.r_database.PerformClick()
+                                q.Button2.PerformClick()
+                            End Sub)
+        f.Button4.PerformClick()
+        Assert.Equal({"Введите имя SQL сервера."}, Msgs.ToArray)
+        Assert.Equal(0, f.trv1.Nodes.Count)
+        Assert.Equal("0", tblCommand1("select count(*) from tblFiles"))
+        m.Close()
+    End Sub
+
+    <Fact>
     Public Sub MergingModelsMovesTheirDevicesToTheChosenOne()
         TestDb.Fresh()
         tblCommand(Icon("tblSprType", "fldKodType, fldNameType", "'t1', 'Принтер'", "fldIcoType"))
@@ -294,6 +312,15 @@ Public Class SearchTests
         Assert.Equal(2, f.trv1.Nodes(0).Nodes.Count)
         Assert.Equal("3", tblCommand1("select fldColumnRasd1 from tblCfk where fldName='Отчёт A'"))
         Assert.Equal("0", tblCommand1("select fldColumnRasd1 from tblCfk where fldName='Отчёт B'"))
+        ' A group of the report and two of its fields: the serial and the model.
+        f.t_nameGr.Text = "Мониторы" : f.t_Gr.Text = "[Monitor]"
+        f.Button3.PerformClick()
+        For Each p As String In {"2=Серийный номер", "1=Модель"}
+            f.cmb2.SelectedIndex = CInt(p.Split("="c)(0)) : f.txt_par.Text = p.Split("="c)(1) : f.t_ColumnPar.Text = "2"
+            f.Button7.PerformClick()
+        Next
+        Assert.Equal(2, f.lsv1.Items.Count)
+        Assert.Equal("2", tblCommand1("select count(*) from tblImportPar, tblImportGr, tblCfk where tblImportPar.fldKodGr=tblImportGr.fldKodGr and tblImportGr.fldKodCfk=tblCfk.fldKodCfk and tblCfk.fldName='Отчёт B' and tblImportGr.fldNameGr='Мониторы'"))
         m.Close()
     End Sub
 
