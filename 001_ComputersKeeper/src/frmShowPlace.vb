@@ -431,12 +431,12 @@ Partial Public Class frmShowPlace
         add_f(fs, "tblSite.fldNameSite", cSite, txtSite, ccSite)
 
         If TypeOfVersion = "0" Then
-            sdaPlace.SelectCommand.CommandText = fs & fxx & " order by tblSprPlace.fldName "
+            sdaPlace.SelectCommand.CommandText = fs & IIf(fxx <> "", " AND " & Replace(fxx, " fldKodFirm", " tblSprFirm.fldKodFirm"), "") & " order by tblSprPlace.fldName "
             sdaPlace.Fill(ds, "tblPlace")
         End If
 
         If TypeOfVersion = "1" Then
-            sdaSQLPlace.SelectCommand.CommandText = fs & fxx & " order by tblSprPlace.fldName "
+            sdaSQLPlace.SelectCommand.CommandText = fs & IIf(fxx <> "", " AND " & Replace(fxx, " fldKodFirm", " tblSprFirm.fldKodFirm"), "") & " order by tblSprPlace.fldName "
             sdaSQLPlace.Fill(ds, "tblPlace")
         End If
 

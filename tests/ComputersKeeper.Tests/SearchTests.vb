@@ -114,6 +114,36 @@ Public Class SearchTests
     End Sub
 
     <Fact>
+    Public Sub WorkplaceSearchLeavesOutTheFirmsTheUsersGroupMayNotSee()
+        TestDb.Fresh()
+        Org()
+        tblCommand(Icon("tblSprFirm", "fldKodFirm, fldName", "'f2', 'Филиал'", "fldIconFirm"))
+        tblCommand(Icon("tblSprShop", "fldKodShop, fldKodFirm, fldName", "'s2', 'f2', 'Касса'", "fldIcoShop"))
+        tblCommand(Icon("tblSite", "fldKodSite, fldKodShop, fldKodFirm, fldNameSite", "'t2', 's2', 'f2', 'Зал'", "fldIconSite"))
+        tblCommand(Icon("tblSprPlace", "fldKodPlace, fldKodFirm, fldKodShop, fldKodSite, fldName", "'w2', 'f2', 's2', 't2', 'Касса 2'", "fldIconPlace"))
+        Place("w1", "Касса 1")
+        For Each t As String In {"tblSprFirm", "tblSprShop", "tblSite", "tblSprPlace"}
+            tblCommand("insert into tblGrTables (fldKodGrTables, fldKodGr, fldItemName, fldItemRead, fldItemE) values ('" & t & "', 'g2', '" & t & "', 1, 1)")
+        Next
+        tblCommand("insert into tblGrFirm (fldKodGrFirm, fldKodGr, fldKodFirm) values ('b1', 'g2', 'f2')")
+        Dim m As Form = Mdi()
+        NameGr = "Бухгалтерия" : KodGr = "g2"
+        Try
+            EnSeekPlace = True
+            Dim fw As New frmShowPlace With {.MdiParent = m}
+            EnSeekPlace = False
+            fw.Show()
+            fw.cName.Checked = True
+            fw.txtName.Text = "касса"
+            fw.Button1.PerformClick()
+            Assert.Equal({"Касса 1"}, fw.lsv.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
+        Finally
+            NameGr = Str_Name_Adm : KodGr = "1"
+            m.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SavedSearchByTypeAndCapacityListsTheDevicesItMatches()
         TestDb.Fresh()
         tblCommand(Icon("tblSprType", "fldKodType, fldNameType", "'t1', 'Монитор'", "fldIcoType"))
