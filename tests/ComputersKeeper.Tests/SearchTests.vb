@@ -73,7 +73,7 @@ Public Class SearchTests
         tblCommand(Icon("tblSprModel", "fldKodModel, fldKodType, fldKodCorp, fldKodEdizm, fldNameModel, fldCapacity", "'" & kod & "', '" & type & "', '1', '1', '" & name & "', " & capacity, "fldIcoModel"))
     End Sub
 
-    ' A device in the first depot.
+    ' A device in the first depot; its placing date is short-date text, as frmArrival writes it.
     Private Shared Sub Device(ByVal kod As String, ByVal type As String, ByVal model As String, ByVal ser As String, ByVal inv As String)
         tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodState, fldKodAdd, fldKodPlacing, fldKodFirm, fldSerNom, fldInvNom, fldPrice, fldCourseU, fldPriceU, fldDatePost, fldDatePlacing) " & _
                    "values ('" & kod & "', '" & type & "', '" & model & "', '1', '', '', '1', '1', '1', '1', '1', '1', '', '" & ser & "', '" & inv & "', 0, 0, 0, '" & Today.AddDays(-3).ToString("yyyy-MM-dd") & " 00:00:00', '" & Today.AddDays(-3).ToShortDateString & "')")
