@@ -1,0 +1,101 @@
+' Картотеки: the card files and reference lists, opened as main's menu items open them.
+<Collection("db")>
+Public Class CardsTests
+
+    Private Shared Sub SignIn()
+        TestDb.Fresh()
+        KodUs = "1" : KodGr = "1" : NameGr = Str_Name_Adm
+    End Sub
+
+    ' Answers every message box with its default button and keeps the texts shown.
+    Private Shared Function Answer(ByVal a As Action) As List(Of String)
+        Dim said As New List(Of String)
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                    If f.GetType.Name = "MessageBoxForm" Then
+                                        said.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                        CType(f.AcceptButton, Button).PerformClick()
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            a()
+        Finally
+            tm.Stop()
+        End Try
+        Return said
+    End Function
+
+    ' Runs a while the timer does what a user does in the dialog that a opens.
+    Private Shared Sub InDialog(Of T As Form)(ByVal a As Action, ByVal user As Action(Of T))
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                Dim d As T = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                If d IsNot Nothing Then tm.Stop() : user(d)
+                            End Sub
+        tm.Start()
+        a()
+        tm.Stop()
+    End Sub
+
+    Private Shared Function StaffCard() As frmSprPeopleNew
+        PublicEnablePlace = False : PublicEnablePeople = True
+        PublicEnableDepot = False : PublicEnableDevice = False : PublicEnableTree = False
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "xxx" : strKodDevice = "xxx"
+        Dim f As New frmSprPeopleNew
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Sub Rename(ByVal f As frmSprPeopleNew, ByVal n As TreeNode, ByVal name As String)
+        f.trv1.SelectedNode = n
+        f.txtName.Text = name
+        Answer(Sub() f.Button1.PerformClick())
+    End Sub
+
+    ' Картотека сотрудников: organisations, divisions and departments are added, named, moved and deleted and kept;
+    ' this unregistered copy refuses employees and workplaces beyond the limits the code gives it.
+    <Fact>
+    Public Sub StaffCardKeepsTheTreeAndRefusesEmployeesBeyondTheLimit()
+        SignIn()
+        Dim f As frmSprPeopleNew = StaffCard()
+        Assert.Equal(0, f.trv1.Nodes.Count)
+        f.MenuItem1.PerformClick()
+        f.MenuItem1.PerformClick()
+        Dim a As MTr = f.trv1.Nodes(0), b As MTr = f.trv1.Nodes(1)
+        Rename(f, a, "ООО Ромашка")
+        Rename(f, b, "ООО Лютик")
+        f.trv1.SelectedNode = a
+        f.MenuItem2.PerformClick()
+        Dim shop As MTr = a.Nodes(0)
+        Rename(f, shop, "Бухгалтерия")
+        f.MenuItem3.PerformClick()
+        Rename(f, shop.Nodes(0), "Расчётный отдел")
+        Assert.Equal("Расчётный отдел", tblCommand1("select fldNameSite from tblSite where fldKodShop='" & shop.KodShop & "'"))
+        ' The limits: no employee, no workplace.
+        f.trv1.SelectedNode = shop.Nodes(0)
+        Assert.Equal({"Число пользователей для данной версии = 0"}, Answer(Sub() f.MenuItem4.PerformClick()))
+        Assert.Equal("0", tblCommand1("select count(*) from tblSprPeople"))
+        ' A division moves to the other organisation (frmMoving).
+        f.trv1.SelectedNode = shop
+        InDialog(Of frmMoving)(Sub() f.MenuItem24.PerformClick(),
+                               Sub(d)
+                                   d.trv1.SelectedNode = d.trv1.Nodes.Cast(Of MTr).First(Function(n) n.KodFirm = b.KodFirm)
+                                   d.MenuItem1.PerformClick()
+                               End Sub)
+        Assert.Equal(b.KodFirm, tblCommand1("select fldKodFirm from tblSite where fldKodShop='" & shop.KodShop & "'"))
+        ' An organisation with a division cannot be deleted; the empty one can.
+        f.trv1.SelectedNode = b
+        Assert.Contains("ссылки", String.Join("", Answer(Sub() f.Button2.PerformClick())))
+        f.trv1.SelectedNode = a
+        Answer(Sub() f.Button2.PerformClick())
+        f.Close()
+        f = StaffCard()
+        Assert.Equal({"ООО Лютик"}, f.trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim).ToArray)
+        Assert.Equal("Бухгалтерия", f.trv1.Nodes(0).Nodes(0).Text.Trim)
+        f.Close()
+    End Sub
+
+End Class
