@@ -98,4 +98,55 @@ Public Class CardsTests
         f.Close()
     End Sub
 
+    Private Shared Sub Raise(ByVal f As Form, ByVal handler As String)
+        f.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function RefList(ByVal table As String) As frmSpr
+        Dim m As New Form With {.IsMdiContainer = True}
+        WItem = New MenuItem
+        m.Show()
+        ShowSpr(table, m)
+        Return CType(m.MdiChildren(0), frmSpr)
+    End Function
+
+    Private Shared Function Names(ByVal l As ListView) As String()
+        Return l.Items.Cast(Of ListViewItem).Select(Function(it) it.Text).Where(Function(t) t.Trim <> "").OrderBy(Function(t) t).ToArray
+    End Function
+
+    ' Должности (frmSpr through ShowSpr): add two, change one, find one through frmSeekSpr, delete one, kept on reopening.
+    <Fact>
+    Public Sub ReferenceListAddsChangesFindsAndDeletes()
+        SignIn()
+        Dim f As frmSpr = RefList("tblSprPost")
+        f.txtName.Text = "Инженер" : f.Button3.PerformClick()
+        f.txtName.Text = "Бухгалтер" : f.Button3.PerformClick()
+        f.txtName.Text = "Главный бухгалтер"
+        Answer(Sub() f.Button1.PerformClick())
+        f.TextBoxName.Text = "инж"
+        InDialog(Of frmSeekSpr)(Sub() f.Button6.PerformClick(), Sub(d) Raise(d, "lsv_DoubleClick"))
+        Assert.Equal("Инженер", f.lsv1.SelectedItems(0).Text)
+        Answer(Sub() f.Button2.PerformClick())
+        f.Close()
+        f = RefList("tblSprPost")
+        Assert.Equal({"Главный бухгалтер"}, Names(f.lsv1))
+        f.Close()
+    End Sub
+
+    ' A list keeps its last record and the records other tables use.
+    <Fact>
+    Public Sub ReferenceListKeepsItsLastRecordAndRecordsInUse()
+        SignIn()
+        Dim f As frmSpr = RefList("tblSprState")
+        f.lsv1.Items(0).Selected = True
+        Assert.Equal("Данные не удалены, т.к. в базе не может быть меньше одной записи.", Answer(Sub() f.Button2.PerformClick()).Last)
+        f.Close()
+        f = RefList("tblEdizm")
+        f.txtName.Text = "шт" : f.Button3.PerformClick()
+        tblCommand("insert into tblSprModel (fldKodModel, fldNameModel, fldKodEdizm) values ('m1', 'Модель', '" & CStr(f.lsv1.SelectedItems(0).Tag) & "')")
+        Assert.Equal(2, Answer(Sub() f.Button2.PerformClick()).Count)
+        Assert.Equal("2", tblCommand1("select count(*) from tblEdizm"))
+        f.Close()
+    End Sub
+
 End Class
