@@ -827,7 +827,8 @@ CREATE TABLE "tblSprCorp" (
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldWww" VARCHAR(40) COLLATE NOCASE,
-  "fldUser" VARCHAR(30) COLLATE NOCASE
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME
 );
 CREATE TABLE "tblSprDepot" (
   "fldKodDepot" VARCHAR(20) PRIMARY KEY,
@@ -1258,7 +1259,10 @@ CREATE TABLE "tblTypeOutlay" (
 CREATE TABLE "tblTypeProgram" (
   "fldKodTypeProgram" VARCHAR(20) PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
-  "fldNote" VARCHAR(250) COLLATE NOCASE
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblUsers" (
   "fldKodUsers" VARCHAR(20) PRIMARY KEY,
@@ -1347,7 +1351,7 @@ INSERT INTO "tblSetting" ("fldS") VALUES ('1');
 INSERT INTO "tblDomain" ("fldKodDomain", "fldName", "fldAdmName", "fldContr", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblEdizm" ("fldKodEdizm", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDop" ("fldKodAdd", "fldNameDop", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
-INSERT INTO "tblSprCorp" ("fldKodCorp", "fldName", "fldWww", "fldNote", "fldOperator", "fldUser") VALUES ('1', '', ' ', '', '', '');
+INSERT INTO "tblSprCorp" ("fldKodCorp", "fldName", "fldWww", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', ' ', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDepot" ("fldKodDepot", "fldName", "fldAdr", "fldFio", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDriver" ("fldKodDriver", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprLiquidate" ("fldKodLiquidate", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');

@@ -149,4 +149,56 @@ Public Class CardsTests
         f.Close()
     End Sub
 
+    Private Shared Function Kid(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Return f
+    End Function
+
+    ' Контрагенты and Программное обеспечение: add two, change one, find one, delete one, kept on reopening; the list
+    ' keeps its last contractor.
+    <Fact>
+    Public Sub ContractorsAndSoftwareAreKept()
+        SignIn()
+        Dim s As frmSprSupplierNew = Kid(New frmSprSupplierNew)
+        s.lsv1.Items(0).Selected = True
+        Assert.Equal("Запись не удалена, т.к. в базе должен быть, по крайней мере, один поставщик.", Answer(Sub() s.Button2.PerformClick()).Last)
+        s.txtName.Text = "ООО Поставка" : s.txtInn.Text = "7701" : s.Button3.PerformClick()
+        s.txtName.Text = "ИП Сидоров" : s.Button3.PerformClick()
+        s.txtPhone.Text = "555-10-10"
+        Answer(Sub() s.Button1.PerformClick())
+        s.lsv1.Items.Cast(Of ListViewItem).First(Function(it) it.Text = "ООО Поставка").Selected = True
+        Answer(Sub() s.Button2.PerformClick())
+        s.Close()
+        s = Kid(New frmSprSupplierNew)
+        Assert.Equal({"ИП Сидоров"}, Names(s.lsv1))
+        Assert.Equal("555-10-10", tblCommand1("select fldPhone from tblSprSupplier where fldName='ИП Сидоров'"))
+        s.Close()
+
+        ' A type of software first (Типы программного обеспечения), then the software; its maker is picked from the list.
+        Dim t As frmSpr = RefList("tblTypeProgram")
+        t.txtName.Text = "Офисные" : t.Button3.PerformClick()
+        t.Close()
+        Dim p As frmSprPrograms = Kid(New frmSprPrograms)
+        InDialog(Of frmSpr)(Sub() p.Button8.PerformClick(),
+                            Sub(d)
+                                d.txtName.Text = "Корпорация" : d.Button3.PerformClick()
+                                Raise(d, "lsv1_DoubleClick")
+                            End Sub)
+        Assert.Equal("Корпорация", p.cmbCorp.Text)
+        p.txtName.Text = "Офисный пакет" : p.Button3.PerformClick()
+        p.txtName.Text = "Антивирус" : p.Button3.PerformClick()
+        p.txtKey.Text = "AAAA-BBBB"
+        Answer(Sub() p.Button1.PerformClick())
+        p.TextBoxName.Text = "офис"
+        InDialog(Of frmSeekSpr)(Sub() p.Button6.PerformClick(), Sub(d) Raise(d, "lsv_DoubleClick"))
+        Assert.Equal("Офисный пакет", p.lsv1.SelectedItems(0).Text)
+        Answer(Sub() p.Button2.PerformClick())
+        p.Close()
+        p = Kid(New frmSprPrograms)
+        Assert.Equal({"Антивирус"}, Names(p.lsv1))
+        Assert.Equal("AAAA-BBBB", tblCommand1("select fldKey from tblSprProgramms where fldNameProg='Антивирус'"))
+        Assert.Equal("Корпорация", tblCommand1("select tblSprCorp.fldName from tblSprProgramms, tblSprCorp where tblSprCorp.fldKodCorp=tblSprProgramms.fldKodCorp and fldNameProg='Антивирус'"))
+        p.Close()
+    End Sub
+
 End Class
