@@ -1339,6 +1339,8 @@ CREATE TABLE "tblMenu" (
   "fldKodMenu" VARCHAR(20) PRIMARY KEY
 );
 CREATE VIEW "tblSprPeopleS" AS SELECT * FROM "tblSprPeople";
+-- frmShowLicenseDetail joins the licence's owner (fldKodFirm1) to the firms through this second name.
+CREATE VIEW "tblSprFirm1" AS SELECT "fldKodFirm" AS "fldKodFirm1", "fldName" FROM "tblSprFirm";
 
 -- Rows a new database holds: the administrator group (its name is the program's Str_Name_Adm) and
 -- its user "Администратор" with an empty password (fldP ' ', as frmAdm writes it), one placeholder

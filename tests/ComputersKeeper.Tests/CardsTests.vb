@@ -201,4 +201,69 @@ Public Class CardsTests
         p.Close()
     End Sub
 
+    ' An organisation with a division, a department, a workplace and an employee, as an import leaves them (this copy
+    ' adds none itself).
+    Private Shared Sub Imported()
+        Const icon As String = " fldIconFirm from tblSprFirm where fldKodFirm='1'"
+        tblCommand("update tblSprFirm set fldName='ООО Ромашка' where fldKodFirm='1'")
+        tblCommand("insert into tblSprShop (fldKodShop, fldKodFirm, fldName, fldIcoShop) select 's1', '1', 'Бухгалтерия'," & icon)
+        tblCommand("insert into tblSite (fldKodSite, fldKodShop, fldKodFirm, fldNameSite, fldIconSite) select 't1', 's1', '1', 'Расчётный отдел'," & icon)
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldKodSite, fldKodShop, fldKodFirm, fldName, fldIconPlace) select 'p1', 't1', 's1', '1', 'Кабинет 5'," & icon)
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldKodSite, fldKodShop, fldKodFirm, fldKodPlace, fldFio, fldIco) select 'e1', 't1', 's1', '1', 'xxx', 'Петров П.П.'," & icon)
+    End Sub
+
+    Private Shared Function Node(ByVal nodes As TreeNodeCollection, ByVal found As Func(Of MTr, Boolean)) As MTr
+        For Each n As MTr In nodes
+            If found(n) Then Return n
+            Dim d As MTr = Node(n.Nodes, found)
+            If d IsNot Nothing Then Return d
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Sub Pick(ByVal trv As TreeView, ByVal found As Func(Of MTr, Boolean), ByVal choose As MenuItem)
+        trv.SelectedNode = Node(trv.Nodes, found)
+        choose.PerformClick()
+    End Sub
+
+    ' Картотека лицензий на ПО: a licence for two installs goes to a workplace and to an employee, then none is free.
+    <Fact>
+    Public Sub LicenceIsInstalledToAWorkplaceAndAnEmployeeUntilNoneIsFree()
+        SignIn()
+        Imported()
+        Dim t As frmSpr = RefList("tblTypeProgram")
+        t.txtName.Text = "Офисные" : t.Button3.PerformClick()
+        Dim m As Form = t.MdiParent
+        Answer(Sub() InDialog(Of frmShowLicenseFilter)(Sub() Call New frmShowLicenseFilter().ShowDialog(m), Sub(d) d.Button1.PerformClick()))
+        Dim l As frmShowLicense = m.MdiChildren.OfType(Of frmShowLicense).Single
+        l.txtNameL.Text = "Пакет на двоих" : l.txtNameP.Text = "Офисный пакет" : l.txtQ.Text = "2" : l.txtQUsers.Text = "1"
+        l.btnAdd.PerformClick()
+        l.txtNameL.Text = "Лишняя" : l.btnAdd.PerformClick()
+        Answer(Sub() l.btnDel.PerformClick())
+        l.lsv1.Items(0).Selected = True
+        Dim kod As String = CStr(l.lsv1.SelectedItems(0).Tag)
+        l.txtInvNom.Text = "ИНВ-7"
+        Answer(Sub() l.btnSave.PerformClick())
+        InDialog(Of frmShowPlace)(Sub() l.MenuItem2.PerformClick(), Sub(d) Pick(d.trv1, Function(n) n.KodPlace = "p1", d.MenuItem1))
+        InDialog(Of frmShowPeople)(Sub() l.MenuItem3.PerformClick(), Sub(d) Pick(d.trv1, Function(n) n.KodPeople = "e1", d.MenuItem1))
+        Assert.Equal("0", tblCommand1("select fldRest from tblLicense where fldKodLicense='" & kod & "'"))
+        Assert.Equal("2", tblCommand1("select count(*) from tblProgramms where fldKodPlace='p1' or fldKodPeople='e1'"))
+        Assert.Equal({"Остаток в картотеке нулевой"}, Answer(Sub() l.MenuItem2.PerformClick()))
+        InDialog(Of frmSeekLicense)(Sub() l.MenuItem4.PerformClick(), Sub(d) d.Close())
+        ' The software directory shows the licence of the software it installed (frmShowLicenseDetail).
+        Dim p As frmSprPrograms = Kid(New frmSprPrograms)
+        p.lsv1.Items.Cast(Of ListViewItem).First(Function(it) it.Text = "Офисный пакет").Selected = True
+        Dim shown As String = ""
+        InDialog(Of frmShowLicenseDetail)(Sub() p.MenuItem1.PerformClick(), Sub(d)
+                                                                                        shown = d.txtNameL.Text
+                                                                                        d.Close()
+                                                                                    End Sub)
+        Assert.Equal("Пакет на двоих", shown)
+        p.Close()
+        Assert.Equal("ИНВ-7", tblCommand1("select fldInvNom from tblLicense where fldKodLicense='" & kod & "'"))
+        l.Close()
+        Answer(Sub() InDialog(Of frmShowLicenseFilter)(Sub() Call New frmShowLicenseFilter().ShowDialog(m), Sub(d) d.Button1.PerformClick()))
+        Assert.Equal({"Пакет на двоих"}, Names(m.MdiChildren.OfType(Of frmShowLicense).Single.lsv1))
+    End Sub
+
 End Class
