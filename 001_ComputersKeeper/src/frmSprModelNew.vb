@@ -382,7 +382,7 @@ Partial Public Class frmSprModelNew
     Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
         ' frmPict reads the path from ShowPicture, which is reset once the dialog closes. Errors
         ' while showing the picture are ignored.
-        Dim f As String = ImageDevices + "\" + txtNFile.Text.Trim
+        Dim f As String = IO.Path.Combine(ImageDevices, txtNFile.Text.Trim)
         If System.IO.File.Exists(f) = True Then
             Try : ShowPicture = f
                 Dim p As frmPict = New frmPict() : p.ShowDialog(Me) : ShowPicture = ""

@@ -451,7 +451,7 @@ Public Class frmSprModelOutlayNew
 
         ' The stored value is only a file name and is resolved under ImageOutlay. The global
         ' ShowPicture carries the path into frmPict and is cleared once the dialog closes.
-        s = ImageOutlay & "\" & txtNFile.Text.Trim
+        s = Path.Combine(ImageOutlay, txtNFile.Text.Trim)
 
         If File.Exists(s) Then
             Try

@@ -266,4 +266,72 @@ Public Class CardsTests
         Assert.Equal({"Пакет на двоих"}, Names(m.MdiChildren.OfType(Of frmShowLicense).Single.lsv1))
     End Sub
 
+    Private Shared Sub Save(ByVal trv As TreeView, ByVal n As TreeNode, ByVal box As TextBox, ByVal name As String, ByVal save As Button)
+        trv.SelectedNode = n
+        box.Text = name
+        Answer(Sub() save.PerformClick())
+    End Sub
+
+    ' Список моделей: a type with two models, its maker picked from the list, an icon (frmIcon) and a picture
+    ' (frmPict); a type with models is kept, a model goes; the same in Картотека видов (frmSprModelOutlayNew).
+    <Fact>
+    Public Sub ModelsAndGoodsKindsAreKept()
+        SignIn()
+        ImageDevices = Path.Combine(Cur_Dir, "pict")
+        Directory.CreateDirectory(ImageDevices)
+        Using b As New Drawing.Bitmap(40, 30) : b.Save(Path.Combine(ImageDevices, "lj.png"), Drawing.Imaging.ImageFormat.Png) : End Using
+        Dim f As frmSprModelNew = Kid(New frmSprModelNew)
+        f.MenuItem2.PerformClick()
+        Dim type As TreeNode = f.trvType.SelectedNode
+        Save(f.trvType, type, f.txtNameType, "Принтеры", f.btnSaveModel)
+        f.MenuItem3.PerformClick()
+        Dim one As TreeNode = f.trvType.SelectedNode
+        f.trvType.SelectedNode = type
+        f.MenuItem3.PerformClick()
+        Dim two As TreeNode = f.trvType.SelectedNode
+        f.trvType.SelectedNode = one
+        InDialog(Of frmSpr)(Sub() f.Button4.PerformClick(),
+                            Sub(d)
+                                d.txtName.Text = "HP" : d.Button3.PerformClick()
+                                Raise(d, "lsv1_DoubleClick")
+                            End Sub)
+        f.txtNFile.Text = "lj.png"
+        Save(f.trvType, one, f.txtNameModel, "LaserJet 1020", f.btnSaveModel)
+        Save(f.trvType, two, f.txtNameModel, "LaserJet 1018", f.btnSaveModel)
+        f.trvType.SelectedNode = one
+        InDialog(Of frmIcon)(Sub() f.btnImg1.PerformClick(), Sub(d) d.btnSelect.PerformClick())
+        Dim shown As Drawing.Image = Nothing
+        InDialog(Of frmPict)(Sub() f.btnShow.PerformClick(),
+                             Sub(d)
+                                 shown = d.pct.Image
+                                 d.Close()
+                             End Sub)
+        Assert.Equal(40, shown.Width)
+        f.trvType.SelectedNode = type
+        Assert.Contains("есть модели устройств", Answer(Sub() f.btnDelModel.PerformClick()).Last)
+        f.trvType.SelectedNode = two
+        Answer(Sub() f.btnDelModel.PerformClick())
+        f.Close()
+        f = Kid(New frmSprModelNew)
+        Dim t As TreeNode = f.trvType.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Trim = "Принтеры")
+        Assert.Equal({"LaserJet 1020"}, t.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim).ToArray)
+        Assert.Equal("HP", tblCommand1("select tblSprCorp.fldName from tblSprModel, tblSprCorp where tblSprCorp.fldKodCorp=tblSprModel.fldKodCorp and fldNameModel='LaserJet 1020'"))
+        f.Close()
+
+        Dim g As frmSprModelOutlayNew = Kid(New frmSprModelOutlayNew)
+        g.MenuItem2.PerformClick()
+        Dim kind As TreeNode = g.trvType.SelectedNode
+        Save(g.trvType, kind, g.txtNameType, "Картриджи", g.btnSaveModel)
+        g.MenuItem3.PerformClick()
+        Save(g.trvType, g.trvType.SelectedNode, g.txtNameModel, "Картридж 12A", g.btnSaveModel)
+        g.trvType.SelectedNode = kind
+        g.MenuItem3.PerformClick()
+        Answer(Sub() g.btnDelModel.PerformClick())
+        g.Close()
+        g = Kid(New frmSprModelOutlayNew)
+        Dim k As TreeNode = g.trvType.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Trim = "Картриджи")
+        Assert.Equal({"Картридж 12A"}, k.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim).ToArray)
+        g.Close()
+    End Sub
+
 End Class
