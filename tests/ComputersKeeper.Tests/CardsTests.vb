@@ -210,6 +210,7 @@ Public Class CardsTests
         tblCommand("insert into tblSite (fldKodSite, fldKodShop, fldKodFirm, fldNameSite, fldIconSite) select 't1', 's1', '1', 'Расчётный отдел'," & icon)
         tblCommand("insert into tblSprPlace (fldKodPlace, fldKodSite, fldKodShop, fldKodFirm, fldName, fldIconPlace) select 'p1', 't1', 's1', '1', 'Кабинет 5'," & icon)
         tblCommand("insert into tblSprPeople (fldKodPeople, fldKodSite, fldKodShop, fldKodFirm, fldKodPlace, fldFio, fldIco) select 'e1', 't1', 's1', '1', 'xxx', 'Петров П.П.'," & icon)
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldKodSite, fldKodShop, fldKodFirm, fldKodPlace, fldFio, fldIco) select 'e2', 't1', 's1', '1', 'xxx', 'Сидоров С.С.'," & icon)
     End Sub
 
     Private Shared Function Node(ByVal nodes As TreeNodeCollection, ByVal found As Func(Of MTr, Boolean)) As MTr
@@ -332,6 +333,32 @@ Public Class CardsTests
         Dim k As TreeNode = g.trvType.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Trim = "Картриджи")
         Assert.Equal({"Картридж 12A"}, k.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim).ToArray)
         g.Close()
+    End Sub
+
+    ' Специалисты по обслуживанию and Ответственные лица: two employees are chosen (frmShowPeople), one note changed,
+    ' one entry deleted, an employee already listed is not added twice; kept on reopening.
+    <Fact>
+    Public Sub ServiceSpecialistsAndResponsiblePersonsAreChosenFromStaff()
+        SignIn()
+        Imported()
+        For Each link As String In {"tblSprServicePeople", "tblSprMolPeople"}
+            Dim f As parent = If(link = "tblSprMolPeople", CType(New frmSprMol, parent), New frmSprServicePeople)
+            f.Show()
+            Dim lsv As ListView = CType(f.Controls.Find("lsv1", True)(0), ListView)
+            Dim add As Button = CType(f.Controls.Find("Button3", True)(0), Button)
+            For Each e As String In {"e1", "e2", "e1"}
+                Answer(Sub() InDialog(Of frmShowPeople)(Sub() add.PerformClick(), Sub(d) Pick(d.trv1, Function(n) n.KodPeople = e, d.MenuItem1)))
+            Next
+            Assert.Equal(2, lsv.Items.Count)
+            lsv.Items(0).Selected = True
+            CType(f.Controls.Find("tNote", True)(0), TextBox).Text = "Выезд по вторникам"
+            Answer(Sub() CType(f.Controls.Find("Button1", True)(0), Button).PerformClick())
+            lsv.Items(1).Selected = True
+            Answer(Sub() CType(f.Controls.Find("Button2", True)(0), Button).PerformClick())
+            f.Close()
+            Assert.Equal("1", tblCommand1("select count(*) from " & link))
+            Assert.Equal("Выезд по вторникам", tblCommand1("select fldNote from " & link))
+        Next
     End Sub
 
 End Class
