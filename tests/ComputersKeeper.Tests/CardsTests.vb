@@ -40,8 +40,8 @@ Public Class CardsTests
         tm.Stop()
     End Sub
 
-    Private Shared Function StaffCard() As frmSprPeopleNew
-        PublicEnablePlace = False : PublicEnablePeople = True
+    Private Shared Function StaffCard(Optional ByVal place As Boolean = False) As frmSprPeopleNew
+        PublicEnablePlace = place : PublicEnablePeople = Not place
         PublicEnableDepot = False : PublicEnableDevice = False : PublicEnableTree = False
         strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "xxx" : strKodDevice = "xxx"
         Dim f As New frmSprPeopleNew
@@ -95,6 +95,12 @@ Public Class CardsTests
         f = StaffCard()
         Assert.Equal({"ООО Лютик"}, f.trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim).ToArray)
         Assert.Equal("Бухгалтерия", f.trv1.Nodes(0).Nodes(0).Text.Trim)
+        f.Close()
+        ' Картотека рабочих мест: no workplace either.
+        f = StaffCard(True)
+        f.trv1.SelectedNode = f.trv1.Nodes(0).Nodes(0).Nodes(0)
+        Assert.Equal({"Максимальное количество для данной версии = 0"}, Answer(Sub() f.MenuItem5.PerformClick()))
+        Assert.Equal("0", tblCommand1("select count(*) from tblSprPlace"))
         f.Close()
     End Sub
 
