@@ -137,6 +137,17 @@ Public Class CardsTests
         f = RefList("tblSprPost")
         Assert.Equal({"Главный бухгалтер"}, Names(f.lsv1))
         f.Close()
+        ' A depot's devices (frmShowDevice) open from Картотека складов.
+        f = RefList("tblSprDepot")
+        f.txtName.Text = "Склад 1" : f.Button3.PerformClick()
+        Dim opened As Boolean = False
+        InDialog(Of frmShowDevice)(Sub() f.MenuItem1.PerformClick(),
+                                   Sub(d)
+                                       opened = True
+                                       d.Close()
+                                   End Sub)
+        Assert.True(opened)
+        f.Close()
     End Sub
 
     ' A list keeps its last record and the records other tables use.
