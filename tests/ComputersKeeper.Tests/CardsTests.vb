@@ -95,6 +95,9 @@ Public Class CardsTests
         f = StaffCard()
         Assert.Equal({"ООО Лютик"}, f.trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim).ToArray)
         Assert.Equal("Бухгалтерия", f.trv1.Nodes(0).Nodes(0).Text.Trim)
+        f.TextBoxName.Text = "расчётный"
+        f.Button10.PerformClick()
+        Assert.Equal("Расчётный отдел", f.trv1.SelectedNode.Text.Trim)
         f.Close()
         ' Картотека рабочих мест: no workplace either.
         f = StaffCard(True)
