@@ -1354,6 +1354,7 @@ INSERT INTO "tblDomain" ("fldKodDomain", "fldName", "fldAdmName", "fldContr", "f
 INSERT INTO "tblEdizm" ("fldKodEdizm", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDop" ("fldKodAdd", "fldNameDop", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprCorp" ("fldKodCorp", "fldName", "fldWww", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', ' ', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblTypeProgram" ("fldKodTypeProgram", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDepot" ("fldKodDepot", "fldName", "fldAdr", "fldFio", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDriver" ("fldKodDriver", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprLiquidate" ("fldKodLiquidate", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
