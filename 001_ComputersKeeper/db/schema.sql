@@ -832,7 +832,8 @@ CREATE TABLE "tblSprCorp" (
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldWww" VARCHAR(40) COLLATE NOCASE,
-  "fldUser" VARCHAR(30) COLLATE NOCASE
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldChange" DATETIME
 );
 CREATE TABLE "tblSprDepot" (
   "fldKodDepot" VARCHAR(20) PRIMARY KEY,
@@ -1263,7 +1264,10 @@ CREATE TABLE "tblTypeOutlay" (
 CREATE TABLE "tblTypeProgram" (
   "fldKodTypeProgram" VARCHAR(20) PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
-  "fldNote" VARCHAR(250) COLLATE NOCASE
+  "fldNote" VARCHAR(250) COLLATE NOCASE,
+  "fldChange" DATETIME,
+  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblUsers" (
   "fldKodUsers" VARCHAR(20) PRIMARY KEY,
@@ -1340,6 +1344,8 @@ CREATE TABLE "tblMenu" (
   "fldKodMenu" VARCHAR(20) PRIMARY KEY
 );
 CREATE VIEW "tblSprPeopleS" AS SELECT * FROM "tblSprPeople";
+-- frmShowLicenseDetail joins the licence's owner (fldKodFirm1) to the firms through this second name.
+CREATE VIEW "tblSprFirm1" AS SELECT "fldKodFirm" AS "fldKodFirm1", "fldName" FROM "tblSprFirm";
 
 -- Rows a new database holds: the administrator group (its name is the program's Str_Name_Adm) and
 -- its user "Администратор" with an empty password (fldP ' ', as frmAdm writes it), one placeholder
@@ -1352,7 +1358,8 @@ INSERT INTO "tblSetting" ("fldS") VALUES ('1');
 INSERT INTO "tblDomain" ("fldKodDomain", "fldName", "fldAdmName", "fldContr", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblEdizm" ("fldKodEdizm", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDop" ("fldKodAdd", "fldNameDop", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
-INSERT INTO "tblSprCorp" ("fldKodCorp", "fldName", "fldWww", "fldNote", "fldOperator", "fldUser") VALUES ('1', '', ' ', '', '', '');
+INSERT INTO "tblSprCorp" ("fldKodCorp", "fldName", "fldWww", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', ' ', '', '', '', '2015-11-24 00:00:00');
+INSERT INTO "tblTypeProgram" ("fldKodTypeProgram", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDepot" ("fldKodDepot", "fldName", "fldAdr", "fldFio", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprDriver" ("fldKodDriver", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
 INSERT INTO "tblSprLiquidate" ("fldKodLiquidate", "fldName", "fldNote", "fldOperator", "fldUser", "fldChange") VALUES ('1', '', '', '', '', '2015-11-24 00:00:00');
