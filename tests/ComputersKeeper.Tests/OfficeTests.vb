@@ -1,0 +1,200 @@
+Imports System.Reflection
+Imports NPOI.SS.UserModel
+
+' Exports, acts and imports through the Office stand-ins, once with Excel and once with OpenOffice chosen
+' (ToExcel): each reads back the .xls file the program leaves in the Documents folder ($HOME).
+<Collection("db")>
+Public Class OfficeTests
+    Private ReadOnly Docs As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+
+    ' A fresh database with a device type, a model (with its icon), a state and two devices in the first depot.
+    Private Sub Prepare(ByVal excel As Boolean)
+        TestDb.Fresh()
+        XLT_Dir = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_ComputersKeeper/src/bin/Debug/net48/XLT"))
+        UserXLT_Dir = Cur_Dir
+        ToExcel = excel
+        NameGr = Str_Name_Adm
+        Directory.CreateDirectory(Docs)
+        For Each f As String In Directory.GetFiles(Docs, "*.xls") : File.Delete(f) : Next
+        Dim ico As New MemoryStream
+        Using b As New System.Drawing.Bitmap(1, 1) : b.Save(ico, System.Drawing.Imaging.ImageFormat.Png) : End Using
+        tblCommand("insert into tblSprState (fldKodState, fldName, fldR, fldG, fldB, fldColor) values ('S1', 'Исправно', 0, 0, 0, 0)")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType) values ('T1', 'Принтер')")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldIcoModel) values ('M1', 'T1', 'LaserJet', X'" & BitConverter.ToString(ico.ToArray).Replace("-", "") & "')")
+        For Each d As String In {"1", "2"}
+            tblCommand("insert into tblDevice (fldKodDevice, fldKodDevice1, fldKodType, fldKodModel, fldKodState, fldKodDepot, fldKodPlace, fldKodPeople, fldKodSupplier, fldSerNom, fldInvNom, fldPrice, fldDatePost, fldHistoryMove, fldKompl, fldRas, fldNote) " &
+                       "values ('D" & d & "', 'xxx', 'T1', 'M1', 'S1', '1', 'xxx', 'xxx', '1', 'SN-" & d & "', 'INV-" & d & "', " & d & "00, '2024-01-1" & d & " 00:00:00', 0, 0, 0, '')")
+        Next
+    End Sub
+
+    Private Sub Handler(ByVal f As Object, ByVal name As String)
+        f.GetType.GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Private Function Ctl(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True).Single
+    End Function
+
+    ' Answers every message box that opens while the action runs, and returns their texts.
+    Private Function Answer(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                    If f.GetType.Name.Contains("MessageBox") Then
+                                        seen.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                        f.DialogResult = result
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            action()
+        Finally
+            tm.Stop()
+        End Try
+        Return seen
+    End Function
+
+    ' The texts of the sheet's cells, row by row ("" for none), of the one workbook the export wrote.
+    Private Function Sheet(ByVal name As String, Optional ByVal file As String = Nothing) As String()
+        Application.RaiseIdle(EventArgs.Empty)
+        If file Is Nothing Then file = Directory.GetFiles(Docs, "*.xls").Single
+        Dim wb As IWorkbook
+        Using s As New FileStream(file, FileMode.Open, FileAccess.Read)
+            wb = WorkbookFactory.Create(s)
+        End Using
+        Dim fmt As New DataFormatter
+        Dim sh As ISheet = wb.GetSheet(name)
+        Return Enumerable.Range(0, sh.LastRowNum + 1).Select(Function(r) If(sh.GetRow(r) Is Nothing, "", String.Join("|", sh.GetRow(r).Cells.Select(Function(c) fmt.FormatCellValue(c)).Where(Function(t) t <> "")))).ToArray
+    End Function
+
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub DirectoryExportListsItsRecords(ByVal excel As Boolean)
+        Prepare(excel)
+        tblCommand("insert into tblSprPlacing (fldKodPlacing, fldName, fldNote, fldOperator, fldUser, fldChange) values ('2', 'Ремонт', 'после поломки', '', 'tester', '2024-01-01 00:00:00')")
+        SprNameTable = "tblSprPlacing"
+        Using f As New frmSpr
+            Handler(f, "Button4_Click")
+        End Using
+        Dim rows As String() = Sheet("Placing")
+        Assert.Contains(rows, Function(r) r.Contains("Ремонт|после поломки"))
+    End Sub
+
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub DeviceListExportListsTheDepotsDevices(ByVal excel As Boolean)
+        Prepare(excel)
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strWhere = ""
+        Using f As New frmShowDevice
+            f.Show()
+            Handler(f, "MenuItem5_Click_1")
+        End Using
+        Dim rows As String() = Sheet("Device")
+        Assert.Contains(rows, Function(r) r.StartsWith("Принтер|LaserJet|SN-1|INV-1"))
+        Assert.Contains(rows, Function(r) r.StartsWith("Принтер|LaserJet|SN-2|INV-2"))
+    End Sub
+
+    ' The report wizard over the device table (its description as Sub main gives it, first fields only).
+    Private Function Wizard() As frmReports
+        Array.Clear(Arr_TableInfo, 0, Arr_TableInfo.Length)
+        Arr_TableInfo(0, 0) = "tblDevice" : Arr_TableInfo(1, 0) = "Таблица устройств"
+        Arr_TableInfo(0, 1) = "fldKodDevice" : Arr_TableInfo(1, 1) = "Код устройства"
+        Arr_TableInfo(0, 2) = "fldSerNom" : Arr_TableInfo(1, 2) = "Серийный номер"
+        Arr_TableInfo(0, 3) = "fldInvNom" : Arr_TableInfo(1, 3) = "Инвентарный номер"
+        Dim r As New frmReports
+        r.Show()
+        Dim trv2 As TreeView = Ctl(r, "trv2")
+        trv2.Nodes(1).Checked = True
+        trv2.Nodes(2).Checked = True
+        Return r
+    End Function
+
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub QueryResultGoesToTheSpreadsheet(ByVal excel As Boolean)
+        Prepare(excel)
+        Using r As frmReports = Wizard()
+            Handler(r, "Button1_Click")
+            Dim d As Form = Application.OpenForms.Cast(Of Form).Single(Function(x) TypeOf x Is frmSeleDialog)
+            Handler(d, "btnNext_Click")
+            Dim s As Form = Application.OpenForms.Cast(Of Form).Single(Function(x) TypeOf x Is frmShowSele)
+            Handler(s, "MenuItem1_Click")
+            s.Close()
+        End Using
+        Dim rows As String() = Sheet("List")
+        Assert.Contains("SN-1|INV-1", rows)
+        Assert.Contains("SN-2|INV-2", rows)
+    End Sub
+
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub ReportTemplateIsSavedAndLoadedBack(ByVal excel As Boolean)
+        Prepare(excel)
+        Using r As frmReports = Wizard()
+            Ctl(r, "tNameFile").Text = "devices"
+            Handler(r, "Button8_Click")
+        End Using
+        Dim saved As String = Path.Combine(UserXLT_Dir, "devices.xlt")
+        Assert.Contains(Sheet("XLT", saved), Function(x) x.Contains("tblDevice_fldSerNom"))
+        Using r As New frmReports
+            r.Show()
+            Dim tm As New Timer With {.Interval = 300}
+            AddHandler tm.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                        If f.AcceptButton IsNot Nothing AndAlso f IsNot r Then
+                                            f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = saved
+                                            CType(f.AcceptButton, Button).PerformClick()
+                                        End If
+                                    Next
+                                End Sub
+            tm.Start()
+            Handler(r, "Button9_Click")
+            tm.Stop()
+            Dim trv2 As TreeView = Ctl(r, "trv2")
+            Assert.Equal({"fldSerNom", "fldInvNom"}, trv2.Nodes.Cast(Of TreeNode).Where(Function(n) n.Checked).Select(Function(n) n.Text.Split(" "c)(0)).ToArray)
+        End Using
+    End Sub
+
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub WriteOffActFillsOc04(ByVal excel As Boolean)
+        Prepare(excel)
+        strKodDevice = "D2"
+        Dim a As repo_SeleDeactivating = Nothing
+        Answer(DialogResult.OK, Sub() a = New repo_SeleDeactivating)
+        Assert.Equal("LaserJet", Ctl(a, "txtN2").Text)
+        Ctl(a, "txtFio").Text = "Петров П.П."
+        Handler(a, "Button1_Click")
+        Dim rows As String() = Sheet("Oc04")
+        Assert.Contains(rows, Function(r) r.Contains("INV-2"))
+        Assert.Contains(rows, Function(r) r.Contains("Петров П.П."))
+        Assert.Equal("Петров П.П.", tblCommand1("select fldFio from tblDeactivating"))
+    End Sub
+
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub Os1ActFillsOc01(ByVal excel As Boolean)
+        Prepare(excel)
+        strKodDevice = "D1"
+        Dim a As repo_SeleCertificateInput1 = Nothing
+        Answer(DialogResult.OK, Sub() a = New repo_SeleCertificateInput1)
+        Ctl(a, "NameOrg1").Text = "ООО Сдатчик"
+        Handler(a, "Button1_Click")
+        Dim p1 As String() = Sheet("стр1")
+        Assert.Contains(p1, Function(r) r.Contains("Принтер ( LaserJet )"))
+        Assert.Contains(p1, Function(r) r.Contains("INV-1"))
+        Assert.Contains(p1, Function(r) r.Contains("ООО Сдатчик"))
+        Assert.Contains(Sheet("стр2"), Function(r) r.Contains("100"))
+    End Sub
+
+    <Fact>
+    Public Sub CompressionReplacesTheDatabaseWithACompactedCopy()
+        Prepare(True)
+        Dim db As String = Path.Combine(Cur_Dir, name_Data)
+        Dim msgs As List(Of String) = Answer(DialogResult.OK, Sub()
+                                                                  Using f As New frmCompression
+                                                                      Handler(f, "Button1_Click")
+                                                                  End Using
+                                                              End Sub)
+        Assert.Contains(msgs, Function(m) m.Contains("Сжатие базы успешно завершено."))
+        Assert.False(File.Exists(db & "tmp"))
+        Assert.Equal("SN-2", tblCommand1("select fldSerNom from tblDevice where fldKodDevice='D2'"))
+    End Sub
+
+End Class
