@@ -133,7 +133,7 @@ Public Class OfficeTests
             Handler(r, "Button8_Click")
         End Using
         Dim saved As String = Path.Combine(UserXLT_Dir, "devices.xlt")
-        Assert.Contains(Sheet("XLT", saved), Function(x) x.Contains("tblDevice_fldSerNom"))
+        Assert.Contains("tblDevice_fldSerNom|tblDevice_fldInvNom", Sheet("List", saved))
         Using r As New frmReports
             r.Show()
             Dim tm As New Timer With {.Interval = 300}
