@@ -19,11 +19,12 @@ Public Class OfficeTests
         Dim ico As New MemoryStream
         Using b As New System.Drawing.Bitmap(1, 1) : b.Save(ico, System.Drawing.Imaging.ImageFormat.Png) : End Using
         tblCommand("insert into tblSprState (fldKodState, fldName, fldR, fldG, fldB, fldColor) values ('S1', 'Исправно', 0, 0, 0, 0)")
-        tblCommand("insert into tblSprType (fldKodType, fldNameType) values ('T1', 'Принтер')")
-        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldIcoModel) values ('M1', 'T1', 'LaserJet', X'" & BitConverter.ToString(ico.ToArray).Replace("-", "") & "')")
+        Dim hex As String = "X'" & BitConverter.ToString(ico.ToArray).Replace("-", "") & "'"
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Принтер', " & hex & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldIcoModel) values ('M1', 'T1', 'LaserJet', " & hex & ")")
         For Each d As String In {"1", "2"}
-            tblCommand("insert into tblDevice (fldKodDevice, fldKodDevice1, fldKodType, fldKodModel, fldKodState, fldKodDepot, fldKodPlace, fldKodPeople, fldKodSupplier, fldSerNom, fldInvNom, fldPrice, fldDatePost, fldHistoryMove, fldKompl, fldRas, fldNote) " &
-                       "values ('D" & d & "', 'xxx', 'T1', 'M1', 'S1', '1', 'xxx', 'xxx', '1', 'SN-" & d & "', 'INV-" & d & "', " & d & "00, '2024-01-1" & d & " 00:00:00', 0, 0, 0, '')")
+            tblCommand("insert into tblDevice (fldKodDevice, fldKodDevice1, fldKodType, fldKodModel, fldKodState, fldKodDepot, fldKodPlace, fldKodPeople, fldKodSupplier, fldSerNom, fldInvNom, fldPrice, fldDatePost, fldHistoryMove, fldKompl, fldRas, fldNote, fldBillNom, fldKodAdd) " &
+                       "values ('D" & d & "', 'xxx', 'T1', 'M1', 'S1', '1', 'xxx', 'xxx', '1', 'SN-" & d & "', 'INV-" & d & "', " & d & "00, '2024-01-1" & d & " 00:00:00', 0, 0, 0, '', '?', '1')")
         Next
     End Sub
 
@@ -183,12 +184,33 @@ Public Class OfficeTests
         Assert.Contains(Sheet("стр2"), Function(r) r.Contains("100"))
     End Sub
 
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub CostsReportListsThePeriodsCashPurchases(ByVal excel As Boolean)
+        Prepare(excel)
+        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldNote) values ('1', 'Отдел', 'К-1')")
+        tblCommand("insert into tblSite (fldKodSite, fldKodShop, fldKodFirm, fldNameSite) values ('1', '1', '1', 'Участок')")
+        tblCommand("update tblDevice set fldKodDepot='xxx', fldKodPlace='1', fldKodPayer='1', fldKodFirm='1', fldKodShop='1', fldKodSite='1'")
+        Dim msgs As List(Of String) = Answer(DialogResult.OK, Sub()
+                                                                  Using f As New repo_SeleCostsAll
+                                                                      CType(Ctl(f, "d_x1"), DateTimePicker).Value = #1/1/2024#
+                                                                      CType(Ctl(f, "d_x2"), DateTimePicker).Value = #1/31/2024#
+                                                                      Handler(f, "Button1_Click")
+                                                                  End Using
+                                                              End Sub)
+        Assert.Empty(msgs)
+        Dim rows As String() = Sheet("Авансовый отчет", Path.Combine(Docs, "Затраты_202401_Фамилия.xls"))
+        Assert.Contains(rows, Function(r) r.Contains("Принтер ( LaserJet )") AndAlso r.Contains("100"))
+        Assert.Contains(rows, Function(r) r.Contains("Принтер ( LaserJet )") AndAlso r.Contains("200"))
+    End Sub
+
     <Fact>
     Public Sub CompressionReplacesTheDatabaseWithACompactedCopy()
         Prepare(True)
         Dim db As String = Path.Combine(Cur_Dir, name_Data)
         Dim msgs As List(Of String) = Answer(DialogResult.OK, Sub()
                                                                   Using f As New frmCompression
+                                                                      Dim dbg As String = String.Join(",", {"cmb_Payer", "cmb_firm", "cmb_shop", "cmb_site", "cmb_depot", "cmb_Dop"}.Select(Function(n) n & "=" & CType(Ctl(f, n), ComboBox).Items.Count & "/" & CType(Ctl(f, n), ComboBox).SelectedIndex)) & " tree=" & CType(Ctl(f, "trvDevice"), TreeView).Nodes.Count & " chk=" & CType(Ctl(f, "d_x1"), DateTimePicker).Checked
+                                                                      Assert.True(False, dbg)
                                                                       Handler(f, "Button1_Click")
                                                                   End Using
                                                               End Sub)
