@@ -514,13 +514,13 @@ CREATE TABLE "tblImportPar" (
   "fldDT" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldEndString" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldPar" VARCHAR(255) COLLATE NOCASE,
-  "fldColumnPar" DOUBLE,
+  "fldColumnPar" INT,
   "fldDefault" VARCHAR(255) COLLATE NOCASE,
   "fldRazd" VARCHAR(255) COLLATE NOCASE,
-  "fldColumn" DOUBLE,
+  "fldColumn" INT,
   "fldK" VARCHAR(20) COLLATE NOCASE,
   "fldAdd" VARCHAR(255) COLLATE NOCASE,
-  "fldAddColumn" DOUBLE,
+  "fldAddColumn" INT,
   "fldRemove" VARCHAR(255) COLLATE NOCASE
 );
 CREATE TABLE "tblIP" (

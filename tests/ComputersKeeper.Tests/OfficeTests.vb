@@ -203,14 +203,41 @@ Public Class OfficeTests
         Assert.Contains(rows, Function(r) r.Contains("Принтер ( LaserJet )") AndAlso r.Contains("200"))
     End Sub
 
+    ' Общий импорт with the "Excel" coding: each row's cells, read through Excel, make one line of the import file.
+    <Fact>
+    Public Sub GeneralImportReadsAnXlsFileThroughExcel()
+        Prepare(True)
+        Dim hex As String = tblCommand1("select hex(fldIcoType) from tblSprType")
+        tblCommand("insert into tblCfk (fldKodCfk, fldName, fldF, fldCoding, fldRasd1) values ('C1', 'Таблица', 'xls', '" & sccc6 & "', '?')")
+        tblCommand("insert into tblImportGr (fldKodGr, fldKodCfk, fldGr, fldNameGr, fldPgr, fldKodGr1, fldIcoGr) values ('G1', 'C1', '?', 'Устройства', 0, 'xxx', X'" & hex & "')")
+        For Each p As String() In {New String() {"P1", "1", "Тип"}, New String() {"P2", "2", "Модель"}}
+            tblCommand("insert into tblImportPar (fldKodPar, fldKodGr, fldTip, fldT, fldPar, fldColumnPar, fldRazd, fldColumn, fldAdd, fldAddColumn, fldRemove, fldK) values ('" & p(0) & "', 'G1', '" & p(1) & "', '0', '" & p(2) & "', 0, '=', 0, '', 0, '', '')")
+        Next
+        Dim xls As String = Path.Combine(Cur_Dir, "pc1.xls")
+        Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
+        Dim sh As ISheet = wb.CreateSheet("Лист1")
+        Dim lines As String() = {"Тип = Принтер", "Модель = LaserJet", "", "Тип = Сканер", "Модель = ScanJet"}
+        For r As Integer = 0 To lines.Length - 1
+            If lines(r) <> "" Then sh.CreateRow(r).CreateCell(0).SetCellValue(lines(r))
+        Next
+        Using fs As New FileStream(xls, FileMode.Create) : wb.Write(fs) : End Using
+        Using f As New frmImportMag
+            f.Show()
+            For Each v As String() In {New String() {"Rasd1", "?"}, New String() {"Cur_Coding", sccc6}, New String() {"StrKodCfk", "C1"}, New String() {"S_fn", xls}}
+                GetType(frmImportMag).GetField(v(0), BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, v(1))
+            Next
+            Dim trv As New TreeView, trv1 As New TreeView
+            GetType(frmImportMag).GetMethod("decod", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {trv, trv1, Nothing, New ImageList, New ImageList})
+            Assert.Equal({"Принтер ( LaserJet )", "Сканер ( ScanJet )"}, trv.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Replace("  ", " ")).ToArray)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CompressionReplacesTheDatabaseWithACompactedCopy()
         Prepare(True)
         Dim db As String = Path.Combine(Cur_Dir, name_Data)
         Dim msgs As List(Of String) = Answer(DialogResult.OK, Sub()
                                                                   Using f As New frmCompression
-                                                                      Dim dbg As String = String.Join(",", {"cmb_Payer", "cmb_firm", "cmb_shop", "cmb_site", "cmb_depot", "cmb_Dop"}.Select(Function(n) n & "=" & CType(Ctl(f, n), ComboBox).Items.Count & "/" & CType(Ctl(f, n), ComboBox).SelectedIndex)) & " tree=" & CType(Ctl(f, "trvDevice"), TreeView).Nodes.Count & " chk=" & CType(Ctl(f, "d_x1"), DateTimePicker).Checked
-                                                                      Assert.True(False, dbg)
                                                                       Handler(f, "Button1_Click")
                                                                   End Using
                                                               End Sub)
