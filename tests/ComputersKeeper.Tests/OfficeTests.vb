@@ -169,9 +169,10 @@ Public Class OfficeTests
         Assert.Equal("Петров П.П.", tblCommand1("select fldFio from tblDeactivating"))
     End Sub
 
-    <Theory, InlineData(True), InlineData(False)>
-    Public Sub Os1ActFillsOc01(ByVal excel As Boolean)
-        Prepare(excel)
+    ' The act of 21.01.2003 is written through Excel whatever ToExcel says (the code has no OpenOffice branch).
+    <Fact>
+    Public Sub Os1ActFillsOc01()
+        Prepare(False)
         strKodDevice = "D1"
         Dim a As repo_SeleCertificateInput1 = Nothing
         Answer(DialogResult.OK, Sub() a = New repo_SeleCertificateInput1)
