@@ -411,10 +411,10 @@ Partial Module Module_main
         If Len(FullName_set) > 0 Then
             ' Only files directly inside User_Pictures are accepted. The folder part must match
             ' User_Pictures exactly as text.
-            If FullName_set.Substring(0, FullName_set.LastIndexOf("\")) = User_Pictures Then
+            If FullName_set.Substring(0, FullName_set.LastIndexOf(IO.Path.DirectorySeparatorChar)) = User_Pictures Then
                 If File.Exists(FullName_set) Then
                     ' Only the file name is kept. Show_NPict joins it back onto User_Pictures.
-                    txt.Text = FullName_set.Substring(FullName_set.LastIndexOf("\") + 1).Trim
+                    txt.Text = FullName_set.Substring(FullName_set.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).Trim
                     If File.Exists(FullName_set) Then
                         Try
                             pct.Image = System.Drawing.Image.FromFile(FullName_set)
@@ -466,9 +466,9 @@ Partial Module Module_main
         Dim FileName_set As String = ""
         If Len(FullName_set) > 0 Then
             ' Only files directly inside Cfk_dir are accepted, matched exactly as text.
-            If FullName_set.Substring(0, FullName_set.LastIndexOf("\")) = Cfk_dir Then
+            If FullName_set.Substring(0, FullName_set.LastIndexOf(IO.Path.DirectorySeparatorChar)) = Cfk_dir Then
                 If File.Exists(FullName_set) Then
-                    FileName_set = FullName_set.Substring(FullName_set.LastIndexOf("\") + 1).Trim
+                    FileName_set = FullName_set.Substring(FullName_set.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).Trim
                     ' The name is stored without its extension, e.g. "office.cfk" becomes
                     ' "office".
                     txt.Text = FileName_set.Substring(0, FileName_set.LastIndexOf("."))

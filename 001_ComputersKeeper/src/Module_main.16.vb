@@ -43,9 +43,9 @@ Partial Module Module_main
         ' A cancelled dialog leaves FileName empty, and the text box keeps its old value.
         If Len(NamFl) > 0 Then
             'проверка того, чтобы файл был из папки файлов конфигурации
-            If NamFl.Substring(0, NamFl.LastIndexOf("\")) = Cfk_dir Then
+            If NamFl.Substring(0, NamFl.LastIndexOf(IO.Path.DirectorySeparatorChar)) = Cfk_dir Then
                 If System.IO.File.Exists(NamFl) Then
-                    FlName = NamFl.Substring(NamFl.LastIndexOf("\") + 1).Trim
+                    FlName = NamFl.Substring(NamFl.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).Trim
                     txt.Text = FlName
                 Else
                     MsgBox("Файл не найден.", 64 + 0, "Внимание ...")
@@ -144,9 +144,9 @@ Partial Module Module_main
 
         If Len(NamFl) > 0 Then
             'проверка того, чтобы файл был из папки рисунков
-            If NamFl.Substring(0, NamFl.LastIndexOf("\")) = Sd Then
+            If NamFl.Substring(0, NamFl.LastIndexOf(IO.Path.DirectorySeparatorChar)) = Sd Then
                 If System.IO.File.Exists(NamFl) Then
-                    txt.Text = NamFl.Substring(NamFl.LastIndexOf("\") + 1).Trim
+                    txt.Text = NamFl.Substring(NamFl.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).Trim
                 Else
                     MsgBox("Файл не найден.", 64 + 0, "Внимание ...")
                 End If

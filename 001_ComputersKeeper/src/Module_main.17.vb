@@ -9,7 +9,7 @@ Module Module_main
     Public PQuantityDay As Integer
     Public Lang As String = "1"
     Public r As String = ".cfk"
-    Public TypeOfVersion As String
+    Public TypeOfVersion As String = "0"
     Public S_Con1 As String
     Public SprNameTable As String
     Public EmptyString As String = ""

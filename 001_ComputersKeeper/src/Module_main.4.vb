@@ -13,9 +13,19 @@ Partial Module Module_main
     ''' </summary>
     <STAThread()>
     Public Sub main()
+        start()
+        Dim cn As New main
+        ' ShowDialog runs its own message loop and returns only when the main form closes. main
+        ' then ends, and the program ends with it.
+        cn.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The start before the main window: settings, folders, the database, the menu captions.
+    ''' </summary>
+    Public Sub start()
         'объявление локальных переменных
         Dim reg_key, Value, Value1, User_Name1, User_Name2 As String
-        Dim cn As main
         Dim I As Integer
 
         '--------------------------------------------------------------
@@ -1776,9 +1786,5 @@ Partial Module Module_main
             cbSQLGlob = New SqlClient.SqlCommandBuilder(daSQLGlob)
         End If
 
-        cn = New main
-        ' ShowDialog runs its own message loop and returns only when the main form closes. main
-        ' then ends, and the program ends with it.
-        cn.ShowDialog()
     End Sub
 End Module

@@ -345,8 +345,8 @@ Partial Module Module_main
         If Len(str) > 0 Then
             ' Only a file whose name equals name_Data is accepted; cancelling the dialog leaves
             ' FileName empty and changes nothing.
-            If str.Substring(str.LastIndexOf("\") + 1) = name_Data Then
-                Cur_Dir = str.Substring(0, str.LastIndexOf("\"))
+            If str.Substring(str.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) = name_Data Then
+                Cur_Dir = str.Substring(0, str.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 set_Con()
                 ' Kept in the registry so the folder is found at the next start.
                 SaveSetting(MyName, MySection, name1, Cur_Dir)

@@ -501,7 +501,7 @@ m1:
         If Len(str) > 0 Then
             ' Only a file whose name equals name_Data exactly is accepted. The one in Cur_Dir is
             ' the working database and is refused.
-            If str.Substring(str.LastIndexOf("\") + 1) = name_Data Then
+            If str.Substring(str.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) = name_Data Then
                 If str <> Cur_Dir & "\" & name_Data Then
                     For Each node As mFiles In trv1.Nodes
                         ' Duplicates are found by trimmed path. The comparison is case-sensitive.

@@ -42,10 +42,10 @@ Partial Public Class frmReports
             MsgBox("Вы не задали имя файла для сохранения шаблона.", vbExclamation, "Внимание ...") : tNameFile.Select()
         Else
             tNameFile.Text = tNameFile.Text.Trim
-            ' A name containing a backslash is taken as a full path. A name with a dot goes into
+            ' A name containing a folder separator is taken as a full path. A name with a dot goes into
             ' UserXLT_Dir as typed, and anything else gets ".xlt" added: "Monthly" becomes
             ' UserXLT_Dir\Monthly.xlt.
-            If tNameFile.Text.Trim.IndexOf("\") >= 0 Then
+            If tNameFile.Text.Trim.IndexOf(IO.Path.DirectorySeparatorChar) >= 0 Then
                 NameFile = tNameFile.Text.Trim
             ElseIf tNameFile.Text.Trim.IndexOf(".") >= 0 Then
                 NameFile = Module_main.UserXLT_Dir + "\" + tNameFile.Text.Trim

@@ -275,9 +275,9 @@ Public Class frmSeekEvent
                                                     End Select
                                                     If f1 Then ' нашли строку, создали в list элемент
                                                         s_m(0) = CType(dr2.Item("fldName"), String)
-                                                        ' Only the file name after the last backslash is
+                                                        ' Only the file name after the last separator is
                                                         ' shown.
-                                                        s_m(1) = file1.Substring(file1.LastIndexOf("\") + 1)
+                                                        s_m(1) = file1.Substring(file1.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
                                                         s_m(2) = s1_ob
                                                         b1 = CType(dr2.Item("fldImage"), Byte())
                                                         Dim stream As New System.IO.MemoryStream(b1)

@@ -24,7 +24,7 @@ Partial Public Class frmSetup
     End Sub
     ''' <summary>
     ''' Picks a folder by letting the user pick any file inside it. Only the part before the last
-    ''' backslash is kept, so "C:\Cfg\a.cfk" becomes "C:\Cfg". A cancelled dialog leaves FileName
+    ''' separator is kept, so "C:\Cfg\a.cfk" becomes "C:\Cfg". A cancelled dialog leaves FileName
     ''' empty and nothing changes.
     ''' </summary>
     Sub open_cfk()
@@ -37,8 +37,8 @@ Partial Public Class frmSetup
         op.ShowDialog()
         f = Trim(op.FileName)
         If Len(f) > 0 Then
-            If IO.Directory.Exists(f.Substring(0, f.LastIndexOf("\"))) Then
-                Module_main.Cfk_dir = f.Substring(0, f.LastIndexOf("\"))
+            If IO.Directory.Exists(f.Substring(0, f.LastIndexOf(IO.Path.DirectorySeparatorChar))) Then
+                Module_main.Cfk_dir = f.Substring(0, f.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 SaveSetting(MyName, MySection, name3, Module_main.Cfk_dir)
             Else
                 ' Answering OK calls this method again with a fresh dialog. Each refusal adds one
@@ -84,8 +84,8 @@ Partial Public Class frmSetup
         op.ShowDialog()
         f = Trim(op.FileName)
         If Len(f) > 0 Then
-            If IO.Directory.Exists(f.Substring(0, f.LastIndexOf("\"))) Then
-                Module_main.Log_Dir = f.Substring(0, f.LastIndexOf("\"))
+            If IO.Directory.Exists(f.Substring(0, f.LastIndexOf(IO.Path.DirectorySeparatorChar))) Then
+                Module_main.Log_Dir = f.Substring(0, f.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 SaveSetting(MyName, MySection, name9, Module_main.Log_Dir)
             Else
                 If MsgBox("Эта папка не найдена." & vbCr & "Продолжать выбор", vbOKCancel + vbQuestion, "Ошибка ...") = vbOK Then
@@ -331,8 +331,8 @@ Partial Public Class frmSetup
         op.ShowDialog()
         f = Trim(op.FileName)
         If Len(f) > 0 Then
-            If f.Substring(f.LastIndexOf("\") + 1) = name_Data Then
-                path_config = f.Substring(0, f.LastIndexOf("\"))
+            If f.Substring(f.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) = name_Data Then
+                path_config = f.Substring(0, f.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 ' Repaints the form after the dialog closes, before the long import blocks the UI
                 ' thread.
                 Refresh()

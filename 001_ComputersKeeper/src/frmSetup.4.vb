@@ -215,10 +215,10 @@ Partial Public Class frmSetup
         ' ShowDialog's result is not checked. A cancelled dialog leaves FileName empty, so both
         ' the folder variable and the stored setting keep their old value.
         If Len(s) > 0 Then
-            ' The dialog picks a file, and the folder is everything before its last backslash:
-            ' "C:\Rep\a.xlt" gives "C:\Rep". No trailing backslash is stored.
-            If Directory.Exists(s.Substring(0, s.LastIndexOf("\"))) Then
-                UserXLT_Dir = s.Substring(0, s.LastIndexOf("\"))
+            ' The dialog picks a file, and the folder is everything before its last separator:
+            ' "C:\Rep\a.xlt" gives "C:\Rep". No trailing separator is stored.
+            If Directory.Exists(s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))) Then
+                UserXLT_Dir = s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 ' SaveSetting writes under the current Windows user's registry settings for MyName
                 ' and MySection, so each user keeps a separate folder.
                 SaveSetting(MyName, MySection, name20, UserXLT_Dir)
@@ -247,8 +247,8 @@ Partial Public Class frmSetup
         dlg.ShowDialog()
         Dim s As String = Trim(dlg.FileName)
         If Len(s) > 0 Then
-            If Directory.Exists(s.Substring(0, s.LastIndexOf("\"))) Then
-                XLT_Dir = s.Substring(0, s.LastIndexOf("\"))
+            If Directory.Exists(s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))) Then
+                XLT_Dir = s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 SaveSetting(MyName, MySection, name19, XLT_Dir)
             Else
                 If (MsgBox("Эта папка не найдена." & Chr(13) & "Продолжать выбор", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Ошибка ...")) = MsgBoxResult.Ok Then
@@ -278,8 +278,8 @@ Partial Public Class frmSetup
         dlg.ShowDialog()
         Dim s As String = Trim(dlg.FileName)
         If Len(s) > 0 Then
-            If Directory.Exists(s.Substring(0, s.LastIndexOf("\"))) Then
-                User_Color = s.Substring(0, s.LastIndexOf("\"))
+            If Directory.Exists(s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))) Then
+                User_Color = s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 SaveSetting(MyName, MySection, name21, User_Color)
             Else
                 If (MsgBox("Эта папка не найдена." & Chr(13) & "Продолжать выбор", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Ошибка ...")) = MsgBoxResult.Ok Then
@@ -363,8 +363,8 @@ Partial Public Class frmSetup
         dlg.ShowDialog()
         Dim s As String = Trim(dlg.FileName)
         If Len(s) > 0 Then
-            If Directory.Exists(s.Substring(0, s.LastIndexOf("\"))) Then
-                User_Pictures = s.Substring(0, s.LastIndexOf("\"))
+            If Directory.Exists(s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))) Then
+                User_Pictures = s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 SaveSetting(MyName, MySection, name36, User_Pictures)
             Else
                 If (MsgBox("Эта папка не найдена." & Chr(13) & "Продолжать выбор", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Ошибка ...")) = MsgBoxResult.Ok Then
@@ -518,10 +518,10 @@ Partial Public Class frmSetup
         dlg.ShowDialog()
         Dim s As String = Trim(dlg.FileName)
         If Len(s) > 0 Then
-            If Directory.Exists(s.Substring(0, s.LastIndexOf("\"))) Then
+            If Directory.Exists(s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))) Then
                 ' sp is ByRef, so the caller's variable receives the new folder. The recursive
                 ' call passes sp along, so a folder chosen on a retry also reaches the caller.
-                sp = s.Substring(0, s.LastIndexOf("\"))
+                sp = s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 SaveSetting(MyName, MySection, ns, sp)
             Else
                 If (MsgBox("Эта папка не найдена." & Chr(13) & "Продолжать выбор", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Ошибка ...")) = MsgBoxResult.Ok Then

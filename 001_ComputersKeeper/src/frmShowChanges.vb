@@ -81,7 +81,7 @@ Partial Public Class frmShowChanges
                 Me.lsw1.Items.Clear()
                 Dim i As Integer
                 For Each file_n In Directory.GetFiles(Cfk_dir, "*" & r)
-                    i = file_n.LastIndexOf("\")
+                    i = file_n.LastIndexOf(IO.Path.DirectorySeparatorChar)
                     ' An empty n_Comp lists every computer. Otherwise the file name, without its
                     ' folder and without the r suffix, must match n_Comp ignoring case. For
                     ' example, "...\PC01" followed by r gives "PC01".
