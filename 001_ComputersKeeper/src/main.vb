@@ -149,13 +149,13 @@ Public Class main
             s = Arr_Menu(n, 0)
             If Tops.IndexOf("|" & s & "|") >= 0 Then
                 top = Menu.MenuItems.Add(s)
-                top.Enabled = Access(s)
+                top.Enabled = MenuAccess(s)
                 If s = "Окно" Then WItem = top
             Else
                 If (s = "-" Or Seps.IndexOf("|" & s & "|") >= 0) And top.MenuItems.Count > 0 Then add_item(top, "-")
                 If M.ContainsKey(s) Then
                     mi = add_item(top, s)
-                    mi.Enabled = Access(s)
+                    mi.Enabled = MenuAccess(s)
                     AddHandler mi.Click, AddressOf item_Click
                 End If
             End If
@@ -163,6 +163,28 @@ Public Class main
         End While
         wl = add_item(WItem, "-")
     End Sub
+
+    ''' <summary>
+    ''' The group's right to a menu caption: fldItemE of its tblGrMenu row, as frmAdm sets it (no
+    ''' row: denied); the administrators may use all.
+    ''' </summary>
+    Private Function MenuAccess(ByVal s As String) As Boolean
+        If NameGr = Str_Name_Adm Then Return True
+        Dim ds As New DataSet
+        If TypeOfVersion = "0" Then
+            Dim da As New OleDbDataAdapter("select fldItemE from tblGrMenu where fldKodGr=? and fldItemName=? ", New OleDbConnection(S_Con))
+            da.SelectCommand.Parameters.AddWithValue("fldKodGr", If(KodGr, ""))
+            da.SelectCommand.Parameters.AddWithValue("fldItemName", s)
+            da.Fill(ds)
+        End If
+        If TypeOfVersion = "1" Then
+            Dim da As New SqlDataAdapter("select fldItemE from tblGrMenu where fldKodGr=@g and fldItemName=@s ", New SqlConnection(S_Con1))
+            da.SelectCommand.Parameters.AddWithValue("@g", If(KodGr, ""))
+            da.SelectCommand.Parameters.AddWithValue("@s", s)
+            da.Fill(ds)
+        End If
+        Return ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 AndAlso CBool(ds.Tables(0).Rows(0)(0))
+    End Function
 
     Private Function add_item(ByVal top As MenuItem, ByVal s As String) As MenuItem
         add_item = If(top Is WItem, New MW, New MenuItem)

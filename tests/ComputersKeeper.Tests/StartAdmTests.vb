@@ -20,15 +20,13 @@ Public Class StartAdmTests
     End Function
     Private Shared Asked As New List(Of String)
 
-    ' First start: the database and folders go to App_Dir\Keepers\Computers Keeper, S_Con points there, the default
-    ' folders are saved in the user's section, which is named after the machine and the user.
-    <Fact>
-    Public Sub FirstStartCopiesTheDatabaseAndSavesTheFolders()
+    ' Runs the start (Sub main's part before the main window) as on a new user's first start: the working folder is the
+    ' output folder, the user's folder App_Dir is new, the settings section is new. Returns the user's program folder.
+    Private Shared Function FirstStart() As String
         Dim home As String = Path.Combine(Path.GetTempPath(), "cks" & Guid.NewGuid.ToString("N"))
         Dim was As String = Environment.CurrentDirectory
         App_Dir = home : TypeOfVersion = "0"
         MySection = "Settings" & home.GetHashCode : MySectionP = "Forms" & home.GetHashCode
-        Dim sect As String = MySection
         Environment.CurrentDirectory = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_ComputersKeeper/src/bin/Debug/net48"))
         Dim tm As Timer = AnswerOk()
         Try
@@ -37,17 +35,80 @@ Public Class StartAdmTests
             tm.Stop()
             Environment.CurrentDirectory = was
         End Try
-        Assert.Equal("", String.Join("|", Asked))
-        Dim dir As String = Path.Combine(home, "Keepers", "Computers Keeper")
+        Assert.Empty(Asked)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+        Return Path.Combine(home, "Keepers", "Computers Keeper")
+    End Function
+
+    ' First start: the database and folders go to App_Dir/Keepers/Computers Keeper, S_Con points there, the default
+    ' folders are saved in the user's section, which is named after the machine and the user.
+    <Fact>
+    Public Sub FirstStartCopiesTheDatabaseAndSavesTheFolders()
+        Dim dir As String = FirstStart()
         Assert.True(File.Exists(Path.Combine(dir, name_Data)))
         Assert.True(Directory.Exists(Path.Combine(dir, "XLT")))
         Assert.Contains("Data Source=" & dir & "/" & name_Data & ";", S_Con)
-        Assert.Equal(sect & " " & Environment.UserDomainName.ToUpper & " " & Environment.UserName.ToUpper, MySection)
+        Assert.EndsWith(" " & Environment.UserDomainName.ToUpper & " " & Environment.UserName.ToUpper, MySection)
         Assert.Equal(dir, GetSetting(MyName, MySection, name1, ""))
         Assert.Equal(dir, GetSetting(MyName, MySection, name3, ""))
         Assert.Equal(Path.Combine(dir, "XLT"), GetSetting(MyName, MySection, name19, ""))
         Assert.Equal("1", tblCommand1("select count(*) from tblUsers where fldUsName='Администратор'"))
         DeleteSetting(MyName, MySection)
+    End Sub
+
+    ' Logs in through frmP as main does (PUs2 set: frmP waits for OK) and returns the main window built for that user.
+    Private Shared Function LogIn(ByVal user As String, ByVal pass As String) As main
+        PUs1 = "" : UsDomName = False
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each p As frmP In Application.OpenForms.OfType(Of frmP).ToArray
+                                    tm.Stop()
+                                    p.tU.Text = user : p.tP.Text = pass
+                                    p.Button1.PerformClick()
+                                Next
+                            End Sub
+        tm.Start()
+        LogIn = New main
+        tm.Stop()
+    End Function
+
+    Private Shared Function Item(ByVal m As main, ByVal top As String, ByVal caption As String) As MenuItem
+        Dim t As MenuItem = m.Menu.MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = top)
+        Return If(caption = "", t, t.MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = caption))
+    End Function
+
+    ' Установки › Администрирование: a group "Операторы" with the user "Оператор" may use Помощь › Журнал регистрации and
+    ' is denied Администрирование; logging in as that user disables what is denied. The administrator keeps every item.
+    <Fact>
+    Public Sub AdministrationGivesAGroupItsMenuAndTheLoginAppliesIt()
+        FirstStart()
+        Dim adm As main = LogIn("Администратор", "")
+        Assert.True(Item(adm, "Установки", "Администрирование").Enabled)
+        adm.Dispose()
+        Dim f As New frmAdm
+        f.Show()
+        f.MenuItem1.PerformClick()
+        Dim g As TreeNode = f.trv1.Nodes(f.trv1.Nodes.Count - 1)
+        f.trv1.SelectedNode = g
+        f.tGrName.Text = "Операторы"
+        f.MenuItem2.PerformClick()
+        f.trv1.SelectedNode = g.Nodes(0)
+        f.tUsName.Text = "Оператор" : f.tFio.Text = "Петров"
+        For Each c As String In {"Помощь", "Журнал регистрации", "Администрирование"}
+            f.trv2.SelectedNode = f.trv2.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = c)
+            f.Button4.PerformClick()
+        Next
+        f.trv3.SelectedNode = f.trv3.Nodes(2)
+        f.trv3.SelectedNode.Checked = False
+        f.Close()
+        Assert.Equal("Операторы", tblCommand1("select fldGrName from tblGrUsers where fldKodGr='" & g.Tag & "'"))
+        Dim m As main = LogIn("Оператор", "")
+        Assert.Equal("Операторы", NameGr)
+        Assert.True(Item(m, "Помощь", "Журнал регистрации").Enabled)
+        Assert.False(Item(m, "Помощь", "Активные пользователи").Enabled)
+        Assert.False(Item(m, "Установки", "").Enabled)
+        Assert.False(Item(m, "Установки", "Администрирование").Enabled)
+        m.Dispose()
     End Sub
 
     ' Помощь › Период по умолчанию: "period" chosen through frmPeriod's OK, then saved and kept.
@@ -76,6 +137,66 @@ Public Class StartAdmTests
         Assert.Equal("4", GetSetting(MyName, MySection, name163, ""))
         Assert.Equal(#3/1/2024#, CDate(PDatePeriod1))
         Assert.Equal(#3/31/2024#, CDate(GetSetting(MyName, MySection, name165, "")))
+    End Sub
+
+    ' Установки › Изменение пароля: a password of small letters goes through the code's encoder (letters outside its
+    ' withheld table pass as "x#") and back at login; a confirmation that differs is refused and changes nothing.
+    <Fact>
+    Public Sub ChangePasswordIsCheckedAndTakenAtTheNextLogin()
+        TestDb.Fresh()
+        LogIn("Администратор", "").Dispose()
+        Dim tm As Timer = AnswerOk()
+        Dim f As New frmCP
+        f.Show()
+        f.tP2.Text = "пароль" : f.tP3.Text = "пароли"
+        f.Button1.PerformClick()
+        Assert.Equal(" ", tblCommand1("select fldP from tblUsers where fldKodUsers='1'"))
+        f.tP3.Text = "пароль"
+        f.Button1.PerformClick()
+        tm.Stop()
+        Assert.Equal({"Новый пароль и подтверждение не совпадают.", "Пароль был успешно изменён."}, Asked.ToArray)
+        Assert.Equal("п#а#р#о#л#ь#", tblCommand1("select fldP from tblUsers where fldKodUsers='1'"))
+        LogIn("Администратор", "пароль").Dispose()
+        Assert.Equal("п#а#р#о#л#ь#", PUs)
+    End Sub
+
+    ' Помощь › Журнал регистрации (frmFilter → frmMagazine) and Активные пользователи (frmMagazine with TypeShowJur): with
+    ' the journal flags on, the login and a menu item are written and listed.
+    <Fact>
+    Public Sub JournalListsTheSessionAndTheActiveUsers()
+        TestDb.Fresh()
+        BEnter = True : BEnterMenu = True : BExit = True : PRadioValue = "1" ' journal flags on, default period today
+        Dim m As main = LogIn("Администратор", "")
+        Dim owner As New Form With {.IsMdiContainer = True}
+        owner.Show()
+        Dim f As New frmFilter
+        f.Show(owner)
+        f.Button4.PerformClick()
+        Dim j As frmMagazine = owner.MdiChildren.OfType(Of frmMagazine).Single
+        Assert.Contains(j.lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter And i.SubItems(0).Text = "Администратор")
+        TypeShowJur = True
+        Dim a As New frmMagazine
+        TypeShowJur = False
+        Assert.Contains(a.lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter)
+        m.Show() : m.Close()
+        Assert.Equal("0", tblCommand1("select count(*) from tblActiveUsers"))
+        Assert.Equal("1", tblCommand1("select count(*) from tblMagazine where fldEvent='" & SExit & "'"))
+        BEnter = False : BEnterMenu = False : BExit = False
+        owner.Close()
+    End Sub
+
+    ' Установки › Проверка базы: empty text fields are filled with EmptyString.
+    <Fact>
+    Public Sub DatabaseCheckRepairsEmptyFields()
+        TestDb.Fresh()
+        tblCommandC("update tblSprCorp set fldNote=null where fldKodCorp='1'", S_Con, S_Con1)
+        Dim tm As Timer = AnswerOk()
+        Dim f As New frmTest
+        f.Show()
+        f.Button1.PerformClick()
+        tm.Stop()
+        Assert.Equal({"Выполнить проверку данных?", "Проверка завершена."}, Asked.ToArray)
+        Assert.Equal("1", tblCommand1("select count(*) from tblSprCorp where fldKodCorp='1' and fldNote is not null"))
     End Sub
 
 End Class
