@@ -24,9 +24,15 @@ Public Class StartAdmTests
     ' output folder, the user's folder App_Dir is new, the settings section is new. Returns the user's program folder.
     Private Shared Function FirstStart() As String
         Dim home As String = Path.Combine(Path.GetTempPath(), "cks" & Guid.NewGuid.ToString("N"))
+        StartIn(home, "Settings" & home.GetHashCode)
+        Return Path.Combine(home, "Keepers", "Computers Keeper")
+    End Function
+
+    ' A start in a new process: MySection/MySectionP as declared (here unique to the test), then start().
+    Private Shared Sub StartIn(ByVal home As String, ByVal sect As String)
         Dim was As String = Environment.CurrentDirectory
         App_Dir = home : TypeOfVersion = "0"
-        MySection = "Settings" & home.GetHashCode : MySectionP = "Forms" & home.GetHashCode
+        MySection = sect : MySectionP = "Forms" & sect
         Environment.CurrentDirectory = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_ComputersKeeper/src/bin/Debug/net48"))
         Dim tm As Timer = AnswerOk()
         Try
@@ -37,8 +43,7 @@ Public Class StartAdmTests
         End Try
         Assert.Empty(Asked)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
-        Return Path.Combine(home, "Keepers", "Computers Keeper")
-    End Function
+    End Sub
 
     ' First start: the database and folders go to App_Dir/Keepers/Computers Keeper, S_Con points there, the default
     ' folders are saved in the user's section, which is named after the machine and the user.
@@ -197,6 +202,39 @@ Public Class StartAdmTests
         tm.Stop()
         Assert.Equal({"Выполнить проверку данных?", "Проверка завершена."}, Asked.ToArray)
         Assert.Equal("1", tblCommand1("select count(*) from tblSprCorp where fldKodCorp='1' and fldNote is not null"))
+    End Sub
+
+    ' Установки › Настройка программы: a journal flag, a display field, inventory numbering with a length out of range
+    ' (55, kept within 40) and the VAT rate are saved and read back by the next start.
+    <Fact>
+    Public Sub SettingsAreSavedAndReadBackByTheNextStart()
+        Dim home As String = Path.Combine(Path.GetTempPath(), "cks" & Guid.NewGuid.ToString("N"))
+        Dim sect As String = "Settings" & home.GetHashCode
+        StartIn(home, sect)
+        Dim list0 As Boolean = PcList0
+        Dim f As New frmSetup
+        f.Show()
+        f.CEnter.Checked = True
+        f.cList0.Checked = Not list0
+        f.CheckNumber.Checked = True
+        f.tNumber.Text = "55"
+        f.ActiveControl = f.txt_ONDS
+        f.txt_ONDS.Text = "20"
+        f.ActiveControl = f.tNumber
+        f.Close()
+        BEnter = False : PcList0 = list0 : P_InvNumber = False : P_TNumber = 0 : P_ONDS = 0
+        StartIn(home, sect)
+        Assert.True(BEnter)
+        Assert.Equal(Not list0, PcList0)
+        Assert.True(P_InvNumber)
+        Assert.Equal(40, P_TNumber)
+        Assert.Equal(20.0, P_ONDS)
+        Dim g As New frmSetup
+        Assert.True(g.CEnter.Checked)
+        Assert.Equal("40", g.tNumber.Text)
+        g.Dispose()
+        DeleteSetting(MyName, MySection)
+        BEnter = False
     End Sub
 
 End Class
