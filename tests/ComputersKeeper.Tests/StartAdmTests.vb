@@ -114,6 +114,13 @@ Public Class StartAdmTests
         Assert.False(Item(m, "Установки", "").Enabled)
         Assert.False(Item(m, "Установки", "Администрирование").Enabled)
         m.Dispose()
+        ' No table rights given: the journal's rows and its clearing buttons are hidden from the group.
+        d_x1 = "" : d_x2 = Today.ToShortDateString
+        Dim j As New frmMagazine
+        j.Show()
+        Assert.False(j.Button1.Visible)
+        Assert.Empty(j.lsv1.Items)
+        j.Close()
     End Sub
 
     ' Помощь › Период по умолчанию: "period" chosen through frmPeriod's OK, then saved and kept.
@@ -148,7 +155,7 @@ Public Class StartAdmTests
     ' withheld table pass as "x#") and back at login; a confirmation that differs is refused and changes nothing.
     <Fact>
     Public Sub ChangePasswordIsCheckedAndTakenAtTheNextLogin()
-        TestDb.Fresh()
+        FirstStart()
         LogIn("Администратор", "").Dispose()
         Dim tm As Timer = AnswerOk()
         Dim f As New frmCP
@@ -169,7 +176,7 @@ Public Class StartAdmTests
     ' the journal flags on, the login and a menu item are written and listed.
     <Fact>
     Public Sub JournalListsTheSessionAndTheActiveUsers()
-        TestDb.Fresh()
+        FirstStart()
         BEnter = True : BEnterMenu = True : BExit = True : PRadioValue = "1" ' journal flags on, default period today
         Dim m As main = LogIn("Администратор", "")
         Dim owner As New Form With {.IsMdiContainer = True}
@@ -178,6 +185,7 @@ Public Class StartAdmTests
         f.Show(owner)
         f.Button4.PerformClick()
         Dim j As frmMagazine = owner.MdiChildren.OfType(Of frmMagazine).Single
+        Assert.True(j.Button1.Visible)
         Assert.Contains(j.lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter And i.SubItems(0).Text = "Администратор")
         TypeShowJur = True
         Dim a As New frmMagazine
@@ -235,6 +243,56 @@ Public Class StartAdmTests
         g.Dispose()
         DeleteSetting(MyName, MySection)
         BEnter = False
+    End Sub
+
+    ' Установки › Очистка баз данных with every part chosen: the lists and the data are emptied and each list gets its
+    ' one blank entry back.
+    <Fact>
+    Public Sub ClearingEmptiesTheDatabaseAndRefillsTheBlankEntries()
+        FirstStart()
+        LogIn("Администратор", "").Dispose()
+        tblCommandC("insert into tblEdizm (fldKodEdizm, fldName) values ('k9', 'Литр')", S_Con, S_Con1)
+        tblCommandC("insert into tblSprDepot (fldKodDepot, fldName) values ('d2', 'Склад 2')", S_Con, S_Con1)
+        Dim tm As Timer = AnswerOk()
+        Dim f As New frmClearNew
+        f.Show()
+        f.btn1.PerformClick()
+        tm.Stop()
+        Assert.Single(Asked)
+        Assert.Equal("0", tblCommand1("select count(*) from tblEdizm where fldName='Литр'"))
+        Assert.Equal("1", tblCommand1("select count(*) from tblEdizm"))
+        Assert.Equal("1", tblCommand1("select count(*) from tblSprDepot"))
+    End Sub
+
+    ' Администрирование › a group's banned depots (frmGrDepot from frmAdm): the depot chosen is written for the group and
+    ' leaves the list of depots still allowed.
+    <Fact>
+    Public Sub DepotBanIsWrittenForTheGroup()
+        FirstStart()
+        LogIn("Администратор", "").Dispose()
+        tblCommandC("insert into tblSprDepot (fldKodDepot, fldName) values ('d2', 'Склад 2')", S_Con, S_Con1)
+        Dim f As New frmAdm
+        f.Show()
+        f.MenuItem1.PerformClick()
+        Dim g As TreeNode = f.trv1.Nodes(f.trv1.Nodes.Count - 1)
+        f.trv1.SelectedNode = g
+        Dim ok As Timer = AnswerOk()
+        Dim tm As New Timer With {.Interval = 300}
+        AddHandler tm.Tick, Sub()
+                                For Each d As frmGrDepot In Application.OpenForms.OfType(Of frmGrDepot).ToArray
+                                    tm.Stop()
+                                    d.trv2.SelectedNode = d.trv2.Nodes.Cast(Of TreeNode).First(Function(n) n.Text.Contains("Склад 2"))
+                                    d.Button1.PerformClick()
+                                    Assert.DoesNotContain(d.trv2.Nodes.Cast(Of TreeNode), Function(n) n.Text.Contains("Склад 2"))
+                                    d.Close()
+                                Next
+                            End Sub
+        tm.Start()
+        f.MenuItem6.PerformClick()
+        tm.Stop() : ok.Stop()
+        f.Close()
+        Assert.Equal("1", tblCommand1("select count(*) from tblGrDepot where fldKodGr='" & g.Tag & "' and fldKodDepot='d2'"))
+        Assert.Empty(Asked)
     End Sub
 
 End Class
