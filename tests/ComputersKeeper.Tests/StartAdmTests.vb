@@ -295,4 +295,42 @@ Public Class StartAdmTests
         Assert.Empty(Asked)
     End Sub
 
+    ' Настройка программы › the database file (open_file): another "Computers Keeper.mdb" chosen in the dialog becomes the
+    ' database and is kept for the next start.
+    <Fact>
+    Public Sub AnotherDatabaseFileIsChosenAndKept()
+        FirstStart()
+        Dim other As String = Path.Combine(Path.GetTempPath(), "cko" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(other)
+        File.Copy(Path.Combine(Cur_Dir, name_Data), Path.Combine(other, name_Data))
+        Dim f As New frmSetup
+        f.Show()
+        Dim tm As New Timer With {.Interval = 300}
+        AddHandler tm.Tick, Sub()
+                                For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                    If d.GetType.Name = "DialogForm" Then
+                                        tm.Stop()
+                                        Descend(d).OfType(Of ComboBox).First(Function(c) c.Text = "").Text = Path.Combine(other, name_Data)
+                                        Descend(d).OfType(Of Button).First(Function(c) c.Text = "Open").PerformClick()
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        f.Button1.PerformClick()
+        tm.Stop()
+        f.Close()
+        Assert.Equal(other, Cur_Dir)
+        Assert.Contains("Data Source=" & other & "/" & name_Data & ";", S_Con)
+        Assert.Equal(other, GetSetting(MyName, MySection, name1, ""))
+    End Sub
+
+    Private Shared Iterator Function Descend(ByVal c As Control) As IEnumerable(Of Control)
+        For Each k As Control In c.Controls
+            Yield k
+            For Each x As Control In Descend(k)
+                Yield x
+            Next
+        Next
+    End Function
+
 End Class
