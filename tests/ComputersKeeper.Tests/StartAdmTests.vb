@@ -172,30 +172,39 @@ Public Class StartAdmTests
         Assert.Equal("п#а#р#о#л#ь#", PUs)
     End Sub
 
-    ' Помощь › Журнал регистрации (frmFilter → frmMagazine) and Активные пользователи (frmMagazine with TypeShowJur): with
-    ' the journal flags on, the login and a menu item are written and listed.
+    ' The main window with the journal flags on: Помощь › Журнал регистрации (frmFilter → frmMagazine) lists the login,
+    ' Помощь › Активные пользователи (frmMagazine with TypeShowJur) the session; Окно lists both windows and arranges them;
+    ' closing the window ends the session in the journal and in tblActiveUsers.
     <Fact>
-    Public Sub JournalListsTheSessionAndTheActiveUsers()
+    Public Sub MainWindowJournalActiveUsersAndWindowMenu()
         FirstStart()
         BEnter = True : BEnterMenu = True : BExit = True : PRadioValue = "1" ' journal flags on, default period today
         Dim m As main = LogIn("Администратор", "")
-        Dim owner As New Form With {.IsMdiContainer = True}
-        owner.Show()
-        Dim f As New frmFilter
-        f.Show(owner)
-        f.Button4.PerformClick()
-        Dim j As frmMagazine = owner.MdiChildren.OfType(Of frmMagazine).Single
-        Assert.True(j.Button1.Visible)
-        Assert.Contains(j.lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter And i.SubItems(0).Text = "Администратор")
-        TypeShowJur = True
-        Dim a As New frmMagazine
-        TypeShowJur = False
-        Assert.Contains(a.lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter)
-        m.Show() : m.Close()
+        m.Show()
+        Dim tm As New Timer With {.Interval = 300}
+        AddHandler tm.Tick, Sub()
+                                For Each d As frmFilter In Application.OpenForms.OfType(Of frmFilter).ToArray
+                                    tm.Stop()
+                                    d.Button4.PerformClick()
+                                Next
+                            End Sub
+        tm.Start()
+        Item(m, "Помощь", "Журнал регистрации").PerformClick()
+        tm.Stop()
+        Item(m, "Помощь", "Активные пользователи").PerformClick()
+        Dim j() As frmMagazine = m.MdiChildren.OfType(Of frmMagazine).ToArray
+        Assert.Equal(2, j.Length)
+        Assert.True(j(0).Button1.Visible)
+        Assert.Contains(j(0).lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter And i.SubItems(0).Text = "Администратор")
+        Assert.Contains(j(1).lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter)
+        Assert.EndsWith("Активные пользователи", j(1).Text)
+        Item(m, "Окно", "Каскадом").PerformClick()
+        Assert.True(j(1).Top > j(0).Top)
+        Assert.Equal(j.Select(Function(x) x.Text), WItem.MenuItems.Cast(Of MenuItem).Skip(4).Select(Function(x) x.Text))
+        m.Close()
         Assert.Equal("0", tblCommand1("select count(*) from tblActiveUsers"))
         Assert.Equal("1", tblCommand1("select count(*) from tblMagazine where fldEvent='" & SExit & "'"))
         BEnter = False : BEnterMenu = False : BExit = False
-        owner.Close()
     End Sub
 
     ' Установки › Проверка базы: empty text fields are filled with EmptyString.
