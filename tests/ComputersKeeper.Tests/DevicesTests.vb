@@ -1,0 +1,139 @@
+Imports System.Reflection
+
+' Issue 13: devices in depots, at workplaces and with employees, the device tree, moves, history, service, acts and
+' the recycle bin, driven through the forms as the main window's menu opens them.
+<Collection("db")>
+Public Class DevicesTests
+
+    Private Const Ico As String = "X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082'"
+    Private Const BF As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    ' A database with a depot, a workplace, an employee, two device types and a model of each, signed in as the
+    ' administrator (rows inserted directly, as the brief allows).
+    Private Shared Sub Setup()
+        TestDb.Fresh()
+        NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True : PEnableMod = True : PEnableDele = True
+        strWhere = "" : PShowGarTo = False
+        tblCommand("update tblSprDepot set fldName='Склад 1' where fldKodDepot='1'")
+        tblCommand("update tblSprFirm set fldName='Фирма' where fldKodFirm='1'")
+        tblCommand("update tblSprState set fldName='Исправно' where fldKodState='1'")
+        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldKodFirm) values ('s1', 'Отдел', '1')")
+        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm) values ('t1', 'Участок', 's1', '1')")
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldIconPlace) values ('p1', 'Кабинет 1', '1', 's1', 't1', 'xxx', " & Ico & ")")
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'xxx', " & Ico & ")")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Системный блок', " & Ico & ")")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T2', 'Монитор', " & Ico & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'Корпус A', '1', '1', 0, " & Ico & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M2', 'T2', 'LCD 19', '1', '1', 0, " & Ico & ")")
+    End Sub
+
+    ' A device row as the forms write one, in the depot, at a workplace or with an employee, or inside a container.
+    Private Shared Sub Dev(ByVal kod As String, ByVal model As String, ByVal depot As String, ByVal place As String, ByVal people As String, Optional ByVal parent As String = "xxx")
+        tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldUser) values ('" &
+                   kod & "', 'T" & model.Substring(1) & "', '" & model & "', '" & depot & "', '" & place & "', '" & people & "', 'xxx', 'xxx', 'xxx', '" & parent & "', '1', '1', '1', '1', '1', 'xxx', 'SN-" & kod & "', 'INV-" & kod & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 'Администратор')")
+    End Sub
+
+    Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
+        Dim p As PropertyInfo = f.GetType().GetProperty(name, BF)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Return f.GetType().GetField(name, BF).GetValue(f)
+    End Function
+
+    Private Shared Sub SetFld(ByVal f As Object, ByVal name As String, ByVal v As Object)
+        f.GetType().GetField(name, BF).SetValue(f, v)
+    End Sub
+
+    ' Calls a form's event handler (or any Sub) by name.
+    Private Shared Sub Run(ByVal f As Object, ByVal name As String, ParamArray args() As Object)
+        Dim m As MethodInfo = f.GetType().GetMethod(name, BF)
+        If args.Length = 0 AndAlso m.GetParameters.Length = 2 Then args = {Nothing, EventArgs.Empty}
+        m.Invoke(f, args)
+    End Sub
+
+    ' When a dialog of type T opens (modally), act on it.
+    Private Shared Sub OnOpen(Of T As Form)(ByVal act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                If f IsNot Nothing Then tm.Stop() : tm.Dispose() : act(f)
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ' Answers the next message box with the button that gives r.
+    Private Shared Sub Answer(ByVal r As DialogResult)
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name.Contains("MessageBox"))
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = r)
+                                If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = r
+                            End Sub
+        tm.Start()
+    End Sub
+
+    Private Shared Function Open(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).Last
+    End Function
+
+    Private Shared Function Q(ByVal sql As String) As String
+        Return tblCommand1(sql)
+    End Function
+
+    ' Picks a model in the model card the way a user does: the node, then the "Выбрать" item.
+    Private Shared Sub PickModel(ByVal f As frmSprModelNew, ByVal model As String)
+        Dim tv As TreeView = Ctl(f, "trvType")
+        Dim nd As TreeNode = tv.Nodes.Cast(Of TreeNode).SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)).First(Function(n) n.Text.Trim = model)
+        SetFld(f, "mySelectedNode", nd)
+        Run(f, "MenuItem1_Click")
+    End Sub
+
+    ' Job 1: На складах → frmShowDevice: add a device, fill its details, clone it, delete to the recycle bin.
+    <Fact>
+    Public Sub DepotDevicesAreAddedDetailedClonedAndDeleted()
+        Setup()
+        Dev("d0", "M2", "1", "xxx", "xxx")
+        Dim sel As New frmShowSeleDevice1
+        sel.Show()
+        Dim trv2 As TreeView = Ctl(sel, "trv2")
+        Assert.Equal("Склад 1", trv2.Nodes(0).Text)
+        trv2.Nodes(0).Checked = True
+        Run(sel, "btn1_Click")
+        Dim fd As frmShowDevice = Open(Of frmShowDevice)()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        Assert.Equal(1, trv1.Nodes.Count)
+        OnOpen(Of frmSprModelNew)(Sub(f) PickModel(f, "Корпус A"))
+        Run(fd, "MenuItem1_Click")
+        Assert.Equal(2, trv1.Nodes.Count)
+        Dim kod As String = Q("select fldKodDevice from tblDevice where fldKodModel='M1'")
+        Assert.Equal("1", Q("select fldKodDepot from tblDevice where fldKodDevice='" & kod & "'"))
+        OnOpen(Of frmDetailsDevice)(Sub(f)
+                                         CType(Ctl(f, "txtSerNom"), TextBox).Text = "SN-1"
+                                         CType(Ctl(f, "txtInvNom"), TextBox).Text = "INV-1"
+                                         CType(Ctl(f, "txtBillNom"), TextBox).Text = "Б-7"
+                                         CType(Ctl(f, "txtPrice"), TextBox).Text = "1500"
+                                         CType(Ctl(f, "txtGarPeriod"), TextBox).Text = "12"
+                                         Run(f, "btnSave_Click")
+                                     End Sub)
+        Run(fd, "item_Details_Click")
+        Assert.Equal("INV-1", Q("select fldInvNom from tblDevice where fldKodDevice='" & kod & "'"))
+        Assert.Equal("1500", Q("select fldPrice from tblDevice where fldKodDevice='" & kod & "'"))
+        OnOpen(Of frmCopysOfClone)(Sub(f)
+                                       CType(Ctl(f, "txt"), TextBox).Text = "2"
+                                       Run(f, "btn_Click")
+                                   End Sub)
+        Run(fd, "MenuItem8_Click")
+        Assert.Equal("3", Q("select count(*) from tblDevice where fldKodModel='M1'"))
+        Assert.Equal(4, trv1.Nodes.Count)
+        trv1.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = "d0").Checked = True
+        Answer(DialogResult.OK)
+        Run(fd, "Button5_Click")
+        Assert.Equal(3, trv1.Nodes.Count)
+        Assert.Equal("0", Q("select count(*) from tblDevice where fldKodDevice='d0'"))
+        Assert.Equal("1", Q("select count(*) from tblRecycleDevice where fldKodDevice='d0'"))
+        fd.Close()
+        sel.Close()
+    End Sub
+
+End Class
