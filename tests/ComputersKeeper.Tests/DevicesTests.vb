@@ -29,8 +29,8 @@ Public Class DevicesTests
 
     ' A device row as the forms write one, in the depot, at a workplace or with an employee, or inside a container.
     Private Shared Sub Dev(ByVal kod As String, ByVal model As String, ByVal depot As String, ByVal place As String, ByVal people As String, Optional ByVal parent As String = "xxx")
-        tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldUser) values ('" &
-                   kod & "', 'T" & model.Substring(1) & "', '" & model & "', '" & depot & "', '" & place & "', '" & people & "', 'xxx', 'xxx', 'xxx', '" & parent & "', '1', '1', '1', '1', '1', 'xxx', 'SN-" & kod & "', 'INV-" & kod & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 'Администратор')")
+        tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldKodAdd, fldKodPayer, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldCourseU, fldPriceU, fldUser, fldOperator, fldChange) values ('" &
+                   kod & "', 'T" & model.Substring(1) & "', '" & model & "', '" & depot & "', '" & place & "', '" & people & "', 'xxx', 'xxx', 'xxx', '" & parent & "', '1', '1', '1', '1', '1', 'xxx', '1', '1', 'SN-" & kod & "', 'INV-" & kod & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 0, 0, 'Администратор', 'tester', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "')")
     End Sub
 
     Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
@@ -134,6 +134,31 @@ Public Class DevicesTests
         Assert.Equal("1", Q("select count(*) from tblRecycleDevice where fldKodDevice='d0'"))
         fd.Close()
         sel.Close()
+    End Sub
+
+    ' Job 7: Корзина устройств: one deleted device is restored to its depot, the other deleted for good.
+    <Fact>
+    Public Sub RecycleBinRestoresAndPurges()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx")
+        For Each k As String In {"d1", "d2"}
+            Save_RecycleDevice(k) : tblCommand("delete from tblDevice where fldKodDevice='" & k & "'")
+        Next
+        Dim f As New frmRecycleDevice
+        f.Show()
+        Dim lsv As ListView = Ctl(f, "lsvDevice")
+        Assert.Equal(2, lsv.Items.Count)
+        lsv.Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = "d1").Checked = True
+        Answer(DialogResult.OK)
+        Run(f, "Button8_Click")
+        lsv.Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = "d2").Checked = True
+        Answer(DialogResult.OK)
+        Run(f, "Button9_Click")
+        Assert.Equal(0, lsv.Items.Count)
+        f.Close()
+        Assert.Equal("1", Q("select fldKodDepot from tblDevice where fldKodDevice='d1'"))
+        Assert.Equal("0", Q("select count(*) from tblDevice where fldKodDevice='d2'"))
+        Assert.Equal("0", Q("select count(*) from tblRecycleDevice"))
     End Sub
 
 End Class
