@@ -63,6 +63,8 @@ Namespace Global.System.Data.OleDb
                 Next
                 s = s.Substring(0, f.Groups(2).Index) & String.Join(",", items) & s.Substring(f.Groups(2).Index + f.Groups(2).Length)
             End If
+            ' A range test on a "?" takes a date text (dd.MM.yyyy) as the date, as Jet compares it.
+            s = Regex.Replace(s, "(<|>)(=?)\s*\?", "$1$2 datearg(?)")
             n = s.Length - s.Replace("?", "").Length
             s = Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) lits(CInt(m.Groups(1).Value)))
             SyncLock Cache
@@ -95,7 +97,7 @@ Namespace Global.System.Data.OleDb
         Friend Shared Sub Register()
             SyncLock Likes
                 If _registered Then Return
-                For Each t As Type In {GetType(CDateFn), GetType(CDblFn), GetType(IsNumericFn), GetType(LikeFn), GetType(NoCaseFn)}
+                For Each t As Type In {GetType(CDateFn), GetType(DateArgFn), GetType(CDblFn), GetType(IsNumericFn), GetType(LikeFn), GetType(NoCaseFn)}
                     SqliteFunction.RegisterFunction(t)
                 Next
                 _registered = True
@@ -111,6 +113,16 @@ Namespace Global.System.Data.OleDb
                 If TypeOf v Is Double OrElse TypeOf v Is Long Then Return DateText(Date.FromOADate(CDbl(v)))
                 If Date.TryParse(CStr(v), CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return DateText(d)
                 Return DBNull.Value
+            End Function
+        End Class
+
+        <SqliteFunction(Name:="datearg", Arguments:=1, FuncType:=FunctionType.Scalar)>
+        Private NotInheritable Class DateArgFn
+            Inherits SqliteFunction
+            Public Overrides Function Invoke(ByVal args As Object()) As Object
+                Dim v As Object = args(0), d As Date
+                If TypeOf v Is String AndAlso Regex.IsMatch(CStr(v), "^\d{1,2}\.\d{1,2}\.\d{4}( \d{1,2}:\d{2}(:\d{2})?)?$") AndAlso Date.TryParse(CStr(v), CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return DateText(d)
+                Return v
             End Function
         End Class
 

@@ -15,12 +15,12 @@ Public Class DevicesTests
         NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True : PEnableMod = True : PEnableDele = True
         strWhere = "" : PShowGarTo = False
         tblCommand("update tblSprDepot set fldName='Склад 1' where fldKodDepot='1'")
-        tblCommand("update tblSprFirm set fldName='Фирма' where fldKodFirm='1'")
+        tblCommand("update tblSprFirm set fldName='Фирма', fldIconFirm=" & Ico & " where fldKodFirm='1'")
         tblCommand("update tblSprState set fldName='Исправно' where fldKodState='1'")
-        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldKodFirm) values ('s1', 'Отдел', '1')")
-        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm) values ('t1', 'Участок', 's1', '1')")
-        tblCommand("insert into tblSprPlace (fldKodPlace, fldName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldIconPlace) values ('p1', 'Кабинет 1', '1', 's1', 't1', 'xxx', " & Ico & ")")
-        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'xxx', " & Ico & ")")
+        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldKodFirm, fldIcoShop) values ('s1', 'Отдел', '1', " & Ico & ")")
+        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm, fldIconSite) values ('t1', 'Участок', 's1', '1', " & Ico & ")")
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldKodDomain, fldHar, fldAdr, fldNetName, fldNote, fldIconPlace) values ('p1', 'Кабинет 1', '1', 's1', 't1', 'xxx', '1', '', '', '', '', " & Ico & ")")
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain, fldDol, fldAdr, fldPhone, fldTn, fldNetName, fldNote, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'xxx', '1', '', '', '', '', '', '', " & Ico & ")")
         tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Системный блок', " & Ico & ")")
         tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T2', 'Монитор', " & Ico & ")")
         tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'Корпус A', '1', '1', 0, " & Ico & ")")
@@ -31,6 +31,7 @@ Public Class DevicesTests
     Private Shared Sub Dev(ByVal kod As String, ByVal model As String, ByVal depot As String, ByVal place As String, ByVal people As String, Optional ByVal parent As String = "xxx")
         tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldKodAdd, fldKodPayer, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldCourseU, fldPriceU, fldUser, fldOperator, fldChange) values ('" &
                    kod & "', 'T" & model.Substring(1) & "', '" & model & "', '" & depot & "', '" & place & "', '" & people & "', 'xxx', 'xxx', 'xxx', '" & parent & "', '1', '1', '1', '1', '1', 'xxx', '1', '1', 'SN-" & kod & "', 'INV-" & kod & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 0, 0, 'Администратор', 'tester', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "')")
+        tblCommand("update tblDevice set " & String.Join(", ", "WayBillNom WayBillDate BillNom BillDate PayNom PayDate GarNom GarDate GarPeriod GarTo MakeDate Liquidate FioPlacing Prof Note".Split(" "c).Select(Function(c) "fld" & c & "=' '")) & " where fldKodDevice='" & kod & "'")
     End Sub
 
     Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
@@ -77,9 +78,25 @@ Public Class DevicesTests
         Return Application.OpenForms.OfType(Of T).Last
     End Function
 
+    ' Where a device is: workplace|employee|depot.
+    Private Shared Function Holder(ByVal kod As String) As String
+        Return String.Join("|", {"Place", "People", "Depot"}.Select(Function(c) Q("select fldKod" & c & " from tblDevice where fldKodDevice='" & kod & "'")))
+    End Function
+
     Private Shared Function Q(ByVal sql As String) As String
         Return tblCommand1(sql)
     End Function
+
+    Private Shared Function Nodes(ByVal nc As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nc.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
+    End Function
+
+    ' Selects the first node of the form's tree that fits, then calls the form's pick item (MenuItem1).
+    Private Shared Sub Pick(ByVal f As Form, ByVal tree As String, ByVal fits As Func(Of TreeNode, Boolean))
+        Dim tv As TreeView = Ctl(f, tree)
+        tv.SelectedNode = Nodes(tv.Nodes).First(fits)
+        Run(f, "MenuItem1_Click")
+    End Sub
 
     ' Picks a model in the model card the way a user does: the node, then the "Выбрать" item.
     Private Shared Sub PickModel(ByVal f As frmSprModelNew, ByVal model As String)
@@ -159,6 +176,43 @@ Public Class DevicesTests
         Assert.Equal("1", Q("select fldKodDepot from tblDevice where fldKodDevice='d1'"))
         Assert.Equal("0", Q("select count(*) from tblDevice where fldKodDevice='d2'"))
         Assert.Equal("0", Q("select count(*) from tblRecycleDevice"))
+    End Sub
+
+    ' Job 3: Дерево устройств: a depot's container with a component goes to a workplace, then to an employee, then
+    ' back to the depot (frmShowPlace/frmShowPeople/frmSeleDepot, then frmPlacing); the component follows each time.
+    <Fact>
+    Public Sub TreeMovesAContainerWithItsComponentBetweenHolders()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx", "d1")
+        d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today : s_where1 = "" : s_where2 = "" : s_where3 = ""
+        Dim placing As Action(Of frmPlacing) = Sub(p) Run(p, "Button1_Click")
+        ' Opens the tree (again, as a user does after a move) on the holder that fits and selects its first device.
+        Dim f As frmTree = Nothing, trv2 As TreeView = Nothing
+        Dim open As Action(Of Func(Of frmTree.TreeNodeF, Boolean)) = Sub(fits)
+                                                                      If f IsNot Nothing Then f.Close()
+                                                                      f = New frmTree : f.Show()
+                                                                      Dim trv1 As TreeView = Ctl(f, "trv1")
+                                                                      trv1.SelectedNode = Nodes(trv1.Nodes).OfType(Of frmTree.TreeNodeF).First(fits)
+                                                                      trv2 = Ctl(f, "trv2")
+                                                                      trv2.SelectedNode = trv2.Nodes(0)
+                                                                  End Sub
+        open(Function(n) n.KodDepot = "1")
+        Assert.Equal("d2", CStr(trv2.Nodes(0).Nodes(0).Tag))
+        OnOpen(Of frmShowPlace)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPlace = "p1"))
+        OnOpen(placing)
+        Run(f, "item_Place_Click")
+        Assert.Equal("p1|xxx|xxx", Holder("d2"))
+        open(Function(n) n.KodPlace = "p1")
+        OnOpen(Of frmShowPeople)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPeople = "e1"))
+        OnOpen(placing)
+        Run(f, "item_People_Click")
+        Assert.Equal("xxx|e1|xxx", Holder("d2"))
+        open(Function(n) n.KodPeople = "e1")
+        OnOpen(Of frmSeleDepot)(Sub(p) Pick(p, "trv1", Function(n) CStr(n.Tag) = "1"))
+        OnOpen(placing)
+        Run(f, "item_Depot_Click")
+        Assert.Equal("xxx|xxx|1", Holder("d2"))
+        f.Close()
     End Sub
 
 End Class
