@@ -63,8 +63,8 @@ Namespace Global.System.Data.OleDb
                 Next
                 s = s.Substring(0, f.Groups(2).Index) & String.Join(",", items) & s.Substring(f.Groups(2).Index + f.Groups(2).Length)
             End If
-            ' A range test on a "?" takes a date text (dd.MM.yyyy) as the date, as Jet compares it.
-            s = Regex.Replace(s, "(<|>)(=?)\s*\?", "$1$2 datearg(?)")
+            ' A range test of a column on a "?" compares date texts (dd.MM.yyyy) as dates, as Jet does.
+            s = Regex.Replace(s, "\b([A-Za-z_]\w*(?:\.[A-Za-z_]\w*)?)\s*(<=|>=|<|>)\s*\?", "datearg($1) $2 datearg(?)")
             n = s.Length - s.Replace("?", "").Length
             s = Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) lits(CInt(m.Groups(1).Value)))
             SyncLock Cache
