@@ -74,6 +74,19 @@ Public Class DevicesTests
         tm.Start()
     End Sub
 
+    ' Closes any message box that opens (none should), keeping its text for the test to show.
+    Private Shared Function Guard() As List(Of String)
+        Dim seen As New List(Of String)
+        Dim tm As New Timer With {.Interval = 500}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToArray
+                                    seen.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))) : f.Close()
+                                Next
+                            End Sub
+        tm.Start()
+        Return seen
+    End Function
+
     Private Shared Function Open(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).Last
     End Function
@@ -213,6 +226,24 @@ Public Class DevicesTests
         Run(f, "item_Depot_Click")
         Assert.Equal("xxx|xxx|1", Holder("d2"))
         f.Close()
+    End Sub
+
+    ' Job 2: На рабочих местах / Выданные сотрудникам: frmShowSeleDevice offers the types and models of the devices at
+    ' workplaces (1) or with employees (2) only.
+    <Fact>
+    Public Sub DevicesByModelAtWorkplacesOrWithEmployees()
+        Setup()
+        Dev("d1", "M1", "xxx", "p1", "xxx") : Dev("d2", "M2", "xxx", "xxx", "e1") : Dev("d3", "M2", "1", "xxx", "xxx")
+        For Each c In {New With {.Kod = 1, .Type = "Системный блок", .Model = "Корпус A"}, New With {.Kod = 2, .Type = "Монитор", .Model = "LCD 19"}}
+            PublicEnablePlace = c.Kod = 1 : PublicEnablePeople = c.Kod = 2
+            kod_ShowDevice = c.Kod
+            Dim sel As New frmShowSeleDevice
+            Dim trv1 As TreeView = Ctl(sel, "trv1")
+            Assert.Equal({c.Type}, trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim))
+            Assert.Equal({c.Model}, trv1.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim))
+            sel.Dispose()
+        Next
+        kod_ShowDevice = 0
     End Sub
 
 End Class
