@@ -246,4 +246,35 @@ Public Class DevicesTests
         kod_ShowDevice = 0
     End Sub
 
+    ' Job 4: a move with automatic history (AutoHistoryForDevice) from the depot to a workplace in frmShowDevice: the
+    ' record keeps the old place, the device (and its component) the new one; frmShowHistoryMove lists the record.
+    <Fact>
+    Public Sub MoveWritesHistoryOfTheOldPlaceAndTheListShowsIt()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx", "d1")
+        AutoHistoryForDevice = True
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        trv1.Nodes(0).Checked = True
+        OnOpen(Of frmShowPlace)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPlace = "p1"))
+        OnOpen(Of frmShowNoteHM)(Sub(n)
+                                     CType(Ctl(n, "txtNote"), TextBox).Text = "в кабинет"
+                                     Run(n, "Button1_Click")
+                                 End Sub)
+        OnOpen(Of frmShowPlacing)(Sub(p) Run(p, "Button1_Click"))
+        Run(fd, "Button1_Click")
+        AutoHistoryForDevice = False
+        Assert.Equal(0, trv1.Nodes.Count)
+        Assert.Equal("p1|xxx|xxx", Holder("d1"))
+        Assert.Equal("p1|xxx|xxx", Holder("d2"))
+        Assert.Equal("1", Q("select fldKodDepot from tblHistoryMove where fldKodDevice='d1' and fldKodPlace='xxx' and fldNote='в кабинет'"))
+        fd.Close()
+        strKodDevice = "d1"
+        Dim h As New frmShowHistoryMove
+        Assert.Equal(1, CType(Ctl(h, "lsv1"), ListView).Items.Count)
+        h.Dispose()
+    End Sub
+
 End Class
