@@ -417,7 +417,7 @@ Partial Module Module_main
     ''' <summary>
     ''' This stays Nothing until a ReDim, and indexing it before then throws NullReferenceException.
     ''' </summary>
-    Public Arr_Motion() As String
+    Public Arr_Motion(9999) As String
     Public K_Motion As Integer
     Public Kod_S As String
     Public d_Def As Date

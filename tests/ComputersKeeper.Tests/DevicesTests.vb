@@ -277,4 +277,39 @@ Public Class DevicesTests
         h.Dispose()
     End Sub
 
+    ' Job 8: the receipt order and the requisition of a depot's devices (frmShowDevice → frmYourSelect → frmArrivalOrder
+    ' / frmArrivalDemand) list the devices checked, with inventory number and price, and name the depot.
+    <Fact>
+    Public Sub ReceiptOrderAndRequisitionListTheCheckedDevices()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim lines As New List(Of String), holder As String = ""
+        Dim check As Action(Of frmYourSelect, String) = Sub(y, item)
+                                                            Nodes(CType(Ctl(y, "trv1"), TreeView).Nodes).First(Function(n) CStr(n.Tag) = "d2").Checked = True
+                                                            Run(y, item)
+                                                            y.Close()
+                                                        End Sub
+        OnOpen(Of frmYourSelect)(Sub(y) check(y, "MenuItem1_Click"))
+        OnOpen(Of frmArrivalOrder)(Sub(o)
+                                       lines.AddRange(CType(Ctl(o, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text & "/" & i.SubItems(2).Text & "/" & i.SubItems(5).Text))
+                                       holder = CType(Ctl(o, "txtTo"), TextBox).Text
+                                       o.Close()
+                                   End Sub)
+        Run(fd, "MenuItem10_Click")
+        Assert.Equal({"Монитор (LCD 19)/INV-d2/100"}, lines)
+        Assert.Equal("Склад 1", holder)
+        lines.Clear()
+        OnOpen(Of frmYourSelect)(Sub(y) check(y, "MenuItem2_Click"))
+        OnOpen(Of frmArrivalDemand)(Sub(o)
+                                        lines.AddRange(CType(Ctl(o, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
+                                        o.Close()
+                                    End Sub)
+        Run(fd, "MenuItem11_Click")
+        Assert.Equal({"INV-d2"}, lines)
+        fd.Close()
+    End Sub
+
 End Class
