@@ -312,4 +312,35 @@ Public Class DevicesTests
         fd.Close()
     End Sub
 
+    ' Job 5: the first service record of a device (frmShowDevice → "История обслуживания", asked to start one →
+    ' frmSprHistory) is kept with its price, and its technician gets a pay line.
+    <Fact>
+    Public Sub ServiceHistoryIsStartedWithTheTechnician()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx")
+        tblCommand("insert into tblSprServicePeople (fldKodServicePeople, fldKodPeople, fldDop, fldNote) values ('sp1', 'e1', '', '')")
+        tblCommand("insert into tblDeviceServicePeople (fldKodDeviceServicePeople, fldKodServicePeople, fldKodDevice) values ('ds1', 'sp1', 'd1')")
+        tblCommand("update tblSprService set fldNameService='Чистка' where fldKodService='1'")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        trv1.SelectedNode = trv1.Nodes(0)
+        Dim people As Integer = -1
+        Answer(DialogResult.OK)
+        OnOpen(Of frmSprHistory)(Sub(h)
+                                     CType(Ctl(h, "txtHar"), TextBox).Text = "Замена вентилятора"
+                                     CType(Ctl(h, "txtPrice"), TextBox).Text = "500"
+                                     CType(Ctl(h, "txtPay"), TextBox).Text = "0"
+                                     Run(h, "Button3_Click")
+                                     people = CType(Ctl(h, "lsv2"), ListView).Items.Count
+                                     h.Close()
+                                 End Sub)
+        Run(fd, "item_history_Click")
+        fd.Close()
+        Assert.Equal(1, people)
+        Assert.Equal("500", Q("select fldPrice from tblHistoryService where fldKodDevice='d1' and fldHar='Замена вентилятора'"))
+        Assert.Equal("sp1", Q("select fldKodServicePeople from tblHistoryServicePeople"))
+    End Sub
+
 End Class
