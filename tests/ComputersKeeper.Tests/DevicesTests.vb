@@ -51,12 +51,21 @@ Public Class DevicesTests
         m.Invoke(f, args)
     End Sub
 
+    ' What a dialog's handler threw (a throw inside its modal loop would end the test host).
+    Private Shared Failure As Exception
+
     ' When a dialog of type T opens (modally), act on it.
     Private Shared Sub OnOpen(Of T As Form)(ByVal act As Action(Of T))
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
                                 Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault
-                                If f IsNot Nothing Then tm.Stop() : tm.Dispose() : act(f)
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                Try
+                                    act(f)
+                                Catch ex As Exception
+                                    Failure = ex : f.Close()
+                                End Try
                             End Sub
         tm.Start()
     End Sub
