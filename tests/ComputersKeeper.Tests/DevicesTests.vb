@@ -1,0 +1,355 @@
+Imports System.Reflection
+
+' Issue 13: devices in depots, at workplaces and with employees, the device tree, moves, history, service, acts and
+' the recycle bin, driven through the forms as the main window's menu opens them.
+<Collection("db")>
+Public Class DevicesTests
+
+    Private Const Ico As String = "X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082'"
+    Private Const BF As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    ' A database with a depot, a workplace, an employee, two device types and a model of each, signed in as the
+    ' administrator (rows inserted directly, as the brief allows).
+    Private Shared Sub Setup()
+        TestDb.Fresh()
+        NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True : PEnableMod = True : PEnableDele = True
+        strWhere = "" : PShowGarTo = False
+        tblCommand("update tblSprDepot set fldName='Склад 1' where fldKodDepot='1'")
+        tblCommand("update tblSprFirm set fldName='Фирма', fldIconFirm=" & Ico & " where fldKodFirm='1'")
+        tblCommand("update tblSprState set fldName='Исправно' where fldKodState='1'")
+        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldKodFirm, fldIcoShop) values ('s1', 'Отдел', '1', " & Ico & ")")
+        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm, fldIconSite) values ('t1', 'Участок', 's1', '1', " & Ico & ")")
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldKodDomain, fldHar, fldAdr, fldNetName, fldNote, fldIconPlace) values ('p1', 'Кабинет 1', '1', 's1', 't1', 'xxx', '1', '', '', '', '', " & Ico & ")")
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain, fldDol, fldAdr, fldPhone, fldTn, fldNetName, fldNote, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'xxx', '1', '', '', '', '', '', '', " & Ico & ")")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Системный блок', " & Ico & ")")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T2', 'Монитор', " & Ico & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'Корпус A', '1', '1', 0, " & Ico & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M2', 'T2', 'LCD 19', '1', '1', 0, " & Ico & ")")
+    End Sub
+
+    ' A device row as the forms write one, in the depot, at a workplace or with an employee, or inside a container.
+    Private Shared Sub Dev(ByVal kod As String, ByVal model As String, ByVal depot As String, ByVal place As String, ByVal people As String, Optional ByVal parent As String = "xxx")
+        tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldKodAdd, fldKodPayer, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldCourseU, fldPriceU, fldUser, fldOperator, fldChange) values ('" &
+                   kod & "', 'T" & model.Substring(1) & "', '" & model & "', '" & depot & "', '" & place & "', '" & people & "', 'xxx', 'xxx', 'xxx', '" & parent & "', '1', '1', '1', '1', '1', 'xxx', '1', '1', 'SN-" & kod & "', 'INV-" & kod & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 0, 0, 'Администратор', 'tester', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "')")
+        tblCommand("update tblDevice set " & String.Join(", ", "WayBillNom WayBillDate BillNom BillDate PayNom PayDate GarNom GarDate GarPeriod GarTo MakeDate Liquidate FioPlacing Prof Note".Split(" "c).Select(Function(c) "fld" & c & "=' '")) & " where fldKodDevice='" & kod & "'")
+    End Sub
+
+    Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
+        Dim p As PropertyInfo = f.GetType().GetProperty(name, BF)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Return f.GetType().GetField(name, BF).GetValue(f)
+    End Function
+
+    Private Shared Sub SetFld(ByVal f As Object, ByVal name As String, ByVal v As Object)
+        f.GetType().GetField(name, BF).SetValue(f, v)
+    End Sub
+
+    ' Calls a form's event handler (or any Sub) by name.
+    Private Shared Sub Run(ByVal f As Object, ByVal name As String, ParamArray args() As Object)
+        Dim m As MethodInfo = f.GetType().GetMethod(name, BF)
+        If args.Length = 0 AndAlso m.GetParameters.Length = 2 Then args = {Nothing, EventArgs.Empty}
+        m.Invoke(f, args)
+    End Sub
+
+    ' What a dialog's handler threw (a throw inside its modal loop would end the test host).
+    Private Shared Failure As Exception
+
+    ' When a dialog of type T opens (modally), act on it.
+    Private Shared Sub OnOpen(Of T As Form)(ByVal act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                Try
+                                    act(f)
+                                Catch ex As Exception
+                                    Failure = ex : f.Close()
+                                End Try
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ' Answers the next message box with the button that gives r.
+    Private Shared Sub Answer(ByVal r As DialogResult)
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name.Contains("MessageBox"))
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = r)
+                                If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = r
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ' Closes any message box that opens (none should), keeping its text for the test to show.
+    Private Shared Function Guard() As List(Of String)
+        Dim seen As New List(Of String)
+        Dim tm As New Timer With {.Interval = 500}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToArray
+                                    seen.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))) : f.Close()
+                                Next
+                            End Sub
+        tm.Start()
+        Return seen
+    End Function
+
+    Private Shared Function Open(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).Last
+    End Function
+
+    ' Where a device is: workplace|employee|depot.
+    Private Shared Function Holder(ByVal kod As String) As String
+        Return String.Join("|", {"Place", "People", "Depot"}.Select(Function(c) Q("select fldKod" & c & " from tblDevice where fldKodDevice='" & kod & "'")))
+    End Function
+
+    Private Shared Function Q(ByVal sql As String) As String
+        Return tblCommand1(sql)
+    End Function
+
+    Private Shared Function Nodes(ByVal nc As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nc.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
+    End Function
+
+    ' Selects the first node of the form's tree that fits, then calls the form's pick item (MenuItem1).
+    Private Shared Sub Pick(ByVal f As Form, ByVal tree As String, ByVal fits As Func(Of TreeNode, Boolean))
+        Dim tv As TreeView = Ctl(f, tree)
+        tv.SelectedNode = Nodes(tv.Nodes).First(fits)
+        Run(f, "MenuItem1_Click")
+    End Sub
+
+    ' Picks a model in the model card the way a user does: the node, then the "Выбрать" item.
+    Private Shared Sub PickModel(ByVal f As frmSprModelNew, ByVal model As String)
+        Dim tv As TreeView = Ctl(f, "trvType")
+        Dim nd As TreeNode = tv.Nodes.Cast(Of TreeNode).SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)).First(Function(n) n.Text.Trim = model)
+        SetFld(f, "mySelectedNode", nd)
+        Run(f, "MenuItem1_Click")
+    End Sub
+
+    ' Job 1: На складах → frmShowDevice: add a device, fill its details, clone it, delete to the recycle bin.
+    <Fact>
+    Public Sub DepotDevicesAreAddedDetailedClonedAndDeleted()
+        Setup()
+        Dev("d0", "M2", "1", "xxx", "xxx")
+        Dim sel As New frmShowSeleDevice1
+        sel.Show()
+        Dim trv2 As TreeView = Ctl(sel, "trv2")
+        Assert.Equal("Склад 1", trv2.Nodes(0).Text)
+        trv2.Nodes(0).Checked = True
+        Run(sel, "btn1_Click")
+        Dim fd As frmShowDevice = Open(Of frmShowDevice)()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        Assert.Equal(1, trv1.Nodes.Count)
+        OnOpen(Of frmSprModelNew)(Sub(f) PickModel(f, "Корпус A"))
+        Run(fd, "MenuItem1_Click")
+        Assert.Equal(2, trv1.Nodes.Count)
+        Dim kod As String = Q("select fldKodDevice from tblDevice where fldKodModel='M1'")
+        Assert.Equal("1", Q("select fldKodDepot from tblDevice where fldKodDevice='" & kod & "'"))
+        OnOpen(Of frmDetailsDevice)(Sub(f)
+                                         CType(Ctl(f, "txtSerNom"), TextBox).Text = "SN-1"
+                                         CType(Ctl(f, "txtInvNom"), TextBox).Text = "INV-1"
+                                         CType(Ctl(f, "txtBillNom"), TextBox).Text = "Б-7"
+                                         CType(Ctl(f, "txtPrice"), TextBox).Text = "1500"
+                                         CType(Ctl(f, "txtGarPeriod"), TextBox).Text = "12"
+                                         Run(f, "btnSave_Click")
+                                     End Sub)
+        Run(fd, "item_Details_Click")
+        Assert.Equal("INV-1", Q("select fldInvNom from tblDevice where fldKodDevice='" & kod & "'"))
+        Assert.Equal("1500", Q("select fldPrice from tblDevice where fldKodDevice='" & kod & "'"))
+        OnOpen(Of frmCopysOfClone)(Sub(f)
+                                       CType(Ctl(f, "txt"), TextBox).Text = "2"
+                                       Run(f, "btn_Click")
+                                   End Sub)
+        Run(fd, "MenuItem8_Click")
+        Assert.Equal("3", Q("select count(*) from tblDevice where fldKodModel='M1'"))
+        Assert.Equal(4, trv1.Nodes.Count)
+        trv1.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = "d0").Checked = True
+        Answer(DialogResult.OK)
+        Run(fd, "Button5_Click")
+        Assert.Equal(3, trv1.Nodes.Count)
+        Assert.Equal("0", Q("select count(*) from tblDevice where fldKodDevice='d0'"))
+        Assert.Equal("1", Q("select count(*) from tblRecycleDevice where fldKodDevice='d0'"))
+        fd.Close()
+        sel.Close()
+    End Sub
+
+    ' Job 7: Корзина устройств: one deleted device is restored to its depot, the other deleted for good.
+    <Fact>
+    Public Sub RecycleBinRestoresAndPurges()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx")
+        For Each k As String In {"d1", "d2"}
+            Save_RecycleDevice(k) : tblCommand("delete from tblDevice where fldKodDevice='" & k & "'")
+        Next
+        Dim f As New frmRecycleDevice
+        f.Show()
+        Dim lsv As ListView = Ctl(f, "lsvDevice")
+        Assert.Equal(2, lsv.Items.Count)
+        lsv.Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = "d1").Checked = True
+        Answer(DialogResult.OK)
+        Run(f, "Button8_Click")
+        lsv.Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = "d2").Checked = True
+        Answer(DialogResult.OK)
+        Run(f, "Button9_Click")
+        Assert.Equal(0, lsv.Items.Count)
+        f.Close()
+        Assert.Equal("1", Q("select fldKodDepot from tblDevice where fldKodDevice='d1'"))
+        Assert.Equal("0", Q("select count(*) from tblDevice where fldKodDevice='d2'"))
+        Assert.Equal("0", Q("select count(*) from tblRecycleDevice"))
+    End Sub
+
+    ' Job 3: Дерево устройств: a depot's container with a component goes to a workplace, then to an employee, then
+    ' back to the depot (frmShowPlace/frmShowPeople/frmSeleDepot, then frmPlacing); the component follows each time.
+    <Fact>
+    Public Sub TreeMovesAContainerWithItsComponentBetweenHolders()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx", "d1")
+        d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today : s_where1 = "" : s_where2 = "" : s_where3 = ""
+        Dim placing As Action(Of frmPlacing) = Sub(p) Run(p, "Button1_Click")
+        ' Opens the tree (again, as a user does after a move) on the holder that fits and selects its first device.
+        Dim f As frmTree = Nothing, trv2 As TreeView = Nothing
+        Dim open As Action(Of Func(Of frmTree.TreeNodeF, Boolean)) = Sub(fits)
+                                                                      If f IsNot Nothing Then f.Close()
+                                                                      f = New frmTree : f.Show()
+                                                                      Dim trv1 As TreeView = Ctl(f, "trv1")
+                                                                      trv1.SelectedNode = Nodes(trv1.Nodes).OfType(Of frmTree.TreeNodeF).First(fits)
+                                                                      trv2 = Ctl(f, "trv2")
+                                                                      trv2.SelectedNode = trv2.Nodes(0)
+                                                                  End Sub
+        open(Function(n) n.KodDepot = "1")
+        Assert.Equal("d2", CStr(trv2.Nodes(0).Nodes(0).Tag))
+        OnOpen(Of frmShowPlace)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPlace = "p1"))
+        OnOpen(placing)
+        Run(f, "item_Place_Click")
+        Assert.Equal("p1|xxx|xxx", Holder("d2"))
+        open(Function(n) n.KodPlace = "p1")
+        OnOpen(Of frmShowPeople)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPeople = "e1"))
+        OnOpen(placing)
+        Run(f, "item_People_Click")
+        Assert.Equal("xxx|e1|xxx", Holder("d2"))
+        open(Function(n) n.KodPeople = "e1")
+        OnOpen(Of frmSeleDepot)(Sub(p) Pick(p, "trv1", Function(n) CStr(n.Tag) = "1"))
+        OnOpen(placing)
+        Run(f, "item_Depot_Click")
+        Assert.Equal("xxx|xxx|1", Holder("d2"))
+        f.Close()
+    End Sub
+
+    ' Job 2: На рабочих местах / Выданные сотрудникам: frmShowSeleDevice offers the types and models of the devices at
+    ' workplaces (1) or with employees (2) only.
+    <Fact>
+    Public Sub DevicesByModelAtWorkplacesOrWithEmployees()
+        Setup()
+        Dev("d1", "M1", "xxx", "p1", "xxx") : Dev("d2", "M2", "xxx", "xxx", "e1") : Dev("d3", "M2", "1", "xxx", "xxx")
+        For Each c In {New With {.Kod = 1, .Type = "Системный блок", .Model = "Корпус A"}, New With {.Kod = 2, .Type = "Монитор", .Model = "LCD 19"}}
+            PublicEnablePlace = c.Kod = 1 : PublicEnablePeople = c.Kod = 2
+            kod_ShowDevice = c.Kod
+            Dim sel As New frmShowSeleDevice
+            Dim trv1 As TreeView = Ctl(sel, "trv1")
+            Assert.Equal({c.Type}, trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim))
+            Assert.Equal({c.Model}, trv1.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Trim))
+            sel.Dispose()
+        Next
+        kod_ShowDevice = 0
+    End Sub
+
+    ' Job 4: a move with automatic history (AutoHistoryForDevice) from the depot to a workplace in frmShowDevice: the
+    ' record keeps the old place, the device (and its component) the new one; frmShowHistoryMove lists the record.
+    <Fact>
+    Public Sub MoveWritesHistoryOfTheOldPlaceAndTheListShowsIt()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx", "d1")
+        AutoHistoryForDevice = True
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        trv1.Nodes(0).Checked = True
+        OnOpen(Of frmShowPlace)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPlace = "p1"))
+        OnOpen(Of frmShowNoteHM)(Sub(n)
+                                     CType(Ctl(n, "txtNote"), TextBox).Text = "в кабинет"
+                                     Run(n, "Button1_Click")
+                                 End Sub)
+        OnOpen(Of frmShowPlacing)(Sub(p) Run(p, "Button1_Click"))
+        Run(fd, "Button1_Click")
+        AutoHistoryForDevice = False
+        Assert.Equal(0, trv1.Nodes.Count)
+        Assert.Equal("p1|xxx|xxx", Holder("d1"))
+        Assert.Equal("p1|xxx|xxx", Holder("d2"))
+        Assert.Equal("1", Q("select fldKodDepot from tblHistoryMove where fldKodDevice='d1' and fldKodPlace='xxx' and fldNote='в кабинет'"))
+        fd.Close()
+        strKodDevice = "d1"
+        Dim h As New frmShowHistoryMove
+        Assert.Equal(1, CType(Ctl(h, "lsv1"), ListView).Items.Count)
+        h.Dispose()
+    End Sub
+
+    ' Job 8: the receipt order and the requisition of a depot's devices (frmShowDevice → frmYourSelect → frmArrivalOrder
+    ' / frmArrivalDemand) list the devices checked, with inventory number and price, and name the depot.
+    <Fact>
+    Public Sub ReceiptOrderAndRequisitionListTheCheckedDevices()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim lines As New List(Of String), holder As String = ""
+        Dim check As Action(Of frmYourSelect, String) = Sub(y, item)
+                                                            Nodes(CType(Ctl(y, "trv1"), TreeView).Nodes).First(Function(n) CStr(n.Tag) = "d2").Checked = True
+                                                            Run(y, item)
+                                                            y.Close()
+                                                        End Sub
+        OnOpen(Of frmYourSelect)(Sub(y) check(y, "MenuItem1_Click"))
+        OnOpen(Of frmArrivalOrder)(Sub(o)
+                                       lines.AddRange(CType(Ctl(o, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text & "/" & i.SubItems(2).Text & "/" & i.SubItems(5).Text))
+                                       holder = CType(Ctl(o, "txtTo"), TextBox).Text
+                                       o.Close()
+                                   End Sub)
+        Run(fd, "MenuItem10_Click")
+        Assert.Equal({"Монитор (LCD 19)/INV-d2/100"}, lines)
+        Assert.Equal("Склад 1", holder)
+        lines.Clear()
+        OnOpen(Of frmYourSelect)(Sub(y) check(y, "MenuItem2_Click"))
+        OnOpen(Of frmArrivalDemand)(Sub(o)
+                                        lines.AddRange(CType(Ctl(o, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
+                                        o.Close()
+                                    End Sub)
+        Run(fd, "MenuItem11_Click")
+        Assert.Equal({"INV-d2"}, lines)
+        fd.Close()
+    End Sub
+
+    ' Job 5: the first service record of a device (frmShowDevice → "История обслуживания", asked to start one →
+    ' frmSprHistory) is kept with its price, and its technician gets a pay line.
+    <Fact>
+    Public Sub ServiceHistoryIsStartedWithTheTechnician()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx")
+        tblCommand("insert into tblSprServicePeople (fldKodServicePeople, fldKodPeople, fldDop, fldNote) values ('sp1', 'e1', '', '')")
+        tblCommand("insert into tblDeviceServicePeople (fldKodDeviceServicePeople, fldKodServicePeople, fldKodDevice) values ('ds1', 'sp1', 'd1')")
+        tblCommand("update tblSprService set fldNameService='Чистка' where fldKodService='1'")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        trv1.SelectedNode = trv1.Nodes(0)
+        Dim people As Integer = -1
+        Answer(DialogResult.OK)
+        OnOpen(Of frmSprHistory)(Sub(h)
+                                     CType(Ctl(h, "txtHar"), TextBox).Text = "Замена вентилятора"
+                                     CType(Ctl(h, "txtPrice"), TextBox).Text = "500"
+                                     CType(Ctl(h, "txtPay"), TextBox).Text = "0"
+                                     Run(h, "Button3_Click")
+                                     people = CType(Ctl(h, "lsv2"), ListView).Items.Count
+                                     h.Close()
+                                 End Sub)
+        Run(fd, "item_history_Click")
+        fd.Close()
+        Assert.Equal(1, people)
+        Assert.Equal("500", Q("select fldPrice from tblHistoryService where fldKodDevice='d1' and fldHar='Замена вентилятора'"))
+        Assert.Equal("sp1", Q("select fldKodServicePeople from tblHistoryServicePeople"))
+    End Sub
+
+End Class
