@@ -44,7 +44,7 @@ Public Class main
         M.Add("На складах", Sub() Dlg(New frmShowSeleDevice1))
         M.Add("На рабочих местах", Sub() People(True, 1))
         M.Add("Выданные сотрудникам", Sub() People(False, 2))
-        M.Add("Дерево устройств", Sub() Kid(New frmTree))
+        M.Add("Дерево устройств", Sub() Tree())
         M.Add("Поиск сотрудника", Sub() Seek(False))
         M.Add("Поиск рабочего места", Sub() Seek(True))
         M.Add("Поиск по параметрам", Sub() Kid(New frmQuery))
@@ -255,6 +255,13 @@ Public Class main
     Private Sub Stock()
         strKodDepot = "xxx"
         Dlg(New frmShowOutlayDepot)
+    End Sub
+
+    ' The tree shows what stands in the period d_x1..d_x2 and the filters s_where1..3, as frmArrival sets them.
+    Private Sub Tree()
+        d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today
+        s_where1 = "" : s_where2 = "" : s_where3 = ""
+        Kid(New frmTree)
     End Sub
 
     Private Sub Changes()

@@ -251,7 +251,7 @@ Public Class StartAdmTests
         Assert.Equal("40", g.tNumber.Text)
         g.Dispose()
         DeleteSetting(MyName, MySection)
-        BEnter = False
+        BEnter = False : PcList0 = list0 : P_InvNumber = False : P_TNumber = 0 : P_ONDS = 0
     End Sub
 
     ' Установки › Очистка баз данных with every part chosen: the lists and the data are emptied and each list gets its

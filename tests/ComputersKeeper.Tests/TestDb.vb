@@ -10,5 +10,10 @@ Module TestDb
         user_fio = "tester"
         UsName = "Администратор"
         set_Con()
+        ' Settings start empty too, as on a machine where the program never ran.
+        Try
+            DeleteSetting(MyName)
+        Catch ex As Exception
+        End Try
     End Sub
 End Module
