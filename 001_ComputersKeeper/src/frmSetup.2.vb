@@ -331,8 +331,8 @@ Partial Public Class frmSetup
         op.ShowDialog()
         f = Trim(op.FileName)
         If Len(f) > 0 Then
-            If f.Substring(f.LastIndexOf("\") + 1) = name_Data Then
-                path_config = f.Substring(0, f.LastIndexOf("\"))
+            If f.Substring(f.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) = name_Data Then
+                path_config = f.Substring(0, f.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 ' Repaints the form after the dialog closes, before the long import blocks the UI
                 ' thread.
                 Refresh()
