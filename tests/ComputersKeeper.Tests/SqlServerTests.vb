@@ -113,4 +113,61 @@ Public Class SqlServerTests
         Next
     End Sub
 
+    ' Starts the program (Sub main) as a restart does, signs on as the shipped user and hands the main window to onMain;
+    ' the settings frmSetup saved are read under the section Sub main makes for this user.
+    Private Sub Restart(ByVal said As List(Of String), ByVal onMain As Action(Of Form))
+        Dim m0 As String = MySection, p0 As String = MySectionP, done As Boolean = False
+        Dim tm As Timer = Answer(said)
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToArray
+                                    If TypeOf f Is frmP Then CType(f, frmP).Button1.PerformClick()
+                                    If TypeOf f Is main AndAlso Not done Then done = True : onMain(f) : f.Close()
+                                Next
+                            End Sub
+        MySection = m0 : MySectionP = p0
+        Try
+            Module_main.main()
+        Finally
+            tm.Stop()
+            MySection = m0 : MySectionP = p0
+        End Try
+        Assert.True(done)
+    End Sub
+
+    Private Sub SetupFor(ByVal server As String, ByVal said As List(Of String))
+        TestDb.Fresh()
+        Dim m0 As String = MySection
+        MySection = m0 & " " & Environment.UserDomainName.ToUpper & " " & Environment.UserName.ToUpper
+        SaveSetting(MyName, MySection, name1, Cur_Dir)
+        Setup("ck", said)
+        If server <> "" Then SaveSetting(MyName, MySection, name14, server)
+        MySection = m0
+    End Sub
+
+    <Fact>
+    Public Sub RestartOpensInSqlServerModeWithADirectoryThatSaves()
+        Dim said As New List(Of String), mode As String = "", rows As Integer = -1
+        SetupFor("", said)
+        Restart(said, Sub(m)
+                          mode = TypeOfVersion
+                          m.Menu.MenuItems.Cast(Of MenuItem).SelectMany(Function(x) x.MenuItems.Cast(Of MenuItem)).First(Function(x) x.Text = "Картотека состояний").PerformClick()
+                          Dim f As frmSpr = m.MdiChildren.OfType(Of frmSpr).Single
+                          rows = f.lsv1.Items.Count
+                          f.txtName.Text = "Ожидает SQL"
+                          f.Button3.PerformClick()
+                      End Sub)
+        Assert.Equal("1", mode)
+        Assert.Equal(CInt(tblCommand1("select count(*) from tblSprState")) - 1, rows)
+        Assert.Equal("1", tblCommand1("select count(*) from tblSprState where fldName='Ожидает SQL'"))
+    End Sub
+
+    <Fact>
+    Public Sub ServerDownFallsBackToAccessWithItsMessage()
+        Dim said As New List(Of String), mode As String = ""
+        SetupFor("127.0.0.1,1", said)
+        Restart(said, Sub(m) mode = TypeOfVersion)
+        Assert.Equal("0", mode)
+        Assert.Contains("Невозможно установить связь с SQL." & Chr(13) & "Работаем с Access.", said)
+    End Sub
+
 End Class
