@@ -113,18 +113,18 @@ Public Class SqlServerTests
         Next
     End Sub
 
-    ' Starts the program (Sub main) as a restart does, signs on as the shipped user and hands the main window to onMain;
-    ' the settings frmSetup saved are read under the section Sub main makes for this user.
-    Private Sub Restart(ByVal said As List(Of String), ByVal onMain As Action(Of Form))
+    ' Starts the program (Sub main) as a restart does, signs on as the shipped user and hands the main window to step on
+    ' each tick until it returns True, then closes it; the settings frmSetup saved are read under the section Sub main
+    ' makes for this user. A step opens a dialog through BeginInvoke, so that later ticks can answer it.
+    Private Sub Restart(ByVal said As List(Of String), ByVal [step] As Func(Of Form, Boolean))
         Dim m0 As String = MySection, p0 As String = MySectionP, done As Boolean = False
         Dim tm As Timer = Answer(said)
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToArray
                                     If TypeOf f Is frmP Then CType(f, frmP).Button1.PerformClick()
-                                    If TypeOf f Is main AndAlso Not done Then done = True : onMain(f) : f.Close()
+                                    If TypeOf f Is main AndAlso Not done AndAlso [step](f) Then done = True : f.Close()
                                 Next
                             End Sub
-        MySection = m0 : MySectionP = p0
         Try
             Module_main.main()
         Finally
@@ -144,28 +144,77 @@ Public Class SqlServerTests
         MySection = m0
     End Sub
 
+    Private Shared Sub Menu(ByVal m As Form, ByVal item As String)
+        m.Menu.MenuItems.Cast(Of MenuItem).SelectMany(Function(x) x.MenuItems.Cast(Of MenuItem)).First(Function(x) x.Text = item).PerformClick()
+    End Sub
+
+    ' After a restart with a printer in a depot of the server's database: Картотека состояний lists the states and saves
+    ' an added one there, На складах lists the printer and Ведомость наличия устройств reports it.
     <Fact>
-    Public Sub RestartOpensInSqlServerModeWithADirectoryThatSaves()
-        Dim said As New List(Of String), mode As String = "", rows As Integer = -1
+    Public Sub RestartOpensInSqlServerMode()
+        Dim said As New List(Of String), mode As String = "", rows As Integer = -1, devices As String = "", report As String = ""
         SetupFor("", said)
-        Restart(said, Sub(m)
-                          mode = TypeOfVersion
-                          m.Menu.MenuItems.Cast(Of MenuItem).SelectMany(Function(x) x.MenuItems.Cast(Of MenuItem)).First(Function(x) x.Text = "Картотека состояний").PerformClick()
-                          Dim f As frmSpr = m.MdiChildren.OfType(Of frmSpr).Single
-                          rows = f.lsv1.Items.Count
-                          f.txtName.Text = "Ожидает SQL"
-                          f.Button3.PerformClick()
-                      End Sub)
+        For Each q As String In {"delete from tblDevice", "delete from tblSprDepot where fldKodDepot='D1'", "delete from tblSprType", "delete from tblSprModel", "delete from tblSprFirm where fldKodFirm='F1'", "delete from tblSprShop", "delete from tblSite", "delete from tblSprSupplier where fldKodSupplier='SU1'", "delete from tblSprState where fldName='Ожидает SQL'",
+                                 "insert into tblSprDepot (fldKodDepot, fldName, fldAdr, fldFio) values ('D1', 'Склад', '', '')",
+                                 "insert into tblSprType (fldKodType, fldNameType) values ('TY1', 'Принтер')",
+                                 "insert into tblSprModel (fldKodModel, fldNameModel, fldKodType, fldKodCorp, fldKodEdizm) values ('M1', 'LaserJet', 'TY1', '1', '1')",
+                                 "insert into tblSprFirm (fldKodFirm, fldName) values ('F1', 'Альфа')",
+                                 "insert into tblSprShop (fldKodShop, fldName, fldKodFirm) values ('S1', 'Цех', 'F1')",
+                                 "insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm) values ('T1', 'Участок', 'S1', 'F1')",
+                                 "insert into tblSprSupplier (fldKodSupplier, fldName) values ('SU1', 'Поставщик')",
+                                 "insert into tblDevice (fldKodDevice, fldKodPlace, fldKodPeople, fldKodDepot, fldSerNom, fldInvNom, fldKodDevice1, fldKodType, fldKodModel, fldKodState, fldKodSupplier, fldKodPlacing, fldKodLiquidate, fldKodDriver, fldKodPayer, fldKodAdd, fldKodFirm, fldKodShop, fldKodSite, fldUser) values ('DV3', 'xxx', 'xxx', 'D1', 'SN3', 'ISN3', 'xxx', 'TY1', 'M1', '1', 'SU1', '1', '1', '1', 'F1', '1', 'F1', 'S1', 'T1', 'Администратор')"}
+            tblCommand(q)
+        Next
+        Dim ico As New MemoryStream ' the icon the lists of types and models keep with each entry
+        Using b As New Drawing.Bitmap(16, 16)
+            b.Save(ico, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Using c As New SqlClient.SqlConnection(S_Con1)
+            c.Open()
+            For Each q As String In {"update tblSprType set fldIcoType=@i", "update tblSprModel set fldIcoModel=@i"}
+                Dim cmd As New SqlClient.SqlCommand(q, c)
+                cmd.Parameters.AddWithValue("@i", ico.ToArray)
+                cmd.ExecuteNonQuery()
+            Next
+        End Using
+        Dim n As Integer = 0
+        Restart(said, Function(m)
+                          n += 1
+                          If n = 1 Then
+                              mode = TypeOfVersion
+                              Menu(m, "Картотека состояний")
+                              Dim f As frmSpr = m.MdiChildren.OfType(Of frmSpr).Single
+                              rows = f.lsv1.Items.Count
+                              f.txtName.Text = "Ожидает SQL"
+                              f.Button3.PerformClick()
+                              m.BeginInvoke(Sub() Menu(m, "На складах"))
+                          ElseIf Application.OpenForms.OfType(Of frmShowSeleDevice1).Any Then
+                              Application.OpenForms.OfType(Of frmShowSeleDevice1).First.btn1.PerformClick()
+                          ElseIf m.MdiChildren.OfType(Of frmShowDevice).Any AndAlso devices = "" Then
+                              devices = String.Join("|", m.MdiChildren.OfType(Of frmShowDevice).Single.trv1.Nodes.Cast(Of MDev).Select(Function(x) x.SModel & " " & x.SSerNom))
+                              Menu(m, "Ведомость наличия устройств")
+                              m.MdiChildren.OfType(Of repo_SeleDeviceInv).Single.Button1.PerformClick()
+                              report = Application.OpenForms.OfType(Of repo_deviceInv).Single.Controls.Find("rv1", True)(0).Controls(0).Text
+                              Return True
+                          End If
+                          Return n > 50
+                      End Function)
         Assert.Equal("1", mode)
         Assert.Equal(CInt(tblCommand1("select count(*) from tblSprState")) - 1, rows)
         Assert.Equal("1", tblCommand1("select count(*) from tblSprState where fldName='Ожидает SQL'"))
+        Assert.Equal("LaserJet SN3", devices)
+        Assert.Contains("[tblDevice] 1", report)
+        Assert.Contains("| Склад |", report)
     End Sub
 
     <Fact>
     Public Sub ServerDownFallsBackToAccessWithItsMessage()
         Dim said As New List(Of String), mode As String = ""
         SetupFor("127.0.0.1,1", said)
-        Restart(said, Sub(m) mode = TypeOfVersion)
+        Restart(said, Function(m)
+                          mode = TypeOfVersion
+                          Return True
+                      End Function)
         Assert.Equal("0", mode)
         Assert.Contains("Невозможно установить связь с SQL." & Chr(13) & "Работаем с Access.", said)
     End Sub
