@@ -111,6 +111,8 @@ Public Class frmRemove
                 End If
 
                 cmbDatabase.Items.Clear()
+                daSQLx = New SqlDataAdapter("SELECT name FROM sys.databases", cSQLx)
+                daSQLx.Fill(ds, "databases")
                 For Each r As DataRow In ds.Tables("databases").Rows
                     cmbDatabase.Items.Add(r(0))
                 Next

@@ -73,37 +73,58 @@ Public Class SqlServerTests
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
     End Function
 
+    ' Runs a under the settings section Sub main makes for this user (MySection and the user's domain and name).
+    Private Shared Sub AsUser(ByVal a As Action)
+        Dim m0 As String = MySection
+        MySection = m0 & " " & Environment.UserDomainName.ToUpper & " " & Environment.UserName.ToUpper
+        Try
+            a()
+        Finally
+            MySection = m0
+        End Try
+    End Sub
+
     ' Настройка программы: server 127.0.0.1,port, database db, Windows sign-in, "Проверить".
     Private Sub Setup(ByVal db As String, ByVal said As List(Of String))
-        For Each n As String In GetType(Module_main).GetFields().Select(Function(x) x.Name).Where(Function(x) x Like "name#*" AndAlso Val(x.Substring(4)) >= 23)
-            If {36, 67, 68, 84, 85, 86, 87, 88}.Contains(CInt(Val(n.Substring(4)))) = False Then set_Event(n, False) ' the flags Sub main saves on a first start
-        Next
-        Dim f As New frmSetup
-        f.Show()
-        f.ckbSql.Checked = True
-        f.rbtNt.Checked = True
-        f.cmbServer.Text = "127.0.0.1," & SqlServerFixture.Port
-        f.cmbDatabase.Text = db
-        Dim tm As Timer = Answer(said)
-        f.btnCheck.PerformClick()
-        tm.Stop()
-        f.Dispose()
+        AsUser(Sub()
+                   For Each n As String In GetType(Module_main).GetFields().Select(Function(x) x.Name).Where(Function(x) x Like "name#*" AndAlso Val(x.Substring(4)) >= 23)
+                       If {36, 67, 68, 84, 85, 86, 87, 88}.Contains(CInt(Val(n.Substring(4)))) = False Then set_Event(n, False) ' the flags Sub main saves on a first start
+                   Next
+                   Dim f As New frmSetup
+                   f.Show()
+                   f.ckbSql.Checked = True
+                   f.rbtNt.Checked = True
+                   f.cmbServer.Text = "127.0.0.1," & SqlServerFixture.Port
+                   f.cmbDatabase.Text = db
+                   Dim tm As Timer = Answer(said)
+                   f.btnCheck.PerformClick()
+                   tm.Stop()
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    ' A fresh Access database, which Sub main will find, and frmSetup pointed at ck (server given: then at that server).
+    Private Sub SetupFor(ByVal server As String, ByVal said As List(Of String))
+        TestDb.Fresh()
+        AsUser(Sub() SaveSetting(MyName, MySection, name1, Cur_Dir))
+        Setup("ck", said)
+        If server <> "" Then AsUser(Sub() SaveSetting(MyName, MySection, name14, server))
     End Sub
 
     <Fact>
     Public Sub SetupChecksTheServerAndImportsTheAccessDatabase()
-        TestDb.Fresh()
         Dim said As New List(Of String)
-        Setup("ck", said)
+        SetupFor("", said)
         Assert.Equal("1", TypeOfVersion)
         Assert.Contains("initial catalog=ck;integrated security=SSPI", S_Con1)
-        Dim f As New frmSetup
-        f.Show()
-        f.ckbSql.Checked = True
-        Dim tm As Timer = Answer(said, Path.Combine(Cur_Dir, name_Data))
-        f.Button4.PerformClick()
-        tm.Stop()
-        f.Dispose()
+        AsUser(Sub()
+                   Dim f As New frmSetup
+                   f.Show()
+                   Dim tm As Timer = Answer(said, Path.Combine(Cur_Dir, name_Data))
+                   f.Button4.PerformClick()
+                   tm.Stop()
+                   f.Dispose()
+               End Sub)
         Assert.Contains("Импорт данных завершён.", said.Last)
         For Each t As String In {"tblSprState", "tblSprType", "tblSetting"}
             Dim n As String = tblCommand1("select count(*) from " & t)
@@ -132,16 +153,6 @@ Public Class SqlServerTests
             MySection = m0 : MySectionP = p0
         End Try
         Assert.True(done)
-    End Sub
-
-    Private Sub SetupFor(ByVal server As String, ByVal said As List(Of String))
-        TestDb.Fresh()
-        Dim m0 As String = MySection
-        MySection = m0 & " " & Environment.UserDomainName.ToUpper & " " & Environment.UserName.ToUpper
-        SaveSetting(MyName, MySection, name1, Cur_Dir)
-        Setup("ck", said)
-        If server <> "" Then SaveSetting(MyName, MySection, name14, server)
-        MySection = m0
     End Sub
 
     Private Shared Sub Menu(ByVal m As Form, ByVal item As String)
@@ -217,6 +228,30 @@ Public Class SqlServerTests
                       End Function)
         Assert.Equal("0", mode)
         Assert.Contains("Невозможно установить связь с SQL." & Chr(13) & "Работаем с Access.", said)
+    End Sub
+
+    ' Перенос данных: with ck as the working database, the source ck2 is picked from the server's list and copied in.
+    <Fact>
+    Public Sub TransferCopiesAnotherDatabaseOfTheServer()
+        Dim said As New List(Of String)
+        SetupFor("", said)
+        Setup("ck2", said)
+        tblCommand("delete from tblSprDepot where fldKodDepot='R2'")
+        tblCommand("insert into tblSprDepot (fldKodDepot, fldName, fldAdr, fldFio) values ('R2', 'Склад из ck2', '', '')")
+        Setup("ck", said)
+        Dim tm As Timer = Answer(said), n As Integer = said.Count
+        Dim f As New frmRemove
+        f.Show()
+        f.rbtNt.Checked = True
+        f.cmbServer.Text = "127.0.0.1," & SqlServerFixture.Port
+        f.r_database.PerformClick()
+        f.cmbDatabase.SelectedItem = "ck2"
+        f.btnCheck.PerformClick()
+        tm.Stop()
+        f.Dispose()
+        Assert.Equal({"Перенос данных завершён."}, said.Skip(n))
+        Assert.Equal("Склад из ck2", tblCommand1("select fldName from tblSprDepot where fldKodDepot='R2'"))
+        Assert.Equal(tblCommand1("select count(*) from tblSprDepot"), "2")
     End Sub
 
 End Class
