@@ -8,9 +8,14 @@ Public Class SqlServerFixture
 
     Public Sub New()
         Dim root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
-        If Process.Start(New ProcessStartInfo("klist", "-s") With {.UseShellExecute = False}).WaitForExitAndCode() <> 0 Then
-            Throw New InvalidOperationException("No Kerberos ticket: run (as root) sh stubs/SqlServer/kerberos-setup.sh " & Port)
-        End If
+        Dim ok As Boolean = False ' a ticket for the server's principal: the realm of kerberos-setup.sh is up
+        Try
+            Dim k As Process = Process.Start(New ProcessStartInfo("kvno", "MSSQLSvc/127.0.0.1:" & Port) With {.UseShellExecute = False})
+            k.WaitForExit()
+            ok = k.ExitCode = 0
+        Catch ex As ComponentModel.Win32Exception
+        End Try
+        If Not ok Then Throw New InvalidOperationException("No Kerberos realm for the SQL Server stand-in: run (as root) sh stubs/SqlServer/kerberos-setup.sh " & Port)
         Directory.CreateDirectory(Dir)
         For Each db As String In {"ck", "ck2"}
             Dim p As Process = Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 '" & Path.Combine(Dir, db & ".db") & "' < '" & root & "/001_ComputersKeeper/db/schema.sql'""") With {.UseShellExecute = False})
@@ -26,6 +31,7 @@ Public Class SqlServerFixture
                 Threading.Thread.Sleep(100)
             End Try
         Next
+        If _srv.HasExited Then Throw New InvalidOperationException("The SQL Server stand-in did not start on 127.0.0.1:" & Port)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -33,14 +39,6 @@ Public Class SqlServerFixture
         Directory.Delete(Dir, True)
     End Sub
 End Class
-
-Module ProcessExt
-    <Runtime.CompilerServices.Extension>
-    Function WaitForExitAndCode(ByVal p As Process) As Integer
-        p.WaitForExit()
-        Return p.ExitCode
-    End Function
-End Module
 
 <Collection("db")>
 Public Class SqlServerTests
@@ -138,7 +136,7 @@ Public Class SqlServerTests
     ' each tick until it returns True, then closes it; the settings frmSetup saved are read under the section Sub main
     ' makes for this user. A step opens a dialog through BeginInvoke, so that later ticks can answer it.
     Private Sub Restart(ByVal said As List(Of String), ByVal [step] As Func(Of Form, Boolean))
-        Dim m0 As String = MySection, p0 As String = MySectionP, done As Boolean = False
+        Dim m0 As String = MySection, p0 As String = MySectionP, mf As Form = MainF, done As Boolean = False
         Dim tm As Timer = Answer(said)
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToArray
@@ -150,7 +148,7 @@ Public Class SqlServerTests
             Module_main.main()
         Finally
             tm.Stop()
-            MySection = m0 : MySectionP = p0
+            MySection = m0 : MySectionP = p0 : MainF = mf
         End Try
         Assert.True(done)
     End Sub
