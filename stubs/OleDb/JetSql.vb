@@ -28,8 +28,6 @@ Namespace Global.System.Data.OleDb
                                                                       Return ChrW(1) & (lits.Count - 1) & ChrW(2)
                                                                   End Function)
             s = Regex.Replace(s, "@[A-Za-z_]\w*", "?")
-            ' A text date (ToShortDateString) compared with a date parameter is compared as a date, as Jet does.
-            s = Regex.Replace(s, "([\w.]*\bfld(?:DatePlacing|GarTo)\b)(\s*[<>]=?\s*\?)", "cdate($1)$2", Opt)
             s = Regex.Replace(s, "\bDISTINCTROW\b", "DISTINCT", Opt)
             s = Regex.Replace(s, "^\s*DELETE\s+\*\s*FROM\b", "DELETE FROM", Opt)
             s = Regex.Replace(s, "^\s*DELETE\s+(\w+)\.\*\s*FROM\s+(.*)$", "DELETE FROM $1 WHERE rowid IN (SELECT $1.rowid FROM $2)", Opt)
