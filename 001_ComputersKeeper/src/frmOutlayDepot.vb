@@ -159,8 +159,8 @@ Public Class frmOutlayDepot
             ' Extra conditions must be appended here, before ORDER BY is added below, or the SQL
             ' is invalid.
             sdaMotion.SelectCommand.CommandText = sdaMotion.SelectCommand.CommandText & s0 & s_where
-            sdaMotion.SelectCommand.Parameters("fldDateMotion").Value = CDate(d_x1)
-            sdaMotion.SelectCommand.Parameters("fldDateMotion1").Value = CDate(d_x2)
+            sdaMotion.SelectCommand.Parameters("fldDateMotion").Value = d_x1
+            sdaMotion.SelectCommand.Parameters("fldDateMotion1").Value = d_x2
 
             ' Rows come grouped by type, then model, then date.
             sdaMotion.SelectCommand.CommandText = sdaMotion.SelectCommand.CommandText & " ORDER BY tblTypeOutlay.fldNameTypeOutlay, tblModelOutlay.fldNameModelOutlay, tblMotionOutlay.fldDateMotion"
@@ -169,6 +169,8 @@ Public Class frmOutlayDepot
 
         If TypeOfVersion = "1" Then
             sdaSQLMotion.SelectCommand.CommandText = sdaSQLMotion.SelectCommand.CommandText & s0 & s_where
+            ' The SQL branch converts the bounds with CDate, while the OleDb branch passes d_x1
+            ' and d_x2 as they are.
             sdaSQLMotion.SelectCommand.Parameters("@fldDateMotion").Value = CDate(d_x1)
             sdaSQLMotion.SelectCommand.Parameters("@fldDateMotion1").Value = CDate(d_x2)
 

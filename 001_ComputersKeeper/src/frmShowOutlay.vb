@@ -73,8 +73,8 @@ Public Class frmShowOutlay
             ' first and the to-date second, matching the order of the ? markers.
             sdaMotion.SelectCommand.Parameters.AddWithValue("fldDateMotion", Today())
             sdaMotion.SelectCommand.Parameters.AddWithValue("fldDateMotion1", Today())
-            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion").Value = CDate(d_x1)
-            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion1").Value = CDate(d_x2)
+            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion").Value = d_x1
+            sdaMotion.SelectCommand.Parameters.Item("fldDateMotion1").Value = d_x2
             sdaMotion.Fill(ds_ShowOutlay1, "tblMotionOutlay")
 
         End If

@@ -226,7 +226,7 @@ Public Class frmShowOutlayDepot
             Else
                 da2.SelectCommand.Parameters("fldDateMotion").Value = d_Def
             End If
-            da2.SelectCommand.Parameters("fldDateMotion1").Value = CDate(txt_d_x2.Value.ToShortDateString)
+            da2.SelectCommand.Parameters("fldDateMotion1").Value = txt_d_x2.Value.ToShortDateString
             ' The bounds actually used are published in d_x1/d_x2.
             d_x1 = da2.SelectCommand.Parameters("fldDateMotion").Value
             d_x2 = da2.SelectCommand.Parameters("fldDateMotion1").Value
