@@ -352,4 +352,24 @@ Public Class DevicesTests
         Assert.Equal("sp1", Q("select fldKodServicePeople from tblHistoryServicePeople"))
     End Sub
 
+    ' Job 6: the OS-1 act for a device (repo_SeleCertificateInput, asked to load the device's data) is saved in
+    ' tblCertificate and reaches the act's viewer (repo_CertificateInput).
+    <Fact>
+    Public Sub CertificateActTakesTheDeviceAndReachesItsViewer()
+        Setup()
+        Dev("d1", "M1", "1", "p1", "xxx")
+        strKodDevice = "d1"
+        Dim owner As New Form With {.IsMdiContainer = True}
+        owner.Show()
+        Answer(DialogResult.OK)
+        Dim f As New repo_SeleCertificateInput
+        f.Show(owner)
+        Assert.Equal("INV-d1", CType(Ctl(f, "inv"), TextBox).Text)
+        Run(f, "Button1_Click")
+        Assert.Equal("INV-d1", Q("select fldIn from tblCertificate"))
+        Dim v As repo_CertificateInput = Open(Of repo_CertificateInput)()
+        Assert.Contains("INV-d1", v.Controls.Find("rv1", True)(0).Controls(0).Text)
+        v.Close() : owner.Close()
+    End Sub
+
 End Class
