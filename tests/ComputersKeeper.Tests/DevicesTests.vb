@@ -372,4 +372,24 @@ Public Class DevicesTests
         v.Close() : owner.Close()
     End Sub
 
+    ' Job 1: a depot's devices (frmArrival, as the device tree opens it): a device added with its bill, price,
+    ' warranty and inventory number is kept in that depot.
+    <Fact>
+    Public Sub DepotFormAddsADeviceWithBillPriceAndWarranty()
+        Setup()
+        strKodDepot = "1" : strWhere = " tbldevice.fldkoddepot='1' "
+        Dim f As New frmArrival
+        f.Show()
+        OnOpen(Of frmSprModelNew)(Sub(m) PickModel(m, "LCD 19"))
+        Run(f, "btnType_Click")
+        CType(Ctl(f, "txtInvNom"), TextBox).Text = "INV-7"
+        CType(Ctl(f, "txtBillNom"), TextBox).Text = "Б-9"
+        CType(Ctl(f, "txtPrice"), TextBox).Text = "2500"
+        CType(Ctl(f, "txtGarPeriod"), TextBox).Text = "24"
+        Run(f, "btnAdd_Click")
+        f.Close() : strWhere = ""
+        Assert.Equal("M2|1|INV-7|Б-9|24", Q("select fldKodModel || '|' || fldKodDepot || '|' || fldInvNom || '|' || fldBillNom || '|' || fldGarPeriod from tblDevice"))
+        Assert.Equal("2500", Q("select fldPrice from tblDevice"))
+    End Sub
+
 End Class
