@@ -203,6 +203,20 @@ Public Class main
         wl.refrCheck()
     End Sub
 
+    ''' <summary>
+    ''' With "Показывать после старта устр., у которых истёк срок гарантии" set, the devices whose warranty
+    ''' ends within PGarTo1 days or ended within the last PGarTo2 days open in frmShowDevice (PShowGarTo).
+    ''' </summary>
+    Private Sub main_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        If Not PCGarTo Then Exit Sub
+        d_x1 = Today.AddDays(-PGarTo2).ToShortDateString : d_x2 = Today.AddDays(PGarTo1).ToShortDateString
+        strWhere = If(TypeOfVersion = "1", "tblDevice.fldGarTo >= @fldGarTo and tblDevice.fldGarTo <= @fldGarTo1", "tblDevice.fldGarTo >= ? and tblDevice.fldGarTo <= ?")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "xxx"
+        PShowGarTo = True
+        Kid(New frmShowDevice)
+        PShowGarTo = False : strWhere = ""
+    End Sub
+
     Private Sub main_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed
         SetMagazine(SExit, MyName, "")
     End Sub

@@ -333,6 +333,31 @@ Public Class StartAdmTests
         Assert.Equal(other, GetSetting(MyName, MySection, name1, ""))
     End Sub
 
+    ' Настройка программы › "Показывать после старта устр., у которых истёк срок гарантии": after the login the main
+    ' window lists the devices whose warranty ends within 30 days or ended within the last 20 (the defaults), no other.
+    <Fact>
+    Public Sub WarrantyEndingDevicesAreListedAfterTheStart()
+        FirstStart()
+        tblCommand("insert into tblSprType (fldKodType, fldNameType) values ('T1', 'Монитор')")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'LCD 19', '1', '1', 0, X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082')")
+        For Each d As Integer In {10, -5, 90, -40}
+            tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice1, fldKodState, fldSerNom, fldInvNom, fldGarTo) values ('D" & d & "', 'T1', 'M1', '1', 'xxx', 'xxx', 'xxx', '1', 'SN" & d & "', '', '" & Today.AddDays(d).ToShortDateString & "')")
+        Next
+        PCGarTo = True
+        Dim m As main = LogIn("Администратор", "")
+        Try
+            m.Show()
+            Application.DoEvents()
+            Dim f As frmShowDevice = m.MdiChildren.OfType(Of frmShowDevice).Single
+            Assert.Equal("Данные по устройствам с истекающим сроком гарантии", f.Text)
+            Dim shown As String = String.Join("|", f.trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Tag))
+            Assert.Equal("D10|D-5", shown)
+        Finally
+            PCGarTo = False
+            m.Dispose()
+        End Try
+    End Sub
+
     Private Shared Iterator Function Descend(ByVal c As Control) As IEnumerable(Of Control)
         For Each k As Control In c.Controls
             Yield k
