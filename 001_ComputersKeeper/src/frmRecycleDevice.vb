@@ -941,7 +941,7 @@ Public Class frmRecycleDevice : Inherits parent
                 ' Items are removed in a second pass so the restore loop walks an unchanged list.
                 ' Every checked item is removed, including one whose recycle row was not found.
                 If fl Then
-                    For Each Itm As ListViewItem In lsvDevice.Items
+                    For Each Itm As ListViewItem In lsvDevice.Items.Cast(Of ListViewItem).ToArray
                         If Itm.Checked Then
                             Itm.Remove()
                         End If
@@ -977,7 +977,7 @@ Public Class frmRecycleDevice : Inherits parent
                 Next
                 ' Removal from the list waits until all delete statements have run, so the loop
                 ' above walks an unchanged list.
-                For Each Itm As ListViewItem In lsvDevice.Items
+                For Each Itm As ListViewItem In lsvDevice.Items.Cast(Of ListViewItem).ToArray
                     If Itm.Checked Then
                         Itm.Remove()
                     End If
