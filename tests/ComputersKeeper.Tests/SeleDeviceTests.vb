@@ -75,7 +75,17 @@ Public Class SeleDeviceTests
                                     End Try
                                 End Sub
             tm.Start()
+            ' Should the card find a holder after all, its licence message is closed rather than left to hang the run
+            ' (the program then ends, and so does the run).
+            Dim guard As New Timer With {.Interval = 500}
+            AddHandler guard.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToArray
+                                           f.Close()
+                                       Next
+                                   End Sub
+            guard.Start()
             sel.ShowDialog(owner)
+            guard.Stop()
             sel.Dispose()
             kod_ShowDevice = 0
             Assert.Null(failure)
