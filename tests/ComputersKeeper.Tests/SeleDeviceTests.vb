@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Issue 13, job 2: На рабочих местах / Выданные сотрудникам, as main's People(place, kod) opens them.
+' Issue 13, job 2 (На рабочих местах / Выданные сотрудникам, as main's People(place, kod) opens them) and job 7 (Корзина устройств).
 <Collection("db")>
 Public Class SeleDeviceTests
 
