@@ -1,0 +1,236 @@
+Imports System.Reflection
+
+' Issue 13, job 5: a device's service history (frmShowHistoryService from the device tree) and its planned service
+' (frmShowDevice → "Плановое обслуживание" → frmSprPlan → "Фактически выполненные работы" → frmSprHistory →
+' "Плановые задания" → frmShowPlan), driven through the forms as the program opens them.
+<Collection("db")>
+Public Class ServiceTests
+
+    Private Const Ico As String = "X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082'"
+    Private Const BF As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    ' A depot holding two devices, an employee who is the devices' technician and two kinds of service, signed in as
+    ' the administrator (rows inserted directly, as the brief allows).
+    Private Shared Sub Setup()
+        TestDb.Fresh()
+        NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True : PEnableMod = True : PEnableDele = True
+        strWhere = "" : PShowGarTo = False
+        tblCommand("update tblSprDepot set fldName='Склад 1' where fldKodDepot='1'")
+        tblCommand("update tblSprFirm set fldName='Фирма', fldIconFirm=" & Ico & " where fldKodFirm='1'")
+        tblCommand("update tblSprState set fldName='Исправно' where fldKodState='1'")
+        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldKodFirm, fldIcoShop) values ('s1', 'Отдел', '1', " & Ico & ")")
+        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm, fldIconSite) values ('t1', 'Участок', 's1', '1', " & Ico & ")")
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain, fldDol, fldAdr, fldPhone, fldTn, fldNetName, fldNote, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'xxx', '1', 'техник', '', '', '', '', '', " & Ico & ")")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Системный блок', " & Ico & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'Корпус A', '1', '1', 0, " & Ico & ")")
+        tblCommand("update tblSprService set fldNameService='Чистка' where fldKodService='1'")
+        tblCommand("insert into tblSprService (fldKodService, fldNameService, fldNote, fldOperator, fldUser) values ('2', 'Ремонт', '', '', '')")
+        tblCommand("insert into tblSprServicePeople (fldKodServicePeople, fldKodPeople, fldDop, fldNote) values ('sp1', 'e1', '', '')")
+        For Each k As String In {"d1", "d2"}
+            tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldKodAdd, fldKodPayer, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldCourseU, fldPriceU, fldUser, fldOperator, fldChange) values ('" &
+                       k & "', 'T1', 'M1', '1', 'xxx', 'xxx', 'xxx', 'xxx', 'xxx', 'xxx', '1', '1', '1', '1', '1', 'xxx', '1', '1', 'SN-" & k & "', 'INV-" & k & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 0, 0, 'Администратор', 'tester', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "')")
+            tblCommand("update tblDevice set " & String.Join(", ", "WayBillNom WayBillDate BillNom BillDate PayNom PayDate GarNom GarDate GarPeriod GarTo MakeDate Liquidate FioPlacing Prof Note".Split(" "c).Select(Function(c) "fld" & c & "=' '")) & " where fldKodDevice='" & k & "'")
+            tblCommand("insert into tblDeviceServicePeople (fldKodDeviceServicePeople, fldKodServicePeople, fldKodDevice) values ('ds" & k & "', 'sp1', '" & k & "')")
+        Next
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
+    End Sub
+
+    Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
+        Dim p As PropertyInfo = f.GetType().GetProperty(name, BF)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Return f.GetType().GetField(name, BF).GetValue(f)
+    End Function
+
+    Private Shared Sub SetText(ByVal f As Object, ByVal ParamArray pairs() As String)
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            CType(Ctl(f, pairs(i)), Control).Text = pairs(i + 1)
+        Next
+    End Sub
+
+    ' Calls a form's event handler (or any Sub) by name.
+    Private Shared Sub Run(ByVal f As Object, ByVal name As String, ParamArray args() As Object)
+        Dim m As MethodInfo = f.GetType().GetMethod(name, BF)
+        If args.Length = 0 AndAlso m.GetParameters.Length = 2 Then args = {Nothing, EventArgs.Empty}
+        m.Invoke(f, args)
+    End Sub
+
+    ' What a dialog's handler threw (a throw inside its modal loop would end the test host).
+    Private Shared Failure As Exception
+
+    ' When a dialog of type T opens (modally), act on it.
+    Private Shared Sub OnOpen(Of T As Form)(ByVal act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                Try
+                                    act(f)
+                                Catch ex As Exception
+                                    Failure = ex : f.Close()
+                                End Try
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ' Answers the next message box with the button that gives r, keeping its title.
+    Private Shared Function Answer(ByVal r As DialogResult) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name.Contains("MessageBox"))
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                seen.Add(f.Text)
+                                Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = r)
+                                If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = r
+                            End Sub
+        tm.Start()
+        Return seen
+    End Function
+
+    Private Shared Function Q(ByVal sql As String) As String
+        Return tblCommand1(sql)
+    End Function
+
+    Private Shared Function Nodes(ByVal nc As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nc.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
+    End Function
+
+    Private Shared Function Texts(ByVal lsv As ListView, ByVal col As Integer) As String()
+        Return lsv.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(col).Text).ToArray
+    End Function
+
+    ' Opens the device tree on the depot, selects the device and calls "История обслуживания"; act works the
+    ' frmShowHistoryService that opens.
+    Private Shared Sub TreeHistory(ByVal kod As String, ByVal act As Action(Of frmShowHistoryService))
+        d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today : s_where1 = "" : s_where2 = "" : s_where3 = ""
+        Dim f As New frmTree
+        f.Show()
+        Dim trv1 As TreeView = Ctl(f, "trv1")
+        trv1.SelectedNode = Nodes(trv1.Nodes).OfType(Of frmTree.TreeNodeF).First(Function(n) n.KodDepot = "1")
+        Dim trv2 As TreeView = Ctl(f, "trv2")
+        trv2.SelectedNode = trv2.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = kod)
+        Failure = Nothing
+        OnOpen(Of frmShowHistoryService)(Sub(h)
+                                             act(h)
+                                             h.Close()
+                                         End Sub)
+        Run(f, "item_history_Click")
+        f.Close()
+        If Failure IsNot Nothing Then Throw Failure
+    End Sub
+
+    ' Job 5 (1): Дерево устройств → "История обслуживания" (frmShowHistoryService): the first device's history gets
+    ' two records, one edited and one deleted; on the second device a delete pressed by mistake is answered Cancel
+    ' and keeps its record. Reopened, each list shows what was kept.
+    <Fact>
+    Public Sub ServiceHistoryIsListedEditedAndDeletedFromTheTree()
+        Setup()
+        Answer(DialogResult.OK)
+        TreeHistory("d1", Sub(h)
+                              Dim cmb As ComboBox = Ctl(h, "cmb")
+                              SetText(h, "txtHar", "Чистка от пыли", "txtNote", "раз в год")
+                              Run(h, "btnAdd_Click")
+                              cmb.SelectedIndex = 1
+                              SetText(h, "txtHar", "Замена БП", "txtNote", "")
+                              Run(h, "btnAdd_Click")
+                              Dim lsv As ListView = Ctl(h, "lsv1")
+                              Assert.Equal({"Чистка от пыли", "Замена БП"}, Texts(lsv, 3))
+                              lsv.Items(0).Selected = True
+                              Run(h, "btnModify_Click")
+                              SetText(h, "txtHar", "Чистка и смазка", "txtOperator", "Петров")
+                              Run(h, "btnSave_Click")
+                              lsv.SelectedItems.Cast(Of ListViewItem).ToList.ForEach(Sub(i) i.Selected = False)
+                              lsv.Items(1).Selected = True
+                              Answer(DialogResult.OK)
+                              Run(h, "btnDel_Click")
+                          End Sub)
+        Answer(DialogResult.OK)
+        TreeHistory("d2", Sub(h)
+                              SetText(h, "txtHar", "Замена кулера")
+                              Run(h, "btnAdd_Click")
+                              Answer(DialogResult.Cancel)
+                              Run(h, "btnDel_Click")
+                          End Sub)
+        Dim listed As New List(Of String)
+        For Each k As String In {"d1", "d2"}
+            TreeHistory(k, Sub(h) listed.AddRange(CType(Ctl(h, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text & "/" & i.SubItems(3).Text & "/" & i.SubItems(4).Text)))
+        Next
+        Assert.Equal({"Чистка/Чистка и смазка/Петров", "Чистка/Замена кулера/tester"}, listed)
+        Assert.Equal("1|Чистка и смазка|раз в год", Q("select fldKodService || '|' || fldHar || '|' || fldNote from tblHistoryService where fldKodDevice='d1'"))
+    End Sub
+
+    ' Opens the devices of the depot (frmShowDevice), selects the device and calls the item; act works the dialog
+    ' of type T that opens.
+    Private Shared Sub DeviceItem(Of T As Form)(ByVal kod As String, ByVal item As String, ByVal act As Action(Of T))
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        trv1.SelectedNode = trv1.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = kod)
+        Failure = Nothing
+        OnOpen(Of T)(Sub(d)
+                         act(d)
+                         d.Close()
+                     End Sub)
+        Run(fd, item)
+        fd.Close()
+        If Failure IsNot Nothing Then Throw Failure
+    End Sub
+
+    ' Job 5 (2): frmShowDevice → "Плановое обслуживание" (frmSprPlan): a plan for the first device with dates, kind,
+    ' price and planned pay gives its technician a line whose pay is set in the list; the work done on it
+    ' ("Фактически выполненные работы", frmSprHistory) is tied to the plan, and its "Плановые задания" shows the plan
+    ' (frmShowPlan). On the second device a pay typed as text is reported and not kept. Reopened, the plans are kept.
+    <Fact>
+    Public Sub PlannedServiceKeepsTechnicianPayAndItsWorkShowsThePlan()
+        Setup()
+        Dim shown As String = ""
+        Answer(DialogResult.OK)
+        DeviceItem(Of frmSprPlan)("d1", "MenuItem6_Click",
+                   Sub(p)
+                       CType(Ctl(p, "txtD1"), DateTimePicker).Value = #3/1/2025#
+                       CType(Ctl(p, "txtD2"), DateTimePicker).Value = #3/5/2025#
+                       CType(Ctl(p, "cmb"), ComboBox).SelectedIndex = 1
+                       SetText(p, "txtHar", "Замена диска", "txtPrice", "1200", "txtPay", "300", "tNote", "срочно")
+                       Run(p, "Button3_Click")
+                       Dim lsv2 As ListView = Ctl(p, "lsv2")
+                       Assert.Equal({"Иванов И.И., техник, , "}, Texts(lsv2, 1))
+                       lsv2.Items(0).Selected = True
+                       Run(p, "lsv2_AfterLabelEdit", lsv2, New LabelEditEventArgs(0, "150"))
+                       OnOpen(Of frmSprHistory)(Sub(h)
+                                                    SetText(h, "txtHar", "Диск заменён", "txtPrice", "1100")
+                                                    Run(h, "Button3_Click")
+                                                    OnOpen(Of frmShowPlan)(Sub(s)
+                                                                               shown = String.Join("|", {"txtCmb", "txtHar", "txtPrice", "txtPay", "tNote"}.Select(Function(c) CType(Ctl(s, c), Control).Text)) &
+                                                                                       "|" & CType(Ctl(s, "trv1"), TreeView).Nodes(0).Text.Split(","c)(0)
+                                                                               s.Close()
+                                                                           End Sub)
+                                                    Run(h, "Button5_Click")
+                                                    h.Close()
+                                                End Sub)
+                       Run(p, "Button5_Click")
+                   End Sub)
+        Assert.Equal("Ремонт|Замена диска|1200|300|срочно|Зар.плата - 150", shown)
+        Dim said As List(Of String) = Nothing
+        Answer(DialogResult.OK)
+        DeviceItem(Of frmSprPlan)("d2", "MenuItem6_Click",
+                   Sub(p)
+                       Run(p, "Button3_Click")
+                       Dim lsv2 As ListView = Ctl(p, "lsv2")
+                       lsv2.Items(0).Selected = True
+                       said = Answer(DialogResult.OK)
+                       Run(p, "lsv2_AfterLabelEdit", lsv2, New LabelEditEventArgs(0, "сто"))
+                   End Sub)
+        Assert.Equal({"Ошибка, неправильное число ..."}, said)
+        Dim listed As New List(Of String)
+        For Each k As String In {"d1", "d2"}
+            DeviceItem(Of frmSprPlan)(k, "MenuItem6_Click", Sub(p) listed.Add(String.Join("/", Texts(Ctl(p, "lsv1"), 3)) & "/" & String.Join("/", Texts(Ctl(p, "lsv2"), 0))))
+        Next
+        Assert.Equal({"Замена диска/150", "?/0"}, listed)
+        Dim plan As String = Q("select fldKodPlan from tblPlanService where fldKodDevice='d1'")
+        Assert.Equal("Диск заменён", Q("select fldHar from tblHistoryService where fldKodDevice='d1' and fldKodPlan='" & plan & "'"))
+        Assert.Equal("150", Q("select fldPay from tblPlanServicePeople where fldKodPlan='" & plan & "'"))
+    End Sub
+
+End Class
