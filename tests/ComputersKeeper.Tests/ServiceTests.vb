@@ -73,15 +73,17 @@ Public Class ServiceTests
         tm.Start()
     End Sub
 
-    ' Answers the next message box with the button that gives r, keeping its title.
-    Private Shared Function Answer(ByVal r As DialogResult) As List(Of String)
+    ' Answers the next message boxes, one after the other, with the buttons that give rs, keeping their titles.
+    Private Shared Function Answer(ByVal ParamArray rs() As DialogResult) As List(Of String)
         Dim seen As New List(Of String)
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
                                 Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name.Contains("MessageBox"))
-                                If f Is Nothing Then Exit Sub
-                                tm.Stop() : tm.Dispose()
+                                If f Is Nothing OrElse f.Tag Is tm Then Exit Sub
+                                f.Tag = tm
+                                Dim r As DialogResult = rs(seen.Count)
                                 seen.Add(f.Text)
+                                If seen.Count = rs.Length Then tm.Stop() : tm.Dispose()
                                 Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = r)
                                 If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = r
                             End Sub
@@ -158,6 +160,9 @@ Public Class ServiceTests
             TreeHistory(k, Sub(h) listed.AddRange(CType(Ctl(h, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text & "/" & i.SubItems(3).Text & "/" & i.SubItems(4).Text)))
         Next
         Assert.Equal({"Чистка/Чистка и смазка/Петров", "Чистка/Замена кулера/tester"}, listed)
+        Dim other As String() = Nothing
+        DeviceItem(Of frmSprHistory)("d1", "item_history_Click", Sub(h) other = Texts(Ctl(h, "lsv1"), 3))
+        Assert.Equal({"Чистка и смазка"}, other)
         Assert.Equal("1|Чистка и смазка|раз в год", Q("select fldKodService || '|' || fldHar || '|' || fldNote from tblHistoryService where fldKodDevice='d1'"))
     End Sub
 
@@ -202,7 +207,7 @@ Public Class ServiceTests
                                                     SetText(h, "txtHar", "Диск заменён", "txtPrice", "1100")
                                                     Run(h, "Button3_Click")
                                                     OnOpen(Of frmShowPlan)(Sub(s)
-                                                                               shown = String.Join("|", {"txtCmb", "txtHar", "txtPrice", "txtPay", "tNote"}.Select(Function(c) CType(Ctl(s, c), Control).Text)) &
+                                                                               shown = String.Join("|", {"txtD1", "txtD2", "txtCmb", "txtHar", "txtPrice", "txtPay", "tNote"}.Select(Function(c) CType(Ctl(s, c), Control).Text)) &
                                                                                        "|" & CType(Ctl(s, "trv1"), TreeView).Nodes(0).Text.Split(","c)(0)
                                                                                s.Close()
                                                                            End Sub)
@@ -211,7 +216,7 @@ Public Class ServiceTests
                                                 End Sub)
                        Run(p, "Button5_Click")
                    End Sub)
-        Assert.Equal("Ремонт|Замена диска|1200|300|срочно|Зар.плата - 150", shown)
+        Assert.Equal("01.03.2025|05.03.2025|Ремонт|Замена диска|1200|300|срочно|Зар.плата - 150", shown)
         Dim said As List(Of String) = Nothing
         Answer(DialogResult.OK)
         DeviceItem(Of frmSprPlan)("d2", "MenuItem6_Click",
@@ -231,6 +236,107 @@ Public Class ServiceTests
         Dim plan As String = Q("select fldKodPlan from tblPlanService where fldKodDevice='d1'")
         Assert.Equal("Диск заменён", Q("select fldHar from tblHistoryService where fldKodDevice='d1' and fldKodPlan='" & plan & "'"))
         Assert.Equal("150", Q("select fldPay from tblPlanServicePeople where fldKodPlan='" & plan & "'"))
+    End Sub
+
+    ' A plan of d1 (rows as frmSprPlan writes them) with its technician's line and, where work is given, a record of
+    ' work done on it.
+    Private Shared Sub Plan(ByVal kod As String, ByVal har As String, Optional ByVal done As String = Nothing)
+        tblCommand("insert into tblPlanService (fldKodPlan, fldD1, fldD2, fldHar, fldNote, fldPrice, fldOperator1, fldPay1, fldKodService, fldKodDevice, fldUser, fldChange, fldOperator) values ('" &
+                   kod & "', '2025-03-01 00:00:00', '2025-03-05 00:00:00', '" & har & "', '', 0, '?', 0, '1', 'd1', 'Администратор', '2025-03-01 00:00:00', 'tester')")
+        tblCommand("insert into tblPlanServicePeople (fldKodPlanServicePeople, fldPay, fldCheck, fldKodPlan, fldKodServicePeople, fldChange, fldUser, fldOperator) values ('ps" & kod & "', 0, 0, '" & kod & "', 'sp1', '2025-03-01 00:00:00', 'Администратор', 'tester')")
+        If done IsNot Nothing Then Work(done, kod)
+    End Sub
+
+    Private Shared Sub Work(ByVal kod As String, ByVal plan As String)
+        tblCommand("insert into tblHistoryService (fldKodHistory, fldKodDevice, fldD1, fldD2, fldHar, fldKodService, fldNote, fldOperator, fldKodPlan, fldOperator1, fldPrice, fldPay1, fldUser, fldChange) values ('" &
+                   kod & "', 'd1', '2025-03-02 00:00:00', '2025-03-03 00:00:00', 'работа " & kod & "', '1', '', 'tester', '" & plan & "', '?', 0, 0, 'Администратор', '2025-03-03 00:00:00')")
+    End Sub
+
+    ' Deleting a plan that has work done on it asks whether the work goes too: OK deletes it, Cancel keeps it untied
+    ' from the plan ("xxx"); the plan's technician lines go either way.
+    <Fact>
+    Public Sub DeletingAPlanDeletesOrUntiesItsWork()
+        Setup()
+        Plan("pl1", "первый", "h1") : Plan("pl2", "второй", "h2")
+        Dim said As New List(Of List(Of String))
+        DeviceItem(Of frmSprPlan)("d1", "MenuItem6_Click",
+                   Sub(p)
+                       Dim lsv1 As ListView = Ctl(p, "lsv1")
+                       For Each c In {New With {.Kod = "pl1", .Work = DialogResult.OK}, New With {.Kod = "pl2", .Work = DialogResult.Cancel}}
+                           lsv1.Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = c.Kod).Selected = True
+                           said.Add(Answer(DialogResult.OK, c.Work))
+                           Run(p, "Button2_Click")
+                       Next
+                       Assert.Equal(0, lsv1.Items.Count)
+                   End Sub)
+        Assert.Equal({2, 2}, said.Select(Function(x) x.Count))
+        Assert.Equal("0", Q("select count(*) from tblPlanService"))
+        Assert.Equal("0", Q("select count(*) from tblPlanServicePeople"))
+        Assert.Equal("h2|xxx", Q("select fldKodHistory || '|' || fldKodPlan from tblHistoryService"))
+    End Sub
+
+    ' Opened from a plan ("Фактически выполненные работы"), frmSprHistory lists only that plan's work; opened from
+    ' the device it lists all of the device's work, and "Плановые задания" opens the plan of a planned record only.
+    <Fact>
+    Public Sub WorkIsListedByPlanOrAllForTheDevice()
+        Setup()
+        Plan("pl1", "первый", "h1") : Plan("pl2", "второй", "h2") : Work("h3", "xxx")
+        Dim byPlan As String() = Nothing
+        DeviceItem(Of frmSprPlan)("d1", "MenuItem6_Click",
+                   Sub(p)
+                       CType(Ctl(p, "lsv1"), ListView).Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = "pl2").Selected = True
+                       OnOpen(Of frmSprHistory)(Sub(h)
+                                                    byPlan = Texts(Ctl(h, "lsv1"), 3)
+                                                    h.Close()
+                                                End Sub)
+                       Run(p, "Button5_Click")
+                   End Sub)
+        Assert.Equal({"работа h2"}, byPlan)
+        Dim opened As New List(Of String)
+        DeviceItem(Of frmSprHistory)("d1", "item_history_Click",
+                   Sub(h)
+                       Dim lsv1 As ListView = Ctl(h, "lsv1")
+                       Assert.Equal({"работа h1", "работа h2", "работа h3"}, Texts(lsv1, 3).OrderBy(Function(x) x))
+                       OnOpen(Of frmShowPlan)(Sub(s)
+                                                  opened.Add(CType(Ctl(s, "txtHar"), TextBox).Text)
+                                                  s.Close()
+                                              End Sub)
+                       For Each k As String In {"h3", "h1"}
+                           lsv1.SelectedItems.Cast(Of ListViewItem).ToList.ForEach(Sub(i) i.Selected = False)
+                           lsv1.Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = k).Selected = True
+                           Run(h, "Button5_Click")
+                       Next
+                   End Sub)
+        Assert.Equal({"первый"}, opened)
+    End Sub
+
+    ' A technician's line ticked in the plan (lsv2's check box, written on the mouse press) is kept as done: the plan
+    ' reopened shows it ticked, and frmShowPlan (from the work done on the plan) gives it the "done" picture.
+    <Fact>
+    Public Sub TechnicianTickedInThePlanIsKeptAsDone()
+        Setup()
+        Plan("pl1", "первый", "h1")
+        Dim ticked As New List(Of Boolean)
+        For Each i As Integer In {1, 2}
+            DeviceItem(Of frmSprPlan)("d1", "MenuItem6_Click",
+                       Sub(p)
+                           Dim lsv2 As ListView = Ctl(p, "lsv2")
+                           ticked.Add(lsv2.Items(0).Checked)
+                           Dim r As Drawing.Rectangle = lsv2.Items(0).Bounds
+                           If i = 1 Then Run(p, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
+                       End Sub)
+        Next
+        Assert.Equal({False, True}, ticked)
+        Dim picture As Integer = -1
+        DeviceItem(Of frmSprHistory)("d1", "item_history_Click",
+                   Sub(h)
+                       OnOpen(Of frmShowPlan)(Sub(s)
+                                                  picture = CType(Ctl(s, "trv1"), TreeView).Nodes(0).ImageIndex
+                                                  s.Close()
+                                              End Sub)
+                       Run(h, "Button5_Click")
+                   End Sub)
+        Assert.Equal(1, picture)
     End Sub
 
 End Class
