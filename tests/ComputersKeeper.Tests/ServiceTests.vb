@@ -157,13 +157,14 @@ Public Class ServiceTests
                           End Sub)
         Dim listed As New List(Of String)
         For Each k As String In {"d1", "d2"}
-            TreeHistory(k, Sub(h) listed.AddRange(CType(Ctl(h, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text & "/" & i.SubItems(3).Text & "/" & i.SubItems(4).Text)))
+            TreeHistory(k, Sub(h) listed.AddRange(CType(Ctl(h, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text & "/" & i.SubItems(3).Text)))
         Next
-        Assert.Equal({"Чистка/Чистка и смазка/Петров", "Чистка/Замена кулера/tester"}, listed)
+        Assert.Equal({"Чистка/Чистка и смазка", "Чистка/Замена кулера"}, listed)
+        ' The device's other service view (frmShowDevice → frmSprHistory) lists the kept record too.
         Dim other As String() = Nothing
         DeviceItem(Of frmSprHistory)("d1", "item_history_Click", Sub(h) other = Texts(Ctl(h, "lsv1"), 3))
         Assert.Equal({"Чистка и смазка"}, other)
-        Assert.Equal("1|Чистка и смазка|раз в год", Q("select fldKodService || '|' || fldHar || '|' || fldNote from tblHistoryService where fldKodDevice='d1'"))
+        Assert.Equal("1|Чистка и смазка|раз в год|Петров", Q("select fldKodService || '|' || fldHar || '|' || fldNote || '|' || fldOperator from tblHistoryService where fldKodDevice='d1'"))
     End Sub
 
     ' Opens the devices of the depot (frmShowDevice), selects the device and calls the item; act works the dialog
