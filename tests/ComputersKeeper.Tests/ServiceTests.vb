@@ -186,7 +186,8 @@ Public Class ServiceTests
 
     ' Job 5 (2): frmShowDevice → "Плановое обслуживание" (frmSprPlan): a plan for the first device with dates, kind,
     ' price and planned pay gives its technician a line whose pay is set in the list; the work done on it
-    ' ("Фактически выполненные работы", frmSprHistory) is tied to the plan, and its "Плановые задания" shows the plan
+    ' ("Фактически выполненные работы", frmSprHistory, with the technician's pay for it) is tied to the plan, and its
+    ' "Плановые задания" shows the plan
     ' (frmShowPlan). On the second device a pay typed as text is reported and not kept. Reopened, the plans are kept.
     <Fact>
     Public Sub PlannedServiceKeepsTechnicianPayAndItsWorkShowsThePlan()
@@ -207,6 +208,9 @@ Public Class ServiceTests
                        OnOpen(Of frmSprHistory)(Sub(h)
                                                     SetText(h, "txtHar", "Диск заменён", "txtPrice", "1100")
                                                     Run(h, "Button3_Click")
+                                                    Dim done As ListView = Ctl(h, "lsv2")
+                                                    done.Items(0).Selected = True
+                                                    Run(h, "lsv2_AfterLabelEdit", done, New LabelEditEventArgs(0, "120"))
                                                     OnOpen(Of frmShowPlan)(Sub(s)
                                                                                shown = String.Join("|", {"txtD1", "txtD2", "txtCmb", "txtHar", "txtPrice", "txtPay", "tNote"}.Select(Function(c) CType(Ctl(s, c), Control).Text)) &
                                                                                        "|" & CType(Ctl(s, "trv1"), TreeView).Nodes(0).Text.Split(","c)(0)
@@ -237,6 +241,7 @@ Public Class ServiceTests
         Dim plan As String = Q("select fldKodPlan from tblPlanService where fldKodDevice='d1'")
         Assert.Equal("Диск заменён", Q("select fldHar from tblHistoryService where fldKodDevice='d1' and fldKodPlan='" & plan & "'"))
         Assert.Equal("150", Q("select fldPay from tblPlanServicePeople where fldKodPlan='" & plan & "'"))
+        Assert.Equal("120", Q("select fldPay from tblHistoryServicePeople where fldKodServicePeople='sp1'"))
     End Sub
 
     ' A plan of d1 (rows as frmSprPlan writes them) with its technician's line and, where work is given, a record of
