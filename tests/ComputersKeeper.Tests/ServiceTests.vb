@@ -187,7 +187,8 @@ Public Class ServiceTests
     ' Job 5 (2): frmShowDevice → "Плановое обслуживание" (frmSprPlan): a plan for the first device with dates, kind,
     ' price and planned pay gives its technician a line whose pay is set in the list; the work done on it
     ' ("Фактически выполненные работы", frmSprHistory, with the technician's pay for it) is tied to the plan, and its
-    ' "Плановые задания" shows the plan (frmShowPlan). On the second device a pay typed as text is reported and not kept. Reopened, the plans are kept.
+    ' "Плановые задания" shows the plan (frmShowPlan). On the second device a pay typed as text is reported and not
+    ' kept. Reopened, the plans are kept.
     <Fact>
     Public Sub PlannedServiceKeepsTechnicianPayAndItsWorkShowsThePlan()
         Setup()
