@@ -498,7 +498,8 @@ Partial Public Class frmImportMag
     ' thread will marshal this invokation back to the Main Thread so it can update
     ' the progress dialog
     Protected Sub jobSayHandler(ByVal kod As String, ByVal kodPlace As String, ByVal kodPeople As String, ByVal Pmess As String, ByVal mess As String, ByVal fldDo As Boolean, ByVal trv2Dev As System.Windows.Forms.TreeView, ByVal trv3Dev As System.Windows.Forms.TreeView, ByVal trv2Prog As System.Windows.Forms.TreeView, ByVal trv3Prog As System.Windows.Forms.TreeView)
-        Me.BeginInvoke(New JSayHandler(AddressOf J2Handler), New Object() {kod, kodPlace, kodPeople, Pmess, mess, fldDo, trv2Dev, trv3Dev, trv2Prog, trv3Prog})
+        ' Invoke waits until the journal has read the trees, which the job clears or prunes right after.
+        Me.Invoke(New JSayHandler(AddressOf J2Handler), New Object() {kod, kodPlace, kodPeople, Pmess, mess, fldDo, trv2Dev, trv3Dev, trv2Prog, trv3Prog})
     End Sub
 
     ' thread will marshal this invokation back to the Main Thread so it can update

@@ -204,33 +204,49 @@ Public Class OfficeTests
         Assert.Contains(rows, Function(r) r.Contains("Принтер ( LaserJet )") AndAlso r.Contains("200"))
     End Sub
 
-    ' Общий импорт with the "Excel" coding: each row's cells, read through Excel, make one line of the import file.
-    <Fact>
-    Public Sub GeneralImportReadsAnXlsFileThroughExcel()
-        Prepare(True)
+    ' Общий импорт (frmImportMag) of a workplace whose import file is an .xls sheet, "Excel" coding: each row's cells,
+    ' read through Excel whatever ToExcel says (the code has no OpenOffice branch), make one line; the two devices and
+    ' the program found in no record are added to the workplace and listed in the journal. The import gives no
+    ' inventory number, with the numbering settings (P_InvNom, P_InvNumber) on or off. The workplace is written to the
+    ' database directly: unregistered, the program lets no workplace be added (frmSprPeopleNew, maxPlace = 0).
+    <Theory, InlineData(False), InlineData(True)>
+    Public Sub GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(ByVal invNumber As Boolean)
+        Prepare(False)
+        P_InvNom = invNumber : P_InvNumber = invNumber
+        Cfk_dir = Cur_Dir
         Dim hex As String = tblCommand1("select hex(fldIcoType) from tblSprType")
+        tblCommand("insert into tblSprShop (fldKodShop, fldKodFirm, fldName) values ('SH', '1', 'Цех')")
+        tblCommand("insert into tblSite (fldKodSite, fldKodShop, fldKodFirm, fldNameSite) values ('ST', 'SH', '1', 'Участок')")
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldKodFirm, fldKodShop, fldKodSite, fldName, fldE, fldNFileI) values ('W1', '1', 'SH', 'ST', 'Место 1', 1, 'pc1.xls')")
         tblCommand("insert into tblCfk (fldKodCfk, fldName, fldF, fldCoding, fldRasd1) values ('C1', 'Таблица', 'xls', '" & sccc6 & "', '?')")
-        tblCommand("insert into tblImportGr (fldKodGr, fldKodCfk, fldGr, fldNameGr, fldPgr, fldKodGr1, fldIcoGr) values ('G1', 'C1', '?', 'Устройства', 0, 'xxx', X'" & hex & "')")
-        For Each p As String() In {New String() {"P1", "1", "Тип"}, New String() {"P2", "2", "Модель"}}
-            tblCommand("insert into tblImportPar (fldKodPar, fldKodGr, fldTip, fldT, fldPar, fldColumnPar, fldRazd, fldColumn, fldAdd, fldAddColumn, fldRemove, fldK) values ('" & p(0) & "', 'G1', '" & p(1) & "', '0', '" & p(2) & "', 0, '=', 0, '', 0, '', '')")
+        For Each g As String In {"0", "1"}
+            tblCommand("insert into tblImportGr (fldKodGr, fldKodCfk, fldGr, fldNameGr, fldPgr, fldKodGr1, fldIcoGr) values ('G" & g & "', 'C1', '?', 'Группа', " & g & ", 'xxx', X'" & hex & "')")
         Next
-        Dim xls As String = Path.Combine(Cur_Dir, "pc1.xls")
+        For Each p As String() In {({"P1", "G0", "1", "Тип"}), ({"P2", "G0", "2", "Модель"}), ({"P3", "G0", "3", "Серийный"}), ({"P4", "G1", "6", "Программа"})}
+            tblCommand("insert into tblImportPar (fldKodPar, fldKodGr, fldTip, fldT, fldPar, fldColumnPar, fldRazd, fldColumn, fldAdd, fldAddColumn, fldRemove, fldK) values ('" & p(0) & "', '" & p(1) & "', '" & p(2) & "', '0', '" & p(3) & "', 0, '=', 0, '', 0, '', '')")
+        Next
         Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
         Dim sh As ISheet = wb.CreateSheet("Лист1")
-        Dim lines As String() = {"Тип = Принтер", "Модель = LaserJet", "", "Тип = Сканер", "Модель = ScanJet"}
+        Dim lines As String() = {"Тип = Принтер", "Модель = LaserJet", "Серийный = SN-9", "", "Тип = Сканер", "Модель = ScanJet", "Серийный = SN-10", "Программа = Office"}
         For r As Integer = 0 To lines.Length - 1
             If lines(r) <> "" Then sh.CreateRow(r).CreateCell(0).SetCellValue(lines(r))
         Next
-        Using fs As New FileStream(xls, FileMode.Create) : wb.Write(fs) : End Using
+        Using fs As New FileStream(Path.Combine(Cfk_dir, "pc1.xls"), FileMode.Create) : wb.Write(fs) : End Using
         Using f As New frmImportMag
             f.Show()
-            For Each v As String() In {New String() {"Rasd1", "?"}, New String() {"Cur_Coding", sccc6}, New String() {"StrKodCfk", "C1"}, New String() {"S_fn", xls}}
-                GetType(frmImportMag).GetField(v(0), BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, v(1))
-            Next
-            Dim trv As New TreeView, trv1 As New TreeView
-            GetType(frmImportMag).GetMethod("decod", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {trv, trv1, Nothing, New ImageList, New ImageList})
-            Assert.Equal({"Принтер ( LaserJet )", "Сканер ( ScanJet )"}, trv.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text.Replace("  ", " ")).ToArray)
+            f.cAuto.Checked = False
+            f.Button1.PerformClick()
+            Dim t As Date = Now.AddSeconds(30)
+            While Not f.Button1.Enabled AndAlso Now < t
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            Assert.True(f.Button1.Enabled, "the import did not end")
         End Using
+        P_InvNom = False : P_InvNumber = False
+        Assert.Equal("Принтер|LaserJet|SN-9||Сканер|ScanJet|SN-10|", tblCommand1("select ifnull(group_concat(x, '|'), '') from (select fldNameType || '|' || trim(fldNameModel) || '|' || trim(fldSerNom) || '|' || fldInvNom as x from tblDevice, tblSprType, tblSprModel where fldKodPlace='W1' and tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel order by fldNameType)"))
+        Assert.Equal("Office", tblCommand1("select ifnull(max(trim(fldNameProg)), '') from tblProgramms, tblSprProgramms where fldKodPlace='W1' and tblProgramms.fldKodProgramm=tblSprProgramms.fldKodProgramm"))
+        Assert.Equal("LaserJet|ScanJet", tblCommand1("select ifnull(group_concat(trim(fldNameModelI), '|'), '') from (select fldNameModelI from tblImportDevProg where fldDev=1 order by fldNameModelI)"))
     End Sub
 
     <Fact>
