@@ -1,0 +1,205 @@
+Imports System.Reflection
+
+' Issue 13, jobs 1 and 3: components put into a container (a depot's devices form and the device tree), and the
+' workplace and employee forms the tree opens (frmDevicePlace, frmDevicePeople).
+<Collection("db")>
+Public Class ComponentsTests
+
+    Private Const Ico As String = "X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082'"
+    Private Const BF As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    ' A database with a depot, a workplace, an employee, two device types and a model of each, signed in as the
+    ' administrator (rows inserted directly, as an import would).
+    Private Shared Sub Setup()
+        TestDb.Fresh()
+        NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True : PEnableMod = True : PEnableDele = True
+        strWhere = "" : PShowGarTo = False : AutoHistoryForDevice = False
+        tblCommand("update tblSprDepot set fldName='Склад 1' where fldKodDepot='1'")
+        tblCommand("update tblSprFirm set fldName='Фирма', fldIconFirm=" & Ico & " where fldKodFirm='1'")
+        tblCommand("update tblSprState set fldName='Исправно' where fldKodState='1'")
+        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldAdr, fldKodFirm, fldIcoShop) values ('s1', 'Отдел', '', '1', " & Ico & ")")
+        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldPhone, fldAdr, fldKodShop, fldKodFirm, fldIconSite) values ('t1', 'Участок', '', '', 's1', '1', " & Ico & ")")
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldKodDomain, fldHar, fldAdr, fldNetName, fldNote, fldIconPlace) values ('p1', 'Кабинет 1', '1', 's1', 't1', 'e1', '1', '', '', '', '', " & Ico & ")")
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain, fldDol, fldAdr, fldPhone, fldTn, fldNetName, fldNote, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'p1', '1', '', '', '', '', '', '', " & Ico & ")")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Системный блок', " & Ico & ")")
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T2', 'Монитор', " & Ico & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'Корпус A', '1', '1', 0, " & Ico & ")")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M2', 'T2', 'LCD 19', '1', '1', 0, " & Ico & ")")
+    End Sub
+
+    ' A device row as the forms write one, in the depot, at a workplace or with an employee; kompl marks a container.
+    Private Shared Sub Dev(ByVal kod As String, ByVal model As String, ByVal depot As String, ByVal place As String, ByVal people As String, Optional ByVal kompl As Boolean = False)
+        tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldKodAdd, fldKodPayer, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldCourseU, fldPriceU, fldUser, fldOperator, fldChange, fldKompl) values ('" &
+                   kod & "', 'T" & model.Substring(1) & "', '" & model & "', '" & depot & "', '" & place & "', '" & people & "', 'xxx', 'xxx', 'xxx', 'xxx', '1', '1', '1', '1', '1', 'xxx', '1', '1', 'SN-" & kod & "', 'INV-" & kod & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 0, 0, 'Администратор', 'tester', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "', " & If(kompl, 1, 0) & ")")
+        tblCommand("update tblDevice set " & String.Join(", ", "WayBillNom WayBillDate BillNom BillDate PayNom PayDate GarNom GarDate GarPeriod GarTo MakeDate Liquidate FioPlacing Prof Note".Split(" "c).Select(Function(c) "fld" & c & "=' '")) & " where fldKodDevice='" & kod & "'")
+    End Sub
+
+    Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
+        Dim p As PropertyInfo = f.GetType().GetProperty(name, BF)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Return f.GetType().GetField(name, BF).GetValue(f)
+    End Function
+
+    ' Calls a form's event handler (or any Sub) by name.
+    Private Shared Sub Run(ByVal f As Object, ByVal name As String, ParamArray args() As Object)
+        Dim m As MethodInfo = f.GetType().GetMethod(name, BF)
+        If args.Length = 0 AndAlso m.GetParameters.Length = 2 Then args = {Nothing, EventArgs.Empty}
+        m.Invoke(f, args)
+    End Sub
+
+    ' What a dialog's handler threw (a throw inside its modal loop would end the test host).
+    Private Shared Failure As Exception
+
+    ' When a dialog of type T opens (modally), act on it.
+    Private Shared Sub OnOpen(Of T As Form)(ByVal act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                Try
+                                    act(f)
+                                Catch ex As Exception
+                                    Failure = ex : f.Close()
+                                End Try
+                            End Sub
+        tm.Start()
+    End Sub
+
+    Private Shared Function Q(ByVal sql As String) As String
+        Return tblCommand1(sql)
+    End Function
+
+    ' Where a device is: workplace|employee|depot.
+    Private Shared Function Holder(ByVal kod As String) As String
+        Return String.Join("|", {"Place", "People", "Depot"}.Select(Function(c) Q("select fldKod" & c & " from tblDevice where fldKodDevice='" & kod & "'")))
+    End Function
+
+    Private Shared Function Nodes(ByVal nc As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nc.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
+    End Function
+
+    Private Shared Function Node(ByVal tv As TreeView, ByVal tag As String) As TreeNode
+        Return Nodes(tv.Nodes).First(Function(n) CStr(n.Tag) = tag)
+    End Function
+
+    ' Selects the first node of the form's tree that fits, then calls the form's pick item (MenuItem1).
+    Private Shared Sub Pick(ByVal f As Form, ByVal tree As String, ByVal fits As Func(Of TreeNode, Boolean))
+        Dim tv As TreeView = Ctl(f, tree)
+        tv.SelectedNode = Nodes(tv.Nodes).First(fits)
+        Run(f, "MenuItem1_Click")
+    End Sub
+
+    ' Picks a model in the model card the way a user does: the node, then the "Выбрать" item.
+    Private Shared Sub PickModel(ByVal f As frmSprModelNew, ByVal model As String)
+        Dim tv As TreeView = Ctl(f, "trvType")
+        Dim nd As TreeNode = tv.Nodes.Cast(Of TreeNode).SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)).First(Function(n) n.Text.Trim = model)
+        f.GetType().GetField("mySelectedNode", BF).SetValue(f, nd)
+        Run(f, "MenuItem1_Click")
+    End Sub
+
+    ' Takes the device node (Захватить обьект), selects the container node and puts it in (Переместить в контейнер);
+    ' frmPlacing asks for the placing details.
+    Private Shared Sub PutInto(ByVal f As Form, ByVal tree As String, ByVal item As String, ByVal dev As String, ByVal box As String)
+        Dim tv As TreeView = Ctl(f, tree)
+        tv.SelectedNode = Node(tv, dev)
+        Run(f, "MenuItem1_Click")
+        tv.SelectedNode = Node(tv, box)
+        OnOpen(Of frmPlacing)(Sub(p) Run(p, "Button1_Click"))
+        Run(f, item)
+    End Sub
+
+    ' Job 1: a depot's devices (frmArrival, as the device tree opens it): a system unit added as a container and a
+    ' monitor; the monitor is put into the unit and is its component after reopening.
+    <Fact>
+    Public Sub DepotFormPutsADeviceIntoAContainer()
+        Setup()
+        strKodDepot = "1" : strWhere = " tbldevice.fldkoddepot='1' "
+        Dim f As New frmArrival
+        f.Show()
+        For Each m As String In {"Корпус A", "LCD 19"}
+            OnOpen(Of frmSprModelNew)(Sub(d) PickModel(d, m))
+            Run(f, "btnType_Click")
+            CType(Ctl(f, "ckbKompl"), CheckBox).Checked = (m = "Корпус A")
+            Run(f, "btnAdd_Click")
+        Next
+        Dim unit As String = Q("select fldKodDevice from tblDevice where fldKodModel='M1'")
+        Dim mon As String = Q("select fldKodDevice from tblDevice where fldKodModel='M2'")
+        PutInto(f, "trv1", "MenuItem2_Click", mon, unit)
+        f.Close()
+        Assert.Null(Failure)
+        Assert.Equal(unit, Q("select fldKodDevice1 from tblDevice where fldKodDevice='" & mon & "'"))
+        f = New frmArrival
+        f.Show()
+        Dim trv1 As TreeView = Ctl(f, "trv1")
+        Assert.Equal({unit}, trv1.Nodes.Cast(Of TreeNode).Select(Function(n) CStr(n.Tag)))
+        Assert.Equal(mon, CStr(trv1.Nodes(0).Nodes(0).Tag))
+        f.Close() : strWhere = ""
+    End Sub
+
+    ' Opens the device tree as the main window does (whole period, no filter) on the holder that fits.
+    Private Shared Function Tree(ByVal fits As Func(Of frmTree.TreeNodeF, Boolean)) As frmTree
+        d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today : s_where1 = "" : s_where2 = "" : s_where3 = ""
+        Dim f As New frmTree
+        f.Show()
+        Dim trv1 As TreeView = Ctl(f, "trv1")
+        trv1.SelectedNode = Nodes(trv1.Nodes).OfType(Of frmTree.TreeNodeF).First(fits)
+        Return f
+    End Function
+
+    ' Job 3: Дерево устройств: a depot's monitor is put into its system unit and shows under it after reopening.
+    <Fact>
+    Public Sub TreeAttachesADeviceToAContainer()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx", True) : Dev("d2", "M2", "1", "xxx", "xxx")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDevice = "xxx"
+        Dim f As frmTree = Tree(Function(n) n.KodDepot = "1")
+        PutInto(f, "trv2", "item_move_Click", "d2", "d1")
+        f.Close()
+        Assert.Null(Failure)
+        Assert.Equal("d1", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d2'"))
+        f = Tree(Function(n) n.KodDepot = "1")
+        Dim trv2 As TreeView = Ctl(f, "trv2")
+        Assert.Equal("d2", CStr(Node(trv2, "d1").Nodes(0).Tag))
+        f.Close()
+    End Sub
+
+    ' In a device list form (frmDevicePlace/frmDevicePeople): notes the devices its trv2 lists, selects d2 and moves it
+    ' with the item named, choosing the new holder in dialog T, then closes the form.
+    Private Shared Function Move(Of T As Form)(ByVal listed As List(Of String), ByVal item As String, ByVal choose As Action(Of T)) As Action(Of Form)
+        Return Sub(d As Form)
+                   Dim trv2 As TreeView = Ctl(d, "trv2")
+                   listed.Add(String.Join(" ", trv2.Nodes.Cast(Of TreeNode).Select(Function(n) CStr(n.Tag))))
+                   trv2.SelectedNode = Node(trv2, "d2")
+                   OnOpen(Of T)(choose)
+                   OnOpen(Of frmPlacing)(Sub(p) Run(p, "Button1_Click"))
+                   Run(d, item)
+                   d.Close()
+               End Sub
+    End Function
+
+    ' Job 3: the tree's Рабочее место (frmDevicePlace) lists the workplace's devices and gives one to the employee;
+    ' its Сотрудник (frmDevicePeople) lists the employee's device and hands it in to the depot.
+    <Fact>
+    Public Sub WorkplaceAndEmployeeFormsListAndMoveTheirDevices()
+        Setup()
+        Dev("d1", "M1", "xxx", "p1", "xxx") : Dev("d2", "M2", "xxx", "p1", "xxx")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDevice = "xxx"
+        Dim listed As New List(Of String)
+        Dim f As frmTree = Tree(Function(n) n.KodPlace = "p1")
+        OnOpen(Of frmDevicePlace)(Move(Of frmShowPeople)(listed, "item_People_Click", Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPeople = "e1")))
+        Run(f, "MenuItem6_Click")
+        f.Close()
+        Assert.Null(Failure)
+        Assert.Equal("xxx|e1|xxx", Holder("d2"))
+        f = Tree(Function(n) n.KodPeople = "e1")
+        OnOpen(Of frmDevicePeople)(Move(Of frmSeleDepot)(listed, "item_depot_Click", Sub(p) Pick(p, "trv1", Function(n) CStr(n.Tag) = "1")))
+        Run(f, "MenuItem7_Click")
+        f.Close()
+        Assert.Null(Failure)
+        Assert.Equal({"d2 d1", "d2"}, listed)
+        Assert.Equal("xxx|xxx|1", Holder("d2"))
+        Assert.Equal("p1|xxx|xxx", Holder("d1"))
+    End Sub
+
+End Class
