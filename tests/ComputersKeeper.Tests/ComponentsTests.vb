@@ -66,6 +66,21 @@ Public Class ComponentsTests
         tm.Start()
     End Sub
 
+    ' Closes the next message box, keeping its caption and text.
+    Private Shared Function Said() As List(Of String)
+        Dim seen As New List(Of String)
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name = "MessageBoxForm")
+                                If f Is Nothing Then Exit Sub
+                                tm.Stop() : tm.Dispose()
+                                seen.Add(f.Text & ": " & CStr(f.GetType.GetField("msgbox_text", BF).GetValue(f)))
+                                f.Close()
+                            End Sub
+        tm.Start()
+        Return seen
+    End Function
+
     Private Shared Function Q(ByVal sql As String) As String
         Return tblCommand1(sql)
     End Function
@@ -200,6 +215,31 @@ Public Class ComponentsTests
         Assert.Equal({"d2 d1", "d2"}, listed)
         Assert.Equal("xxx|xxx|1", Holder("d2"))
         Assert.Equal("p1|xxx|xxx", Holder("d1"))
+    End Sub
+
+    ' Rules the tree's moves rest on: only a device marked as a container takes another; a component is not moved on
+    ' its own (the tree says why) but is first taken out of its container (Убрать из контейнера).
+    <Fact>
+    Public Sub OnlyAContainerTakesADeviceAndAComponentLeavesItBeforeMoving()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx", True) : Dev("d2", "M2", "1", "xxx", "xxx") : Dev("d3", "M2", "1", "xxx", "xxx")
+        tblCommand("update tblDevice set fldKodDevice1='d1' where fldKodDevice='d3'")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDevice = "xxx"
+        Dim f As frmTree = Tree(Function(n) n.KodDepot = "1")
+        Dim trv2 As TreeView = Ctl(f, "trv2")
+        trv2.SelectedNode = Node(trv2, "d1") : Run(f, "MenuItem1_Click")
+        trv2.SelectedNode = Node(trv2, "d2") : Run(f, "item_move_Click")
+        Assert.Equal("xxx", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d1'"))
+        trv2.SelectedNode = Node(trv2, "d3")
+        Dim seen As List(Of String) = Said()
+        Run(f, "item_Place_Click")
+        Assert.Equal({"Внимание ...: Устройство в составе контейнера," & Chr(13) & "и не может быть перемещено."}, seen)
+        OnOpen(Of frmPlacing)(Sub(p) Run(p, "Button1_Click"))
+        Run(f, "item_remove_Click")
+        f.Close()
+        Assert.Null(Failure)
+        Assert.Equal("xxx", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d3'"))
+        Assert.Equal("xxx|xxx|1", Holder("d3"))
     End Sub
 
 End Class
