@@ -4,39 +4,11 @@ Imports System.Reflection
 <Collection("db")>
 Public Class SeleDeviceTests
 
-    Private Const Ico As String = "X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082'"
-    Private Const BF As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    ' A depot, a workplace, an employee, two device types with a model each, a device at the workplace and one with
-    ' the employee, rows put straight into the database as an import does; signed in as the administrator.
+    ' DeviceDb's database with a device at the workplace and one with the employee.
     Private Shared Sub Setup()
-        TestDb.Fresh()
-        NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True : PEnableMod = True : PEnableDele = True
-        strWhere = ""
-        tblCommand("update tblSprFirm set fldName='Фирма', fldIconFirm=" & Ico & " where fldKodFirm='1'")
-        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldKodFirm, fldIcoShop) values ('s1', 'Отдел', '1', " & Ico & ")")
-        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm, fldIconSite) values ('t1', 'Участок', 's1', '1', " & Ico & ")")
-        tblCommand("insert into tblSprPlace (fldKodPlace, fldName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldKodDomain, fldHar, fldAdr, fldNetName, fldNote, fldIconPlace) values ('p1', 'Кабинет 1', '1', 's1', 't1', 'xxx', '1', '', '', '', '', " & Ico & ")")
-        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain, fldDol, fldAdr, fldPhone, fldTn, fldNetName, fldNote, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'xxx', '1', '', '', '', '', '', '', " & Ico & ")")
-        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Системный блок', " & Ico & ")")
-        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T2', 'Монитор', " & Ico & ")")
-        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'Корпус A', '1', '1', 0, " & Ico & ")")
-        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M2', 'T2', 'LCD 19', '1', '1', 0, " & Ico & ")")
-        Dev("d1", "M1", "p1", "xxx") : Dev("d2", "M2", "xxx", "e1")
+        DeviceDb.Setup()
+        Dev("d1", "M1", "xxx", "p1", "xxx") : Dev("d2", "M2", "xxx", "xxx", "e1")
     End Sub
-
-    ' A device row as the forms write one (DevicesTests.Dev), at a workplace or with an employee.
-    Private Shared Sub Dev(ByVal kod As String, ByVal model As String, ByVal place As String, ByVal people As String)
-        tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldKodAdd, fldKodPayer, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldCourseU, fldPriceU, fldUser, fldOperator, fldChange) values ('" &
-                   kod & "', 'T" & model.Substring(1) & "', '" & model & "', 'xxx', '" & place & "', '" & people & "', 'xxx', 'xxx', 'xxx', 'xxx', '1', '1', '1', '1', '1', 'xxx', '1', '1', 'SN-" & kod & "', 'INV-" & kod & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 0, 0, 'Администратор', 'tester', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "')")
-        tblCommand("update tblDevice set " & String.Join(", ", "WayBillNom WayBillDate BillNom BillDate PayNom PayDate GarNom GarDate GarPeriod GarTo MakeDate Liquidate FioPlacing Prof Note".Split(" "c).Select(Function(c) "fld" & c & "=' '")) & " where fldKodDevice='" & kod & "'")
-    End Sub
-
-    Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
-        Dim p As PropertyInfo = f.GetType().GetProperty(name, BF)
-        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
-        Return f.GetType().GetField(name, BF).GetValue(f)
-    End Function
 
     ' Job 2: the dialog (modal, owned by the main window) offers only the model held at workplaces (1) or by
     ' employees (2); the model picked goes to the card (frmSprPeopleNew) as its filter.
@@ -96,19 +68,6 @@ Public Class SeleDeviceTests
             Assert.Equal(0, card.trv1.Nodes.Count)
             owner.Close()
         Next
-    End Sub
-
-    ' Answers the next message box with the button that gives r.
-    Private Shared Sub Answer(ByVal r As DialogResult)
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name.Contains("MessageBox"))
-                                If f Is Nothing Then Exit Sub
-                                tm.Stop() : tm.Dispose()
-                                Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = r)
-                                If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = r
-                            End Sub
-        tm.Start()
     End Sub
 
     ' Job 7 with two devices at once: the workplace's and the employee's devices, deleted to the bin, are restored

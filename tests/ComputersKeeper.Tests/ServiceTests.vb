@@ -6,71 +6,24 @@ Imports System.Reflection
 <Collection("db")>
 Public Class ServiceTests
 
-    Private Const Ico As String = "X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082'"
-    Private Const BF As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    ' A depot holding two devices, an employee who is the devices' technician and two kinds of service, signed in as
-    ' the administrator (rows inserted directly, as the brief allows).
+    ' DeviceDb's database with two devices in the depot, the employee as their technician and two kinds of service.
     Private Shared Sub Setup()
-        TestDb.Fresh()
-        NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True : PEnableMod = True : PEnableDele = True
-        strWhere = "" : PShowGarTo = False
-        tblCommand("update tblSprDepot set fldName='Склад 1' where fldKodDepot='1'")
-        tblCommand("update tblSprFirm set fldName='Фирма', fldIconFirm=" & Ico & " where fldKodFirm='1'")
-        tblCommand("update tblSprState set fldName='Исправно' where fldKodState='1'")
-        tblCommand("insert into tblSprShop (fldKodShop, fldName, fldKodFirm, fldIcoShop) values ('s1', 'Отдел', '1', " & Ico & ")")
-        tblCommand("insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm, fldIconSite) values ('t1', 'Участок', 's1', '1', " & Ico & ")")
-        tblCommand("insert into tblSprPeople (fldKodPeople, fldFio, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain, fldDol, fldAdr, fldPhone, fldTn, fldNetName, fldNote, fldIco) values ('e1', 'Иванов И.И.', '1', 's1', 't1', 'xxx', '1', 'техник', '', '', '', '', '', " & Ico & ")")
-        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) values ('T1', 'Системный блок', " & Ico & ")")
-        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'Корпус A', '1', '1', 0, " & Ico & ")")
+        DeviceDb.Setup()
+        tblCommand("update tblSprPeople set fldDol='техник' where fldKodPeople='e1'")
         tblCommand("update tblSprService set fldNameService='Чистка' where fldKodService='1'")
         tblCommand("insert into tblSprService (fldKodService, fldNameService, fldNote, fldOperator, fldUser) values ('2', 'Ремонт', '', '', '')")
         tblCommand("insert into tblSprServicePeople (fldKodServicePeople, fldKodPeople, fldDop, fldNote) values ('sp1', 'e1', '', '')")
         For Each k As String In {"d1", "d2"}
-            tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodFirm, fldKodShop, fldKodSite, fldKodDevice1, fldKodState, fldKodSupplier, fldKodDriver, fldKodLiquidate, fldKodPlacing, fldKodDeviceOld, fldKodAdd, fldKodPayer, fldSerNom, fldInvNom, fldDatePost, fldDatePlacing, fldPrice, fldCourseU, fldPriceU, fldUser, fldOperator, fldChange) values ('" &
-                       k & "', 'T1', 'M1', '1', 'xxx', 'xxx', 'xxx', 'xxx', 'xxx', 'xxx', '1', '1', '1', '1', '1', 'xxx', '1', '1', 'SN-" & k & "', 'INV-" & k & "', '2024-01-10 00:00:00', '2024-01-10 00:00:00', 100, 0, 0, 'Администратор', 'tester', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "')")
-            tblCommand("update tblDevice set " & String.Join(", ", "WayBillNom WayBillDate BillNom BillDate PayNom PayDate GarNom GarDate GarPeriod GarTo MakeDate Liquidate FioPlacing Prof Note".Split(" "c).Select(Function(c) "fld" & c & "=' '")) & " where fldKodDevice='" & k & "'")
+            Dev(k, "M1", "1", "xxx", "xxx")
             tblCommand("insert into tblDeviceServicePeople (fldKodDeviceServicePeople, fldKodServicePeople, fldKodDevice) values ('ds" & k & "', 'sp1', '" & k & "')")
         Next
         strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodFirm = "xxx" : strKodShop = "xxx" : strKodSite = "xxx" : strKodDevice = "xxx"
     End Sub
 
-    Private Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
-        Dim p As PropertyInfo = f.GetType().GetProperty(name, BF)
-        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
-        Return f.GetType().GetField(name, BF).GetValue(f)
-    End Function
-
     Private Shared Sub SetText(ByVal f As Object, ByVal ParamArray pairs() As String)
         For i As Integer = 0 To pairs.Length - 1 Step 2
             CType(Ctl(f, pairs(i)), Control).Text = pairs(i + 1)
         Next
-    End Sub
-
-    ' Calls a form's event handler (or any Sub) by name.
-    Private Shared Sub Run(ByVal f As Object, ByVal name As String, ParamArray args() As Object)
-        Dim m As MethodInfo = f.GetType().GetMethod(name, BF)
-        If args.Length = 0 AndAlso m.GetParameters.Length = 2 Then args = {Nothing, EventArgs.Empty}
-        m.Invoke(f, args)
-    End Sub
-
-    ' What a dialog's handler threw (a throw inside its modal loop would end the test host).
-    Private Shared Failure As Exception
-
-    ' When a dialog of type T opens (modally), act on it.
-    Private Shared Sub OnOpen(Of T As Form)(ByVal act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault
-                                If f Is Nothing Then Exit Sub
-                                tm.Stop() : tm.Dispose()
-                                Try
-                                    act(f)
-                                Catch ex As Exception
-                                    Failure = ex : f.Close()
-                                End Try
-                            End Sub
-        tm.Start()
     End Sub
 
     ' Answers the next message boxes, one after the other, with the buttons that give rs, keeping their titles.
@@ -89,14 +42,6 @@ Public Class ServiceTests
                             End Sub
         tm.Start()
         Return seen
-    End Function
-
-    Private Shared Function Q(ByVal sql As String) As String
-        Return tblCommand1(sql)
-    End Function
-
-    Private Shared Function Nodes(ByVal nc As TreeNodeCollection) As IEnumerable(Of TreeNode)
-        Return nc.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
     End Function
 
     Private Shared Function Texts(ByVal lsv As ListView, ByVal col As Integer) As String()
