@@ -73,6 +73,33 @@ Public Class DevicesTests
         sel.Close()
     End Sub
 
+    ' Настройка программы: with new devices numbered and numbers padded to 6 digits, a device added and its clone take
+    ' the largest numeric inventory number plus one (a text number such as "INV-d1" does not count).
+    <Fact>
+    Public Sub NewDevicesTakeTheNextPaddedInventoryNumber()
+        Setup()
+        Dev("d0", "M2", "1", "xxx", "xxx") : Dev("d1", "M2", "1", "xxx", "xxx")
+        tblCommand("update tblDevice set fldInvNom='41' where fldKodDevice='d0'")
+        P_InvNom = True : P_InvNumber = True : P_TNumber = 6
+        Try
+            strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1"
+            Dim fd As New frmShowDevice
+            fd.Show()
+            OnOpen(Of frmSprModelNew)(Sub(f) PickModel(f, "Корпус A"))
+            Run(fd, "MenuItem1_Click")
+            Assert.Equal("000042", Q("select fldInvNom from tblDevice where fldKodModel='M1'"))
+            OnOpen(Of frmCopysOfClone)(Sub(f)
+                                           CType(Ctl(f, "txt"), TextBox).Text = "1"
+                                           Run(f, "btn_Click")
+                                       End Sub)
+            Run(fd, "MenuItem8_Click")
+            Assert.Equal("000042|000043", String.Join("|", Enumerable.Range(0, 2).Select(Function(i) Q("select fldInvNom from tblDevice where fldKodModel='M1' order by fldInvNom limit 1 offset " & i))))
+            fd.Close()
+        Finally
+            P_InvNom = False : P_InvNumber = False : P_TNumber = 0
+        End Try
+    End Sub
+
     ' Job 7: Корзина устройств: one deleted device is restored to its depot, the other deleted for good.
     <Fact>
     Public Sub RecycleBinRestoresAndPurges()
