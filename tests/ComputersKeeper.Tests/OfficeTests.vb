@@ -183,6 +183,7 @@ Public Class OfficeTests
         Assert.Contains(p1, Function(r) r.Contains("INV-1"))
         Assert.Contains(p1, Function(r) r.Contains("ООО Сдатчик"))
         Assert.Contains(Sheet("стр2"), Function(r) r.Contains("100"))
+        Assert.Equal("ООО Сдатчик", tblCommand1("select fldNameOrg1 from tblCertificate1"))
     End Sub
 
     <Theory, InlineData(True), InlineData(False)>
