@@ -40,18 +40,23 @@ Module DeviceDb
         tm.Start()
     End Sub
 
-    ' Answers the next message box with the button that gives r.
-    Sub Answer(ByVal r As DialogResult)
+    ' Answers the next message boxes, one after the other, with the buttons that give rs, keeping their titles.
+    Function Answer(ByVal ParamArray rs() As DialogResult) As List(Of String)
+        Dim seen As New List(Of String)
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
                                 Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name.Contains("MessageBox"))
-                                If f Is Nothing Then Exit Sub
-                                tm.Stop() : tm.Dispose()
+                                If f Is Nothing OrElse f.Tag Is tm Then Exit Sub
+                                f.Tag = tm
+                                Dim r As DialogResult = rs(seen.Count)
+                                seen.Add(f.Text)
+                                If seen.Count = rs.Length Then tm.Stop() : tm.Dispose()
                                 Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = r)
                                 If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = r
                             End Sub
         tm.Start()
-    End Sub
+        Return seen
+    End Function
 
     Function Q(ByVal sql As String) As String
         Return tblCommand1(sql)

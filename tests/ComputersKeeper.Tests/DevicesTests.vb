@@ -125,6 +125,38 @@ Public Class DevicesTests
         Assert.Equal("0", Q("select count(*) from tblRecycleDevice"))
     End Sub
 
+    ' Job 7 with two devices at once: the workplace's and the employee's devices, deleted to the bin, are restored
+    ' together to where they were, then (deleted again) purged together; each time the list empties and the bin,
+    ' reopened, is empty.
+    <Fact>
+    Public Sub RecycleBinRestoresAndPurgesTwoDevicesAtOnce()
+        Setup()
+        Dev("d1", "M1", "xxx", "p1", "xxx") : Dev("d2", "M2", "xxx", "xxx", "e1")
+        Dim bin As Action(Of String) = Sub(button)
+                                           For Each k As String In {"d1", "d2"}
+                                               Save_RecycleDevice(k) : tblCommand("delete from tblDevice where fldKodDevice='" & k & "'")
+                                           Next
+                                           Dim f As New frmRecycleDevice
+                                           f.Show()
+                                           Dim lsv As ListView = Ctl(f, "lsvDevice")
+                                           Assert.Equal(2, lsv.Items.Count)
+                                           For Each i As ListViewItem In lsv.Items : i.Checked = True : Next
+                                           Answer(DialogResult.OK)
+                                           Run(f, button)
+                                           Assert.Equal(0, lsv.Items.Count)
+                                           f.Close()
+                                           f = New frmRecycleDevice
+                                           Assert.Equal(0, CType(Ctl(f, "lsvDevice"), ListView).Items.Count)
+                                           f.Dispose()
+                                       End Sub
+        bin("Button8_Click")
+        Assert.Equal("p1|xxx|xxx", Holder("d1"))
+        Assert.Equal("xxx|e1|xxx", Holder("d2"))
+        bin("Button9_Click")
+        Assert.Equal("0", tblCommand1("select count(*) from tblDevice"))
+        Assert.Equal("0", tblCommand1("select count(*) from tblRecycleDevice"))
+    End Sub
+
     ' Job 3: Дерево устройств: a depot's container with a component goes to a workplace, then to an employee, then
     ' back to the depot (frmShowPlace/frmShowPeople/frmSeleDepot, then frmPlacing); the component follows each time.
     <Fact>

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Issue 13, job 2 (На рабочих местах / Выданные сотрудникам, as main's People(place, kod) opens them) and job 7 (Корзина устройств).
+' Issue 13, job 2 (На рабочих местах / Выданные сотрудникам, as main's People(place, kod) opens them).
 <Collection("db")>
 Public Class SeleDeviceTests
 
@@ -68,38 +68,6 @@ Public Class SeleDeviceTests
             Assert.Equal(0, card.trv1.Nodes.Count)
             owner.Close()
         Next
-    End Sub
-
-    ' Job 7 with two devices at once: the workplace's and the employee's devices, deleted to the bin, are restored
-    ' together to where they were, then (deleted again) purged together; each time the list empties and the bin,
-    ' reopened, is empty.
-    <Fact>
-    Public Sub RecycleBinRestoresAndPurgesTwoDevicesAtOnce()
-        Setup()
-        Dim bin As Action(Of String) = Sub(button)
-                                           For Each k As String In {"d1", "d2"}
-                                               Save_RecycleDevice(k) : tblCommand("delete from tblDevice where fldKodDevice='" & k & "'")
-                                           Next
-                                           Dim f As New frmRecycleDevice
-                                           f.Show()
-                                           Dim lsv As ListView = Ctl(f, "lsvDevice")
-                                           Assert.Equal(2, lsv.Items.Count)
-                                           For Each i As ListViewItem In lsv.Items : i.Checked = True : Next
-                                           Answer(DialogResult.OK)
-                                           f.GetType.GetMethod(button, BF).Invoke(f, {Nothing, EventArgs.Empty})
-                                           Assert.Equal(0, lsv.Items.Count)
-                                           f.Close()
-                                           f = New frmRecycleDevice
-                                           Assert.Equal(0, CType(Ctl(f, "lsvDevice"), ListView).Items.Count)
-                                           f.Dispose()
-                                       End Sub
-        bin("Button8_Click")
-        Dim holder As Func(Of String, String) = Function(k) tblCommand1("select fldKodPlace || '|' || fldKodPeople || '|' || fldKodDepot from tblDevice where fldKodDevice='" & k & "'")
-        Assert.Equal("p1|xxx|xxx", holder("d1"))
-        Assert.Equal("xxx|e1|xxx", holder("d2"))
-        bin("Button9_Click")
-        Assert.Equal("0", tblCommand1("select count(*) from tblDevice"))
-        Assert.Equal("0", tblCommand1("select count(*) from tblRecycleDevice"))
     End Sub
 
 End Class

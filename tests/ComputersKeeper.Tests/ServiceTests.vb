@@ -26,24 +26,6 @@ Public Class ServiceTests
         Next
     End Sub
 
-    ' Answers the next message boxes, one after the other, with the buttons that give rs, keeping their titles.
-    Private Shared Function Answer(ByVal ParamArray rs() As DialogResult) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name.Contains("MessageBox"))
-                                If f Is Nothing OrElse f.Tag Is tm Then Exit Sub
-                                f.Tag = tm
-                                Dim r As DialogResult = rs(seen.Count)
-                                seen.Add(f.Text)
-                                If seen.Count = rs.Length Then tm.Stop() : tm.Dispose()
-                                Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = r)
-                                If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = r
-                            End Sub
-        tm.Start()
-        Return seen
-    End Function
-
     Private Shared Function Texts(ByVal lsv As ListView, ByVal col As Integer) As String()
         Return lsv.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(col).Text).ToArray
     End Function

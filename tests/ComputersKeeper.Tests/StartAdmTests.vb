@@ -339,7 +339,7 @@ Public Class StartAdmTests
     Public Sub WarrantyEndingDevicesAreListedAfterTheStart()
         FirstStart()
         tblCommand("insert into tblSprType (fldKodType, fldNameType) values ('T1', 'Монитор')")
-        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'LCD 19', '1', '1', 0, X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082')")
+        tblCommand("insert into tblSprModel (fldKodModel, fldKodType, fldNameModel, fldKodCorp, fldKodEdizm, fldCapacity, fldIcoModel) values ('M1', 'T1', 'LCD 19', '1', '1', 0, " & Ico & ")")
         For Each d As Integer In {10, -5, 90, -40}
             tblCommand("insert into tblDevice (fldKodDevice, fldKodType, fldKodModel, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice1, fldKodState, fldSerNom, fldInvNom, fldGarTo) values ('D" & d & "', 'T1', 'M1', '1', 'xxx', 'xxx', 'xxx', '1', 'SN" & d & "', '', '" & Today.AddDays(d).ToShortDateString & "')")
         Next
