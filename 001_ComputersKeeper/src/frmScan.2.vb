@@ -257,6 +257,9 @@ Partial Public Class frmScan
         Button4.Enabled = False
         Button5.Enabled = False
         Button1.Enabled = False
+        ' The job reports back through BeginInvoke, which needs the window's handle: the first list is asked for
+        ' from the constructor, before the form is shown.
+        If Not IsHandleCreated Then CreateHandle()
         ThreadStart()
     End Sub
 

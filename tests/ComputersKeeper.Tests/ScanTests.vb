@@ -35,6 +35,8 @@ Public Class ScanTests
     ' Opens Сетевой проводник NT and waits for the network list.
     Private Function OpenScan() As frmScan
         Dim f As New frmScan
+        ' The constructor asks for the list; it may come back before the window is shown.
+        Threading.Thread.Sleep(500)
         f.Show()
         WaitFor(Function() f.Button1.Enabled)
         Return f
