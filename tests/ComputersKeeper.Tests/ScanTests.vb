@@ -32,11 +32,13 @@ Public Class ScanTests
         Assert.True(done(), "timed out")
     End Sub
 
-    ' Opens Сетевой проводник NT and waits for the network list.
+    ' Opens Сетевой проводник NT as main's menu does (an MDI child) and waits for the network list. The constructor
+    ' asks for the list; it may come back before the window is shown.
     Private Function OpenScan() As frmScan
         Dim f As New frmScan
-        ' The constructor asks for the list; it may come back before the window is shown.
         Threading.Thread.Sleep(500)
+        WItem = New MenuItem ' main's "Окно" menu, where an MDI child lists itself
+        f.MdiParent = New Form With {.IsMdiContainer = True, .Visible = True}
         f.Show()
         WaitFor(Function() f.Button1.Enabled)
         Return f

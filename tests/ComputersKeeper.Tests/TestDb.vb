@@ -17,3 +17,16 @@ Module TestDb
         End Try
     End Sub
 End Module
+
+' Under Mono an exception in a window's event that nothing handles is written to standard output, and the test host
+' exits; the run shows only the host's standard error, so the tests of the "db" collection send their output there.
+<CollectionDefinition("db")>
+Public Class DbCollection
+    Implements ICollectionFixture(Of OutputToStandardError)
+End Class
+
+Public Class OutputToStandardError
+    Public Sub New()
+        Console.SetOut(Console.Error)
+    End Sub
+End Class
