@@ -144,18 +144,19 @@ Public Class main
     Private Sub make_menu()
         Dim top As MenuItem = Nothing, mi As MenuItem, s As String
         Dim n As Integer = 0
+        Dim rights As HashSet(Of String) = MenuRights()
         Menu = New MainMenu
         While Arr_Menu(n, 0) <> ""
             s = Arr_Menu(n, 0)
             If Tops.IndexOf("|" & s & "|") >= 0 Then
                 top = Menu.MenuItems.Add(s)
-                top.Enabled = MenuAccess(s)
+                top.Enabled = rights Is Nothing OrElse rights.Contains(s)
                 If s = "Окно" Then WItem = top
             Else
                 If (s = "-" Or Seps.IndexOf("|" & s & "|") >= 0) And top.MenuItems.Count > 0 Then add_item(top, "-")
                 If M.ContainsKey(s) Then
                     mi = add_item(top, s)
-                    mi.Enabled = MenuAccess(s)
+                    mi.Enabled = rights Is Nothing OrElse rights.Contains(s)
                     AddHandler mi.Click, AddressOf item_Click
                 End If
             End If
@@ -165,25 +166,25 @@ Public Class main
     End Sub
 
     ''' <summary>
-    ''' The group's right to a menu caption: fldItemE of its tblGrMenu row, as frmAdm sets it (no
-    ''' row: denied); the administrators may use all.
+    ''' The menu captions the user's group may use: those whose tblGrMenu row, as frmAdm sets it, has
+    ''' fldItemE (no row: denied). Nothing for the administrators, who may use all.
     ''' </summary>
-    Private Function MenuAccess(ByVal s As String) As Boolean
-        If NameGr = Str_Name_Adm Then Return True
+    Private Function MenuRights() As HashSet(Of String)
+        If NameGr = Str_Name_Adm Then Return Nothing
         Dim ds As New DataSet
         If TypeOfVersion = "0" Then
-            Dim da As New OleDbDataAdapter("select fldItemE from tblGrMenu where fldKodGr=? and fldItemName=? ", New OleDbConnection(S_Con))
+            Dim da As New OleDbDataAdapter("select fldItemName from tblGrMenu where fldKodGr=? and fldItemE<>0 ", New OleDbConnection(S_Con))
             da.SelectCommand.Parameters.AddWithValue("fldKodGr", If(KodGr, ""))
-            da.SelectCommand.Parameters.AddWithValue("fldItemName", s)
             da.Fill(ds)
         End If
         If TypeOfVersion = "1" Then
-            Dim da As New SqlDataAdapter("select fldItemE from tblGrMenu where fldKodGr=@g and fldItemName=@s ", New SqlConnection(S_Con1))
+            Dim da As New SqlDataAdapter("select fldItemName from tblGrMenu where fldKodGr=@g and fldItemE<>0 ", New SqlConnection(S_Con1))
             da.SelectCommand.Parameters.AddWithValue("@g", If(KodGr, ""))
-            da.SelectCommand.Parameters.AddWithValue("@s", s)
             da.Fill(ds)
         End If
-        Return ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 AndAlso CBool(ds.Tables(0).Rows(0)(0))
+        ' fldItemName compares without case, as the query by name did.
+        MenuRights = New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        If ds.Tables.Count > 0 Then MenuRights.UnionWith(ds.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
     End Function
 
     Private Function add_item(ByVal top As MenuItem, ByVal s As String) As MenuItem
