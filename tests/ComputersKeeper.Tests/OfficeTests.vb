@@ -28,14 +28,6 @@ Public Class OfficeTests
         Next
     End Sub
 
-    Private Sub Handler(ByVal f As Object, ByVal name As String)
-        f.GetType.GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(f, {f, EventArgs.Empty})
-    End Sub
-
-    Private Function Ctl(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True).Single
-    End Function
-
     ' Answers every message box that opens while the action runs, and returns their texts.
     Private Function Answer(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
         Dim seen As New List(Of String)
@@ -76,7 +68,7 @@ Public Class OfficeTests
         tblCommand("insert into tblSprPlacing (fldKodPlacing, fldName, fldNote, fldOperator, fldUser, fldChange) values ('2', 'Ремонт', 'после поломки', '', 'tester', '2024-01-01 00:00:00')")
         SprNameTable = "tblSprPlacing"
         Using f As New frmSpr
-            Handler(f, "Button4_Click")
+            Run(f, "Button4_Click")
         End Using
         Dim rows As String() = Sheet("Placing")
         Assert.Contains(rows, Function(r) r.Contains("Ремонт|после поломки"))
@@ -88,7 +80,7 @@ Public Class OfficeTests
         strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strWhere = ""
         Using f As New frmShowDevice
             f.Show()
-            Handler(f, "MenuItem5_Click_1")
+            Run(f, "MenuItem5_Click_1")
         End Using
         Dim rows As String() = Sheet("Device")
         Assert.Contains(rows, Function(r) r.StartsWith("Принтер|LaserJet|SN-1|INV-1"))
@@ -114,11 +106,11 @@ Public Class OfficeTests
     Public Sub QueryResultGoesToTheSpreadsheet(ByVal excel As Boolean)
         Prepare(excel)
         Using r As frmReports = Wizard()
-            Handler(r, "Button1_Click")
+            Run(r, "Button1_Click")
             Dim d As Form = Application.OpenForms.Cast(Of Form).Single(Function(x) TypeOf x Is frmSeleDialog)
-            Handler(d, "btnNext_Click")
+            Run(d, "btnNext_Click")
             Dim s As Form = Application.OpenForms.Cast(Of Form).Single(Function(x) TypeOf x Is frmShowSele)
-            Handler(s, "MenuItem1_Click")
+            Run(s, "MenuItem1_Click")
             s.Close()
         End Using
         Dim rows As String() = Sheet("List")
@@ -131,7 +123,7 @@ Public Class OfficeTests
         Prepare(excel)
         Using r As frmReports = Wizard()
             Ctl(r, "tNameFile").Text = "devices"
-            Handler(r, "Button8_Click")
+            Run(r, "Button8_Click")
         End Using
         Dim saved As String = Path.Combine(UserXLT_Dir, "devices.xlt")
         Assert.Contains("tblDevice_fldSerNom|tblDevice_fldInvNom", Sheet("List", saved))
@@ -147,7 +139,7 @@ Public Class OfficeTests
                                     Next
                                 End Sub
             tm.Start()
-            Handler(r, "Button9_Click")
+            Run(r, "Button9_Click")
             tm.Stop()
             Dim trv2 As TreeView = Ctl(r, "trv2")
             Assert.Equal({"fldSerNom", "fldInvNom"}, trv2.Nodes.Cast(Of TreeNode).Where(Function(n) n.Checked).Select(Function(n) n.Text.Split(" "c)(0)).ToArray)
@@ -162,7 +154,7 @@ Public Class OfficeTests
         Answer(DialogResult.OK, Sub() a = New repo_SeleDeactivating)
         Assert.Equal("LaserJet", Ctl(a, "txtN2").Text)
         Ctl(a, "txtFio").Text = "Петров П.П."
-        Handler(a, "Button1_Click")
+        Run(a, "Button1_Click")
         Dim rows As String() = Sheet("Oc04")
         Assert.Contains(rows, Function(r) r.Contains("INV-2"))
         Assert.Contains(rows, Function(r) r.Contains("Петров П.П."))
@@ -177,7 +169,7 @@ Public Class OfficeTests
         Dim a As repo_SeleCertificateInput1 = Nothing
         Answer(DialogResult.OK, Sub() a = New repo_SeleCertificateInput1)
         Ctl(a, "NameOrg1").Text = "ООО Сдатчик"
-        Handler(a, "Button1_Click")
+        Run(a, "Button1_Click")
         Dim p1 As String() = Sheet("стр1")
         Assert.Contains(p1, Function(r) r.Contains("Принтер ( LaserJet )"))
         Assert.Contains(p1, Function(r) r.Contains("INV-1"))
@@ -196,7 +188,7 @@ Public Class OfficeTests
                                                                   Using f As New repo_SeleCostsAll
                                                                       CType(Ctl(f, "d_x1"), DateTimePicker).Value = #1/1/2024#
                                                                       CType(Ctl(f, "d_x2"), DateTimePicker).Value = #1/31/2024#
-                                                                      Handler(f, "Button1_Click")
+                                                                      Run(f, "Button1_Click")
                                                                   End Using
                                                               End Sub)
         Assert.Empty(msgs)
@@ -256,7 +248,7 @@ Public Class OfficeTests
         Dim db As String = Path.Combine(Cur_Dir, name_Data)
         Dim msgs As List(Of String) = Answer(DialogResult.OK, Sub()
                                                                   Using f As New frmCompression
-                                                                      Handler(f, "Button1_Click")
+                                                                      Run(f, "Button1_Click")
                                                                   End Using
                                                               End Sub)
         Assert.Contains(msgs, Function(m) m.Contains("Сжатие базы успешно завершено."))

@@ -202,16 +202,6 @@ Public Class SearchTests
         strWhere = ""
     End Sub
 
-    ' Picks a file in the open-file dialog as a user types it.
-    Private Shared Sub Pick(ByVal d As Form, ByVal file As String)
-        Dim c As ComboBox = All(d).OfType(Of ComboBox).First(Function(x) x.GetType Is GetType(ComboBox) AndAlso x.DropDownStyle = ComboBoxStyle.DropDown)
-        c.Text = file
-        CType(d.AcceptButton, Button).PerformClick()
-    End Sub
-
-    Private Shared Function All(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
 
     Private Shared Sub Unit(ByVal kod As String, ByVal name As String, ByVal stamp As String)
         tblCommand("insert into tblEdizm (fldKodEdizm, fldName, fldKod100, fldKod200, fldChange) values ('" & kod & "', '" & name & "', '1', '2', '" & stamp & " 10:00:00')")
@@ -238,11 +228,11 @@ Public Class SearchTests
         f.Button5.PerformClick()
         Assert.Equal("Нет баз для объединения", tblCommand1("select fldMessage from tblMerge where fldTypeRec='003'"))
         ' The working database is refused as a source.
-        OnOpen("Укажите путь к файлу Computers Keeper.mdb", Sub(d) Pick(d, Path.Combine(work, name_Data)))
+        OnOpen("Укажите путь к файлу Computers Keeper.mdb", Sub(d) ChooseFile(d, Path.Combine(work, name_Data)))
         f.Button1.PerformClick()
         Wait(Function() Msgs.Count > 0)
         Assert.Equal({"Нельзя выбирать рабочую базу."}, Msgs.ToArray)
-        OnOpen("Укажите путь к файлу Computers Keeper.mdb", Sub(d) Pick(d, Path.Combine(branch, name_Data)))
+        OnOpen("Укажите путь к файлу Computers Keeper.mdb", Sub(d) ChooseFile(d, Path.Combine(branch, name_Data)))
         f.Button1.PerformClick()
         f.trv1.SelectedNode = f.trv1.Nodes.Cast(Of TreeNode).Single
         f.trv1.Nodes(0).Checked = True

@@ -58,17 +58,12 @@ Public Class SqlServerTests
                                         said.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                                         f.DialogResult = DialogResult.OK
                                     ElseIf f.GetType.Name = "DialogForm" Then
-                                        All(f).OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                        All(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                        ChooseFile(f, file)
                                     End If
                                 Next
                             End Sub
         tm.Start()
         Return tm
-    End Function
-
-    Private Shared Function All(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
     End Function
 
     ' Runs a under the settings section Sub main makes for this user (MySection and the user's domain and name).

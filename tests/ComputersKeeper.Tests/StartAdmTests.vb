@@ -319,8 +319,7 @@ Public Class StartAdmTests
                                 For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray
                                     If d.GetType.Name = "DialogForm" Then
                                         tm.Stop()
-                                        Descend(d).OfType(Of ComboBox).First(Function(c) c.Text = "").Text = Path.Combine(other, name_Data)
-                                        Descend(d).OfType(Of Button).First(Function(c) c.Text = "Open").PerformClick()
+                                        ChooseFile(d, Path.Combine(other, name_Data))
                                     End If
                                 Next
                             End Sub
@@ -357,14 +356,5 @@ Public Class StartAdmTests
             m.Dispose()
         End Try
     End Sub
-
-    Private Shared Iterator Function Descend(ByVal c As Control) As IEnumerable(Of Control)
-        For Each k As Control In c.Controls
-            Yield k
-            For Each x As Control In Descend(k)
-                Yield x
-            Next
-        Next
-    End Function
 
 End Class

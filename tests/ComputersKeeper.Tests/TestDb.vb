@@ -16,6 +16,17 @@ Module TestDb
         Catch ex As Exception
         End Try
     End Sub
+
+    ' Every control inside c, at any depth.
+    Function All(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    ' Picks a file in Mono's open-file dialog as a user types it, and presses Open.
+    Sub ChooseFile(ByVal d As Form, ByVal file As String)
+        All(d).OfType(Of ComboBox).First(Function(x) x.GetType Is GetType(ComboBox) AndAlso x.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        CType(d.AcceptButton, Button).PerformClick()
+    End Sub
 End Module
 
 ' Under Mono an exception in a window's event that nothing handles is written to standard output, and the test host
