@@ -202,13 +202,23 @@ Partial Module Module_main
         Catch ex As Exception
             If Lang = "1" Then MsgBox("Введите число в формате 999,99", MsgBoxStyle.Exclamation, "Ошибка, неправильное число ...")
             If Lang = "2" Then MsgBox("Enter number in a format 999,99", MsgBoxStyle.Exclamation, "Mistake, wrong number...")
-            txt.Undo()
+            undo_txt(txt)
             txt.Focus()
             Return False
         Finally
 
         End Try
     End Function
+
+    ''' <summary>
+    ''' Puts back the text before the last edit, as TextBox.Undo does on Windows. Mono keeps text typed
+    ''' over a selection as two edits, so its Undo alone leaves the box empty; the deletion is undone too.
+    ''' </summary>
+    Sub undo_txt(ByVal txt As TextBox)
+        Do
+            txt.Undo()
+        Loop While txt.Text = "" And txt.CanUndo
+    End Sub
 
     Function test_int_str(ByRef str As String) As Boolean
         Dim a As Integer

@@ -300,8 +300,7 @@ Partial Public Class frmAdm
 
     Private Sub trv3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles trv3.MouseDown
 
-        ' trv3_AfterCheck reads SelectedNode, so the node under the pointer must be selected
-        ' before its checkbox state is written.
+        ' The node under the pointer is selected.
         mySelectedNode2 = trv3.GetNodeAt(e.X, e.Y)
         If mySelectedNode2 IsNot Nothing Then
             trv3.SelectedNode = mySelectedNode2
@@ -357,9 +356,8 @@ Partial Public Class frmAdm
     End Sub
 
     Private Sub trv3_AfterCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trv3.AfterCheck
-        ' The write goes to the selected node's row. It relies on trv3_MouseDown having selected
-        ' the clicked node first.
-        If trv3.SelectedNode Is Nothing Then Return
+        ' The write goes to the checked node's row: under Mono AfterCheck comes before
+        ' trv3_MouseDown selects the clicked node.
 
         Dim oly As DataSet = New DataSet()
         Dim acon As OleDb.OleDbConnection
@@ -375,7 +373,7 @@ Partial Public Class frmAdm
             acommmd4 = New OleDb.OleDbCommandBuilder(adpt5)
             Dim z As String = " select * from tblGrMenu where fldKodGrMenu=? "
             adpt5.SelectCommand.CommandText = z
-            adpt5.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(trv3.SelectedNode.Tag))
+            adpt5.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(e.Node.Tag))
             adpt5.Fill(oly)
         End If
         If TypeOfVersion = "1" Then 'sql server
@@ -384,13 +382,13 @@ Partial Public Class frmAdm
             acommmd40 = New SqlClient.SqlCommandBuilder(adpt15)
             Dim z As String = " select * from tblGrMenu where fldKodGrMenu=@kod "
             adpt15.SelectCommand.CommandText = z
-            adpt15.SelectCommand.Parameters.AddWithValue("@kod", Convert.ToString(trv3.SelectedNode.Tag))
+            adpt15.SelectCommand.Parameters.AddWithValue("@kod", Convert.ToString(e.Node.Tag))
             adpt15.Fill(oly, "tblGrMenu")
         End If
 
         ' If the row is already gone, the check mark changes only on screen.
         If oly.Tables(0).Rows.Count > 0 Then
-            oly.Tables(0).Rows(0)("fldItemE") = trv3.SelectedNode.Checked
+            oly.Tables(0).Rows(0)("fldItemE") = e.Node.Checked
 
             If TypeOfVersion = "0" Then 'access
                 update_table(oly, adpt5, "tblGrMenu", "fldKodGrMenu")

@@ -84,13 +84,13 @@ Partial Public Class frmAdm
     End Sub
 
     Private Sub trv5_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trv5.AfterCheck
-        If Not (Me.trv5.SelectedNode Is Nothing) Then
+        If Not (e.Node Is Nothing) Then
             Dim ds1 As New DataSet, Fld As String
             Dim da1 As OleDbDataAdapter = Nothing
             Dim dp1 As SqlDataAdapter = Nothing
             ' A top-level node stands for one table row and carries its key. A child node's Tag is
             ' a right code from "0" to "3", so for a child the key comes from the parent.
-            If Me.trv5.SelectedNode.Parent Is Nothing Then Fld = Me.trv5.SelectedNode.Tag Else Fld = Me.trv5.SelectedNode.Parent.Tag
+            If e.Node.Parent Is Nothing Then Fld = e.Node.Tag Else Fld = e.Node.Parent.Tag
             If TypeOfVersion = "0" Then
                 Dim cn As New OleDbConnection(S_Con)
                 da1 = New OleDbDataAdapter("select * from tblGrTables ", cn)
@@ -106,21 +106,21 @@ Partial Public Class frmAdm
                 dp1.Fill(ds1, "tblGrTables")
             End If
             If ds1.Tables(0).Rows.Count > 0 Then
-                If Me.trv5.SelectedNode.Parent Is Nothing Then
+                If e.Node.Parent Is Nothing Then
                     ' Checking a top-level node sets fldItemE for the whole table entry.
-                    ds1.Tables(0).Rows(0)("fldItemE") = Me.trv5.SelectedNode.Checked
+                    ds1.Tables(0).Rows(0)("fldItemE") = e.Node.Checked
                 Else
                     ' The codes match the child nodes built in add_2tmp: "0" view, "1" modify, "2"
                     ' add, "3" delete.
-                    Select Case Me.trv5.SelectedNode.Tag.ToString
+                    Select Case e.Node.Tag.ToString
                         Case "0"
-                            ds1.Tables(0).Rows(0)("fldItemRead") = Me.trv5.SelectedNode.Checked
+                            ds1.Tables(0).Rows(0)("fldItemRead") = e.Node.Checked
                         Case "1"
-                            ds1.Tables(0).Rows(0)("fldItemMod") = Me.trv5.SelectedNode.Checked
+                            ds1.Tables(0).Rows(0)("fldItemMod") = e.Node.Checked
                         Case "2"
-                            ds1.Tables(0).Rows(0)("fldItemAdd") = Me.trv5.SelectedNode.Checked
+                            ds1.Tables(0).Rows(0)("fldItemAdd") = e.Node.Checked
                         Case "3"
-                            ds1.Tables(0).Rows(0)("fldItemDel") = Me.trv5.SelectedNode.Checked
+                            ds1.Tables(0).Rows(0)("fldItemDel") = e.Node.Checked
                     End Select
                 End If
                 If TypeOfVersion = "0" Then

@@ -137,12 +137,12 @@ Public Class frmMove
         ' to 0 is rolled back with Undo and focus returns to the field.
         If (txtQ.Text.Trim) > showQ Then
             MsgBox(s1 & Trim(Str(showQ)) & ".", MsgBoxStyle.Exclamation, s2)
-            txtQ.Undo()
+            undo_txt(txtQ)
             txtQ.Focus()
         End If
         If (txtQ.Text.Trim) = 0 Then
             MsgBox(s3, MsgBoxStyle.Exclamation, s2)
-            txtQ.Undo()
+            undo_txt(txtQ)
             txtQ.Focus()
         End If
     End Sub
@@ -154,13 +154,13 @@ Public Class frmMove
     Private Function testQ() As Boolean
         If (txtQ.Text.Trim) > showQ Then
             MsgBox(s1 & Trim(Str(showQ)) & ".", MsgBoxStyle.Exclamation, s2)
-            txtQ.Undo()
+            undo_txt(txtQ)
             txtQ.Focus()
             Return False
         End If
         If (txtQ.Text.Trim) = 0 Then
             MsgBox(s3, MsgBoxStyle.Exclamation, s2)
-            txtQ.Undo()
+            undo_txt(txtQ)
             txtQ.Focus()
             Return False
         End If

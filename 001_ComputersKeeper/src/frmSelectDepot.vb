@@ -86,12 +86,12 @@ Public Class frmSelectDepot
         ' entered quantity. Undo restores the previous text.
         If CDbl(txtQ.Text) > showQ Then
             MsgBox(s1 & Trim(Str(showQ)) & ".", MsgBoxStyle.Exclamation, s2)
-            txtQ.Undo()
+            undo_txt(txtQ)
             txtQ.Focus()
         End If
         If CDbl(txtQ.Text) = 0 Then
             MsgBox(s3, MsgBoxStyle.Exclamation, s2)
-            txtQ.Undo()
+            undo_txt(txtQ)
             txtQ.Focus()
         End If
     End Sub

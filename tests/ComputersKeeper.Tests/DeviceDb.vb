@@ -21,6 +21,14 @@ Module DeviceDb
         m.Invoke(f, args)
     End Sub
 
+    ' Types s over the box's text as the keyboard does (Mono keeps the selection's deletion and the typing apart).
+    Sub TypeOver(ByVal t As TextBox, ByVal s As String)
+        t.SelectAll()
+        For Each c As Char In s
+            Run(t, "WndProc", Message.Create(t.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero))
+        Next
+    End Sub
+
     ' What a dialog's handler threw (a throw inside its modal loop would end the test host).
     Friend Failure As Exception
 

@@ -138,9 +138,10 @@ Public Class GoodsTests
         ' 12 is above the rest of 10: the dialog says so and keeps the rest; then 4 go to the second depot.
         Dim msg As Func(Of String) = Nothing
         OnOpen(Of frmSelectDepot)(Sub(d)
-                                      d.txtQ.Text = "12"
+                                      TypeOver(d.txtQ, "12")
                                       msg = OnMessage()
                                       d.GetType.GetMethod("txtQ_Leave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {d.txtQ, EventArgs.Empty})
+                                      Assert.Equal("10", d.txtQ.Text)
                                       d.txtQ.Text = "4"
                                       d.cmbDepot.SelectedIndex = d.cmbDepot.Items.IndexOf("Второй склад")
                                       d.Button1.PerformClick()
@@ -182,9 +183,10 @@ Public Class GoodsTests
 
         Dim msg As Func(Of String) = Nothing
         OnOpen(Of frmMove)(Sub(m)
-                               m.txtQ.Text = "15"
+                               TypeOver(m.txtQ, "15")
                                msg = OnMessage()
-                               m.People.PerformClick()
+                               Run(m, "txtQ_Leave")
+                               Assert.Equal("10", m.txtQ.Text)
                                m.txtQ.Text = "3"
                                OnOpen(Of frmShowPeople)(Sub(p)
                                                             Pick(p.trv1, Function(n) CType(n, MTr).KodPeople = "W1")

@@ -83,7 +83,8 @@ Public Class StartAdmTests
     End Function
 
     ' Установки › Администрирование: a group "Операторы" with the user "Оператор" may use Помощь › Журнал регистрации and
-    ' is denied Администрирование; logging in as that user disables what is denied. The administrator keeps every item.
+    ' is denied Администрирование (its box unchecked, saved at once), and may not delete arrivals; logging in as that user
+    ' disables what is denied. The administrator keeps every item.
     <Fact>
     Public Sub AdministrationGivesAGroupItsMenuAndTheLoginAppliesIt()
         FirstStart()
@@ -103,10 +104,13 @@ Public Class StartAdmTests
             f.trv2.SelectedNode = f.trv2.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = c)
             f.Button4.PerformClick()
         Next
-        f.trv3.SelectedNode = f.trv3.Nodes(2)
-        f.trv3.SelectedNode.Checked = False
+        f.trv3.Nodes(2).Checked = False ' a click on its box: under Mono AfterCheck comes before the click selects the node
+        f.trv4.SelectedNode = f.trv4.Nodes(0)
+        f.Button6.PerformClick()
+        f.trv5.Nodes(0).Nodes(3).Checked = False ' the table's "Удаление данных", the same way
         f.Close()
         Assert.Equal("Операторы", tblCommand1("select fldGrName from tblGrUsers where fldKodGr='" & g.Tag & "'"))
+        Assert.Equal("False", tblCommand1("select fldItemDel from tblGrTables where fldKodGr='" & g.Tag & "'"))
         Dim m As main = LogIn("Оператор", "")
         Assert.Equal("Операторы", NameGr)
         Assert.True(Item(m, "Помощь", "Журнал регистрации").Enabled)
@@ -114,7 +118,7 @@ Public Class StartAdmTests
         Assert.False(Item(m, "Установки", "").Enabled)
         Assert.False(Item(m, "Установки", "Администрирование").Enabled)
         m.Dispose()
-        ' No table rights given: the journal's rows and its clearing buttons are hidden from the group.
+        ' No right to the journal's table: its rows and its clearing buttons are hidden from the group.
         d_x1 = "" : d_x2 = Today.ToShortDateString
         Dim j As New frmMagazine
         j.Show()
@@ -252,6 +256,25 @@ Public Class StartAdmTests
         g.Dispose()
         DeleteSetting(MyName, MySection)
         BEnter = False : PcList0 = list0 : P_InvNumber = False : P_TNumber = 0 : P_ONDS = 0
+    End Sub
+
+    ' Настройка программы › Дополнения: a length "xx" typed over the new user's 0 is refused with the program's
+    ' message, and the box holds the number again, kept within 1 to 40 (8).
+    <Fact>
+    Public Sub LengthNotANumberIsRefusedAndTheNumberKept()
+        FirstStart()
+        Dim f As New frmSetup
+        f.Show()
+        f.CheckNumber.Checked = True
+        TypeOver(f.tNumber, "xx")
+        Dim tm As Timer = AnswerOk()
+        Run(f, "tNumber_Leave")
+        tm.Stop()
+        Assert.Equal({"Введите число в формате 999,99"}, Asked)
+        Assert.Equal(8, P_TNumber)
+        Assert.Equal("8", f.tNumber.Text)
+        f.Close()
+        P_InvNumber = False : P_TNumber = 0
     End Sub
 
     ' Установки › Очистка баз данных with every part chosen: the lists and the data are emptied and each list gets its
