@@ -211,8 +211,8 @@ Partial Module Module_main
     End Function
 
     ''' <summary>
-    ''' Puts back the text before the last edit, as TextBox.Undo does on Windows. Mono keeps text typed
-    ''' over a selection as two edits, so its Undo alone leaves the box empty; the deletion is undone too.
+    ''' Puts back the text before the last edit, as TextBox.Undo does on Windows. Mono undoes text typed
+    ''' over a selection in steps, the first leaving the box empty, so it undoes on while the box is empty.
     ''' </summary>
     Sub undo_txt(ByVal txt As TextBox)
         Do

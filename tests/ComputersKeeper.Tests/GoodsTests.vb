@@ -163,8 +163,8 @@ Public Class GoodsTests
         card.Dispose()
     End Sub
 
-    ' На складе: the stock of one kind in a depot for a period; part moves to an employee and part to a device, once
-    ' with a quantity above the batch, and the batch goes down each time.
+    ' На складе: the stock of one kind in a depot for a period; part moves to an employee and part to a device, and the
+    ' batch goes down each time. A quantity above the batch typed in is refused (by the item and by Tab), the box back at 10.
     <Fact>
     Public Sub StockOfADepotIsMovedToAnEmployeeAndADevice()
         Seed()
@@ -185,6 +185,10 @@ Public Class GoodsTests
         OnOpen(Of frmMove)(Sub(m)
                                TypeOver(m.txtQ, "15")
                                msg = OnMessage()
+                               m.People.PerformClick()
+                               Assert.Equal("10", m.txtQ.Text)
+                               TypeOver(m.txtQ, "15")
+                               OnMessage()
                                Run(m, "txtQ_Leave")
                                Assert.Equal("10", m.txtQ.Text)
                                m.txtQ.Text = "3"
