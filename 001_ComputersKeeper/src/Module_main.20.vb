@@ -396,6 +396,16 @@ Partial Module Module_main
             f.Select()
         End Sub
         ''' <summary>
+        ''' Mono shows a copy of the main menu, made by CloneMenu, while an MDI child is active: the
+        ''' copy of an entry is an MW for the same form.
+        ''' </summary>
+        Public Overrides Function CloneMenu() As MenuItem
+            Dim c As New MW
+            c.CloneMenu(Me)
+            c.f = f
+            Return c
+        End Function
+        ''' <summary>
         ''' Unticks every item in WItem, whatever its type.
         ''' </summary>
         Public Sub clearCheck()

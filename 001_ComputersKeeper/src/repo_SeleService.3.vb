@@ -140,8 +140,9 @@ Partial Public Class repo_SeleService
             cmb_depot.SelectedIndex = 0
         Else
             cmb_depot.Enabled = False
-            ' The service, supplier, type, device and operator lists are cleared only when both
-            ' the firm list and the depot list came back empty.
+            ' The service, supplier, type, device and operator lists are cleared when both the
+            ' firm list and the depot list came back empty; with no depot to select, init_supp
+            ' fills them for the workplaces and employees.
             If cmb_firm.Enabled = False Then
                 'Service
                 cmb_service.Items.Clear()
@@ -158,6 +159,8 @@ Partial Public Class repo_SeleService
                 'Operator!!!
                 cmb_Operator.Items.Clear()
                 cmb_Operator.Enabled = False
+            Else
+                init_supp()
             End If
         End If
     End Sub

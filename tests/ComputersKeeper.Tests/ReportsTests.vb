@@ -145,6 +145,13 @@ Public Class ReportsTests
         NothingShown(Report(New repo_SeleService, "repo_service", "Button4", Jan1, Jan31))
     End Sub
 
+    ' Every choice left at "Все": with no serviced device in a depot, the lists after the depot's are still filled.
+    <Fact>
+    Public Sub ServiceOfThePeriodWithAllChoices()
+        Seed()
+        Assert.Contains("SV1 | Петров |  | Заправлен | Принтер | Заправка", Report(New repo_SeleService, "repo_service", "Button4", March1, March31))
+    End Sub
+
     <Fact>
     Public Sub GoodsReceivedAndIssued()
         Seed()

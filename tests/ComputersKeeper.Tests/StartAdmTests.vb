@@ -380,4 +380,21 @@ Public Class StartAdmTests
         End Try
     End Sub
 
+    ' Окно › the name of an open window brings that window to the front; with the active window maximized, the menu
+    ' Mono shows is a copy of the main window's.
+    <Fact>
+    Public Sub WindowMenuBringsTheChosenWindowToTheFront()
+        FirstStart()
+        Dim m As main = LogIn("Администратор", "")
+        m.Show()
+        Item(m, "Устройства", "Список моделей").PerformClick()
+        Item(m, "Картотеки", "Специалисты по обслуживанию").PerformClick()
+        Dim first As Form = m.MdiChildren(0)
+        m.ActiveMdiChild.WindowState = FormWindowState.Maximized
+        Dim w As MenuItem = CType(Ctl(m, "ActiveMenu"), Menu).MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = "Окно")
+        w.MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = first.Text).PerformClick()
+        Assert.Same(first, m.ActiveMdiChild)
+        m.Close()
+    End Sub
+
 End Class
