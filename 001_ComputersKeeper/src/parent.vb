@@ -156,7 +156,9 @@ Public Class parent
     ''' </summary>
     Private Sub parent_closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Not Me.MdiParent Is Nothing Then
-            If tt IsNot Nothing Then
+            ' Closing can come twice (Application.Exit after an error); Mono's Remove of an entry
+            ' already taken out throws.
+            If tt IsNot Nothing AndAlso WItem.MenuItems.Contains(tt) Then
                 WItem.MenuItems.Remove(tt)
             End If
         End If

@@ -381,7 +381,7 @@ Public Class StartAdmTests
     End Sub
 
     ' Окно › the name of an open window brings that window to the front; with the active window maximized, the menu
-    ' Mono shows is a copy of the main window's.
+    ' Mono shows is a copy of the main window's. An error's Application.Exit then closes the windows without another.
     <Fact>
     Public Sub WindowMenuBringsTheChosenWindowToTheFront()
         FirstStart()
@@ -394,7 +394,8 @@ Public Class StartAdmTests
         Dim w As MenuItem = CType(Ctl(m, "ActiveMenu"), Menu).MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = "Окно")
         w.MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = first.Text).PerformClick()
         Assert.Same(first, m.ActiveMdiChild)
-        m.Close()
+        Application.Exit()
+        Assert.True(m.IsDisposed)
     End Sub
 
 End Class
