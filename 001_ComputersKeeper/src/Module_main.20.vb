@@ -396,8 +396,8 @@ Partial Module Module_main
             f.Select()
         End Sub
         ''' <summary>
-        ''' Mono shows a copy of the main menu, made by CloneMenu, while an MDI child is active: the
-        ''' copy of an entry is an MW for the same form.
+        ''' Mono shows a copy of the main menu, made by CloneMenu, while the active MDI child is
+        ''' maximized or has a menu of its own: the copy of an entry is an MW for the same form.
         ''' </summary>
         Public Overrides Function CloneMenu() As MenuItem
             Dim c As New MW

@@ -156,8 +156,8 @@ Public Class parent
     ''' </summary>
     Private Sub parent_closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Not Me.MdiParent Is Nothing Then
-            ' Closing can come twice (Application.Exit after an error); Mono's Remove of an entry
-            ' already taken out throws.
+            ' Under Application.Exit (after an error) the entry can be out of the list already;
+            ' Mono's Remove of an entry not in the list throws.
             If tt IsNot Nothing AndAlso WItem.MenuItems.Contains(tt) Then
                 WItem.MenuItems.Remove(tt)
             End If

@@ -381,7 +381,8 @@ Public Class StartAdmTests
     End Sub
 
     ' Окно › the name of an open window brings that window to the front; with the active window maximized, the menu
-    ' Mono shows is a copy of the main window's. An error's Application.Exit then closes the windows without another.
+    ' Mono shows is a copy of the main window's. After an error Mono's Application.Exit closes the main window, which
+    ' closes its windows, and then raises Closing on each window once more: that passes.
     <Fact>
     Public Sub WindowMenuBringsTheChosenWindowToTheFront()
         FirstStart()
@@ -394,8 +395,8 @@ Public Class StartAdmTests
         Dim w As MenuItem = CType(Ctl(m, "ActiveMenu"), Menu).MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = "Окно")
         w.MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = first.Text).PerformClick()
         Assert.Same(first, m.ActiveMdiChild)
-        Application.Exit()
-        Assert.True(m.IsDisposed)
+        m.Close()
+        Run(first, "OnClosing", New ComponentModel.CancelEventArgs)
     End Sub
 
 End Class
