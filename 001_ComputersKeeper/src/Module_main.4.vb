@@ -333,13 +333,13 @@ Partial Module Module_main
         '---если каталог не найден то его выбор-------
         '-------------------------------------------------------------
         Value = GetSetting(MyName, MySection, name20, "")
-        ' The user template default is the "UserXLT" subfolder, saved without being created here.
         If Value <> "" And Directory.Exists(Value) Then
             UserXLT_Dir = Value
         Else
             UserXLT_Dir = Path.Combine(App_Dir, Manufacturer)
             UserXLT_Dir = Path.Combine(UserXLT_Dir, Product)
             UserXLT_Dir = Path.Combine(UserXLT_Dir, "UserXLT")
+            Directory.CreateDirectory(UserXLT_Dir)
             SaveSetting(MyName, MySection, name20, UserXLT_Dir)
         End If
         '-------------------------------------------------------------

@@ -42,8 +42,8 @@ Partial Public Class frmImportMag
 
         Dim lsv As New ListView
 
-        ' Employees are loaded before workplaces so both row counts exist when the overall
-        ' progress total is set below.
+        ' Employees are loaded before workplaces so their row count, where they are compared,
+        ' exists when the overall progress total is set below.
         If PComparePeople Then
 
             ' On the first run the table is not in the DataSet yet, so Tables returns Nothing and
@@ -90,7 +90,7 @@ Partial Public Class frmImportMag
 
             ' Each row adds 100 to the total, matching one row's SetPgr1 run from 0 to 100. For
             ' example, 3 workplaces and 2 employees give (2 + 3) * 100 = 500.
-            RaiseEvent SetPgr2((ds.Tables("tblSprPeople").Rows.Count + ds.Tables("tblSprPlace").Rows.Count) * 100)
+            RaiseEvent SetPgr2((If(PComparePeople, ds.Tables("tblSprPeople").Rows.Count, 0) + ds.Tables("tblSprPlace").Rows.Count) * 100)
 
             If ds.Tables("tblSprPlace").Rows.Count > 0 Then
 

@@ -111,8 +111,8 @@ Public Class frmMagazineImport
         Dim li As ListViewItem
         Dim n As Integer
         Dim x As Boolean = False
-        Dim mes As String = " "
         For Each r As DataRow In ds.Tables("tblImportMag").Rows
+            Dim mes As String = " "
             str(0) = CStr(r("fldChange"))
             str(1) = CStr(r("fldUser"))
             str(2) = CStr(r("fldOperator"))

@@ -83,7 +83,7 @@ Partial Public Class frmSprPeopleNew
         End If
     End Sub
     ''' <summary>
-    ''' Adds a site under the shop found from the selected node.
+    ''' Adds a site under the shop found from the selected node, then selects the new site.
     ''' </summary>
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         Dim dr As DataRow
@@ -154,6 +154,8 @@ Partial Public Class frmSprPeopleNew
                 mt3.ImageIndex = iml.Images.Count - 1
                 mt3.SelectedImageIndex = iml.Images.Count - 1
                 mt2.Nodes.Add(mt3)
+                trv1.SelectedNode = mt3
+                trv1.Select()
             End If
         End If
     End Sub

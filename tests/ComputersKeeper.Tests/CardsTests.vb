@@ -107,6 +107,23 @@ Public Class CardsTests
         f.Close()
     End Sub
 
+    ' Добавить отдел selects the new department: the name typed and saved names it, not its division.
+    <Fact>
+    Public Sub NewDepartmentIsNamedOnSave()
+        SignIn()
+        Dim f As frmSprPeopleNew = StaffCard()
+        f.MenuItem1.PerformClick()
+        f.trv1.SelectedNode = f.trv1.Nodes(0)
+        f.MenuItem2.PerformClick()
+        Dim shop As MTr = f.trv1.Nodes(0).Nodes(0)
+        Rename(f, shop, "Бухгалтерия")
+        f.MenuItem3.PerformClick()
+        f.txtName.Text = "Расчётный отдел"
+        Answer(Sub() f.Button1.PerformClick())
+        Assert.Equal("Бухгалтерия|Расчётный отдел", tblCommand1("select fldName || '|' || fldNameSite from tblSprShop, tblSite where tblSprShop.fldKodShop='" & shop.KodShop & "' and tblSite.fldKodShop=tblSprShop.fldKodShop"))
+        f.Close()
+    End Sub
+
     Private Shared Sub Raise(ByVal f As Form, ByVal handler As String)
         f.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
     End Sub

@@ -11,7 +11,6 @@ Public Class OfficeTests
     Private Sub Prepare(ByVal excel As Boolean)
         TestDb.Fresh()
         XLT_Dir = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../001_ComputersKeeper/src/bin/Debug/net48/XLT"))
-        UserXLT_Dir = Cur_Dir
         ToExcel = excel
         NameGr = Str_Name_Adm
         Directory.CreateDirectory(Docs)
@@ -120,10 +119,11 @@ Public Class OfficeTests
 
     <Theory, InlineData(True), InlineData(False)>
     Public Sub ReportTemplateIsSavedAndLoadedBack(ByVal excel As Boolean)
+        StartAdmTests.FirstStart()
         Prepare(excel)
         Using r As frmReports = Wizard()
             Ctl(r, "tNameFile").Text = "devices"
-            Run(r, "Button8_Click")
+            Assert.Empty(Answer(DialogResult.OK, Sub() Run(r, "Button8_Click")))
         End Using
         Dim saved As String = Path.Combine(UserXLT_Dir, "devices.xlt")
         Assert.Contains("tblDevice_fldSerNom|tblDevice_fldInvNom", Sheet("List", saved))
@@ -200,10 +200,11 @@ Public Class OfficeTests
     ' Общий импорт (frmImportMag) of a workplace whose import file is an .xls sheet, "Excel" coding: each row's cells,
     ' read through Excel whatever ToExcel says (the code has no OpenOffice branch), make one line; the two devices and
     ' the program found in no record are added to the workplace and listed in the journal. The import gives no
-    ' inventory number, with the numbering settings (P_InvNom, P_InvNumber) on or off. The workplace is written to the
-    ' database directly: unregistered, the program lets no workplace be added (frmSprPeopleNew, maxPlace = 0).
-    <Theory, InlineData(False), InlineData(True)>
-    Public Sub GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(ByVal invNumber As Boolean)
+    ' inventory number, with the numbering settings (P_InvNom, P_InvNumber) on or off, and with employees compared or
+    ' only workplaces. The workplace is written to the database directly: unregistered, the program lets no workplace
+    ' be added (frmSprPeopleNew, maxPlace = 0).
+    <Theory, InlineData(False, True), InlineData(True, True), InlineData(False, False)>
+    Public Sub GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(ByVal invNumber As Boolean, ByVal people As Boolean)
         Prepare(False)
         P_InvNom = invNumber : P_InvNumber = invNumber
         Cfk_dir = Cur_Dir
@@ -228,6 +229,7 @@ Public Class OfficeTests
         Using f As New frmImportMag
             f.Show()
             f.cAuto.Checked = False
+            f.CheckBox2.Checked = people
             f.Button1.PerformClick()
             Dim t As Date = Now.AddSeconds(30)
             While Not f.Button1.Enabled AndAlso Now < t

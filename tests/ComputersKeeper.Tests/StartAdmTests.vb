@@ -22,7 +22,7 @@ Public Class StartAdmTests
 
     ' Runs the start (Sub main's part before the main window) as on a new user's first start: the working folder is the
     ' output folder, the user's folder App_Dir is new, the settings section is new. Returns the user's program folder.
-    Private Shared Function FirstStart() As String
+    Friend Shared Function FirstStart() As String
         Dim home As String = Path.Combine(Path.GetTempPath(), "cks" & Guid.NewGuid.ToString("N"))
         StartIn(home, "Settings" & home.GetHashCode)
         Return Path.Combine(home, "Keepers", "Computers Keeper")
