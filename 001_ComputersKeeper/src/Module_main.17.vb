@@ -186,8 +186,9 @@ Module Module_main
     Public Sub show_html(ByVal instr_file As String)
         Try
             ' Setup_Dir is joined to the file name as it is, so it must end with a path separator.
-            ' Process.Start opens the file in the program set for its type.
-            System.Diagnostics.Process.Start(Setup_Dir + instr_file)
+            ' Process.Start opens the file in the program set for its type; Mono's never hands a file on to xdg-open,
+            ' so on Linux xdg-open is called itself.
+            If IO.Path.DirectorySeparatorChar = "/"c Then System.Diagnostics.Process.Start("xdg-open", Chr(34) + (Setup_Dir + instr_file).Replace("\", "/") + Chr(34)) Else System.Diagnostics.Process.Start(Setup_Dir + instr_file)
 
         Catch ex As Exception
             MsgBox("Не удалось открыть файл с инструкцией." + Chr(13) + _
