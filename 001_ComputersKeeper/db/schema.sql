@@ -422,7 +422,7 @@ CREATE TABLE "tblHistoryMove" (
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldTypeMove" INT,
-  "fldUser" VARCHAR(30) COLLATE NOCASE,
+  "fldUser" VARCHAR(30) COLLATE NOCASE DEFAULT '',
   "fldKod100" VARCHAR(20),
   "fldKod200" VARCHAR(20),
   "fldChange" DATETIME

@@ -654,7 +654,7 @@ Public Class frmShowDevice
             dr("fldLiquidate") = EmptyString
             dr("fldKodLiquidate") = setZn("select fldKodLiquidate from tblSprLiquidate order by fldName")
             dr("fldKompl") = False
-            dr("fldDatePlacing") = Today
+            dr("fldDatePlacing") = Today.ToShortDateString
             dr("fldFioPlacing") = EmptyString
             dr("fldKodPlacing") = setZn("select fldKodPlacing from tblSprPlacing order by fldName")
             dr("fldProf") = EmptyString

@@ -274,6 +274,7 @@ Public Class main
 
     ' The tree shows what stands in the period d_x1..d_x2 and the filters s_where1..3, as frmArrival sets them.
     Private Sub Tree()
+        strKodDepot = "xxx" : strKodPlace = "xxx" : strKodPeople = "xxx"
         d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today
         s_where1 = "" : s_where2 = "" : s_where3 = ""
         Kid(New frmTree)

@@ -243,6 +243,85 @@ Public Class DevicesTests
         h.Dispose()
     End Sub
 
+    ' Issue 20: a device added in На складах (frmShowDevice) is edited in the depot form (frmArrival) and saved: its
+    ' price and inventory number reach tblDevice.
+    <Fact>
+    Public Sub DepotFormSavesADeviceAddedInTheDepotList()
+        Setup()
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        OnOpen(Of frmSprModelNew)(Sub(m) PickModel(m, "Корпус A"))
+        Run(fd, "MenuItem1_Click")
+        fd.Close()
+        strWhere = " tbldevice.fldkoddepot='1' "
+        Dim f As New frmArrival
+        f.Show()
+        Dim trv1 As TreeView = Ctl(f, "trv1")
+        trv1.SelectedNode = trv1.Nodes(0)
+        CType(Ctl(f, "txtInvNom"), TextBox).Text = "INV-8"
+        CType(Ctl(f, "txtPrice"), TextBox).Text = "900"
+        Answer(DialogResult.OK)
+        Run(f, "btnSave_Click")
+        f.Close() : strWhere = ""
+        Assert.Equal("INV-8|900.0", Q("select fldInvNom || '|' || fldPrice from tblDevice"))
+    End Sub
+
+    ' Issue 20: Устройства › Дерево устройств opens again after the depot's form (Склад) was opened and a device went from
+    ' the depot to a workplace through the tree's own menu (the other device stays in the depot).
+    <Fact>
+    Public Sub TreeOpensAgainAfterAMove()
+        StartAdmTests.FirstStart()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx") : Dev("d2", "M2", "1", "xxx", "xxx")
+        Dim m As main = StartAdmTests.LogIn("Администратор", "")
+        m.Show()
+        Run(m, "Tree")
+        Dim f As frmTree = m.MdiChildren.OfType(Of frmTree).Single
+        Dim trv1 As TreeView = Ctl(f, "trv1"), trv2 As TreeView = Ctl(f, "trv2")
+        trv1.SelectedNode = Nodes(trv1.Nodes).OfType(Of frmTree.TreeNodeF).First(Function(n) n.KodDepot = "1")
+        OnOpen(Of frmArrival)(Sub(a) a.Close())
+        Run(f, "MenuItem8_Click")
+        trv2.SelectedNode = trv2.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = "d1")
+        OnOpen(Of frmShowPlace)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPlace = "p1"))
+        OnOpen(Of frmPlacing)(Sub(p) Run(p, "Button1_Click"))
+        Run(f, "item_Place_Click")
+        f.Close()
+        Run(m, "Tree")
+        Assert.Equal(2, CType(Ctl(m.MdiChildren.OfType(Of frmTree).Single, "trv1"), TreeView).Nodes.Count)
+        m.Dispose()
+    End Sub
+
+    ' Issue 20: a move through the tree of a device with movement history on, with a note; История перемещений lists
+    ' the move with its note.
+    <Fact>
+    Public Sub TreeMoveWithHistoryIsListedWithItsNote()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx")
+        tblCommand("update tblDevice set fldHistoryMove=1")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "xxx"
+        d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today : s_where1 = "" : s_where2 = "" : s_where3 = ""
+        Dim f As New frmTree
+        f.Show()
+        Dim trv1 As TreeView = Ctl(f, "trv1"), trv2 As TreeView = Ctl(f, "trv2")
+        trv1.SelectedNode = Nodes(trv1.Nodes).OfType(Of frmTree.TreeNodeF).First(Function(n) n.KodDepot = "1")
+        trv2.SelectedNode = trv2.Nodes(0)
+        OnOpen(Of frmShowPlace)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPlace = "p1"))
+        Answer(DialogResult.OK)
+        OnOpen(Of frmAddHistoryMove)(Sub(h)
+                                         CType(Ctl(h, "txtNote"), TextBox).Text = "в кабинет"
+                                         Run(h, "Button1_Click")
+                                     End Sub)
+        OnOpen(Of frmPlacing)(Sub(p) Run(p, "Button1_Click"))
+        Run(f, "item_Place_Click")
+        f.Close()
+        strKodDevice = "d1"
+        Dim h1 As New frmShowHistoryMove
+        Dim it As ListViewItem = CType(Ctl(h1, "lsv1"), ListView).Items(0)
+        Assert.Equal("в кабинет", it.SubItems(10).Text)
+        h1.Dispose()
+    End Sub
+
     ' Job 8: the receipt order and the requisition of a depot's devices (frmShowDevice → frmYourSelect → frmArrivalOrder
     ' / frmArrivalDemand) list the devices checked, with inventory number and price, and name the depot.
     <Fact>

@@ -62,7 +62,7 @@ Public Class StartAdmTests
     End Sub
 
     ' Logs in through frmP as main does (PUs2 set: frmP waits for OK) and returns the main window built for that user.
-    Private Shared Function LogIn(ByVal user As String, ByVal pass As String) As main
+    Friend Shared Function LogIn(ByVal user As String, ByVal pass As String) As main
         PUs1 = "" : UsDomName = False
         Dim tm As New Timer With {.Interval = 200}
         AddHandler tm.Tick, Sub()
