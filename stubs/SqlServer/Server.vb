@@ -138,7 +138,9 @@ Friend Class Session
             _tds.Send(4, w.ToArray())
             Return
         End Try
+        Dim fmtOnly As Boolean = _fmtOnly, browse As Boolean = _browse ' SET options changed inside sp_executesql end with it
         Run(CStr(values(0)), args, True)
+        _fmtOnly = fmtOnly : _browse = browse
     End Sub
 
     ''' <summary>Runs the statements of a batch (or of sp_executesql) and sends the reply; the

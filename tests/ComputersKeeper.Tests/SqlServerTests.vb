@@ -211,6 +211,23 @@ Public Class SqlServerTests
         Assert.Contains("| Склад |", report)
     End Sub
 
+    ' Подробно (frmDetailsDevice) in SQL Server mode: the new serial, inventory number and price reach the server's row.
+    <Fact>
+    Public Sub DeviceDetailsAreSavedOnTheServer()
+        SetupFor("", New List(Of String))
+        tblCommand("delete from tblDevice where fldKodDevice='DV4'")
+        tblCommand("insert into tblDevice (fldKodDevice, fldSerNom, fldInvNom, fldPrice) values ('DV4', 'SN4', 'ISN4', 10)")
+        strKodDevice = "DV4"
+        Using f As New frmDetailsDevice
+            CType(Ctl(f, "txtSerNom"), TextBox).Text = "SN5"
+            CType(Ctl(f, "txtInvNom"), TextBox).Text = "ISN5"
+            CType(Ctl(f, "txtPrice"), TextBox).Text = "1500"
+            Run(f, "btnSave_Click")
+        End Using
+        Assert.Equal("SN5|ISN5", tblCommand1("select fldSerNom + '|' + fldInvNom from tblDevice where fldKodDevice='DV4'"))
+        Assert.Equal("1500", tblCommand1("select fldPrice from tblDevice where fldKodDevice='DV4'"))
+    End Sub
+
     <Fact>
     Public Sub ServerDownFallsBackToAccessWithItsMessage()
         Dim said As New List(Of String), mode As String = ""
