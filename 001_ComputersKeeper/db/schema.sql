@@ -3,20 +3,21 @@
 -- Declared types give the .NET types Jet gave: VARCHAR -> String, DOUBLE -> Double, INT -> Int32,
 -- BOOLEAN -> Boolean, DATETIME -> Date (text 'yyyy-MM-dd HH:mm:ss'), BLOB -> Byte().
 -- Text compares without regard to case: NOCASE, which the stand-in replaces with a collation that
--- knows every alphabet; codes (fldKod...) stay binary. Dates the code keeps as ToShortDateString
+-- knows every alphabet; codes (fldKod...) stay binary (RTRIM). Both ignore trailing blanks, as
+-- Jet's = does. Dates the code keeps as ToShortDateString
 -- text (fldDatePlacing, fldBillDate, ...) are VARCHAR, as in the Jet file. A Yes/No column holds
 -- 0 or 1 and, as in Jet, never Null (a Null written becomes 0). tblOrder.fldk is the autonumber.
 
 CREATE TABLE "tblActiveUsers" (
-  "fldKodActiveUsers" VARCHAR(20) PRIMARY KEY,
+  "fldKodActiveUsers" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblAddNet" (
-  "fldKodAddNet" VARCHAR(20) PRIMARY KEY,
-  "fldKodPlace" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
+  "fldKodAddNet" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldIp" VARCHAR(255) COLLATE NOCASE,
   "fldM" VARCHAR(255) COLLATE NOCASE,
   "fldSh" VARCHAR(255) COLLATE NOCASE,
@@ -25,37 +26,37 @@ CREATE TABLE "tblAddNet" (
   "fldPar" VARCHAR(255) COLLATE NOCASE,
   "fldMac" VARCHAR(255) COLLATE NOCASE,
   "fldDopI" VARCHAR(255) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblAddPeople" (
-  "fldKodAddPeople" VARCHAR(20) PRIMARY KEY,
-  "fldKodPeople" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKodAddPeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblAddPlace" (
-  "fldKodAddPlace" VARCHAR(20) PRIMARY KEY,
-  "fldKodPeople" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKodAddPlace" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblArrivalOutlay" (
-  "fldKodArrivalOutlay" VARCHAR(20) PRIMARY KEY,
-  "fldKodTypeOutlay" VARCHAR(20),
-  "fldKodModelOutlay" VARCHAR(20),
-  "fldKodSupplier" VARCHAR(20),
+  "fldKodArrivalOutlay" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodTypeOutlay" VARCHAR(20) COLLATE RTRIM,
+  "fldKodModelOutlay" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSupplier" VARCHAR(20) COLLATE RTRIM,
   "fldBillNom" VARCHAR(255) COLLATE NOCASE,
   "fldBillDate" VARCHAR(255) COLLATE NOCASE,
   "fldPayNom" VARCHAR(255) COLLATE NOCASE,
@@ -63,18 +64,18 @@ CREATE TABLE "tblArrivalOutlay" (
   "fldWayBillNom" VARCHAR(255) COLLATE NOCASE,
   "fldWayBillDate" VARCHAR(255) COLLATE NOCASE,
   "fldPrice" DOUBLE,
-  "fldKodEdizm" VARCHAR(20),
+  "fldKodEdizm" VARCHAR(20) COLLATE RTRIM,
   "fldQuantity" DOUBLE,
   "fldSum" DOUBLE,
   "fldDate" DATETIME,
-  "fldKodDepot" VARCHAR(20),
+  "fldKodDepot" VARCHAR(20) COLLATE RTRIM,
   "fldOperator" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(255) COLLATE NOCASE,
   "fldRest" DOUBLE,
   "fldCourseU" DOUBLE,
   "fldPriceU" DOUBLE,
-  "fldKodPayer" VARCHAR(20),
-  "fldKodAdd" VARCHAR(20),
+  "fldKodPayer" VARCHAR(20) COLLATE RTRIM,
+  "fldKodAdd" VARCHAR(20) COLLATE RTRIM,
   "fldKOName" VARCHAR(255) COLLATE NOCASE,
   "fldKONDog" VARCHAR(255) COLLATE NOCASE,
   "fldKODateDog" DATETIME,
@@ -89,12 +90,12 @@ CREATE TABLE "tblArrivalOutlay" (
   "fldPrice2" DOUBLE,
   "fldPrice3" DOUBLE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblCertificate" (
-  "fldKod" VARCHAR(20) PRIMARY KEY,
+  "fldKod" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldBasis" VARCHAR(80) COLLATE NOCASE,
   "fldBillDate" VARCHAR(10) COLLATE NOCASE,
   "fldBillNom" VARCHAR(20) COLLATE NOCASE,
@@ -136,7 +137,7 @@ CREATE TABLE "tblCertificate" (
   "fldUser" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblCertificate1" (
-  "fldK" VARCHAR(20) PRIMARY KEY,
+  "fldK" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldAdr1" VARCHAR(50) COLLATE NOCASE,
   "fldAdr2" VARCHAR(50) COLLATE NOCASE,
   "fldBank11" VARCHAR(50) COLLATE NOCASE,
@@ -186,7 +187,7 @@ CREATE TABLE "tblCertificate1" (
   "fldUser" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblCfk" (
-  "fldKodCfk" VARCHAR(20) PRIMARY KEY,
+  "fldKodCfk" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldF" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
@@ -196,7 +197,7 @@ CREATE TABLE "tblCfk" (
   "fldColumnRasd1" DOUBLE
 );
 CREATE TABLE "tblCfkEvent" (
-  "fldKodCfkE" VARCHAR(20) PRIMARY KEY,
+  "fldKodCfkE" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldF" VARCHAR(255) COLLATE NOCASE,
@@ -204,11 +205,11 @@ CREATE TABLE "tblCfkEvent" (
   "fldCoding" VARCHAR(255) COLLATE NOCASE
 );
 CREATE TABLE "tblDemand" (
-  "fldK" VARCHAR(20) PRIMARY KEY,
+  "fldK" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblDevice" (
-  "fldKodDevice" VARCHAR(20) PRIMARY KEY,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldBillDate" VARCHAR(20) COLLATE NOCASE,
   "fldBillNom" VARCHAR(30) COLLATE NOCASE,
   "fldDatePlacing" VARCHAR(20) COLLATE NOCASE,
@@ -221,18 +222,18 @@ CREATE TABLE "tblDevice" (
   "fldHistoryMove" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldHistoryProf" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldInvNom" VARCHAR(40) COLLATE NOCASE,
-  "fldKodDepot" VARCHAR(20),
-  "fldKodDevice1" VARCHAR(20),
-  "fldKodDeviceOld" VARCHAR(20),
-  "fldKodDriver" VARCHAR(20),
-  "fldKodLiquidate" VARCHAR(20),
-  "fldKodModel" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
-  "fldKodPlacing" VARCHAR(20),
-  "fldKodState" VARCHAR(20),
-  "fldKodSupplier" VARCHAR(20),
-  "fldKodType" VARCHAR(20),
+  "fldKodDepot" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDevice1" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDeviceOld" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDriver" VARCHAR(20) COLLATE RTRIM,
+  "fldKodLiquidate" VARCHAR(20) COLLATE RTRIM,
+  "fldKodModel" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlacing" VARCHAR(20) COLLATE RTRIM,
+  "fldKodState" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSupplier" VARCHAR(20) COLLATE RTRIM,
+  "fldKodType" VARCHAR(20) COLLATE RTRIM,
   "fldKompl" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldLiquidate" VARCHAR(20) COLLATE NOCASE,
   "fldMakeDate" VARCHAR(20) COLLATE NOCASE,
@@ -247,11 +248,11 @@ CREATE TABLE "tblDevice" (
   "fldWayBillDate" VARCHAR(20) COLLATE NOCASE,
   "fldWayBillNom" VARCHAR(30) COLLATE NOCASE,
   "fldCourseU" DOUBLE,
-  "fldKodAdd" VARCHAR(20),
-  "fldKodPayer" VARCHAR(20),
+  "fldKodAdd" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPayer" VARCHAR(20) COLLATE RTRIM,
   "fldPriceU" DOUBLE,
-  "fldKodMol" VARCHAR(20),
-  "fldKodServicePeople" VARCHAR(20),
+  "fldKodMol" VARCHAR(20) COLLATE RTRIM,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM,
   "fldDateInput" DATETIME,
   "fldServiceLife" DOUBLE,
   "fldOKFO" VARCHAR(255) COLLATE NOCASE,
@@ -260,9 +261,9 @@ CREATE TABLE "tblDevice" (
   "fldPrice2" DOUBLE,
   "fldPrice3" DOUBLE,
   "fldIzn" DOUBLE,
-  "fldKodFirm" VARCHAR(20),
-  "fldKodShop" VARCHAR(20),
-  "fldKodSite" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
+  "fldKodShop" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSite" VARCHAR(20) COLLATE RTRIM,
   "fldOName" VARCHAR(255) COLLATE NOCASE,
   "fldONDog" VARCHAR(255) COLLATE NOCASE,
   "fldODateDog" DATETIME,
@@ -275,34 +276,34 @@ CREATE TABLE "tblDevice" (
   "fldOBillDate" DATETIME,
   "fldONote" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblDeviceMolPeople" (
-  "fldKodDeviceMolPeople" VARCHAR(20) PRIMARY KEY,
-  "fldKodMol" VARCHAR(20),
-  "fldKodDevice" VARCHAR(20),
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKodDeviceMolPeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodMol" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM,
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblDeviceServicePeople" (
-  "fldKodDeviceServicePeople" VARCHAR(20) PRIMARY KEY,
-  "fldKodServicePeople" VARCHAR(20),
-  "fldKodDevice" VARCHAR(20),
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKodDeviceServicePeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM,
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblDocuments" (
-  "fldKodDocuments" VARCHAR(20) PRIMARY KEY,
-  "fldKodDocument" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
+  "fldKodDocuments" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodDocument" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldSerDoc" VARCHAR(255) COLLATE NOCASE,
   "fldNDoc" VARCHAR(255) COLLATE NOCASE,
   "fldNVDoc" VARCHAR(255) COLLATE NOCASE,
@@ -311,35 +312,35 @@ CREATE TABLE "tblDocuments" (
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblDomain" (
-  "fldKodDomain" VARCHAR(20) PRIMARY KEY,
+  "fldKodDomain" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(30) COLLATE NOCASE,
   "fldAdmName" VARCHAR(30) COLLATE NOCASE,
   "fldContr" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblEdizm" (
-  "fldKodEdizm" VARCHAR(20) PRIMARY KEY,
+  "fldKodEdizm" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(30) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblEvent" (
-  "fldKodEvent" VARCHAR(20) PRIMARY KEY,
+  "fldKodEvent" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldGr" VARCHAR(255) COLLATE NOCASE,
-  "fldKodCfkE" VARCHAR(20),
+  "fldKodCfkE" VARCHAR(20) COLLATE RTRIM,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldPar" VARCHAR(255) COLLATE NOCASE,
@@ -350,20 +351,20 @@ CREATE TABLE "tblEvent" (
   "fldAct" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 CREATE TABLE "tblFamily" (
-  "fldKodFamily" VARCHAR(20) PRIMARY KEY,
+  "fldKodFamily" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDate" VARCHAR(20) COLLATE NOCASE,
-  "fldKodRelation" VARCHAR(20),
+  "fldKodRelation" VARCHAR(20) COLLATE RTRIM,
   "fldNameF" VARCHAR(255) COLLATE NOCASE,
   "fldNoteF" VARCHAR(250) COLLATE NOCASE,
-  "fldKodPeople" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblFiles" (
-  "fldKodFiles" VARCHAR(20) PRIMARY KEY,
+  "fldKodFiles" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldChecked" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldPatch" VARCHAR(255) COLLATE NOCASE,
   "fldNameSQL" VARCHAR(255) COLLATE NOCASE,
@@ -373,25 +374,25 @@ CREATE TABLE "tblFiles" (
   "fldNT" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 CREATE TABLE "tblGrDepot" (
-  "fldKodGrDepot" VARCHAR(20) PRIMARY KEY,
-  "fldKodGr" VARCHAR(20),
-  "fldKodDepot" VARCHAR(20)
+  "fldKodGrDepot" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDepot" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblGrFirm" (
-  "fldKodGrFirm" VARCHAR(20) PRIMARY KEY,
-  "fldKodGr" VARCHAR(20),
-  "fldKodFirm" VARCHAR(20)
+  "fldKodGrFirm" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM,
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblGrMenu" (
-  "fldKodGrMenu" VARCHAR(20) PRIMARY KEY,
-  "fldKodGr" VARCHAR(20),
+  "fldKodGrMenu" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM,
   "fldItemE" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldItemName" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblGrTables" (
-  "fldKodGrTables" VARCHAR(20) PRIMARY KEY,
-  "fldKodGr" VARCHAR(20),
+  "fldKodGrTables" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM,
   "fldItemName" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldItemRead" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -401,103 +402,103 @@ CREATE TABLE "tblGrTables" (
   "fldItemE" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 CREATE TABLE "tblGrUsers" (
-  "fldKodGr" VARCHAR(20) PRIMARY KEY,
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldGrName" VARCHAR(255) COLLATE NOCASE
 );
 CREATE TABLE "tblHistoryMove" (
-  "fldKodMove" VARCHAR(20) PRIMARY KEY,
+  "fldKodMove" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDatePlacing" VARCHAR(20) COLLATE NOCASE,
   "fldFioPlacing" VARCHAR(30) COLLATE NOCASE,
-  "fldKodDepot" VARCHAR(20),
-  "fldKodDevice" VARCHAR(20),
-  "fldKodDevice1" VARCHAR(20),
-  "fldKodFirm" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
-  "fldKodPlacing" VARCHAR(20),
-  "fldKodShop" VARCHAR(20),
-  "fldKodSite" VARCHAR(20),
-  "fldKodState" VARCHAR(20),
+  "fldKodDepot" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDevice1" VARCHAR(20) COLLATE RTRIM,
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlacing" VARCHAR(20) COLLATE RTRIM,
+  "fldKodShop" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSite" VARCHAR(20) COLLATE RTRIM,
+  "fldKodState" VARCHAR(20) COLLATE RTRIM,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldTypeMove" INT,
   "fldUser" VARCHAR(30) COLLATE NOCASE DEFAULT '',
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblHistoryService" (
-  "fldKodHistory" VARCHAR(20) PRIMARY KEY,
-  "fldKodDevice" VARCHAR(20),
+  "fldKodHistory" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM,
   "fldD1" DATETIME,
   "fldD2" DATETIME,
   "fldHar" VARCHAR(250) COLLATE NOCASE,
-  "fldKodService" VARCHAR(20),
+  "fldKodService" VARCHAR(20) COLLATE RTRIM,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKodPlan" VARCHAR(20) DEFAULT 'xxx',
+  "fldKodPlan" VARCHAR(20) COLLATE RTRIM DEFAULT 'xxx',
   "fldOperator1" VARCHAR(255) COLLATE NOCASE DEFAULT '?',
   "fldPrice" DOUBLE DEFAULT 0,
   "fldPay1" DOUBLE DEFAULT 0,
   "fldUser" VARCHAR(30) COLLATE NOCASE DEFAULT '',
   "fldChange" DATETIME,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblHistoryServicePeople" (
-  "fldKodHistoryServicePeople" VARCHAR(20) PRIMARY KEY,
-  "fldKodHistory" VARCHAR(20),
-  "fldKodServicePeople" VARCHAR(20),
+  "fldKodHistoryServicePeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodHistory" VARCHAR(20) COLLATE RTRIM,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM,
   "fldPay" DOUBLE,
   "fldCheck" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblHoliday" (
-  "fldKodHoliday" VARCHAR(20) PRIMARY KEY,
+  "fldKodHoliday" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDate1" VARCHAR(20) COLLATE NOCASE,
   "fldDate2" VARCHAR(20) COLLATE NOCASE,
-  "fldKodTypeHoliday" VARCHAR(20),
+  "fldKodTypeHoliday" VARCHAR(20) COLLATE RTRIM,
   "fldNoteH" VARCHAR(250) COLLATE NOCASE,
-  "fldKodPeople" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblImportDevProg" (
-  "fldKodImportDevProg" VARCHAR(20) PRIMARY KEY,
+  "fldKodImportDevProg" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDev" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldImp" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldNameTypeI" VARCHAR(255) COLLATE NOCASE,
   "fldNameModelI" VARCHAR(255) COLLATE NOCASE,
   "fldSerNomI" VARCHAR(255) COLLATE NOCASE,
   "fldNameProgI" VARCHAR(255) COLLATE NOCASE,
-  "fldKodImportMag" VARCHAR(20),
+  "fldKodImportMag" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldIcoTypeI" BLOB
 );
 CREATE TABLE "tblImportGr" (
-  "fldKodGr" VARCHAR(20) PRIMARY KEY,
-  "fldKodCfk" VARCHAR(20),
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodCfk" VARCHAR(20) COLLATE RTRIM,
   "fldGr" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKodGr1" VARCHAR(20),
+  "fldKodGr1" VARCHAR(20) COLLATE RTRIM,
   "fldNameGr" VARCHAR(255) COLLATE NOCASE,
   "fldPgr" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldColumnGr" DOUBLE,
   "fldIcoGr" BLOB
 );
 CREATE TABLE "tblImportMag" (
-  "fldKodImportMag" VARCHAR(20) PRIMARY KEY,
-  "fldKodMgEvent" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
+  "fldKodImportMag" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodMgEvent" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
   "fldMgMessage" VARCHAR(255) COLLATE NOCASE,
   "fldDo" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldChange" DATETIME,
@@ -505,8 +506,8 @@ CREATE TABLE "tblImportMag" (
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblImportPar" (
-  "fldKodPar" VARCHAR(20) PRIMARY KEY,
-  "fldKodGr" VARCHAR(20),
+  "fldKodPar" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM,
   "fldTip" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldT" VARCHAR(255) COLLATE NOCASE,
@@ -524,7 +525,7 @@ CREATE TABLE "tblImportPar" (
   "fldRemove" VARCHAR(255) COLLATE NOCASE
 );
 CREATE TABLE "tblIP" (
-  "fldKodIP" VARCHAR(20) PRIMARY KEY,
+  "fldKodIP" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldNameIP" VARCHAR(255) COLLATE NOCASE,
   "fldIP" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldIP1" VARCHAR(255) COLLATE NOCASE,
@@ -540,21 +541,21 @@ CREATE TABLE "tblIP" (
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblLicense" (
-  "fldKodLicense" VARCHAR(20) PRIMARY KEY,
+  "fldKodLicense" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldKeyL" VARCHAR(255) COLLATE NOCASE,
   "fldNameL" VARCHAR(255) COLLATE NOCASE,
   "fldDateLicense" DATETIME,
-  "fldKodFirm" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
   "fldSum" DOUBLE,
   "fldSum1" DOUBLE,
   "fldNLicense" VARCHAR(255) COLLATE NOCASE,
   "fldInvNom" VARCHAR(255) COLLATE NOCASE,
-  "fldKodMol" VARCHAR(20),
+  "fldKodMol" VARCHAR(20) COLLATE RTRIM,
   "fldCurVer" VARCHAR(255) COLLATE NOCASE,
   "fldBuyVer" VARCHAR(255) COLLATE NOCASE,
   "fldQ" DOUBLE,
   "fldQUsers" DOUBLE,
-  "fldKodCorp" VARCHAR(20),
+  "fldKodCorp" VARCHAR(20) COLLATE RTRIM,
   "fldDateKey" DATETIME,
   "fldDateR" DATETIME,
   "fldAct" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -564,7 +565,7 @@ CREATE TABLE "tblLicense" (
   "fldOName" VARCHAR(255) COLLATE NOCASE,
   "fldONDog" VARCHAR(255) COLLATE NOCASE,
   "fldODateDog" DATETIME,
-  "fldKodSupplier" VARCHAR(20),
+  "fldKodSupplier" VARCHAR(20) COLLATE RTRIM,
   "fldBillNom" VARCHAR(255) COLLATE NOCASE,
   "fldBillDate" VARCHAR(255) COLLATE NOCASE,
   "fldPayNom" VARCHAR(255) COLLATE NOCASE,
@@ -575,21 +576,21 @@ CREATE TABLE "tblLicense" (
   "fldOBillDate" VARCHAR(255) COLLATE NOCASE,
   "fldDatePlacing" DATETIME,
   "fldLiquidate" VARCHAR(255) COLLATE NOCASE,
-  "fldKodPlacing" VARCHAR(20),
-  "fldKodState" VARCHAR(20),
-  "fldKodLiquidate" VARCHAR(20),
+  "fldKodPlacing" VARCHAR(20) COLLATE RTRIM,
+  "fldKodState" VARCHAR(20) COLLATE RTRIM,
+  "fldKodLiquidate" VARCHAR(20) COLLATE RTRIM,
   "fldNameP" VARCHAR(255) COLLATE NOCASE,
-  "fldKodTypeProgram" VARCHAR(20),
+  "fldKodTypeProgram" VARCHAR(20) COLLATE RTRIM,
   "fldCourseU" DOUBLE,
   "fldSumU" DOUBLE,
-  "fldKodAdd" VARCHAR(20),
+  "fldKodAdd" VARCHAR(20) COLLATE RTRIM,
   "fldRest" DOUBLE,
-  "fldKodFirm1" VARCHAR(20),
-  "fldKodProgramm" VARCHAR(20),
+  "fldKodFirm1" VARCHAR(20) COLLATE RTRIM,
+  "fldKodProgramm" VARCHAR(20) COLLATE RTRIM,
   "fldUser" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblMagazine" (
-  "fldKodMagazine" VARCHAR(20) PRIMARY KEY,
+  "fldKodMagazine" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldEvent" VARCHAR(255) COLLATE NOCASE,
   "fldObject" VARCHAR(255) COLLATE NOCASE,
   "fldAddition" VARCHAR(255) COLLATE NOCASE,
@@ -598,7 +599,7 @@ CREATE TABLE "tblMagazine" (
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblMerge" (
-  "fldKodMerge" VARCHAR(20) PRIMARY KEY,
+  "fldKodMerge" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldChange" DATETIME,
   "fldTypeRec" VARCHAR(255) COLLATE NOCASE,
   "fldMessage" VARCHAR(255) COLLATE NOCASE,
@@ -606,49 +607,49 @@ CREATE TABLE "tblMerge" (
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblModel" (
-  "fldKodQModel" VARCHAR(20) PRIMARY KEY,
-  "fldKodQuery" VARCHAR(20),
-  "fldKodType" VARCHAR(20),
-  "fldKod100" VARCHAR(20),
+  "fldKodQModel" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodQuery" VARCHAR(20) COLLATE RTRIM,
+  "fldKodType" VARCHAR(20) COLLATE RTRIM,
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
   "fldCapacity1" VARCHAR(255) COLLATE NOCASE,
   "fldCapacity2" VARCHAR(255) COLLATE NOCASE,
-  "fldKodModel" VARCHAR(20),
+  "fldKodModel" VARCHAR(20) COLLATE RTRIM,
   "fldNote" VARCHAR(255) COLLATE NOCASE,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblModelOutlay" (
-  "fldKodModelOutlay" VARCHAR(20) PRIMARY KEY,
+  "fldKodModelOutlay" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldNameModelOutlay" VARCHAR(50) COLLATE NOCASE,
-  "fldKodTypeOutlay" VARCHAR(20),
-  "fldKodCorp" VARCHAR(20),
+  "fldKodTypeOutlay" VARCHAR(20) COLLATE RTRIM,
+  "fldKodCorp" VARCHAR(20) COLLATE RTRIM,
   "fldOperator" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(255) COLLATE NOCASE,
-  "fldKodEdizm" VARCHAR(20),
+  "fldKodEdizm" VARCHAR(20) COLLATE RTRIM,
   "fldIcoModelOutlay" BLOB,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldNFile" VARCHAR(255) COLLATE NOCASE,
   "fldChange" DATETIME,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblMotionOutlay" (
-  "fldKodMotion" VARCHAR(20) PRIMARY KEY,
-  "fldKodDevice" VARCHAR(20),
+  "fldKodMotion" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM,
   "fldDateMotion" DATETIME,
-  "fldKodArrivalOutlay" VARCHAR(20),
-  "fldKodDepot" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
+  "fldKodArrivalOutlay" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDepot" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldQMotion" DOUBLE,
   "fldSMotion" DOUBLE,
   "fldPrice2" DOUBLE,
   "fldPrice3" DOUBLE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE
 );
@@ -660,7 +661,7 @@ CREATE TABLE "tblOrder" (
   "fldDepot" VARCHAR(255) COLLATE NOCASE,
   "fldEdizm" VARCHAR(255) COLLATE NOCASE,
   "fldFirm" VARCHAR(255) COLLATE NOCASE,
-  "fldKodForm" VARCHAR(20),
+  "fldKodForm" VARCHAR(20) COLLATE RTRIM,
   "fldN" VARCHAR(255) COLLATE NOCASE,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldPost1" VARCHAR(255) COLLATE NOCASE,
@@ -676,27 +677,27 @@ CREATE TABLE "tblOrder" (
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblPeopleServicePeople" (
-  "fldKodPeopleServicePeople" VARCHAR(20) PRIMARY KEY,
-  "fldKodPeople" VARCHAR(20),
-  "fldKodServicePeople" VARCHAR(20),
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKodPeopleServicePeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblPlaceServicePeople" (
-  "fldKodPlaceServicePeople" VARCHAR(20) PRIMARY KEY,
-  "fldKodPlace" VARCHAR(20),
-  "fldKodServicePeople" VARCHAR(20),
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKodPlaceServicePeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblPlanService" (
-  "fldKodPlan" VARCHAR(20) PRIMARY KEY,
+  "fldKodPlan" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldD1" DATETIME,
   "fldD2" DATETIME,
   "fldHar" VARCHAR(255) COLLATE NOCASE,
@@ -704,50 +705,50 @@ CREATE TABLE "tblPlanService" (
   "fldPrice" DOUBLE,
   "fldOperator1" VARCHAR(255) COLLATE NOCASE,
   "fldPay1" DOUBLE,
-  "fldKodService" VARCHAR(20),
-  "fldKodDevice" VARCHAR(20),
+  "fldKodService" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldChange" DATETIME,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblPlanServicePeople" (
-  "fldKodPlanServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodPlanServicePeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldPay" DOUBLE,
   "fldCheck" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-  "fldKodPlan" VARCHAR(20),
-  "fldKodServicePeople" VARCHAR(20),
+  "fldKodPlan" VARCHAR(20) COLLATE RTRIM,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblProgramms" (
-  "fldKodProg" VARCHAR(20) PRIMARY KEY,
+  "fldKodProg" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDateSetup" DATETIME,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKodPlace" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
-  "fldKodProgramm" VARCHAR(20),
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodProgramm" VARCHAR(20) COLLATE RTRIM,
   "fldInvNom" VARCHAR(255) COLLATE NOCASE,
   "fldPrice" DOUBLE,
   "fldPrice1" DOUBLE,
-  "fldKodSupplier" VARCHAR(20),
-  "fldKodMol" VARCHAR(20),
+  "fldKodSupplier" VARCHAR(20) COLLATE RTRIM,
+  "fldKodMol" VARCHAR(20) COLLATE RTRIM,
   "fldBillNom" VARCHAR(255) COLLATE NOCASE,
   "fldBillDate" VARCHAR(255) COLLATE NOCASE,
   "fldCourseU" DOUBLE,
   "fldPriceU" DOUBLE,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblQuery" (
-  "fldKodQuery" VARCHAR(20) PRIMARY KEY,
+  "fldKodQuery" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldNameQuery" VARCHAR(255) COLLATE NOCASE,
   "fldAnd" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
@@ -756,7 +757,7 @@ CREATE TABLE "tblQuery" (
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblRecycleDevice" (
-  "fldKodDevice" VARCHAR(20) PRIMARY KEY,
+  "fldKodDevice" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldBillDate" VARCHAR(20) COLLATE NOCASE,
   "fldBillNom" VARCHAR(30) COLLATE NOCASE,
   "fldDatePlacing" VARCHAR(20) COLLATE NOCASE,
@@ -769,18 +770,18 @@ CREATE TABLE "tblRecycleDevice" (
   "fldHistoryMove" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldHistoryProf" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldInvNom" VARCHAR(40) COLLATE NOCASE,
-  "fldKodDepot" VARCHAR(20),
-  "fldKodDevice1" VARCHAR(20),
-  "fldKodDeviceOld" VARCHAR(20),
-  "fldKodDriver" VARCHAR(20),
-  "fldKodLiquidate" VARCHAR(20),
-  "fldKodModel" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
-  "fldKodPlacing" VARCHAR(20),
-  "fldKodState" VARCHAR(20),
-  "fldKodSupplier" VARCHAR(20),
-  "fldKodType" VARCHAR(20),
+  "fldKodDepot" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDevice1" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDeviceOld" VARCHAR(20) COLLATE RTRIM,
+  "fldKodDriver" VARCHAR(20) COLLATE RTRIM,
+  "fldKodLiquidate" VARCHAR(20) COLLATE RTRIM,
+  "fldKodModel" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlacing" VARCHAR(20) COLLATE RTRIM,
+  "fldKodState" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSupplier" VARCHAR(20) COLLATE RTRIM,
+  "fldKodType" VARCHAR(20) COLLATE RTRIM,
   "fldKompl" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldLiquidate" VARCHAR(20) COLLATE NOCASE,
   "fldMakeDate" VARCHAR(20) COLLATE NOCASE,
@@ -795,11 +796,11 @@ CREATE TABLE "tblRecycleDevice" (
   "fldWayBillDate" VARCHAR(20) COLLATE NOCASE,
   "fldWayBillNom" VARCHAR(30) COLLATE NOCASE,
   "fldCourseU" DOUBLE,
-  "fldKodAdd" VARCHAR(20),
-  "fldKodPayer" VARCHAR(20),
+  "fldKodAdd" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPayer" VARCHAR(20) COLLATE RTRIM,
   "fldPriceU" DOUBLE,
-  "fldKodMol" VARCHAR(20),
-  "fldKodServicePeople" VARCHAR(20),
+  "fldKodMol" VARCHAR(20) COLLATE RTRIM,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM,
   "fldDateInput" DATETIME,
   "fldServiceLife" DOUBLE,
   "fldOKFO" VARCHAR(255) COLLATE NOCASE,
@@ -808,9 +809,9 @@ CREATE TABLE "tblRecycleDevice" (
   "fldPrice2" DOUBLE,
   "fldPrice3" DOUBLE,
   "fldIzn" DOUBLE,
-  "fldKodFirm" VARCHAR(20),
-  "fldKodShop" VARCHAR(20),
-  "fldKodSite" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
+  "fldKodShop" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSite" VARCHAR(20) COLLATE RTRIM,
   "fldOName" VARCHAR(255) COLLATE NOCASE,
   "fldONDog" VARCHAR(255) COLLATE NOCASE,
   "fldODateDog" DATETIME,
@@ -823,20 +824,20 @@ CREATE TABLE "tblRecycleDevice" (
   "fldOBillDate" DATETIME,
   "fldONote" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSetting" (
-  "fldS" VARCHAR(20) PRIMARY KEY
+  "fldS" VARCHAR(20) COLLATE RTRIM PRIMARY KEY
 );
 CREATE TABLE "tblSite" (
-  "fldKodSite" VARCHAR(20) PRIMARY KEY,
-  "fldKodShop" VARCHAR(20),
-  "fldKodFirm" VARCHAR(20),
+  "fldKodSite" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodShop" VARCHAR(20) COLLATE RTRIM,
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKodBoss" VARCHAR(20),
+  "fldKodBoss" VARCHAR(20) COLLATE RTRIM,
   "fldEmail" VARCHAR(20) COLLATE NOCASE,
   "fldPhone" VARCHAR(30) COLLATE NOCASE,
   "fldAdr" VARCHAR(50) COLLATE NOCASE,
@@ -848,11 +849,11 @@ CREATE TABLE "tblSite" (
   "fldChange" DATETIME,
   "fldNFile1" VARCHAR(255) COLLATE NOCASE,
   "fldNFile2" VARCHAR(255) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprCorp" (
-  "fldKodCorp" VARCHAR(20) PRIMARY KEY,
+  "fldKodCorp" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(40) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
@@ -861,7 +862,7 @@ CREATE TABLE "tblSprCorp" (
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprDepot" (
-  "fldKodDepot" VARCHAR(20) PRIMARY KEY,
+  "fldKodDepot" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldAdr" VARCHAR(50) COLLATE NOCASE,
   "fldFio" VARCHAR(30) COLLATE NOCASE,
   "fldName" VARCHAR(40) COLLATE NOCASE,
@@ -870,61 +871,61 @@ CREATE TABLE "tblSprDepot" (
   "fldNameDepot" VARCHAR(40) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldChange" DATETIME,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprDocuments" (
-  "fldKodDocument" VARCHAR(20) PRIMARY KEY,
+  "fldKodDocument" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprDop" (
-  "fldKodAdd" VARCHAR(20) PRIMARY KEY,
+  "fldKodAdd" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldNameDop" VARCHAR(30) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprDriver" (
-  "fldKodDriver" VARCHAR(20) PRIMARY KEY,
+  "fldKodDriver" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(40) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprEducation" (
-  "fldKodEducation" VARCHAR(20) PRIMARY KEY,
+  "fldKodEducation" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprFamilyStatus" (
-  "fldKodFamilyStatus" VARCHAR(20) PRIMARY KEY,
+  "fldKodFamilyStatus" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprFirm" (
-  "fldKodFirm" VARCHAR(30) PRIMARY KEY,
+  "fldKodFirm" VARCHAR(30) COLLATE RTRIM PRIMARY KEY,
   "fldAdr" VARCHAR(50) COLLATE NOCASE,
   "fldEmail" VARCHAR(20) COLLATE NOCASE,
   "fldName" VARCHAR(50) COLLATE NOCASE,
@@ -933,7 +934,7 @@ CREATE TABLE "tblSprFirm" (
   "fldPhone" VARCHAR(20) COLLATE NOCASE,
   "fldNameFirm" VARCHAR(50) COLLATE NOCASE,
   "fldIconFirm" BLOB,
-  "fldKodBoss" VARCHAR(20),
+  "fldKodBoss" VARCHAR(20) COLLATE RTRIM,
   "fldFax" VARCHAR(255) COLLATE NOCASE,
   "fldRegDate" DATETIME,
   "fldUAdr" VARCHAR(255) COLLATE NOCASE,
@@ -950,28 +951,28 @@ CREATE TABLE "tblSprFirm" (
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldNFile1" VARCHAR(255) COLLATE NOCASE,
   "fldNFile2" VARCHAR(255) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprLiquidate" (
-  "fldKodLiquidate" VARCHAR(20) PRIMARY KEY,
+  "fldKodLiquidate" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(40) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprModel" (
-  "fldKodModel" VARCHAR(20) PRIMARY KEY,
-  "fldKodCorp" VARCHAR(20),
-  "fldKodType" VARCHAR(20),
+  "fldKodModel" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodCorp" VARCHAR(20) COLLATE RTRIM,
+  "fldKodType" VARCHAR(20) COLLATE RTRIM,
   "fldNameModel" VARCHAR(70) COLLATE NOCASE,
   "fldOperator" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(255) COLLATE NOCASE,
-  "fldKodEdizm" VARCHAR(20),
+  "fldKodEdizm" VARCHAR(20) COLLATE RTRIM,
   "fldCapacity" DOUBLE,
   "fldKompl" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldIcoModel" BLOB,
@@ -979,51 +980,51 @@ CREATE TABLE "tblSprModel" (
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldNFile" VARCHAR(255) COLLATE NOCASE,
   "fldChange" DATETIME,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprMolPeople" (
-  "fldKodMol" VARCHAR(20) PRIMARY KEY,
+  "fldKodMol" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDop" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKodPeople" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldChange" DATETIME,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprNation" (
-  "fldKodNation" VARCHAR(20) PRIMARY KEY,
+  "fldKodNation" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprNationality" (
-  "fldKodNationality" VARCHAR(20) PRIMARY KEY,
+  "fldKodNationality" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprPeople" (
-  "fldKodPeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldAdr" VARCHAR(50) COLLATE NOCASE,
   "fldDol" VARCHAR(40) COLLATE NOCASE,
   "fldFio" VARCHAR(40) COLLATE NOCASE,
   "fldIco" BLOB,
-  "fldKodDomain" VARCHAR(20),
-  "fldKodFirm" VARCHAR(20),
-  "fldKodPlace" VARCHAR(20),
-  "fldKodShop" VARCHAR(20),
-  "fldKodSite" VARCHAR(20),
+  "fldKodDomain" VARCHAR(20) COLLATE RTRIM,
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM,
+  "fldKodShop" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSite" VARCHAR(20) COLLATE RTRIM,
   "fldNetName" VARCHAR(40) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
@@ -1044,7 +1045,7 @@ CREATE TABLE "tblSprPeople" (
   "fldEMailS" VARCHAR(255) COLLATE NOCASE,
   "fldAddNetName" VARCHAR(255) COLLATE NOCASE,
   "fldE" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-  "fldKodNation" VARCHAR(20),
+  "fldKodNation" VARCHAR(20) COLLATE RTRIM,
   "fldDateBirth" VARCHAR(20) COLLATE NOCASE,
   "fldSex" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldInternet" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -1052,9 +1053,9 @@ CREATE TABLE "tblSprPeople" (
   "fldPublicEMail" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldPlaceRegistr" VARCHAR(255) COLLATE NOCASE,
   "fldPlaceResiden" VARCHAR(255) COLLATE NOCASE,
-  "fldKodNationality" VARCHAR(20),
-  "fldKodFamilyStatus" VARCHAR(20),
-  "fldKodEducation" VARCHAR(20),
+  "fldKodNationality" VARCHAR(20) COLLATE RTRIM,
+  "fldKodFamilyStatus" VARCHAR(20) COLLATE RTRIM,
+  "fldKodEducation" VARCHAR(20) COLLATE RTRIM,
   "fldNFileI" VARCHAR(255) COLLATE NOCASE,
   "fldLock" VARCHAR(255) COLLATE NOCASE,
   "fldR" VARCHAR(255) COLLATE NOCASE,
@@ -1066,19 +1067,19 @@ CREATE TABLE "tblSprPeople" (
   "fldNFile2" VARCHAR(255) COLLATE NOCASE,
   "fldNFile" VARCHAR(255) COLLATE NOCASE,
   "fldDatePr" VARCHAR(20) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprPlace" (
-  "fldKodPlace" VARCHAR(20) PRIMARY KEY,
+  "fldKodPlace" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldAdr" VARCHAR(40) COLLATE NOCASE,
   "fldHar" VARCHAR(40) COLLATE NOCASE,
   "fldIconPlace" BLOB,
-  "fldKodDomain" VARCHAR(20),
-  "fldKodFirm" VARCHAR(20),
-  "fldKodPeople" VARCHAR(20),
-  "fldKodShop" VARCHAR(20),
-  "fldKodSite" VARCHAR(20),
+  "fldKodDomain" VARCHAR(20) COLLATE RTRIM,
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodShop" VARCHAR(20) COLLATE RTRIM,
+  "fldKodSite" VARCHAR(20) COLLATE RTRIM,
   "fldName" VARCHAR(40) COLLATE NOCASE,
   "fldNetName" VARCHAR(30) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
@@ -1099,88 +1100,88 @@ CREATE TABLE "tblSprPlace" (
   "fldNFile1" VARCHAR(255) COLLATE NOCASE,
   "fldNFile2" VARCHAR(255) COLLATE NOCASE,
   "fldNFile" VARCHAR(255) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprPlacing" (
-  "fldKodPlacing" VARCHAR(20) PRIMARY KEY,
+  "fldKodPlacing" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(40) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprPost" (
-  "fldKodPost" VARCHAR(20) PRIMARY KEY,
+  "fldKodPost" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprProgramms" (
-  "fldKodProgramm" VARCHAR(20) PRIMARY KEY,
+  "fldKodProgramm" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldCorp" VARCHAR(150) COLLATE NOCASE,
   "fldKey" VARCHAR(150) COLLATE NOCASE,
   "fldNameProg" VARCHAR(150) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKodTypeProgram" VARCHAR(20),
-  "fldKodCorp" VARCHAR(20),
-  "fldKodLicense" VARCHAR(20),
+  "fldKodTypeProgram" VARCHAR(20) COLLATE RTRIM,
+  "fldKodCorp" VARCHAR(20) COLLATE RTRIM,
+  "fldKodLicense" VARCHAR(20) COLLATE RTRIM,
   "fldNameL" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldChange" DATETIME,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprRelation" (
-  "fldKodRelation" VARCHAR(20) PRIMARY KEY,
+  "fldKodRelation" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprService" (
-  "fldKodService" VARCHAR(20) PRIMARY KEY,
+  "fldKodService" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldNameService" VARCHAR(150) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprServicePeople" (
-  "fldKodServicePeople" VARCHAR(20) PRIMARY KEY,
+  "fldKodServicePeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDop" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKodPeople" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldChange" DATETIME,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprShop" (
-  "fldKodShop" VARCHAR(20) PRIMARY KEY,
+  "fldKodShop" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(30) COLLATE NOCASE,
   "fldAdr" VARCHAR(50) COLLATE NOCASE,
   "fldPhone" VARCHAR(30) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldEmail" VARCHAR(20) COLLATE NOCASE,
-  "fldKodFirm" VARCHAR(20),
+  "fldKodFirm" VARCHAR(20) COLLATE RTRIM,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldNameShop" VARCHAR(30) COLLATE NOCASE,
   "fldIcoShop" BLOB,
-  "fldKodBoss" VARCHAR(20),
+  "fldKodBoss" VARCHAR(20) COLLATE RTRIM,
   "Fax" VARCHAR(255) COLLATE NOCASE,
   "fldUAdr" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
@@ -1188,11 +1189,11 @@ CREATE TABLE "tblSprShop" (
   "fldNFile1" VARCHAR(255) COLLATE NOCASE,
   "fldNFile2" VARCHAR(255) COLLATE NOCASE,
   "fldFax" VARCHAR(255) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblSprState" (
-  "fldKodState" VARCHAR(20) PRIMARY KEY,
+  "fldKodState" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(40) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
@@ -1202,12 +1203,12 @@ CREATE TABLE "tblSprState" (
   "fldB" DOUBLE DEFAULT 0,
   "fldColor" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprSupplier" (
-  "fldKodSupplier" VARCHAR(20) PRIMARY KEY,
+  "fldKodSupplier" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldAdr" VARCHAR(50) COLLATE NOCASE,
   "fldName" VARCHAR(40) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
@@ -1224,70 +1225,70 @@ CREATE TABLE "tblSprSupplier" (
   "fldKs" VARCHAR(255) COLLATE NOCASE,
   "fldEMailSu" VARCHAR(255) COLLATE NOCASE,
   "fldBux" VARCHAR(255) COLLATE NOCASE,
-  "fldKodBoss" VARCHAR(20),
+  "fldKodBoss" VARCHAR(20) COLLATE RTRIM,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprType" (
-  "fldKodType" VARCHAR(20) PRIMARY KEY,
+  "fldKodType" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldIcoType" BLOB,
   "fldNameType" VARCHAR(70) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
   "fldNote" VARCHAR(255) COLLATE NOCASE,
   "fldCheck1" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblSprTypeHoliday" (
-  "fldKodTypeHoliday" VARCHAR(20) PRIMARY KEY,
+  "fldKodTypeHoliday" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblSprTypeTraining" (
-  "fldKodTypeTraining" VARCHAR(20) PRIMARY KEY,
+  "fldKodTypeTraining" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblTraining" (
-  "fldKodTraining" VARCHAR(20) PRIMARY KEY,
+  "fldKodTraining" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDate1" VARCHAR(20) COLLATE NOCASE,
   "fldDate2" VARCHAR(20) COLLATE NOCASE,
-  "fldKodTypeTraining" VARCHAR(20),
+  "fldKodTypeTraining" VARCHAR(20) COLLATE RTRIM,
   "fldNoteT" VARCHAR(250) COLLATE NOCASE,
-  "fldKodPeople" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblTypeOutlay" (
-  "fldKodTypeOutlay" VARCHAR(20) PRIMARY KEY,
+  "fldKodTypeOutlay" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldNameTypeOutlay" VARCHAR(50) COLLATE NOCASE,
   "fldOperator" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(255) COLLATE NOCASE,
   "fldIcoTypeOutlay" BLOB,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20),
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME
 );
 CREATE TABLE "tblTypeProgram" (
-  "fldKodTypeProgram" VARCHAR(20) PRIMARY KEY,
+  "fldKodTypeProgram" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldName" VARCHAR(255) COLLATE NOCASE,
   "fldNote" VARCHAR(250) COLLATE NOCASE,
   "fldChange" DATETIME,
@@ -1295,8 +1296,8 @@ CREATE TABLE "tblTypeProgram" (
   "fldOperator" VARCHAR(30) COLLATE NOCASE
 );
 CREATE TABLE "tblUsers" (
-  "fldKodUsers" VARCHAR(20) PRIMARY KEY,
-  "fldKodGr" VARCHAR(20),
+  "fldKodUsers" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodGr" VARCHAR(20) COLLATE RTRIM,
   "fldUsName" VARCHAR(255) COLLATE NOCASE,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldDisabled" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -1310,26 +1311,26 @@ CREATE TABLE "tblUsers" (
   "fldUseDomName" BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 CREATE TABLE "tblUsersPeople" (
-  "fldKodUsersPeople" VARCHAR(20) PRIMARY KEY,
-  "fldKodPeople" VARCHAR(20),
-  "fldKodUsers" VARCHAR(20)
+  "fldKodUsersPeople" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
+  "fldKodUsers" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblWorkBook" (
-  "fldKodWorkBook" VARCHAR(20) PRIMARY KEY,
+  "fldKodWorkBook" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldDate1" VARCHAR(20) COLLATE NOCASE,
   "fldDate2" VARCHAR(20) COLLATE NOCASE,
-  "fldKodPost" VARCHAR(20),
+  "fldKodPost" VARCHAR(20) COLLATE RTRIM,
   "fldCompany" VARCHAR(255) COLLATE NOCASE,
   "fldNoteW" VARCHAR(250) COLLATE NOCASE,
-  "fldKodPeople" VARCHAR(20),
+  "fldKodPeople" VARCHAR(20) COLLATE RTRIM,
   "fldChange" DATETIME,
   "fldUser" VARCHAR(30) COLLATE NOCASE,
   "fldOperator" VARCHAR(30) COLLATE NOCASE,
-  "fldKod100" VARCHAR(20),
-  "fldKod200" VARCHAR(20)
+  "fldKod100" VARCHAR(20) COLLATE RTRIM,
+  "fldKod200" VARCHAR(20) COLLATE RTRIM
 );
 CREATE TABLE "tblDeactivating" (
-  "fldK" VARCHAR(20) PRIMARY KEY,
+  "fldK" VARCHAR(20) COLLATE RTRIM PRIMARY KEY,
   "fldNameOrg" VARCHAR(255) COLLATE NOCASE,
   "fldNp" VARCHAR(255) COLLATE NOCASE,
   "fldDolDir" VARCHAR(255) COLLATE NOCASE,
@@ -1366,7 +1367,7 @@ CREATE TABLE "tblDeactivating" (
   "fldFio3" VARCHAR(255) COLLATE NOCASE
 );
 CREATE TABLE "tblMenu" (
-  "fldKodMenu" VARCHAR(20) PRIMARY KEY
+  "fldKodMenu" VARCHAR(20) COLLATE RTRIM PRIMARY KEY
 );
 CREATE VIEW "tblSprPeopleS" AS SELECT * FROM "tblSprPeople";
 -- frmShowLicenseDetail joins the licence's owner (fldKodFirm1) to the firms through this second name.

@@ -240,12 +240,12 @@ Public Class frmOutlayDepot
                 End Try
 
                 If TypeOfVersion = "0" Then
-                    sdaSelectMotion.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodMotion ='" & Replace(Trim(Mid(lsv1.SelectedItems(0).Tag, 1, 20)), "'", "''") & "' "
+                    sdaSelectMotion.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodMotion ='" & Replace(Mid(lsv1.SelectedItems(0).Tag, 1, 20), "'", "''") & "' "
                     sdaSelectMotion.Fill(ds_depotMotion1, "tblMotionOutlay")
                 End If
 
                 If TypeOfVersion = "1" Then
-                    sdaSQLSelectMotion.SelectCommand.CommandText = "select * FROM tblMotionOutlay WHERE fldKodMotion ='" & Replace(Trim(Mid(lsv1.SelectedItems(0).Tag, 1, 20)), "'", "''") & "' "
+                    sdaSQLSelectMotion.SelectCommand.CommandText = "select * FROM tblMotionOutlay WHERE fldKodMotion ='" & Replace(Mid(lsv1.SelectedItems(0).Tag, 1, 20), "'", "''") & "' "
                     sdaSQLSelectMotion.Fill(ds_depotMotion1, "tblMotionOutlay")
                 End If
 
@@ -291,7 +291,7 @@ Public Class frmOutlayDepot
                     'Запись в таблицу перемещений
                     setMagazineDele("tblMotionOutlay", Nothing, dr("fldKodMotion"))
 
-                    tblCommand("delete from tblMotionOutlay where fldKodMotion='" & Replace(Trim(Mid(lsv1.SelectedItems(0).Tag, 1, 20)), "'", "''") & "' ")
+                    tblCommand("delete from tblMotionOutlay where fldKodMotion='" & Replace(Mid(lsv1.SelectedItems(0).Tag, 1, 20), "'", "''") & "' ")
                     Dim [iS] As Integer
                     [iS] = lsv1.SelectedItems(0).Index
                     lsv1.SelectedItems(0).Remove()
@@ -332,7 +332,7 @@ Public Class frmOutlayDepot
 
             Next lvi
             showQ = kol
-            strKodMotion = Trim(Mid(lsv1.SelectedItems(0).Tag, 1, 20))
+            strKodMotion = Mid(lsv1.SelectedItems(0).Tag, 1, 20)
             ' An empty result means the motion no longer exists, so the row is removed instead of
             ' opening the dialog.
             If tblCommand1("select * from tblMotionOutlay where fldKodMotion='" & Replace(strKodMotion, "'", "''") & "' ") <> "" Then
@@ -376,7 +376,7 @@ Public Class frmOutlayDepot
             End If
 
             ' Characters 21-40 of the tag hold the arrival code.
-            strKodArrivalOutlay = Trim(Mid(lsv1.SelectedItems(0).Tag, 21, 20))
+            strKodArrivalOutlay = Mid(lsv1.SelectedItems(0).Tag, 21, 20)
 
             If tblCommand1("select * from tblArrivalOutlay where fldKodArrivalOutlay='" & Replace(strKodArrivalOutlay, "'", "''") & "' ") <> "" Then
                 Dim F_Arr_Out As New frmShowArrivalOutlay1()

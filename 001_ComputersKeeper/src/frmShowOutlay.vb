@@ -156,7 +156,7 @@ Public Class frmShowOutlay
                     lsv1.SelectedItems(1).Selected = False
                 Next
             End If
-            strKodArrivalOutlay = Trim(Mid(lsv1.SelectedItems(0).Tag, 1, 20))
+            strKodArrivalOutlay = Mid(lsv1.SelectedItems(0).Tag, 1, 20)
             Dim F As New frmShowArrivalOutlay1
             F.ShowDialog(Me)
         End If
@@ -206,7 +206,7 @@ Public Class frmShowOutlay
 
             Next
             showQ = Q
-            strKodMotion = Trim(Mid(lsv1.SelectedItems(0).Tag, 21, 20))
+            strKodMotion = Mid(lsv1.SelectedItems(0).Tag, 21, 20)
             s = Mid(lsv1.SelectedItems(0).Tag, 1, 20)
             ' If the movement record no longer exists, the row is only removed from the list and
             ' the move dialog does not open.

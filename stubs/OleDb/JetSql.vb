@@ -164,12 +164,13 @@ Namespace Global.System.Data.OleDb
             End Function
         End Class
 
-        ''' <summary>Replaces SQLite's NOCASE (ASCII only), which schema.sql gives every text column.</summary>
+        ''' <summary>Replaces SQLite's NOCASE (ASCII only), which schema.sql gives every text column; trailing blanks
+        ''' are ignored, as by Jet's = (the codes have SQLite's RTRIM).</summary>
         <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
         Private NotInheritable Class NoCaseFn
             Inherits SqliteFunction
             Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
-                Return String.Compare(param1, param2, CultureInfo.CurrentCulture, CompareOptions.IgnoreCase)
+                Return String.Compare(param1.TrimEnd(" "c), param2.TrimEnd(" "c), CultureInfo.CurrentCulture, CompareOptions.IgnoreCase)
             End Function
         End Class
     End Class

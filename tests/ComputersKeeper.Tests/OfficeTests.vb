@@ -203,8 +203,10 @@ Public Class OfficeTests
     ' inventory number, with the numbering settings (P_InvNom, P_InvNumber) on or off, and with employees compared or
     ' only workplaces. The workplace is written to the database directly: unregistered, the program lets no workplace
     ' be added (frmSprPeopleNew, maxPlace = 0).
-    <Theory, InlineData(False, True), InlineData(True, True), InlineData(False, False)>
-    Public Sub GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(ByVal invNumber As Boolean, ByVal people As Boolean)
+    ' With the group marker "[" the rows "[Устройства]" and "[Программы]" (padded by the read) start the groups, and
+    ' a header the format does not list ends the last one.
+    <Theory, InlineData(False, "?", True), InlineData(True, "?", True), InlineData(False, "[", True), InlineData(False, "?", False)>
+    Public Sub GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(ByVal invNumber As Boolean, ByVal marker As String, ByVal people As Boolean)
         Prepare(False)
         P_InvNom = invNumber : P_InvNumber = invNumber
         Cfk_dir = Cur_Dir
@@ -212,16 +214,16 @@ Public Class OfficeTests
         tblCommand("insert into tblSprShop (fldKodShop, fldKodFirm, fldName) values ('SH', '1', 'Цех')")
         tblCommand("insert into tblSite (fldKodSite, fldKodShop, fldKodFirm, fldNameSite) values ('ST', 'SH', '1', 'Участок')")
         tblCommand("insert into tblSprPlace (fldKodPlace, fldKodFirm, fldKodShop, fldKodSite, fldName, fldE, fldNFileI) values ('W1', '1', 'SH', 'ST', 'Место 1', 1, 'pc1.xls')")
-        tblCommand("insert into tblCfk (fldKodCfk, fldName, fldF, fldCoding, fldRasd1) values ('C1', 'Таблица', 'xls', '" & sccc6 & "', '?')")
+        tblCommand("insert into tblCfk (fldKodCfk, fldName, fldF, fldCoding, fldRasd1) values ('C1', 'Таблица', 'xls', '" & sccc6 & "', '" & marker & "')")
         For Each g As String In {"0", "1"}
-            tblCommand("insert into tblImportGr (fldKodGr, fldKodCfk, fldGr, fldNameGr, fldPgr, fldKodGr1, fldIcoGr) values ('G" & g & "', 'C1', '?', 'Группа', " & g & ", 'xxx', X'" & hex & "')")
+            tblCommand("insert into tblImportGr (fldKodGr, fldKodCfk, fldGr, fldNameGr, fldPgr, fldKodGr1, fldIcoGr) values ('G" & g & "', 'C1', '" & If(marker = "?", "?", {"[Устройства]", "[Программы]"}(CInt(g))) & "', 'Группа', " & g & ", 'xxx', X'" & hex & "')")
         Next
         For Each p As String() In {({"P1", "G0", "1", "Тип"}), ({"P2", "G0", "2", "Модель"}), ({"P3", "G0", "3", "Серийный"}), ({"P4", "G1", "6", "Программа"})}
             tblCommand("insert into tblImportPar (fldKodPar, fldKodGr, fldTip, fldT, fldPar, fldColumnPar, fldRazd, fldColumn, fldAdd, fldAddColumn, fldRemove, fldK) values ('" & p(0) & "', '" & p(1) & "', '" & p(2) & "', '0', '" & p(3) & "', 0, '=', 0, '', 0, '', '')")
         Next
         Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
         Dim sh As ISheet = wb.CreateSheet("Лист1")
-        Dim lines As String() = {"Тип = Принтер", "Модель = LaserJet", "Серийный = SN-9", "", "Тип = Сканер", "Модель = ScanJet", "Серийный = SN-10", "Программа = Office"}
+        Dim lines As String() = {"[Устройства]", "Тип = Принтер", "Модель = LaserJet", "Серийный = SN-9", "", "Тип = Сканер", "Модель = ScanJet", "Серийный = SN-10", "[Программы]", "Программа = Office", "[Конец]"}.Where(Function(l) marker = "[" OrElse Not l.StartsWith("[")).ToArray
         For r As Integer = 0 To lines.Length - 1
             If lines(r) <> "" Then sh.CreateRow(r).CreateCell(0).SetCellValue(lines(r))
         Next
@@ -242,6 +244,21 @@ Public Class OfficeTests
         Assert.Equal("Принтер|LaserJet|SN-9||Сканер|ScanJet|SN-10|", tblCommand1("select ifnull(group_concat(x, '|'), '') from (select fldNameType || '|' || trim(fldNameModel) || '|' || trim(fldSerNom) || '|' || fldInvNom as x from tblDevice, tblSprType, tblSprModel where fldKodPlace='W1' and tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel order by fldNameType)"))
         Assert.Equal("Office", tblCommand1("select ifnull(max(trim(fldNameProg)), '') from tblProgramms, tblSprProgramms where fldKodPlace='W1' and tblProgramms.fldKodProgramm=tblSprProgramms.fldKodProgramm"))
         Assert.Equal("LaserJet|ScanJet", tblCommand1("select ifnull(group_concat(trim(fldNameModelI), '|'), '') from (select fldNameModelI from tblImportDevProg where fldDev=1 order by fldNameModelI)"))
+    End Sub
+
+    ' Журнал импорта (frmPeriodImpMag) after that import, the event "Не найдены устройства" ticked: the journal
+    ' (frmMagazineImport) lists that event's rows, which the import keeps with a blank after the text.
+    <Fact>
+    Public Sub ImportJournalFilteredByAnEventListsItsRows()
+        GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(False, "?", True)
+        Using p As New frmPeriodImpMag
+            p.Show()
+            p.trv2.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Не найдены устройства").Checked = True
+            p.Button4.PerformClick()
+        End Using
+        Using j As frmMagazineImport = Application.OpenForms.OfType(Of frmMagazineImport).Single
+            Assert.Equal({"Не найдены устройства "}, CType(Ctl(j, "lsv1"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text).ToArray)
+        End Using
     End Sub
 
     <Fact>
