@@ -411,7 +411,6 @@ Public Class frmCfk
 
         ' The icon was just appended, so Count - 1 is its index.
         tt = New TreeNode(r("fldNameGr"), iml2.Images.Count - 1, iml2.Images.Count - 1)
-        tt.Tag = r("fldKodGr")
         add_Row(ds1, r, "tblImportGr", "fldKodGr")
         If (TypeOfVersion = "0") Then
             update_table(ds1, da2, "tblImportGr", "fldKodGr", r, True, 1)
@@ -419,6 +418,8 @@ Public Class frmCfk
         If (TypeOfVersion = "1") Then
             update_table(ds1, daSQL2, "tblImportGr", "fldKodGr", r, 1)
         End If
+        ' A key already in the database is replaced while saving, so the node takes the key saved.
+        tt.Tag = r("fldKodGr")
         ' The new node is the last top-level node, and selecting it loads its editors and field
         ' list.
         trv2.Nodes.Add(tt) : trv2.SelectedNode = trv2.Nodes(trv2.GetNodeCount(False) - 1) : trv2.Select()

@@ -317,12 +317,13 @@ Friend Module TSql
         End Function
     End Class
 
-    ''' <summary>Replaces SQLite's NOCASE (ASCII only), which schema.sql gives the text columns.</summary>
+    ''' <summary>Replaces SQLite's NOCASE (ASCII only), which schema.sql gives the text columns; trailing blanks are
+    ''' ignored, as by SQL Server's = (the codes have SQLite's RTRIM).</summary>
     <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
     Private NotInheritable Class NoCaseFn
         Inherits SqliteFunction
         Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
-            Return String.Compare(param1, param2, CultureInfo.InvariantCulture, CompareOptions.IgnoreCase)
+            Return String.Compare(param1.TrimEnd(" "c), param2.TrimEnd(" "c), CultureInfo.InvariantCulture, CompareOptions.IgnoreCase)
         End Function
     End Class
 End Module

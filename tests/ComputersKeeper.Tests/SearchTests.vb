@@ -332,8 +332,15 @@ Public Class SearchTests
         Assert.Equal(2, f.trv1.Nodes(0).Nodes.Count)
         Assert.Equal("3", tblCommand1("select fldColumnRasd1 from tblCfk where fldName='Отчёт A'"))
         Assert.Equal("0", tblCommand1("select fldColumnRasd1 from tblCfk where fldName='Отчёт B'"))
-        ' A group of the report and two of its fields: the serial and the model.
+        ' A group of the report and two of its fields: the serial and the model. The key the group is given first is
+        ' taken already (two keys made in one second can be alike), so it is saved under another, and its fields too.
         f.t_nameGr.Text = "Мониторы" : f.t_Gr.Text = "[Monitor]"
+        Dim s As Date = TimeOfDay
+        While TimeOfDay = s : Threading.Thread.Sleep(5) : End While
+        Rnd(-1) : Randomize(7)
+        Dim taken As String = CStr(Today) + CStr(TimeOfDay) + Trim(Str(CInt(Int(99 * Rnd() + 1))))
+        Rnd(-1) : Randomize(7)
+        tblCommand("insert into tblImportGr (fldKodGr, fldKodCfk, fldGr, fldNameGr, fldKodGr1) values ('" & taken & "', 'x', 'x', 'x', 'xxx')")
         f.Button3.PerformClick()
         For Each p As String In {"2=Серийный номер", "1=Модель"}
             f.cmb2.SelectedIndex = CInt(p.Split("="c)(0)) : f.txt_par.Text = p.Split("="c)(1) : f.t_ColumnPar.Text = "2"
