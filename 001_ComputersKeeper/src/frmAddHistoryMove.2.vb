@@ -145,6 +145,18 @@ Partial Public Class frmAddHistoryMove
                 cb4 = New SqlCommandBuilder(sdaSQLHistory)
                 update_table((Ds_AddHistoryMove1), sdaSQLHistory, "tblHistoryMove", "fldKodMove", newrow, 1)
             End If
+            ' Neither adapter carries fldUser, so the mover's login, which the history list shows
+            ' and filters on, is written to the saved row here.
+            If TypeOfVersion = "0" Then
+                Dim com As New OleDb.OleDbCommand("UPDATE tblHistoryMove SET fldUser=? WHERE fldKodMove=?", odc)
+                com.Parameters.AddWithValue("fldUser", Strings.Left(UsName, 29)) : com.Parameters.AddWithValue("fldKodMove", newrow("fldKodMove"))
+                odc.Open() : com.ExecuteNonQuery() : odc.Close()
+            End If
+            If TypeOfVersion = "1" Then
+                Dim com As New SqlCommand("UPDATE tblHistoryMove SET fldUser=@u WHERE fldKodMove=@k", odc1)
+                com.Parameters.AddWithValue("@u", Strings.Left(UsName, 29)) : com.Parameters.AddWithValue("@k", newrow("fldKodMove"))
+                odc1.Open() : com.ExecuteNonQuery() : odc1.Close()
+            End If
         End If
         ' The form always closes here, whether or not a history row was written, because add()
         ' itself runs from the Closing handler.

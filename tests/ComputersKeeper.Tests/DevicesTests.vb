@@ -293,7 +293,7 @@ Public Class DevicesTests
     End Sub
 
     ' Issue 20: a move through the tree of a device with movement history on, with a note; История перемещений lists
-    ' the move with its note.
+    ' the move with its note and its user.
     <Fact>
     Public Sub TreeMoveWithHistoryIsListedWithItsNote()
         Setup()
@@ -318,7 +318,7 @@ Public Class DevicesTests
         strKodDevice = "d1"
         Dim h1 As New frmShowHistoryMove
         Dim it As ListViewItem = CType(Ctl(h1, "lsv1"), ListView).Items(0)
-        Assert.Equal("в кабинет", it.SubItems(10).Text)
+        Assert.Equal({"в кабинет", "Администратор"}, {it.SubItems(10).Text, it.SubItems(11).Text})
         h1.Dispose()
     End Sub
 

@@ -228,6 +228,23 @@ Public Class SqlServerTests
         Assert.Equal("1500", tblCommand1("select fldPrice from tblDevice where fldKodDevice='DV4'"))
     End Sub
 
+    ' A move's history row (frmAddHistoryMove) in SQL Server mode carries the mover's login, which История перемещений
+    ' shows and filters on.
+    <Fact>
+    Public Sub MoveHistoryOnTheServerKeepsItsUser()
+        SetupFor("", New List(Of String))
+        tblCommand("delete from tblHistoryMove")
+        tblCommand("delete from tblDevice where fldKodDevice='DV6'")
+        tblCommand("insert into tblDevice (fldKodDevice, fldKodDepot, fldKodPlace, fldDatePlacing, fldKodState, fldFioPlacing, fldKodPlacing) values ('DV6', '1', 'xxx', '14.12.2026', '1', ' ', '1')")
+        strKodDevice = "DV6" : intTypeMove = 1
+        Using f As New frmAddHistoryMove
+            f.Show()
+            CType(Ctl(f, "txtNote"), TextBox).Text = "на склад"
+            Run(f, "Button1_Click")
+        End Using
+        Assert.Equal("на склад|" & UsName, tblCommand1("select fldNote + '|' + fldUser from tblHistoryMove where fldKodDevice='DV6'"))
+    End Sub
+
     <Fact>
     Public Sub ServerDownFallsBackToAccessWithItsMessage()
         Dim said As New List(Of String), mode As String = ""
