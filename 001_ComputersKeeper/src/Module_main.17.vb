@@ -183,12 +183,16 @@ Module Module_main
 
     End Sub
 
+    ' Opens a file or web address in the program set for its type, as Process.Start does on Windows; Mono's never
+    ' hands one on to xdg-open, so on Linux xdg-open is called itself.
+    Public Sub shell_open(ByVal target As String)
+        If IO.Path.DirectorySeparatorChar = "/"c Then System.Diagnostics.Process.Start("xdg-open", Chr(34) + target.Replace("\", "/") + Chr(34)) Else System.Diagnostics.Process.Start(target)
+    End Sub
+
     Public Sub show_html(ByVal instr_file As String)
         Try
             ' Setup_Dir is joined to the file name as it is, so it must end with a path separator.
-            ' Process.Start opens the file in the program set for its type; Mono's never hands a file on to xdg-open,
-            ' so on Linux xdg-open is called itself.
-            If IO.Path.DirectorySeparatorChar = "/"c Then System.Diagnostics.Process.Start("xdg-open", Chr(34) + (Setup_Dir + instr_file).Replace("\", "/") + Chr(34)) Else System.Diagnostics.Process.Start(Setup_Dir + instr_file)
+            shell_open(Setup_Dir + instr_file)
 
         Catch ex As Exception
             MsgBox("Не удалось открыть файл с инструкцией." + Chr(13) + _

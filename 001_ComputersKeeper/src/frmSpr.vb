@@ -1173,7 +1173,7 @@ Public Class frmSpr
             If Not TryGetWebUri(Trim(llb_www.Text), target) Then
                 Throw New UriFormatException()
             End If
-            System.Diagnostics.Process.Start(target.AbsoluteUri)
+            shell_open(target.AbsoluteUri)
         Catch ex As Exception
             Dim sMessage As String
             Dim sCaption As String

@@ -186,6 +186,36 @@ Public Class CardsTests
         f.Close()
     End Sub
 
+    ' Производители оборудования: a manufacturer's WWW link opens its address in the browser through xdg-open (here one
+    ' that writes down what it is given); a text that is no web address is refused with the program's message.
+    <Fact>
+    Public Sub ManufacturerLinkOpensItsAddress()
+        SignIn()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ckxdg" & Guid.NewGuid.ToString("N")), opened As String = Path.Combine(dir, "opened")
+        Directory.CreateDirectory(dir)
+        File.WriteAllText(Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > '" & opened & "'" & vbLf)
+        Process.Start("chmod", "+x '" & Path.Combine(dir, "xdg-open") & "'").WaitForExit()
+        Dim path0 As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & path0)
+        Dim f As frmSpr = RefList("tblSprCorp")
+        Dim click As Action = Sub() f.GetType.GetMethod("llb_www_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.llb_www, New LinkLabelLinkClickedEventArgs(Nothing)})
+        Try
+            f.TextBox1.Text = "example.org/drivers"
+            Assert.Empty(Answer(click))
+            For i As Integer = 1 To 50
+                If File.Exists(opened) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal("http://example.org/drivers", File.ReadAllText(opened).Trim)
+            f.TextBox1.Text = ""
+            Assert.Equal({"Адрес введен не верно."}, Answer(click))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path0)
+            f.Close()
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     Private Shared Function Kid(Of T As Form)(ByVal f As T) As T
         f.Show()
         Return f
