@@ -198,7 +198,7 @@ Public Class CardsTests
         Dim path0 As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", dir & ":" & path0)
         Dim f As frmSpr = RefList("tblSprCorp")
-        Dim click As Action = Sub() f.GetType.GetMethod("llb_www_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.llb_www, New LinkLabelLinkClickedEventArgs(Nothing)})
+        Dim click As Action = Sub() Run(f, "llb_www_LinkClicked", f.llb_www, New LinkLabelLinkClickedEventArgs(Nothing))
         Try
             f.TextBox1.Text = "example.org/drivers"
             Assert.Empty(Answer(click))
