@@ -204,8 +204,8 @@ Partial Public Class frmImportMag
 
         ' Restores the culture only when the en-US retry switched it.
         If bk_ex Then System.Threading.Thread.CurrentThread.CurrentCulture = ci2
-        ' In "?" mode no later header completes the current node, so it is added to a tree here.
-        If Rasd1 = "?" Then
+        ' No later header completes the node still pending at the end of the file, so it is added to a tree here.
+        If Not t Is Nothing Then
             prov(trv, trv1, t, iml1, iml2)
         End If
 

@@ -203,8 +203,8 @@ Public Class OfficeTests
     ' inventory number, with the numbering settings (P_InvNom, P_InvNumber) on or off, and with employees compared or
     ' only workplaces. The workplace is written to the database directly: unregistered, the program lets no workplace
     ' be added (frmSprPeopleNew, maxPlace = 0).
-    ' With the group marker "[" the rows "[Устройства]" and "[Программы]" (padded by the read) start the groups, and
-    ' a header the format does not list ends the last one.
+    ' With the group marker "[" the rows "[Устройства]" and "[Программы]" (padded by the read) start the groups; the
+    ' last group of each file stays with its own workplace (a second one whose file holds only a program).
     <Theory, InlineData(False, "?", True), InlineData(True, "?", True), InlineData(False, "[", True), InlineData(False, "?", False)>
     Public Sub GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(ByVal invNumber As Boolean, ByVal marker As String, ByVal people As Boolean)
         Prepare(False)
@@ -223,11 +223,19 @@ Public Class OfficeTests
         Next
         Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
         Dim sh As ISheet = wb.CreateSheet("Лист1")
-        Dim lines As String() = {"[Устройства]", "Тип = Принтер", "Модель = LaserJet", "Серийный = SN-9", "", "Тип = Сканер", "Модель = ScanJet", "Серийный = SN-10", "[Программы]", "Программа = Office", "[Конец]"}.Where(Function(l) marker = "[" OrElse Not l.StartsWith("[")).ToArray
+        Dim lines As String() = {"[Устройства]", "Тип = Принтер", "Модель = LaserJet", "Серийный = SN-9", "", "Тип = Сканер", "Модель = ScanJet", "Серийный = SN-10", "[Программы]", "Программа = Office"}.Where(Function(l) marker = "[" OrElse Not l.StartsWith("[")).ToArray
         For r As Integer = 0 To lines.Length - 1
             If lines(r) <> "" Then sh.CreateRow(r).CreateCell(0).SetCellValue(lines(r))
         Next
         Using fs As New FileStream(Path.Combine(Cfk_dir, "pc1.xls"), FileMode.Create) : wb.Write(fs) : End Using
+        If marker = "[" Then
+            tblCommand("insert into tblSprPlace (fldKodPlace, fldKodFirm, fldKodShop, fldKodSite, fldName, fldE, fldNFileI) values ('W2', '1', 'SH', 'ST', 'Место 2', 1, 'pc2.xls')")
+            wb = New NPOI.HSSF.UserModel.HSSFWorkbook
+            sh = wb.CreateSheet("Лист1")
+            sh.CreateRow(0).CreateCell(0).SetCellValue("[Программы]")
+            sh.CreateRow(1).CreateCell(0).SetCellValue("Программа = Paint")
+            Using fs As New FileStream(Path.Combine(Cfk_dir, "pc2.xls"), FileMode.Create) : wb.Write(fs) : End Using
+        End If
         Using f As New frmImportMag
             f.Show()
             f.cAuto.Checked = False
@@ -242,7 +250,9 @@ Public Class OfficeTests
         End Using
         P_InvNom = False : P_InvNumber = False
         Assert.Equal("Принтер|LaserJet|SN-9||Сканер|ScanJet|SN-10|", tblCommand1("select ifnull(group_concat(x, '|'), '') from (select fldNameType || '|' || trim(fldNameModel) || '|' || trim(fldSerNom) || '|' || fldInvNom as x from tblDevice, tblSprType, tblSprModel where fldKodPlace='W1' and tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel order by fldNameType)"))
-        Assert.Equal("Office", tblCommand1("select ifnull(max(trim(fldNameProg)), '') from tblProgramms, tblSprProgramms where fldKodPlace='W1' and tblProgramms.fldKodProgramm=tblSprProgramms.fldKodProgramm"))
+        For Each w As String() In {({"W1", "Office"}), ({"W2", If(marker = "[", "Paint", "")})}
+            Assert.Equal(w(1), tblCommand1("select ifnull(group_concat(trim(fldNameProg), '|'), '') from tblProgramms, tblSprProgramms where fldKodPlace='" & w(0) & "' and tblProgramms.fldKodProgramm=tblSprProgramms.fldKodProgramm"))
+        Next
         Assert.Equal("LaserJet|ScanJet", tblCommand1("select ifnull(group_concat(trim(fldNameModelI), '|'), '') from (select fldNameModelI from tblImportDevProg where fldDev=1 order by fldNameModelI)"))
     End Sub
 
