@@ -406,6 +406,18 @@ Partial Module Module_main
             Return c
         End Function
         ''' <summary>
+        ''' Mono makes that copy once per window, so when the copy's Окно opens its entries are made
+        ''' again from WItem, with WItem's ticks.
+        ''' </summary>
+        Public Shared Sub fill(ByVal sender As Object, ByVal e As EventArgs)
+            Dim w As MenuItem = CType(sender, MenuItem)
+            If w Is WItem Then Exit Sub
+            w.MenuItems.Clear()
+            For Each x As MenuItem In WItem.MenuItems
+                w.MenuItems.Add(x.CloneMenu())
+            Next
+        End Sub
+        ''' <summary>
         ''' Unticks every item in WItem, whatever its type.
         ''' </summary>
         Public Sub clearCheck()

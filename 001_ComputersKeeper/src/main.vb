@@ -151,7 +151,10 @@ Public Class main
             If Tops.IndexOf("|" & s & "|") >= 0 Then
                 top = Menu.MenuItems.Add(s)
                 top.Enabled = rights Is Nothing OrElse rights.Contains(s)
-                If s = "Окно" Then WItem = top
+                If s = "Окно" Then
+                    WItem = top
+                    AddHandler WItem.Popup, AddressOf MW.fill
+                End If
             Else
                 If (s = "-" Or Seps.IndexOf("|" & s & "|") >= 0) And top.MenuItems.Count > 0 Then add_item(top, "-")
                 If M.ContainsKey(s) Then

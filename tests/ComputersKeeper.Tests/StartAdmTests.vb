@@ -381,20 +381,27 @@ Public Class StartAdmTests
     End Sub
 
     ' Окно › the name of an open window brings that window to the front; with the active window maximized, the menu
-    ' Mono shows is a copy of the main window's. After an error Mono's Application.Exit closes the main window, which
-    ' closes its windows, and then raises Closing on each window once more: that passes.
+    ' Mono shows is a copy of the main window's, made when that window was maximized, and its Окно, as it opens, lists
+    ' every window open now with the active one ticked. After an error Mono's Application.Exit closes the main window,
+    ' which closes its windows, and then raises Closing on each window once more: that passes.
     <Fact>
     Public Sub WindowMenuBringsTheChosenWindowToTheFront()
         FirstStart()
         Dim m As main = LogIn("Администратор", "")
         m.Show()
+        Dim shown As Func(Of MenuItem) = Function()
+                                             Dim w As MenuItem = CType(Ctl(m, "ActiveMenu"), Menu).MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = "Окно")
+                                             Run(w, "PerformPopup")
+                                             Return w
+                                         End Function
         Item(m, "Устройства", "Список моделей").PerformClick()
+        Dim first As Form = m.ActiveMdiChild
+        first.WindowState = FormWindowState.Maximized
+        shown()
         Item(m, "Картотеки", "Специалисты по обслуживанию").PerformClick()
-        Dim first As Form = m.MdiChildren(0)
-        m.ActiveMdiChild.WindowState = FormWindowState.Maximized
-        Dim w As MenuItem = CType(Ctl(m, "ActiveMenu"), Menu).MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = "Окно")
-        w.MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = first.Text).PerformClick()
+        shown().MenuItems.Cast(Of MenuItem).First(Function(i) i.Text = first.Text).PerformClick()
         Assert.Same(first, m.ActiveMdiChild)
+        Assert.Equal(m.MdiChildren.Select(Function(x) x.Text & If(x Is first, "+", "")), shown().MenuItems.Cast(Of MenuItem).Skip(4).Select(Function(x) x.Text & If(x.Checked, "+", "")))
         m.Close()
         Run(first, "OnClosing", New ComponentModel.CancelEventArgs)
     End Sub
