@@ -188,9 +188,9 @@ OK_OO:                          Next
                             Next
                         End If
 
-                        ' Both stay 0 when no marker matched. A marker on row 0 alone, which only
-                        ' the Calc scan can produce, also fails this test.
-                        If First_Riga <> 0 And Last_Riga <> 0 Then
+                        ' b stays False when no marker matched. A marker on row 0, which only
+                        ' the Calc scan can produce, also sets it.
+                        If b = True Then
                             ' The template block spans N_Row + 1 rows. Markers on rows 3 and 4
                             ' give N_Row = 1, a two-row block.
                             Dim N_Row As Integer = (Last_Riga - First_Riga)
