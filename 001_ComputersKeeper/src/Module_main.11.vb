@@ -225,8 +225,8 @@ Partial Module Module_main
                             Next
                         Next
 
-                        ' Both stay 0 when no column name was found.
-                        If KolStr <> 0 And KolStrTo <> 0 Then
+                        ' StrNach stays False when no column name was found.
+                        If StrNach Then
                             ' i1 is the block height minus one. For rows 5 to 7 it is 2, so each
                             ' record takes 3 rows.
                             i1 = KolStrTo - KolStr
