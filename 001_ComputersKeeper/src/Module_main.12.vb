@@ -54,7 +54,7 @@ Partial Module Module_main
         MakePropertyValue.Value = value
     End Function
     Public Function FileNameToURL(ByVal fileName As String) As String
-        If fileName.ToLower.Substring(0, 8) <> "file:///" Then
+        If Not fileName.ToLower.StartsWith("file:///") Then
             fileName = fileName.Replace("\", "/")
             fileName = "file:///" & fileName
         End If
@@ -364,6 +364,7 @@ Partial Module Module_main
 
         backgroundmode = CInt(IIf(Context_TypeFillForeColor = "1", Drawing2D.LinearGradientMode.Vertical, IIf(Context_TypeFillForeColor = "2", Drawing2D.LinearGradientMode.Horizontal, IIf(Context_TypeFillForeColor = "3", Drawing2D.LinearGradientMode.ForwardDiagonal, Drawing2D.LinearGradientMode.BackwardDiagonal))))
 
+        backBrush.Dispose()
         If Not menu_Renamed.Enabled Then
             backBrush = New Drawing2D.LinearGradientBrush(windowRect, Context_DisabledForeColor1, Context_DisabledForeColor2, backgroundmode)
             e.Graphics.DrawString(caption, Context_Font, backBrush, windowRect, sf)
@@ -382,16 +383,19 @@ Partial Module Module_main
 
             ' The selected fill paints over the caption drawn above, so the caption is drawn again
             ' afterwards in the selection colours and font.
+            backBrush.Dispose()
             backBrush = New Drawing2D.LinearGradientBrush(windowRect, Context_SeleBackColor1, Context_SeleBackColor2, backgroundmode)
             e.Graphics.FillRectangle(backBrush, windowRect)
 
             backgroundmode = CInt(IIf(Context_TypeFillSeleForeColor = "1", Drawing2D.LinearGradientMode.Vertical, IIf(Context_TypeFillSeleForeColor = "2", Drawing2D.LinearGradientMode.Horizontal, IIf(Context_TypeFillSeleForeColor = "3", Drawing2D.LinearGradientMode.ForwardDiagonal, Drawing2D.LinearGradientMode.BackwardDiagonal))))
             'Draw the text.
+            backBrush.Dispose()
             backBrush = New Drawing2D.LinearGradientBrush(windowRect, Context_SeleForeColor1, Context_SeleForeColor2, backgroundmode)
             e.Graphics.DrawString(caption, Context_SeleFont, backBrush, windowRect, sf)
             e.DrawFocusRectangle()
         End If
         backBrush.Dispose()
+        sf.Dispose()
     End Sub
 
     Sub Mesu_It(ByVal sender As Object, ByVal e As System.Windows.Forms.MeasureItemEventArgs)
