@@ -164,14 +164,14 @@ Partial Module Module_main
             rect = New RectangleF(2, 2, btn.Size.Width - 4, btn.Size.Height - 4)
             e.Graphics.FillRectangle(backBrush, rect)
             backBrush.Dispose()
-            ' The fill has covered the button image, so the image is drawn again. The horizontal
-            ' centring offset is used for both coordinates, so a 100-wide button with a 32-wide
-            ' image draws it at (34,34).
+            ' The fill has covered the button image, so the image is drawn again. It is centred
+            ' on each axis separately, so a 100x30 button with a 32x32 image draws it at (34,-1).
             If btn.Image Is Nothing Then
             Else
                 offset = CInt(Math.Floor((btn.Size.Width - btn.Image.Size.Width) / 2))
-                e.Graphics.DrawImage(btn.Image, New Point(offset, offset))
+                e.Graphics.DrawImage(btn.Image, New Point(offset, CInt(Math.Floor((btn.Size.Height - btn.Image.Size.Height) / 2))))
             End If
+            TextRenderer.DrawText(e.Graphics, btn.Text, btn.Font, btn.ClientRectangle, btn.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
             backBrush.Dispose()
         End If
 
@@ -190,12 +190,13 @@ Partial Module Module_main
     Public Sub open_FileColor(ByVal sn As String, ByVal tOpen As String, ByRef label1 As LabelX, ByRef button1 As ButtonX, ByRef FR As Form, ByRef TextBox1 As TextBox, ByRef GroupBox1 As GroupBox, ByRef ComboBox1 As ComboBox, ByRef TreeView1 As TreeView, ByRef ListView1 As ListView, ByRef LinkLabel1 As LinkLabel, ByRef RadioButton1 As RadioButton, ByRef CheckBox1 As CheckBox, ByRef List1 As CheckedListBox, ByRef Report1 As CrystalReportViewer, ByRef TabPage1 As TabPage, ByRef DataGrid1 As DataGrid)
         Try
             Dim fileInfo As New FileInfo(sn)
-            Dim reader As StreamReader = fileInfo.OpenText()
+            Using reader As StreamReader = fileInfo.OpenText()
             ' Peek returns -1 at the end of the stream, so an empty file applies nothing.
             While reader.Peek() > -1
                 case_select(reader.ReadLine(), tOpen, label1, button1, FR, TextBox1, GroupBox1, ComboBox1, TreeView1, ListView1, LinkLabel1, RadioButton1, CheckBox1, List1, Report1, TabPage1, DataGrid1)
             End While
             reader.Close()
+            End Using
             ' Controls are repainted immediately only when tOpen is "1", so their paint code picks
             ' up the new colours.
             If tOpen = "1" Then
