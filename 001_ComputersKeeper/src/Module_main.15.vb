@@ -50,9 +50,9 @@ Partial Module Module_main
         key = "Style="
         pos = sf.IndexOf(key) + key.Length
         fStyle = sf.Substring(pos).Trim()
-        ' Size goes through CInt, so any fractional part is rounded away. Units and Style are read
+        ' Size goes through CSng, so a fractional part is kept. Units and Style are read
         ' as numbers, e.g. Units=3 is GraphicsUnit.Point and Style=1 is Bold.
-        Return New Font(fName, CInt(fSize), CInt(fStyle), CInt(fUnits), CByte(fCharSet), CBool(fVertical))
+        Return New Font(fName, CSng(fSize), CInt(fStyle), CInt(fUnits), CByte(fCharSet), CBool(fVertical))
     End Function
 
     Private Sub Load_CurrentSheme()
@@ -430,6 +430,7 @@ Partial Module Module_main
                     ' Each new try opens a fresh dialog. Choosing Cancel ends the selection.
                     open_Nfile(txt, pct)
                 Else
+                    openFD.Dispose()
                     Exit Sub
                 End If
             End If
@@ -442,7 +443,9 @@ Partial Module Module_main
         ' A file that cannot be loaded leaves the earlier picture in place.
         If File.Exists(FullName_set) Then
             Try
+                Dim oldImage As System.Drawing.Image = pct.Image
                 pct.Image = System.Drawing.Image.FromFile(FullName_set)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 pct.Visible = True
             Catch ex As Exception
             End Try
@@ -484,6 +487,7 @@ Partial Module Module_main
                 If MsgBox("Файлы могут быть только из папки для файлов конфигураций!" & Chr(13) & "Будете продолжать выбор?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Внимание ...") = MsgBoxResult.Ok Then
                     open_NfileCfk(txt)
                 Else
+                    openFD.Dispose()
                     Exit Sub
                 End If
             End If
