@@ -56,6 +56,7 @@ Partial Module Module_main
                     'продолжение выбора файла рекурсией
                     open_NfileImport(txt)
                 Else
+                    riDialog.Dispose()
                     Exit Sub
                 End If
             End If
@@ -71,8 +72,11 @@ Partial Module Module_main
             If TypeOfVersion = "1" Then objcmd = New SqlClient.SqlCommand(" ", New SqlClient.SqlConnection(S_Con1))
             objcmd.CommandText = cm
             If objcmd.Connection.State = ConnectionState.Closed Then objcmd.Connection.Open()
-            objcmd.ExecuteNonQuery()
-            objcmd.Connection.Close()
+            Try
+                objcmd.ExecuteNonQuery()
+            Finally
+                objcmd.Connection.Close()
+            End Try
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -86,8 +90,12 @@ Partial Module Module_main
             If TypeOfVersion = "1" Then objcmd = New SqlClient.SqlCommand(" ", New SqlClient.SqlConnection(S_Con1))
             objcmd.CommandText = cm
             If objcmd.Connection.State = ConnectionState.Closed Then objcmd.Connection.Open()
-            Dim x = objcmd.ExecuteScalar
-            objcmd.Connection.Close()
+            Dim x = Nothing
+            Try
+                x = objcmd.ExecuteScalar
+            Finally
+                objcmd.Connection.Close()
+            End Try
             ' A DBNull result fails the String conversion here and ends up as "" through the
             ' Catch.
             z = x
@@ -107,7 +115,11 @@ Partial Module Module_main
         objcmd.CommandText = cm
 
         If objcmd.Connection.State = ConnectionState.Closed Then objcmd.Connection.Open()
-        objcmd.ExecuteNonQuery()
+        Try
+            objcmd.ExecuteNonQuery()
+        Finally
+            objcmd.Connection.Close()
+        End Try
     End Sub
     Sub tblCommandC1(ByVal cm As String, ByVal scon As String, ByVal sconSQL As String, ByVal Ole As String)
         Dim objcmd = Nothing
@@ -118,7 +130,11 @@ Partial Module Module_main
         objcmd.CommandText = cm
 
         If objcmd.Connection.State = ConnectionState.Closed Then objcmd.Connection.Open()
-        objcmd.ExecuteNonQuery()
+        Try
+            objcmd.ExecuteNonQuery()
+        Finally
+            objcmd.Connection.Close()
+        End Try
     End Sub
     Function tblCommandC11(ByVal cm As String, ByVal scon As String, ByVal sconSQL As String, ByVal Ole As String) As String
         Dim objcmd = Nothing
@@ -127,7 +143,11 @@ Partial Module Module_main
         objcmd.CommandText = cm
 
         If objcmd.Connection.State = ConnectionState.Closed Then objcmd.Connection.Open()
-        tblCommandC11 = objcmd.ExecuteScalar
+        Try
+            tblCommandC11 = objcmd.ExecuteScalar
+        Finally
+            objcmd.Connection.Close()
+        End Try
     End Function
     Sub open_NfileDO(ByRef txt As TextBox, ByRef Sd As String)
         'открытие диалога выбора файла
@@ -156,6 +176,7 @@ Partial Module Module_main
                     'продолжение выбора файла рекурсией
                     open_NfileDO(txt, Sd)
                 Else
+                    riDialog.Dispose()
                     Exit Sub
                 End If
             End If
