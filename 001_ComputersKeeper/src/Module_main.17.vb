@@ -72,9 +72,11 @@ Module Module_main
         If nametable <> "tblSprSupplier" Then
             frmSpr = New frmSpr
             frmSpr.ShowDialog(f)
+            frmSpr.Dispose()
         Else
             Dim fSSupplier As New frmSprSupplierNew
             fSSupplier.ShowDialog(f)
+            fSSupplier.Dispose()
         End If
 
         ' The current item's code is read before the list is cleared and refilled below, so the
@@ -139,7 +141,7 @@ Module Module_main
         ' The scan stops at the first Nothing slot, and i is raised before the compare, so slot 0
         ' is never tested. A code in slot 0 still ends at index 0 through the fallback below.
         ' Example: with m_s = {"A","B","C",Nothing} and kod "C", index 2 is selected.
-        While (m_s(i) IsNot Nothing) And (i <= m_s.Length - 1)
+        While (i < m_s.Length - 1) AndAlso (m_s(i) IsNot Nothing)
             i = i + 1
             If m_s(i) = kod Then
                 ' A match past the last combo item means the array holds a code the list no longer
@@ -147,12 +149,12 @@ Module Module_main
                 If (cmb.Items.Count - 1 >= i) Then
                     cmb.SelectedIndex = i
                 Else
-                    cmb.SelectedIndex = 0
+                    If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
                 End If
                 Exit Sub
             End If
         End While
-        cmb.SelectedIndex = 0
+        If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
     Public Sub ShowSprXX(ByVal nametable As String, ByVal kod As String, ByVal SOrd As String, ByRef f As Form, ByRef txt As String)
@@ -166,6 +168,7 @@ Module Module_main
 
         Dim frmSpr As New frmSpr
         frmSpr.ShowDialog(f)
+        frmSpr.Dispose()
 
         Dim s As String = txt
 
