@@ -241,9 +241,9 @@ Partial Module Module_main
                             Next
                         Next
                         addPgr(ff1, 70, vis)
-                        ' Zero here means no placeholder was found. Without a master block nothing
+                        ' BreakSearh_Table1 is set only when a placeholder was found. Without a master block nothing
                         ' is filled and the message after this If is shown.
-                        If m_Position1 <> 0 And m_Position2 <> 0 Then
+                        If BreakSearh_Table1 Then
                             ' Example: master placeholders in rows 3 and 4 and a detail
                             ' placeholder in row 6 give m_Position1 3, m_Position2 4, m_Position3
                             ' 1, both detail positions 6 and m_Position4 0. Row 5 lies in neither
@@ -450,7 +450,7 @@ Partial Module Module_main
                                         If m_Position1 = m_Position2 Then
                                             m_Position1 = m_Position_Table2 + m_Position3 + 1
                                         Else
-                                            m_Position1 = m_Position_Table2 + m_Position3
+                                            m_Position1 = m_Position_Table2 + 1
                                         End If
                                         m_Position2 = m_Position1 + m_Position3
 
