@@ -374,6 +374,7 @@ Partial Module Module_main
                 Else
                     e.Graphics.DrawImage(control.Image, New Point(2, 2))
                 End If
+                TextRenderer.DrawText(e.Graphics, control.Text, control.Font, control.ClientRectangle, control.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
                 b.Dispose()
             End If
             gradientAngle = gradientAngle + 11
