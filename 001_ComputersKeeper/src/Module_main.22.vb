@@ -218,6 +218,8 @@ Partial Module Module_main
                 Else
                     e.Graphics.DrawImage(ctrl2.Image, New RectangleF(2.0, 2.0, ctrl2.Size.Width - 4, ctrl2.Size.Height - 4))
                 End If
+                ' The caption is covered as well, so it is drawn again in ForeColor.
+                TextRenderer.DrawText(e.Graphics, ctrl2.Text, ctrl2.Font, ctrl2.ClientRectangle, ctrl2.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
                 FillRectangle.Dispose()
 
             End If
