@@ -35,9 +35,9 @@ Partial Module Module_main
             End If
             Dim us As String
             For Each us In Directory.GetFiles(sf)
-                ' File.Copy without overwrite throws if the file already exists in the target
+                ' File.Copy overwrites a file that already exists in the target
                 ' folder; only top-level files are copied, and subfolders are skipped.
-                File.Copy(Path.Combine(sf, Path.GetFileName(us)), Path.Combine(ds, Path.GetFileName(us)))
+                File.Copy(Path.Combine(sf, Path.GetFileName(us)), Path.Combine(ds, Path.GetFileName(us)), True)
             Next
         End If
     End Sub
@@ -51,7 +51,8 @@ Partial Module Module_main
         ds = Path.Combine(ds, f)
         sf = Path.Combine(Cur_Dir, f)
         If File.Exists(sf) = True Then
-            File.Copy(sf, ds)
+            Directory.CreateDirectory(Path.GetDirectoryName(ds))
+            File.Copy(sf, ds, True)
         End If
     End Sub
 
