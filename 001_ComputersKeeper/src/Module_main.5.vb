@@ -46,9 +46,9 @@ Partial Module Module_main
     Public Function zag_repo(ByVal d1 As Date, ByVal d2 As Date) As String
 
 #Region "Определение заголовка отчета"
-        ' Only months are compared, not years, so dates in the same month of different years fall
-        ' through to the later branches.
-        If Month(d1) <> Month(d2) Then
+        ' Both months and years are compared, so dates in the same month of different years take
+        ' this branch.
+        If Month(d1) <> Month(d2) Or Year(d1) <> Year(d2) Then
             ' "/" in these formats is the culture's date separator.
             Return " c " + Format(d1, "dd/MM/yyyy") + " г. по " + Format(d2, "dd/MM/yyyy") + " г."
         ElseIf d1.Day = 1 And mm_m(Month(d1), Year(d1)) = d2.Day Then
@@ -251,6 +251,8 @@ Partial Module Module_main
             Dim dr As DataRow
 
             dr = ds.Tables(nameTable).NewRow
+            Dim row_isdeleted As Boolean = (ex.Row.RowState = DataRowState.Deleted)
+            If row_isdeleted Then ex.Row.RejectChanges()
             ' Rows.Find needs a primary key on the table, with itm naming its column. The failed
             ' row is looked up by its key.
             Cur_Row = ds.Tables(nameTable).Rows.Find(ex.Row.Item(itm))
@@ -298,7 +300,10 @@ Partial Module Module_main
                 For Each rCol As DataColumn In Cur_Row.Table.Columns
                     If Not rCol.ReadOnly Then Cur_Row(rCol.ColumnName) = dr(rCol.ColumnName)
                 Next
+                If row_isdeleted Then Cur_Row.Delete()
             Else
+                oleDbReader.Close()
+                oledbcon.Close()
                 ' When the record no longer exists, Delete followed by AcceptChanges removes the
                 ' row from the table and drops the user's edit.
                 Cur_Row.Delete()
@@ -319,6 +324,8 @@ Partial Module Module_main
             Dim dr As DataRow
 
             dr = ds.Tables(nameTable).NewRow
+            Dim row_isdeleted As Boolean = (ex.Row.RowState = DataRowState.Deleted)
+            If row_isdeleted Then ex.Row.RejectChanges()
             Cur_Row = ds.Tables(nameTable).Rows.Find(ex.Row.Item(itm))
 
             For Each rCol As DataColumn In Cur_Row.Table.Columns
@@ -358,8 +365,11 @@ Partial Module Module_main
                 For Each rCol As DataColumn In Cur_Row.Table.Columns
                     If Not rCol.ReadOnly Then Cur_Row(rCol.ColumnName) = dr(rCol.ColumnName)
                 Next
+                If row_isdeleted Then Cur_Row.Delete()
 
             Else
+                oleDbReader.Close()
+                oledbcon.Close()
                 Cur_Row.Delete()
                 Cur_Row.AcceptChanges()
             End If
@@ -382,6 +392,8 @@ Partial Module Module_main
             Dim dr As DataRow
 
             dr = ds.Tables(nameTable).NewRow
+            Dim row_isdeleted As Boolean = (ex.Row.RowState = DataRowState.Deleted)
+            If row_isdeleted Then ex.Row.RejectChanges()
             Cur_Row = ds.Tables(nameTable).Rows.Find(ex.Row.Item(itm))
 
             For Each rCol As DataColumn In Cur_Row.Table.Columns
@@ -421,8 +433,11 @@ Partial Module Module_main
                 For Each rCol As DataColumn In Cur_Row.Table.Columns
                     If Not rCol.ReadOnly Then Cur_Row(rCol.ColumnName) = dr(rCol.ColumnName)
                 Next
+                If row_isdeleted Then Cur_Row.Delete()
 
             Else
+                oleDbReader.Close()
+                oledbcon.Close()
                 Cur_Row.Delete()
                 Cur_Row.AcceptChanges()
             End If
