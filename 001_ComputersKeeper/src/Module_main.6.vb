@@ -28,6 +28,9 @@ Partial Module Module_main
             ' to the table.
             Dim t_row As DataRow = ds.Tables(nameTable).NewRow
             ' Rows.Find needs a primary key on the table, so itm has to be that key column.
+            ' A row deleted locally is restored for the merge and deleted again before the retry.
+            Dim wasDeleted As Boolean = (exp.Row.RowState = DataRowState.Deleted)
+            If wasDeleted Then exp.Row.RejectChanges()
             Cur_Row = ds.Tables(nameTable).Rows.Find(exp.Row.Item(itm))
             For Each cl As DataColumn In Cur_Row.Table.Columns
                 If Not cl.ReadOnly Then
@@ -82,9 +85,12 @@ Partial Module Module_main
             Else
                 ' A row deleted in the database is dropped locally too, so the retry no longer
                 ' tries to write it.
+                dr.Close()
+                Con.Close()
                 Cur_Row.Delete()
                 Cur_Row.AcceptChanges()
             End If
+            If wasDeleted And sext Then Cur_Row.Delete()
             ' Each conflict is retried by recursion with no retry count, until Update succeeds or
             ' another error is raised.
             update_table(ds, sda, nameTable, itm, r, t, setUs)
@@ -92,16 +98,30 @@ Partial Module Module_main
             Dim a As Integer
             a = exp.ErrorCode
             Select Case a
-                ' On this error code the key of r is replaced by a temporary string value and the
-                ' save is retried.
+                ' On this error code the key of r is replaced by a temporary value and the save is
+                ' retried, when that key is already taken in the database.
                 Case -2147467259
-                    add_tmp(r, itm)
-                    update_table(ds, sda, nameTable, itm, r, t, setUs)
+                    If key_taken(nameTable, itm, r) Then
+                        add_tmp(r, itm)
+                        update_table(ds, sda, nameTable, itm, r, t, setUs)
+                    Else
+                        MsgBox(exp.Message + Chr(13) + s_err3, MsgBoxStyle.Exclamation, s_err4)
+                    End If
                 Case Else
                     MsgBox(exp.Message + Chr(13) + s_err3, MsgBoxStyle.Exclamation, s_err4)
             End Select
         End Try
     End Sub
+
+    Private Function key_taken(ByVal nameTable As String, ByVal itm As String, ByVal r As DataRow) As Boolean
+        If r.RowState = DataRowState.Deleted OrElse (r.RowState = DataRowState.Modified AndAlso Object.Equals(r.Item(itm), r.Item(itm, DataRowVersion.Original))) Then Return False
+        Using Con As New OleDbConnection(S_Con)
+            Dim Com1 As New OleDbCommand("Select Count(*) from " + nameTable + " Where " + itm + "=?", Con)
+            Com1.Parameters.AddWithValue("?", r.Item(itm))
+            Con.Open()
+            Return CInt(Com1.ExecuteScalar) > 0
+        End Using
+    End Function
 
     Public Sub update_table(ByRef ds As DataSet, ByRef sda As SqlDataAdapter, ByVal nameTable As String, ByVal itm As String, ByRef r As DataRow, Optional ByVal setUs As Integer = 1)
         Try
@@ -109,6 +129,8 @@ Partial Module Module_main
             sda.Update(ds, nameTable)
         Catch exp As DBConcurrencyException
             Dim t_row As DataRow = ds.Tables(nameTable).NewRow
+            Dim wasDeleted As Boolean = (exp.Row.RowState = DataRowState.Deleted)
+            If wasDeleted Then exp.Row.RejectChanges()
             Cur_Row = ds.Tables(nameTable).Rows.Find(exp.Row.Item(itm))
             For Each cl As DataColumn In Cur_Row.Table.Columns
                 If Not cl.ReadOnly Then
@@ -154,9 +176,12 @@ Partial Module Module_main
                     End If
                 Next
             Else
+                dr.Close()
+                Con.Close()
                 Cur_Row.Delete()
                 Cur_Row.AcceptChanges()
             End If
+            If wasDeleted And sext Then Cur_Row.Delete()
             update_table(ds, sda, nameTable, itm, r, setUs)
         Catch exp As SqlException
             Dim a As Integer
@@ -186,6 +211,8 @@ Partial Module Module_main
             End If
         Catch exp As DBConcurrencyException
             Dim t_row As DataRow = ds.Tables(nameTable).NewRow
+            Dim wasDeleted As Boolean = (exp.Row.RowState = DataRowState.Deleted)
+            If wasDeleted Then exp.Row.RejectChanges()
             Cur_Row = ds.Tables(nameTable).Rows.Find(exp.Row.Item(itm))
             For Each cl As DataColumn In Cur_Row.Table.Columns
                 If Not cl.ReadOnly Then
@@ -231,9 +258,12 @@ Partial Module Module_main
                     End If
                 Next
             Else
+                dr.Close()
+                Con.Close()
                 Cur_Row.Delete()
                 Cur_Row.AcceptChanges()
             End If
+            If wasDeleted And sext Then Cur_Row.Delete()
             ' The literal 1 matches the Integer setUs of the overload above exactly, so this retry
             ' runs through that overload (calling set_Change and updating by table name), not
             ' through this one.
@@ -279,8 +309,15 @@ Partial Module Module_main
             Catch exp As Exception
             End Try
         Catch exp As Exception
-            ' If setting the key fails, the whole fill is tried again.
-            add_tmp(r, n)
+            ' If setting the key fails, the whole fill is tried again for a text column; other
+            ' columns get an integer key, and a read-only column passes the error on.
+            If r.Table.Columns(n).ReadOnly Then
+                Throw
+            ElseIf r.Table.Columns(n).DataType Is GetType(String) Then
+                add_tmp(r, n)
+            Else
+                add_tmpint(r, n)
+            End If
         End Try
     End Sub
 
