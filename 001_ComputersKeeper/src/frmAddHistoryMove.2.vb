@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Imports System.ComponentModel
 Partial Public Class frmAddHistoryMove
     Inherits parent
+    Private bInClosing As Boolean
 
     Private Sub init_comp()
         If lang = "2" Then
@@ -158,14 +159,15 @@ Partial Public Class frmAddHistoryMove
                 odc1.Open() : com.ExecuteNonQuery() : odc1.Close()
             End If
         End If
-        ' The form always closes here, whether or not a history row was written, because add()
-        ' itself runs from the Closing handler.
-        Me.Close()
+        ' The form closes here, whether or not a history row was written, unless add() runs from
+        ' the Closing handler, where the form is already closing.
+        If Not bInClosing Then Me.Close()
     End Sub
 
     Private Sub frmAddHistoryMove_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Saving happens on close, so closing the form by any route (the Next button or the
         ' window's close box) records the move using the note typed so far.
+        bInClosing = True
         add()
     End Sub
 End Class
