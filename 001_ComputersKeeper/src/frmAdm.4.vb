@@ -188,6 +188,8 @@ Partial Public Class frmAdm
             zzz.CommandText = "delete from tblGrTables where fldKodGr=" & prm & " "
             If zzz.Connection.State = ConnectionState.Closed Then zzz.Connection.Open()
             zzz.ExecuteNonQuery()
+            zzz.Connection.Dispose()
+            zzz.Dispose()
 
             trv1.SelectedNode.Remove()
         End If
