@@ -312,6 +312,7 @@ Partial Public Class frmAdm
 
         Dim t As TreeNode
 
+        Try
         For Each t In trv3.Nodes
             If TypeOfVersion = "0" Then
                 cmd.CommandText = "delete from tblGrMenu where fldKodGrMenu=? "
@@ -323,10 +324,13 @@ Partial Public Class frmAdm
             ' Concatenating with "" turns a Nothing Tag into an empty string.
             cmd.Parameters.AddWithValue("@kod", "" & t.Tag)
 
-            ' The connection is opened once and reused for every node; it is not closed here.
+            ' The connection is opened once and reused for every node; it is closed after the loop.
             If cmd.Connection.State = ConnectionState.Closed Then cmd.Connection.Open()
             cmd.ExecuteNonQuery()
         Next
+        Finally
+            If cmd IsNot Nothing Then cmd.Connection.Dispose() : cmd.Dispose()
+        End Try
 
         trv3.Nodes.Clear()
         Me.Cursor = Cursors.Default
