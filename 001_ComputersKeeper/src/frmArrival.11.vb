@@ -351,7 +351,7 @@ Partial Public Class frmArrival
 
             parRow("fldKodType") = txtType.Tag
             parRow("fldKodModel") = txtModel.Tag
-            parRow("fldKodSupplier") = arrSupp(cmbSupp.SelectedIndex)
+            parRow("fldKodSupplier") = If(cmbSupp.SelectedIndex >= 0, arrSupp(cmbSupp.SelectedIndex), "xxx")
             ' An empty serial is stored as a single space. Trim turns it back to "" when node
             ' labels are built, so no sn part is shown.
             If txtSerNom.Text = "" Then
@@ -620,7 +620,7 @@ Partial Public Class frmArrival
             End If
 
         End While
-        cmb.SelectedIndex = 0
+        If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
 
     End Sub
 
