@@ -23,7 +23,7 @@ Partial Public Class frmArrival
             Ds_SelectDevice1.tblDevice(Me.BindingContext(Ds_SelectDevice1, "tblDevice").Position).fldKodModel = txtModel.Tag
             ' Each lookup array is indexed in step with its combo's items, so every combo needs a
             ' selection before saving.
-            Ds_SelectDevice1.tblDevice(Me.BindingContext(Ds_SelectDevice1, "tblDevice").Position).fldKodSupplier = arrSupp(cmbSupp.SelectedIndex)
+            If cmbSupp.SelectedIndex >= 0 Then Ds_SelectDevice1.tblDevice(Me.BindingContext(Ds_SelectDevice1, "tblDevice").Position).fldKodSupplier = arrSupp(cmbSupp.SelectedIndex)
 
             If txtSerNom.Text = "" Then
                     ' An empty serial number is stored as a single space. The tree label trims it,
@@ -148,7 +148,7 @@ Partial Public Class frmArrival
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles item_move.Click
         If t_drop IsNot Nothing Then
-            If trv1.SelectedNode IsNot Nothing Then
+            If trv1.SelectedNode IsNot Nothing AndAlso Not isInside(trv1.SelectedNode, t_drop) Then
                 Ds_SelectDevice1.tblDevice.Clear()
                 sdaSelectDevice.SelectCommand.Parameters("fldKodDevice").Value = Trim(trv1.SelectedNode.Tag)
                 sdaSelectDevice.Fill(Ds_SelectDevice1)
@@ -210,6 +210,14 @@ Partial Public Class frmArrival
             End If
         End If
     End Sub
+
+    Private Function isInside(ByVal n As TreeNode, ByVal t As TreeNode) As Boolean
+        Do While n IsNot Nothing
+            If n Is t Then Return True
+            n = n.Parent
+        Loop
+        Return False
+    End Function
 
     Private Sub ContextMenu1_Popup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
         ' Move is offered only after a node has been marked with MenuItem1.
