@@ -404,8 +404,8 @@ Public Class frmArrivalOutlay
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
-        ' Both a type and a model must have been picked first.
-        If txtType.Tag <> "xxx" And txtModel.Tag <> "xxx" Then
+        ' A type, a model and an entry in each lookup combo must have been picked first.
+        If txtType.Tag <> "xxx" And txtModel.Tag <> "xxx" And cmbSupp.SelectedIndex >= 0 And cmbEdizm.SelectedIndex >= 0 And cmbPayer.SelectedIndex >= 0 And cmbAdd.SelectedIndex >= 0 Then
             Try
                 ds_SelectOutlay1.Clear()
             Catch ex As Exception
@@ -522,7 +522,7 @@ Public Class frmArrivalOutlay
             lv.Tag = dr("fldKodArrivalOutlay")
             lsv1.Items.Add(lv)
 
-            lsv1.Items(lsv1.Items.Count - 1).Selected = True
+            lv.Selected = True
             lsv1.Select()
             lsv1.EnsureVisible(lv.Index)
         Else
@@ -813,7 +813,7 @@ Public Class frmArrivalOutlay
                 Next
                 If q1 > 0 Then
                     For Each lsi In lsv1.SelectedItems
-                        lsi.SubItems(7).Text = dr("fldRest")
+                        lsi.SubItems(7).Text = CStr(0)
                     Next
                 End If
                 Try
