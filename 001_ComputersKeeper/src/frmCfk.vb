@@ -403,11 +403,15 @@ Public Class frmCfk
         pp1.Image.Save(ss2)
         ReDim buf(1500)
         f = New FileStream(ss2, FileMode.OpenOrCreate, FileAccess.Read)
-        f.Read(buf, 0, f.Length)
-        r("fldIcoGr") = buf
-        iml2.Images.Add(Image.FromStream(f))
-        f.Close()
-        File.Delete(ss2)
+        Try
+            f.Read(buf, 0, f.Length)
+            r("fldIcoGr") = buf
+            f.Position = 0
+            iml2.Images.Add(Image.FromStream(f))
+        Finally
+            f.Close()
+            File.Delete(ss2)
+        End Try
 
         ' The icon was just appended, so Count - 1 is its index.
         tt = New TreeNode(r("fldNameGr"), iml2.Images.Count - 1, iml2.Images.Count - 1)
@@ -557,11 +561,14 @@ Public Class frmCfk
                     ss = Path.GetTempFileName()
                     selected_image.Save(ss, System.Drawing.Imaging.ImageFormat.Icon)
                     fileIcon = New FileStream(ss, FileMode.OpenOrCreate, FileAccess.Read)
-                    ReDim bufIcon(1500)
-                    fileIcon.Read(bufIcon, 0, fileIcon.Length)
-                    r("fldIcoGr") = bufIcon
-                    fileIcon.Close()
-                    File.Delete(ss)
+                    Try
+                        ReDim bufIcon(Math.Max(1500, CInt(fileIcon.Length) - 1))
+                        fileIcon.Read(bufIcon, 0, fileIcon.Length)
+                        r("fldIcoGr") = bufIcon
+                    Finally
+                        fileIcon.Close()
+                        File.Delete(ss)
+                    End Try
 
                     ms = New MemoryStream(bufIcon)
                     ' The image is replaced at the node's own index instead of being appended, so
@@ -590,10 +597,16 @@ Public Class frmCfk
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles item_move.Click
         If Not (t_drop Is Nothing) AndAlso Not (trv2.SelectedNode Is Nothing) Then
+            Dim t_target As TreeNode = trv2.SelectedNode
+            Dim t_up As TreeNode = t_target
+            While Not (t_up Is Nothing) AndAlso Not (t_up Is t_drop)
+                t_up = t_up.Parent
+            End While
+            If Not (t_up Is Nothing) Then Exit Sub
             ' A TreeNode can belong to only one collection, so it is removed before Nodes.Add.
             ' Adding a node that is still attached throws.
             t_drop.Remove()
-            trv2.SelectedNode.Nodes.Add(t_drop)
+            t_target.Nodes.Add(t_drop)
             Try ' реф. инф. во фрейме
                 ds1.Tables("tblImportGr").Rows.Clear()
             Catch ex As Exception
@@ -612,7 +625,7 @@ Public Class frmCfk
                 With ds1.Tables("tblImportGr").Rows(0)
                     ' The parent link in the database follows the tree: fldKodGr1 becomes the code
                     ' of the new parent group.
-                    .Item("fldKodGr1") = trv2.SelectedNode.Tag
+                    .Item("fldKodGr1") = t_target.Tag
                     If (TypeOfVersion = "0") Then
                         update_table(ds1, da2, "tblImportGr", "fldKodGr", ds1.Tables("tblImportGr").Rows(0), True, 1)
                     End If
@@ -1003,7 +1016,7 @@ Public Class frmCfk
             itm.Tag = r("fldKodPar")
             lsv1.Items.Add(itm)
 
-            lsv1.Items(lsv1.Items.Count - 1).Selected = True
+            itm.Selected = True
             lsv1.Select()
             lsv1.EnsureVisible(itm.Index)
         End If
