@@ -397,8 +397,8 @@ Public Class frmClear
     ''' clearing returns.
     ''' </summary>
     Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
-        ' Critical and Question are icon flags added into one style value along with OkCancel.
-        If MsgBox(s2, MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.OkCancel, s1) = MsgBoxResult.Ok Then
+        ' Critical is the icon flag added into one style value along with OkCancel.
+        If MsgBox(s2, MsgBoxStyle.Critical + MsgBoxStyle.OkCancel, s1) = MsgBoxResult.Ok Then
             Me.Cursor = Cursors.WaitCursor
             ' Reference lists are cleared before the data tables. When ckb1 is on, ckb2 is locked
             ' on, so both run.
