@@ -191,7 +191,7 @@ Public Class frmClearNew
     Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
         ' Only OK goes on. Cancel, or closing the box, leaves the database and the form as they
         ' were.
-        If MsgBox(s2, MsgBoxStyle.Critical + MsgBoxStyle.OKCancel + MsgBoxStyle.Question, s1) = vbOK Then
+        If MsgBox(s2, MsgBoxStyle.Critical + MsgBoxStyle.OKCancel, s1) = vbOK Then
             Me.Cursor = Cursors.WaitCursor
             ' ckb1 cannot be ticked without ckb2, because its handler forces it, so list_clear is
             ' always followed by data_clear. The tables are cleared one statement at a time, in
