@@ -467,9 +467,18 @@ Public Class frmCompareDevice
 
 
         Dim t1 As MDev
-        For Each t1 In trv.Nodes
-            deleMDev(scom, t1, c, sFirstCh, sDel)
-        Next
+        Try
+            For Each t1 In trv.Nodes
+                deleMDev(scom, t1, c, sFirstCh, sDel)
+            Next
+        Finally
+            If scom IsNot Nothing Then
+                If scom.Connection.State = ConnectionState.Open Then
+                    scom.Connection.Close()
+                End If
+                scom.Dispose()
+            End If
+        End Try
         If c = 0 Then
 
         Else
@@ -623,6 +632,7 @@ Public Class frmCompareDevice
             Dim MyKodCorp, MyKodType, MyKodModel, s As String
             Dim t1, t2 As MytreeNode
             Dim mdd As MDev
+            Dim done As New System.Collections.Generic.List(Of TreeNode)
 
             Dim tmp() As String = {"select * from tblDevice where fldKodPlace='", strKodPlace, "' and fldKodPeople='", strKodPeople, "' and fldKodDepot='", strKodDepot, "' "}
             If tblCommand1(String.Concat(tmp)) <> "" Then
@@ -745,6 +755,9 @@ Public Class frmCompareDevice
                                     daSQL3.Fill(ds1, "tblSprModel")
                                 End If
 
+                                If ds1.Tables("tblSprModel").Rows.Count > 0 Then
+                                    MyKodModel = CStr(ds1.Tables("tblSprModel").Rows(0)("fldKodModel"))
+                                Else
                                 ds1.Clear()
                                 dr = ds1.Tables("tblSprModel").NewRow
                                 add_tmp(dr, "fldKodModel")
@@ -771,6 +784,7 @@ Public Class frmCompareDevice
                                     update_table(ds1, daSQL3, "tblSprModel", "fldKodModel", dr, 1)
                                 End If
                                 MyKodModel = CStr(dr("fldKodModel"))
+                                End If
 
                             End If
 
@@ -911,7 +925,8 @@ Public Class frmCompareDevice
                             End If
 
                         Catch ex As Exception
-
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Внимание ...")
+                            Exit For
                         End Try
 
 
@@ -936,6 +951,7 @@ Public Class frmCompareDevice
                             mdd.SelectedImageIndex() = iml.Images.Count - 1
 
                             CType(t1, MytreeNode).ttt = mdd
+                            done.Add(t1)
 
                             fKodDevice = False
                             If CType(t1, MytreeNode).tP Is Nothing Then
@@ -976,7 +992,7 @@ Public Class frmCompareDevice
                 n1 = trv2.Nodes(0)
                 Do Until n1 Is Nothing
                     n2 = n1.NextNode
-                    If n1.Checked Then
+                    If n1.Checked AndAlso done.Contains(n1) Then
                         n1.Remove()
                     End If
                     n1 = n2
