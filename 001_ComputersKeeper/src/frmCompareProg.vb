@@ -117,7 +117,7 @@ Public Class frmCompareProg
         '------------------------------------------------------------------------------------
         If ArrGlF1(1) = False Then
             MenuItem4.Enabled = False
-            MenuItem4.Enabled = False
+            MenuItem3.Enabled = False
         End If
         If ArrGlF1(3) = False Then
             MenuItem1.Enabled = False
@@ -209,10 +209,10 @@ Public Class frmCompareProg
         For Each mnod As MytreeNode In trv1.Nodes
             flagL = False
             For Each it In lsv1.Items
-                ' A program counts as recorded when the trimmed node text equals the trimmed name
-                ' in list column 1. The comparison is exact and case-sensitive, and one list row
-                ' matches any number of nodes with that name.
-                If it.SubItems(1).Text.Trim = mnod.Text.Trim Then
+                ' A program counts as recorded when the node text, in the form the save stores it
+                ' (apostrophes as spaces, at most 150 characters), equals the name in list column 1.
+                ' The comparison is case-sensitive, and one list row matches any number of nodes.
+                If Strings.Left(it.SubItems(1).Text.Trim.Replace("'", " "), 150).Trim = Strings.Left(mnod.Text.Trim.Replace("'", " "), 150).Trim Then
                     flagL = True
                     Exit For
                 End If
@@ -231,7 +231,7 @@ Public Class frmCompareProg
         For Each it In lsv1.Items
             flagL = False
             For Each mnod As MytreeNode In trv1.Nodes
-                If it.SubItems(1).Text.Trim = mnod.Text.Trim Then
+                If Strings.Left(it.SubItems(1).Text.Trim.Replace("'", " "), 150).Trim = Strings.Left(mnod.Text.Trim.Replace("'", " "), 150).Trim Then
                     flagL = True
                     Exit For
                 End If
@@ -644,6 +644,8 @@ Public Class frmCompareProg
 
 
                 Catch ex As Exception
+                    mnod.Checked = False
+                    MsgBox(mnod.Text & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Внимание...")
                 End Try
             End If
         Next
