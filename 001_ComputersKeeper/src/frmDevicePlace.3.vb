@@ -230,6 +230,7 @@ Partial Public Class frmDevicePlace
 
     Private Sub add_device()
         Ds_SelectDevicePlace1.tblDevice.Clear()
+        iml2.Images.Clear()
         strKodPlace = trv1.SelectedNode.Tag
         sdaDevice.SelectCommand.Parameters("fldKodPlace").Value = trv1.SelectedNode.Tag
 
@@ -273,8 +274,11 @@ Partial Public Class frmDevicePlace
         If row.Length > 0 Then
             For i = 0 To row.Length - 1
                 ico3 = row(i)("fldIcoType")
-                Dim MyWriteStream As New System.IO.MemoryStream(ico3)
-                iml2.Images.Add(Image.FromStream(MyWriteStream))
+                Using MyWriteStream As New System.IO.MemoryStream(ico3)
+                    Using img As Image = Image.FromStream(MyWriteStream)
+                        iml2.Images.Add(New Bitmap(img))
+                    End Using
+                End Using
 
                 s = Trim(row(i)("fldNameType"))
                 s = s & " (" & Trim(row(i)("fldNameModel")) & ")"
@@ -384,6 +388,11 @@ Partial Public Class frmDevicePlace
 
         If Not trv2.SelectedNode Is Nothing AndAlso trv2.SelectedNode.Tag <> t_drop.Tag Then
             Dim complset As Boolean
+            Dim p As TreeNode = trv2.SelectedNode
+            Do While Not p Is Nothing AndAlso Not p Is t_drop
+                p = p.Parent
+            Loop
+            If Not p Is Nothing Then Exit Sub
             Ds_SelectDevicePlaceM1.tblDevice.Clear()
             sdaSelectDevice.SelectCommand.Parameters("fldKodDevice").Value = Trim(trv2.SelectedNode.Tag)
             sdaSelectDevice.Fill(Ds_SelectDevicePlaceM1)
