@@ -71,6 +71,7 @@ Public Class frmFilter
         EnablePeriod = False
         Dim f As New frmPeriod
         f.ShowDialog(Me)
+        f.Dispose()
 
         If EnablePeriod Then
             ' Changing these pickers already fires ValueChanged and refills the lists, possibly
@@ -109,13 +110,13 @@ Public Class frmFilter
 
             For Each nd In Me.trv1.Nodes
                 If nd.Checked Then
-                    ' The text is split at the first hyphen, matching the "user - operator" form
-                    ' that setInfo gives each node. Doubling single quotes keeps a quote in a name
+                    ' The user and operator are read from the node's Tag, which setInfo fills
+                    ' beside the "user - operator" text. Doubling single quotes keeps a quote in a name
                     ' inside the SQL string literal.
-                    strtmp = " ( fldUser='" + nd.Text.Substring(0, nd.Text.IndexOf("-")).Trim().Replace("'", "''") + "' "
+                    strtmp = " ( fldUser='" + CType(nd.Tag, String())(0).Trim().Replace("'", "''") + "' "
                     str = str + strtmp
 
-                    strtmp = "  and fldOperator='" + nd.Text.Substring(nd.Text.IndexOf("-") + 1).Trim().Replace("'", "''") + "' ) "
+                    strtmp = "  and fldOperator='" + CType(nd.Tag, String())(1).Trim().Replace("'", "''") + "' ) "
                     str = str + strtmp
                     count = count + 1
 
@@ -260,6 +261,7 @@ Public Class frmFilter
             ' Image index 0 is the only image in each list, which init_comp loads from the hidden
             ' picture boxes.
             nd = New TreeNode(Me.dr.Item("fldUser").ToString.Trim + " - " + Me.dr.Item("fldOperator").ToString.Trim, 0, 0)
+            nd.Tag = New String() {Me.dr.Item("fldUser").ToString.Trim, Me.dr.Item("fldOperator").ToString.Trim}
             Me.trv1.Nodes.Add(nd)
         Next
 
