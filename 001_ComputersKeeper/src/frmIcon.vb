@@ -20,7 +20,9 @@ Partial Public Class frmIcon
         ofd1.ShowDialog()
         ' A blank name, such as after cancelling with nothing picked, skips loading the image.
         If Len(Trim(ofd1.FileName)) > 0 Then
+            Dim oldImage As Image = btnSelect.Image
             btnSelect.Image = Image.FromFile(ofd1.FileName)
+            If Len(f_Name) > 0 AndAlso oldImage IsNot Nothing Then oldImage.Dispose()
             f_Name = ofd1.FileName
         End If
     End Sub
