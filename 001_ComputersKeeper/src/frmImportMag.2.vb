@@ -325,6 +325,7 @@ Partial Public Class frmImportMag
             ' The time is checked by parsing it on today's date. Only text that parses is saved.
             tmp = CDate(Today.ToShortDateString & " " & tTime.Text.Trim)
             SaveSetting(MyName, MySection, name109, tTime.Text.Trim)
+            PCompareTTime = tTime.Text.Trim
         Catch ex As Exception
             MsgBox("Введите время в формате Часы:Минуты:Секунды.", MsgBoxStyle.Information, "Время определено не верно ...")
             ' On bad input, the last edit is reverted and focus is kept in the box until a valid
