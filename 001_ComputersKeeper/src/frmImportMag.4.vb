@@ -56,6 +56,14 @@ Partial Public Class frmImportMag
                     bk_ex = True
                     j_fr.WorkBooks.Open(S_fn1)
                 Catch ex1 As Exception
+                    System.Threading.Thread.CurrentThread.CurrentCulture = ci2
+                    j_fr.quit()
+                    j_fr = Nothing
+                    ' The trees still hold the previous file's nodes: emptied, they compare nothing.
+                    trv.Nodes.Clear()
+                    trv1.Nodes.Clear()
+                    MsgBox(ex1.Message)
+                    Exit Sub
                 End Try
             End Try
 
@@ -429,7 +437,7 @@ Partial Public Class frmImportMag
             setup_tree1(tn, trv)
             ' setup_tree1 moves top-level nodes away, so the count is read again on every pass.
             k = trv.GetNodeCount(False) - 1
-            ij = ij + 1
+            ij = tn.Index + 1
         End While
     End Sub
 
@@ -448,7 +456,7 @@ Partial Public Class frmImportMag
                 setup_tree1(t, trv)
                 ' Removing a node shifts the later indices, so the scan starts again from the
                 ' front.
-                i = 0
+                i = -1
             End If
             k = trv.GetNodeCount(False) - 1
             i = i + 1
