@@ -18,8 +18,8 @@ Partial Public Class frmImportMag
         ' With no section selected, the line is ignored and s_Name stays empty.
         If Name_Section <> "" Then
 
-            ' An exception not caught further in, such as Substring(0, -1) when the separator is
-            ' missing, ends the loop, so later rules are not tried on this line.
+            ' An exception not caught further in ends the loop, so later rules are not tried on
+            ' this line.
             Try
 
                 For Each dr In ds.Tables("tblImportPar").Rows
@@ -43,7 +43,7 @@ Partial Public Class frmImportMag
                                     Catch ex As Exception
 
                                     End Try
-                                    If s.Trim = "" Then
+                                    If ind2 >= 0 AndAlso s.Trim = "" Then
                                         ind2 = 0
                                     Else
                                         ind2 = -1
@@ -60,9 +60,10 @@ Partial Public Class frmImportMag
                                 ind11 = s1.IndexOf(Trim(dr("fldPar")), dr("fldColumnPar"))
 
                             Else
-                                Dim s As String
-                                s = s1.Substring(0, s1.IndexOf(Trim(dr("fldRazd")), dr("fldColumn")))
-                                If s.Trim = Trim(dr("fldPar")) Then
+                                Dim s As String = ""
+                                Dim iRazd As Integer = s1.IndexOf(Trim(dr("fldRazd")), dr("fldColumn"))
+                                If iRazd >= 0 Then s = s1.Substring(0, iRazd)
+                                If iRazd >= 0 AndAlso s.Trim = Trim(dr("fldPar")) Then
                                     ind11 = 0
                                 Else
                                     ind11 = -1
