@@ -101,6 +101,9 @@ Partial Public Class frmImportMag
                                     daSQLDev3.SelectCommand.CommandText = "select * from tblSprModel where fldNameModel='" & str & "' "
                                     daSQLDev3.Fill(ds, "tblSprModel")
                                 End If
+                                If ds.Tables("tblSprModel").Rows.Count > 0 Then
+                                    KodModel = ds.Tables("tblSprModel").Rows(0).Item("fldKodModel")
+                                Else
                                 ds.Tables("tblSprModel").Rows.Clear()
                                 dr = ds.Tables("tblSprModel").NewRow()
                                 add_tmp(dr, "fldKodModel")
@@ -125,6 +128,7 @@ Partial Public Class frmImportMag
                                     update_table(ds, daSQLDev3, "tblSprModel", "fldKodModel", dr, 1)
                                 End If
                                 KodModel = dr.Item("fldKodModel")
+                                End If
                             End If
                             ds.Tables("tblSprModel").Rows.Clear()
                             str = TT.NameModel.Trim
@@ -265,7 +269,11 @@ Partial Public Class frmImportMag
                             If TypeOfVersion = "1" Then
                                 update_table(ds, daSQLDev4, "tblDevice", "fldKodDevice", dr, 1)
                             End If
+                        Catch ex As System.Threading.ThreadAbortException
+                            ' Closing the form aborts the import; that is no error.
                         Catch ex As Exception
+                            MsgBox(ex.Message)
+                            Continue For
                         End Try
                         Dim X As MDev = New MDev
                         SBar = dr.Item("fldKodDevice")
@@ -320,7 +328,7 @@ Partial Public Class frmImportMag
                 bD = trv2.Nodes(0)
                 Do While bD IsNot Nothing
                     tD = bD.NextNode
-                    If bD.Checked Then bD.Remove()
+                    If bD.Checked AndAlso CType(bD, MytreeNode).ttt IsNot Nothing Then bD.Remove()
                     bD = tD
                 Loop
             End If
