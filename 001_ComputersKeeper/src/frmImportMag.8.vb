@@ -78,8 +78,8 @@ Partial Public Class frmImportMag
         For Each trv_cln1 In trv1.Nodes
             pr = False
             For Each itm In lsv1.Items
-                ' Names are compared after Trim only, and the first match ends the search.
-                If itm.SubItems(1).Text.Trim = trv_cln1.Text.Trim Then
+                ' Names are compared in the form add_prog stores them, and the first match ends the search.
+                If StoredName(itm.SubItems(1).Text) = StoredName(trv_cln1.Text) Then
                     pr = True
                     Exit For
                 End If
@@ -94,7 +94,7 @@ Partial Public Class frmImportMag
         For Each itm In lsv1.Items
             pr = False
             For Each trv_cln2 In trv1.Nodes
-                If itm.SubItems(1).Text.Trim = trv_cln2.Text.Trim Then
+                If StoredName(itm.SubItems(1).Text) = StoredName(trv_cln2.Text) Then
                     pr = True
                     Exit For
                 End If
@@ -153,6 +153,13 @@ Partial Public Class frmImportMag
             Call dele_P(trv3, lsv1)
         End If
     End Sub
+    Private Function StoredName(ByVal s As String) As String
+        Dim n As String = s.Trim.Replace("'", " ")
+        If n.Length > 150 Then
+            n = n.Substring(0, 150)
+        End If
+        Return n.Trim
+    End Function
     ''' <summary>
     ''' Adds the checked nodes of trv2 to the database, then removes them from the tree. Unchecked
     ''' nodes stay.
@@ -170,8 +177,8 @@ Partial Public Class frmImportMag
                 del_nod = True
             End If
         Next
-        ' add_prog swallows errors per node, so a checked node is removed below whether or not its
-        ' rows were saved.
+        ' add_prog unchecks a node whose rows could not be saved, so only saved nodes are removed
+        ' below.
         If del_nod = True Then
             Call add_prog(trv2, KodPlace, KodPeople, lsv1)
         End If
@@ -398,7 +405,11 @@ Partial Public Class frmImportMag
                     item = New ListViewItem(arr)
                     item.Tag = dpr1("fldKodProg")
                     lsv1.Items.Add(item)
+                Catch ex As System.Threading.ThreadAbortException
+                    ' Closing the form aborts the import; that is no error.
                 Catch ex As Exception
+                    trv_cln.Checked = False
+                    MsgBox(trv_cln.NameProg & ": " & ex.Message, MsgBoxStyle.Critical, "Внимание ...")
                 End Try
             End If
         Next
