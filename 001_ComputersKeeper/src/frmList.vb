@@ -1123,6 +1123,7 @@ Public Class frmList
             strwhere = ""
             strsort = "fldKodPlace, fldKodPeople, fldKodDepot"
             drnn = ds_frmList1.Tables(0).Select(strwhere, strsort, DataViewRowState.CurrentRows)
+            ReDim masstree(drnn.Length)
             'Обычные устройства
             Dim count1dev As Integer = 0
             Dim count_all_dev As Integer = 0
@@ -2052,6 +2053,7 @@ Public Class frmList
             codS1 = New SqlConnection(S_Con1)
             cmd = New SqlCommand("", codS1)
         End If
+        Try
         If lsv.SelectedItems.Count > 0 Then
             If MsgBox("Запись будет удалена. Вы уверены?", MsgBoxStyle.OkCancel, "Внимание ...") = MsgBoxResult.Ok Then
                 If (NameGr = Str_Name_Adm) Or (PEnableDele = True) Then
@@ -2184,6 +2186,9 @@ Public Class frmList
             End If
 
         End If
+        Finally
+            If cmd IsNot Nothing Then cmd.Connection.Dispose()
+        End Try
     End Sub
 
     Public Class ListViewItemComparer
