@@ -172,8 +172,12 @@ Public Class frmMagazine
             Comm1.CommandText = "TRUNCATE TABLE tblMagazine "
         End If
 
-        If Comm1.Connection.State = ConnectionState.Closed Then Comm1.Connection.Open()
-        Dim bl As Boolean = Comm1.ExecuteNonQuery()
+        Try
+            If Comm1.Connection.State = ConnectionState.Closed Then Comm1.Connection.Open()
+            Dim bl As Boolean = Comm1.ExecuteNonQuery()
+        Finally
+            Comm1.Connection.Dispose()
+        End Try
 
         '
         SetMagazine(SDele, "Журнал регистрации", "")
@@ -285,8 +289,12 @@ Public Class frmMagazine
             Comm1.Parameters("@fldChange1").Value = CDate(d_x2F).AddDays(1)
         End If
 
-        If Comm1.Connection.State = ConnectionState.Closed Then Comm1.Connection.Open()
-        Dim bl As Boolean = Comm1.ExecuteNonQuery()
+        Try
+            If Comm1.Connection.State = ConnectionState.Closed Then Comm1.Connection.Open()
+            Dim bl As Boolean = Comm1.ExecuteNonQuery()
+        Finally
+            Comm1.Connection.Dispose()
+        End Try
 
         '
         SetMagazine(SDele, "Журнал регистрации", "")
