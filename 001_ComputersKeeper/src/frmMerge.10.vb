@@ -23,9 +23,7 @@ Partial Public Class frmMerge
             Dim dbSQL As SqlClient.SqlDataAdapter = Nothing
             Dim dbSQL1 As SqlClient.SqlDataAdapter = Nothing
             Dim conn As String
-            ' A non-empty Patch means the branch is an Access file at that path. Otherwise the
-            ' branch is a SQL Server database described by NameSQL, NameUser, Pass and DataBase.
-            If t.Patch <> EmptyString Then
+            If TypeOfVersion = "0" Then
                 Dim C As New OleDb.OleDbConnection(S_Con)
                 db = New OleDbDataAdapter("select * from " + nT + " ", C)
                 Dim cb As New OleDb.OleDbCommandBuilder(db)
@@ -36,6 +34,19 @@ Partial Public Class frmMerge
                 db.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
                 db.Fill(ds3, nT)
                 ds3.Clear()
+            End If
+            If TypeOfVersion = "1" Then
+                Dim C As New SqlClient.SqlConnection(S_Con1)
+                dbSQL = New SqlClient.SqlDataAdapter("select * from " + nT + " ", C)
+                Dim cb As New SqlClient.SqlCommandBuilder(dbSQL)
+                dbSQL.Fill(ds, nT)
+                dbSQL.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
+                dbSQL.Fill(ds3, nT)
+                ds3.Clear()
+            End If
+            ' A non-empty Patch means the branch is an Access file at that path. Otherwise the
+            ' branch is a SQL Server database described by NameSQL, NameUser, Pass and DataBase.
+            If t.Patch <> EmptyString Then
                 conn = _
                   "Provider=Microsoft.Jet.OLEDB.4.0;" & _
                   "Password='';" & _
@@ -70,13 +81,6 @@ Partial Public Class frmMerge
                 Dim cb2 As New OleDb.OleDbCommandBuilder(db2)
                 db2.Fill(ds1, nT1)
             Else
-                Dim C As New SqlClient.SqlConnection(S_Con1)
-                dbSQL = New SqlClient.SqlDataAdapter("select * from " + nT + " ", C)
-                Dim cb As New SqlClient.SqlCommandBuilder(dbSQL)
-                dbSQL.Fill(ds, nT)
-                dbSQL.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
-                dbSQL.Fill(ds3, nT)
-                ds3.Clear()
                 conn = set_Con1(t.NameSQL, t.NameUser, t.Pass, t.DataBase)
                 Dim C1 As New SqlClient.SqlConnection(conn)
                 dbSQL1 = New SqlClient.SqlDataAdapter("select * from " + nT + " ", C1)
@@ -201,27 +205,27 @@ Partial Public Class frmMerge
 
 
     ''' <summary>
-    ''' Saves the checked state of the selected node into fldChecked of its tblFiles row, where the
+    ''' Saves the checked state of the checked node into fldChecked of its tblFiles row, where the
     ''' node's Tag is the fldKodFiles key.
     ''' </summary>
     Private Sub trv1_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trv1.AfterCheck
-        If Not trv1.SelectedNode Is Nothing Then
+        If Not e.Node Is Nothing Then
             Try
                 ' Emptied so Rows(0) below is the row just fetched.
                 ds1.Clear()
             Catch Ex As Exception
             End Try
             If TypeOfVersion = "0" Then
-                db1.SelectCommand.CommandText = "select * from tblFiles where fldKodFiles='" + QuoteSql(trv1.SelectedNode.Tag) + "' "
+                db1.SelectCommand.CommandText = "select * from tblFiles where fldKodFiles='" + QuoteSql(e.Node.Tag) + "' "
                 db1.Fill(ds1, "tblFiles")
             End If
             If TypeOfVersion = "1" Then
-                dbSQL1.SelectCommand.CommandText = "select * from tblFiles where fldKodFiles='" + QuoteSql(trv1.SelectedNode.Tag) + "' "
+                dbSQL1.SelectCommand.CommandText = "select * from tblFiles where fldKodFiles='" + QuoteSql(e.Node.Tag) + "' "
                 dbSQL1.Fill(ds1, "tblFiles")
             End If
             If ds1.Tables("tblFiles").Rows.Count > 0 Then
                 dr = ds1.Tables("tblFiles").Rows(0)
-                dr("fldChecked") = trv1.SelectedNode.Checked
+                dr("fldChecked") = e.Node.Checked
                 If TypeOfVersion = "0" Then
                     update_table(ds1, db1, "tblFiles", "fldKodFiles", dr, True, 1)
                 End If
@@ -264,9 +268,9 @@ Partial Public Class frmMerge
                 mergeList(t, "tblSprDriver", "fldKodDriver")
                 mergeList(t, "tblSprLiquidate", "fldKodLiquidate")
                 ' Progress is counted in steps of 100 per checked database: 14, 28, 42, 56, 70,
-                ' 84, 100, each times j. With 3 databases the maximum is 300, and the second
-                ' database ends at 200.
-                RaiseEvent SetPgr(14 * j)
+                ' 84, 100, each added to 100 for every earlier database. With 3 databases the
+                ' maximum is 300, and the second database ends at 200.
+                RaiseEvent SetPgr(100 * (j - 1) + 14)
 
                 mergeList(t, "tblSprProgramms", "fldKodProgramm")
                 mergeList(t, "tblSprService", "fldKodService")
@@ -282,7 +286,7 @@ Partial Public Class frmMerge
                 mergeList(t, "tblSprEducation", "fldKodEducation")
                 mergeList(t, "tblSprDocuments", "fldKodDocument")
                 mergeList(t, "tblSprPost", "fldKodPost")
-                RaiseEvent SetPgr(28 * j)
+                RaiseEvent SetPgr(100 * (j - 1) + 28)
 
                 mergeList(t, "tblSprType", "fldKodType")
                 mergeList(t, "tblSprModel", "fldKodModel")
@@ -292,14 +296,14 @@ Partial Public Class frmMerge
 
                 mergeFirm(t, "tblSprDepot", "fldKodDepot")
 
-                RaiseEvent SetPgr(42 * j)
+                RaiseEvent SetPgr(100 * (j - 1) + 42)
 
                 mergeList(t, "tblSprFirm", "fldKodFirm")
                 mergeShop(t, "tblSprShop", "fldKodShop", "tblSprFirm", "fldKodFirm")
                 mergeShop(t, "tblSite", "fldKodSite", "tblSprShop", "fldKodShop")
                 mergeShop(t, "tblSprPeople", "fldKodPeople", "tblSite", "fldKodSite")
                 mergeShop(t, "tblSprPlace", "fldKodPlace", "tblSite", "fldKodSite")
-                RaiseEvent SetPgr(56 * j)
+                RaiseEvent SetPgr(100 * (j - 1) + 56)
 
                 mergeDevice(t, "tblDevice", "fldKodDevice", "tblSprDepot", "fldKodDepot")
                 mergeOutlay(t, "tblMotionOutlay", "fldKodMotion")
@@ -312,7 +316,7 @@ Partial Public Class frmMerge
                 mergeAdd1(t, "tblDocuments", "fldKodDocuments", "tblSprPeople", "fldKodPeople")
 
                 mergeAdd(t, "tblProgramms", "fldKodProg", "tblSprPlace", "fldKodPlace", "tblSprPeople", "fldKodPeople")
-                RaiseEvent SetPgr(70 * j)
+                RaiseEvent SetPgr(100 * (j - 1) + 70)
 
                 mergeAddAnd(t, "tblAddPeople", "fldKodAddPeople", "tblSprPlace", "fldKodPlace", "tblSprPeople", "fldKodPeople")
                 mergeAddAnd(t, "tblAddPlace", "fldKodAddPlace", "tblSprPlace", "fldKodPlace", "tblSprPeople", "fldKodPeople")
@@ -322,7 +326,7 @@ Partial Public Class frmMerge
                 mergeHistory(t, "tblSprMolPeople", "fldKodMol", "tblSprPeople", "fldKodPeople")
                 mergeHistory(t, "tblSprServicePeople", "fldKodServicePeople", "tblSprPeople", "fldKodPeople")
                 mergeHistory(t, "tblPlanService", "fldKodPlan", "tblDevice", "fldKodDevice")
-                RaiseEvent SetPgr(84 * j)
+                RaiseEvent SetPgr(100 * (j - 1) + 84)
 
                 mergeHistory(t, "tblHistoryService", "fldKodHistory", "tblDevice", "fldKodDevice")
 
@@ -330,7 +334,7 @@ Partial Public Class frmMerge
                 mergeAddAnd(t, "tblDeviceServicePeople", "fldKodDeviceServicePeople", "tblDevice", "fldKodDevice", "tblSprServicePeople", "fldKodServicePeople")
                 mergeAddAnd(t, "tblPlanServicePeople", "fldKodPlanServicePeople", "tblPlanService", "fldKodPlan", "tblSprServicePeople", "fldKodServicePeople")
                 mergeAddAnd(t, "tblHistoryServicePeople", "fldKodHistoryServicePeople", "tblHistoryService", "fldKodHistory", "tblSprServicePeople", "fldKodServicePeople")
-                RaiseEvent SetPgr(100 * j)
+                RaiseEvent SetPgr(100 * (j - 1) + 100)
 
             End If
         Next
