@@ -180,9 +180,7 @@ Partial Public Class frmMerge
 
             Dim ss, sort, Con_Merge As String
 
-            ' A non-empty Patch means the source is a Jet file. An empty Patch, as written when a
-            ' server is added, means a SQL Server source.
-            If t.Patch <> EmptyString Then
+            If TypeOfVersion = "0" Then
                 Dim con As New OleDb.OleDbConnection(S_Con)
                 dt1 = New OleDb.OleDbDataAdapter("select * from " & nT & " ", con)
                 dc1 = New OleDb.OleDbCommandBuilder(dt1)
@@ -196,6 +194,19 @@ Partial Public Class frmMerge
                 dsWork2.Clear()
 
 
+            End If
+            If TypeOfVersion = "1" Then
+                Dim con As New SqlClient.SqlConnection(S_Con1)
+                dt1SQL = New SqlClient.SqlDataAdapter("select * from " & nT & " ", con)
+                dc1SQL = New SqlClient.SqlCommandBuilder(dt1SQL)
+                dt1SQL.Fill(dsWork, nT)
+                dt1SQL.SelectCommand.CommandText = "select * from " & nT & " where " & fldKod & "='xxx'"
+                dt1SQL.Fill(dsWork2, nT)
+                dsWork2.Clear()
+            End If
+            ' A non-empty Patch means the source is a Jet file. An empty Patch, as written when a
+            ' server is added, means a SQL Server source.
+            If t.Patch <> EmptyString Then
                 Con_Merge = "Provider=Microsoft.Jet.OLEDB.4.0;" _
                      & "Password='';User ID=Admin;Data Source=" & t.Patch.Trim _
                      & ";Mode=Share Deny None;Extended Properties='';" _
@@ -220,14 +231,6 @@ Partial Public Class frmMerge
                 dt2.Fill(dsMerge2, nT)
                 dsMerge2.Clear()
             Else
-                Dim con As New SqlClient.SqlConnection(S_Con1)
-                dt1SQL = New SqlClient.SqlDataAdapter("select * from " & nT & " ", con)
-                dc1SQL = New SqlClient.SqlCommandBuilder(dt1SQL)
-                dt1SQL.Fill(dsWork, nT)
-                dt1SQL.SelectCommand.CommandText = "select * from " & nT & " where " & fldKod & "='xxx'"
-                dt1SQL.Fill(dsWork2, nT)
-                dsWork2.Clear()
-
                 Con_Merge = set_Con1(t.NameSQL, t.NameUser, t.Pass, t.DataBase)
 
                 Dim con1 As New SqlClient.SqlConnection(Con_Merge)
@@ -242,7 +245,7 @@ Partial Public Class frmMerge
             For Each dr01 In dsWork.Tables(nT).Rows
                 ' A row is the same record only when fldKod, fldKod100 and fldKod200 all match. A
                 ' row matching on fldKod alone counts as missing.
-                ss = fldKod & "='" & dr01.Item(fldKod) & "' and fldKod100='" & dr01.Item("fldKod100") & "' and fldKod200='" & dr01.Item("fldKod200") & "' "
+                ss = fldKod & "='" & QuoteSql(dr01.Item(fldKod)) & "' and fldKod100='" & QuoteSql(dr01.Item("fldKod100")) & "' and fldKod200='" & QuoteSql(dr01.Item("fldKod200")) & "' "
 
                 sort = ""
                 drs = dsMerge.Tables(nT).Select(ss, sort, DataViewRowState.CurrentRows)
@@ -312,11 +315,11 @@ Partial Public Class frmMerge
                             dr2 = dsMerge2.Tables(nT).Rows(0)
                             dr2.ItemArray = dr01.ItemArray
 
-                            If TypeOfVersion = "0" Then
+                            If t.Patch <> EmptyString Then
                                 update_table(dsMerge2, dt2, nT, fldKod, dr2, True, 0)
                             End If
 
-                            If TypeOfVersion = "1" Then
+                            If t.Patch = EmptyString Then
                                 update_table(dsMerge2, dt2SQL, nT, fldKod, dr2, 0)
                             End If
                         End If
@@ -344,7 +347,7 @@ Partial Public Class frmMerge
             ' just inserted there are not checked again. Only rows absent from the working table
             ' are added, and existing rows were already settled above.
             For Each dr01 In dsMerge.Tables(nT).Rows
-                ss = fldKod & "='" & dr01.Item(fldKod) & "' and fldKod100='" & dr01.Item("fldKod100") & "' and fldKod200='" & dr01.Item("fldKod200") & "' "
+                ss = fldKod & "='" & QuoteSql(dr01.Item(fldKod)) & "' and fldKod100='" & QuoteSql(dr01.Item("fldKod100")) & "' and fldKod200='" & QuoteSql(dr01.Item("fldKod200")) & "' "
 
                 sort = ""
                 drs = dsWork.Tables(nT).Select(ss, sort, DataViewRowState.CurrentRows)
