@@ -28,7 +28,7 @@ Partial Public Class frmMerge
 
 
             'открытие таблиц с удаленного клиента
-            If t.Patch <> EmptyString Then
+            If TypeOfVersion = "0" Then
                 s2 = New OleDbConnection(S_Con)
                 da = New OleDbDataAdapter("select * from " & nT & " ", s2)
                 cb = New OleDbCommandBuilder(da)
@@ -39,7 +39,18 @@ Partial Public Class frmMerge
                 ((fldKod) & "='xxx'")
                 da.Fill(ds3, nT)
                 ds3.Clear()
-
+            End If
+            If TypeOfVersion = "1" Then
+                sC = New SqlConnection(S_Con1)
+                daC = New SqlDataAdapter("select * from " & nT & " ", sC)
+                cb5 = New SqlCommandBuilder(daC)
+                daC.Fill(ds, nT)
+                daC.SelectCommand.CommandText = "select * from " & nT & " where " & _
+                ((fldKod) & "='xxx'")
+                daC.Fill(ds3, nT)
+                ds3.Clear()
+            End If
+            If t.Patch <> EmptyString Then
                 'открытие таблиц с сервера
                 sConStr = "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" & t.Patch.Trim & ";Mode=Share Deny None;Extended Properties='';Jet OLEDB:System database='';Jet OLEDB:Registry Path='';Jet OLEDB:Database Password='';Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password='';Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Without Replica Repair=False;Jet OLEDB:SFP=False"
                 s3 = New OleDbConnection(sConStr)
@@ -67,15 +78,6 @@ Partial Public Class frmMerge
                 da31.Fill(ds5, "tblSprPeople")
 
             Else
-                'открытие таблиц с удаленного клиента
-                sC = New SqlConnection(S_Con1)
-                daC = New SqlDataAdapter("select * from " & nT & " ", sC)
-                cb5 = New SqlCommandBuilder(daC)
-                daC.Fill(ds, nT)
-                daC.SelectCommand.CommandText = "select * from " & nT & " where " & _
-                ((fldKod) & "='xxx'")
-                daC.Fill(ds3, nT)
-                ds3.Clear()
                 'открытие таблиц с сервера
                 sConStr = set_Con1(t.NameSQL, t.NameUser, t.Pass, t.DataBase)
                 s = New SqlConnection(sConStr)
@@ -112,7 +114,7 @@ Partial Public Class frmMerge
             Dim drpeople() As DataRow
             Dim dr As DataRow
             For Each dr In ds1.Tables(nT).Rows
-                sort3 = fldKod + "='" + dr(fldKod) + "' and fldKod100='" + dr("fldKod100") + "' and fldKod200='" + dr("fldKod200") + "' "
+                sort3 = fldKod & "='" & SqlQuote(dr(fldKod)) & "' and fldKod100='" & SqlQuote(dr("fldKod100")) & "' and fldKod200='" & SqlQuote(dr("fldKod200")) & "' "
                 sort1 = ""
                 drN1 = ds.Tables(nT).Select(sort3, sort1, DataViewRowState.CurrentRows)
                 ' The row exists on both sides. Only the first match is used, so duplicate keys on
@@ -190,48 +192,47 @@ Partial Public Class frmMerge
             ' The second pass walks the local rows. It removes shared rows that have lost their
             ' references and copies local-only rows to the remote side.
             For Each dr In ds.Tables(nT).Rows
-                sort3 = fldKod + "='" + dr(fldKod) + "' and fldKod100='" + dr("fldKod100") + "' and fldKod200='" + dr("fldKod200") + "' "
+                sort3 = fldKod & "='" & SqlQuote(dr(fldKod)) & "' and fldKod100='" & SqlQuote(dr("fldKod100")) & "' and fldKod200='" & SqlQuote(dr("fldKod200")) & "' "
                 sort1 = ""
                 drN1 = ds1.Tables(nT).Select(sort3, sort1, DataViewRowState.CurrentRows)
                 If drN1.Length > 0 Then
-                    sort3 = fldKod1 + "='" + dr(fldKod1) + "' "
+                    sort3 = fldKod1 & "='" & SqlQuote(dr(fldKod1)) & "' "
                     sort1 = ""
                     drN1 = ds2.Tables(nT1).Select(sort3, sort1, DataViewRowState.CurrentRows)
 
-                    sort3 = "fldKodPlace='" + dr("fldKodPlace") + "' "
+                    sort3 = "fldKodPlace='" & SqlQuote(dr("fldKodPlace")) & "' "
                     sort1 = ""
-                    drplace = ds5.Tables("tblSprPlace").Select(sort4, sort2, DataViewRowState.CurrentRows)
+                    drplace = ds5.Tables("tblSprPlace").Select(sort3, sort1, DataViewRowState.CurrentRows)
 
-                    sort3 = "fldKodPeople='" + dr("fldKodPeople") + "' "
+                    sort3 = "fldKodPeople='" & SqlQuote(dr("fldKodPeople")) & "' "
                     sort1 = ""
-                    drpeople = ds5.Tables("tblSprPeople").Select(sort4, sort2, DataViewRowState.CurrentRows)
+                    drpeople = ds5.Tables("tblSprPeople").Select(sort3, sort1, DataViewRowState.CurrentRows)
 
                     ' A delete is issued only when none of the three lookups returned a row.
                     If Not (drN1.Length > 0 Or drplace.Length > 0 Or drpeople.Length > 0) Then
-                        tblCommandC("delete from tblDevice where fldKodDevice='" & SqlQuote(dr(fldKod)) & "' and fldKod100='" & SqlQuote(dr("fldKod100")) & "' and fldKod200='" & SqlQuote(dr("fldKod200")) & "' ", sConStr, sConStr)
+                        tblCommandC1("delete from tblDevice where fldKodDevice='" & SqlQuote(dr(fldKod)) & "' and fldKod100='" & SqlQuote(dr("fldKod100")) & "' and fldKod200='" & SqlQuote(dr("fldKod200")) & "' ", sConStr, sConStr, IIf(t.Patch <> EmptyString, "0", "1"))
                     End If
                 Else
-                    sort3 = fldKod1 + "='" + dr(fldKod1) + "' "
+                    sort3 = fldKod1 & "='" & SqlQuote(dr(fldKod1)) & "' "
                     sort1 = ""
                     drN1 = ds2.Tables(nT1).Select(sort3, sort1, DataViewRowState.CurrentRows)
 
-                    sort3 = "fldKodPlace='" + dr("fldKodPlace") + "' "
+                    sort3 = "fldKodPlace='" & SqlQuote(dr("fldKodPlace")) & "' "
                     sort1 = ""
-                    drplace = ds5.Tables("tblSprPlace").Select(sort4, sort2, DataViewRowState.CurrentRows)
+                    drplace = ds5.Tables("tblSprPlace").Select(sort3, sort1, DataViewRowState.CurrentRows)
 
-                    sort3 = "fldKodPeople='" + dr("fldKodPeople") + "' "
+                    sort3 = "fldKodPeople='" & SqlQuote(dr("fldKodPeople")) & "' "
                     sort1 = ""
-                    drpeople = ds5.Tables("tblSprPeople").Select(sort4, sort2, DataViewRowState.CurrentRows)
+                    drpeople = ds5.Tables("tblSprPeople").Select(sort3, sort1, DataViewRowState.CurrentRows)
 
                     If drN1.Length > 0 Or drplace.Length > 0 Or drpeople.Length > 0 Then
                         ds4.Clear()
                         Dim dr1 As DataRow = ds4.Tables(nT).NewRow
                         dr1.ItemArray = dr.ItemArray
                         add_Row(ds4, dr1, nT, fldKod)
-                        If TypeOfVersion = "0" Then
+                        If t.Patch <> EmptyString Then
                             update_table(ds4, da1, nT, fldKod, dr1, True, 0)
-                        End If
-                        If TypeOfVersion = "1" Then
+                        Else
                             update_table(ds4, dac1, nT, fldKod, dr1, 0)
                         End If
                     End If
