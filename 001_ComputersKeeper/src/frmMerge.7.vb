@@ -212,9 +212,9 @@ Partial Public Class frmMerge
             Dim daNT2 As SqlDataAdapter
             Dim select1, S, order As String
 
-            ' Both databases are opened with the same client here: OleDb when t.Patch is set,
-            ' SqlClient otherwise.
-            If t.Patch <> EmptyString Then
+            ' The local database is opened by TypeOfVersion, and the second copy by t.Patch:
+            ' OleDb when t.Patch is set, SqlClient otherwise.
+            If TypeOfVersion = "0" Then
                 '**********************
                 cn = New OleDbConnection(S_Con)
                 d = New OleDbDataAdapter("select * from " & nT & " ", cn)
@@ -223,6 +223,18 @@ Partial Public Class frmMerge
                 d.SelectCommand.CommandText = "select * from " & nT & " where " & fldKod & "='xxx'"
                 d.Fill(dsP, nT)
                 dsP.Clear()
+            End If
+            If TypeOfVersion = "1" Then
+                ''************************SQL
+                cn2 = New SqlConnection(S_Con1)
+                daS = New SqlDataAdapter("select * from " & nT & " ", cn2)
+                SqlCommandBuilder1 = New SqlCommandBuilder(daS)
+                daS.Fill(ds, nT)
+                daS.SelectCommand.CommandText = "select * from " & nT & " where " & fldKod & "='xxx'"
+                daS.Fill(dsP, nT)
+                dsP.Clear()
+            End If
+            If t.Patch <> EmptyString Then
 
                 S = "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" & CType(t.Patch.Trim(), String) & ";Mode=Share Deny None;Extended Properties='';Jet OLEDB:System database='';Jet OLEDB:Registry Path='';Jet OLEDB:Database Password='';Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password='';Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Without Replica Repair=False;Jet OLEDB:SFP=False"
                 cn1 = New OleDbConnection(S)
@@ -245,15 +257,6 @@ Partial Public Class frmMerge
                 dNT2.Fill(dsNT2, nT2)
 
             Else
-                ''************************SQL
-                cn2 = New SqlConnection(S_Con1)
-                daS = New SqlDataAdapter("select * from " & nT & " ", cn2)
-                SqlCommandBuilder1 = New SqlCommandBuilder(daS)
-                daS.Fill(ds, nT)
-                daS.SelectCommand.CommandText = "select * from " & nT & " where " & fldKod & "='xxx'"
-                daS.Fill(dsP, nT)
-                dsP.Clear()
-
                 S = set_Con1(t.NameSQL, t.NameUser, t.Pass, t.DataBase)
                 cn3 = New SqlConnection(S)
 
