@@ -60,25 +60,30 @@ Partial Public Class frmMerge
 
             dt1_ADOSQL = Nothing
             dt2_ADOSQL = Nothing
-            ' An empty Patch means the second copy is on SQL Server. Otherwise Patch is the path
-            ' of the Access file.
-            If t.Patch = EmptyString Then
-
+            If TypeOfVersion = "0" Then
+                d1_Ado = New OleDbConnection(S_Con)
+                dt1_Ado = New OleDbDataAdapter("select * from " & nT & " ", d1_Ado)
+                cb1_Ado = New OleDbCommandBuilder(dt1_Ado)
+                dt1_Ado.Fill(dsCurrent, nT)
+                dt1_Ado.SelectCommand.CommandText = String.Concat("select * from ", nT, " where ", fldKod, "='xxx'")
+                dt1_Ado.Fill(dsCurrent5, nT)
+                dsCurrent5.Clear()
+            End If
+            If TypeOfVersion = "1" Then
                 con1SQL = New SqlConnection(S_Con1)
-
                 dt1_ADOSQL = New SqlDataAdapter("select * from " & nT & " ", con1SQL)
                 cb1SQL = New SqlCommandBuilder(dt1_ADOSQL)
                 dt1_ADOSQL.Fill(dsCurrent, nT)
-
-
                 ' The filter is only there so Fill builds the table's columns. Clear then drops
                 ' any rows, so dsCurrent5 keeps an empty table for NewRow and later single-row
                 ' fills.
                 dt1_ADOSQL.SelectCommand.CommandText = String.Concat("select * from ", nT, " where ", fldKod, "='xxx'")
                 dt1_ADOSQL.Fill(dsCurrent5, nT)
                 dsCurrent5.Clear()
-
-
+            End If
+            ' An empty Patch means the second copy is on SQL Server. Otherwise Patch is the path
+            ' of the Access file.
+            If t.Patch = EmptyString Then
                 strFind2 = set_Con1(t.NameSQL, t.NameUser, t.Pass, t.DataBase)
                 con2SQL = New SqlConnection(strFind2)
                 dt2_ADOSQL = New SqlDataAdapter("select * from " & nT & " ", con2SQL)
@@ -97,17 +102,6 @@ Partial Public Class frmMerge
                 dt3_ADOSQL.Fill(dsCurrent2, nT1)
 
             Else
-
-                d1_Ado = New OleDbConnection(S_Con)
-                dt1_Ado = New OleDbDataAdapter("select * from " & nT & " ", d1_Ado)
-                cb1_Ado = New OleDbCommandBuilder(dt1_Ado)
-                dt1_Ado.Fill(dsCurrent, nT)
-                dt1_Ado.SelectCommand.CommandText = String.Concat("select * from ", nT, " where ", fldKod, "='xxx'")
-
-                dt1_Ado.Fill(dsCurrent5, nT)
-                dsCurrent5.Clear()
-
-
                 strFind2 = "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" & t.Patch.Trim & ";Mode=Share Deny None;Extended Properties='';Jet OLEDB:System database='';Jet OLEDB:Registry Path='';Jet OLEDB:Database Password='';Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password='';Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Without Replica Repair=False;Jet OLEDB:SFP=False"
                 d2_Ado = New OleDbConnection(strFind2)
 
@@ -130,13 +124,13 @@ Partial Public Class frmMerge
             Dim drTbl1() As DataRow = Nothing
 
             For Each drRow In dsCurrent1.Tables(nT).Rows
-                strFind1 = fldKod1 + "='" + drRow(fldKod1) + "' "
+                strFind1 = fldKod1 & "='" & SqlValue(drRow(fldKod1)) & "' "
                 strSort1 = ""
                 drTbl = dsCurrent2.Tables(nT1).Select(strFind1, strSort1, DataViewRowState.CurrentRows)
                 If drTbl.Length > 0 OrElse (drTbl1 IsNot Nothing AndAlso drTbl1.Length > 0) Then
                     ' A record is identified by fldKod, fldKod100 and fldKod200 together, not by
                     ' fldKod alone.
-                    strFind1 = fldKod + "='" + drRow(fldKod) + "' and fldKod100='" + drRow("fldKod100") + "' and fldKod200='" + drRow("fldKod200") + "' "
+                    strFind1 = fldKod & "='" & SqlValue(drRow(fldKod)) & "' and fldKod100='" & SqlValue(drRow("fldKod100")) & "' and fldKod200='" & SqlValue(drRow("fldKod200")) & "' "
                     strSort1 = ""
                     drTbl = dsCurrent.Tables(nT).Select(strFind1, strSort1, DataViewRowState.CurrentRows)
                     If drTbl.Length > 0 Then
@@ -175,8 +169,7 @@ Partial Public Class frmMerge
                         ElseIf rCurrent("fldChange") < drRow("fldChange") Then
                             dsCurrent5.Clear()
                             ' TypeOfVersion picks the local adapter: "0" uses the OleDb one and
-                            ' "1" the SQL one. Only the adapter created in the branch chosen by
-                            ' t.Patch exists, so the two settings must agree.
+                            ' "1" the SQL one.
                             If TypeOfVersion = "0" Then
 
                                 dt1_Ado.SelectCommand.CommandText = "select * from " & nT & " where " & fldKod & "='" & SqlValue(drRow(fldKod)) & "' and fldKod100='" & SqlValue(drRow("fldKod100")) & "' and fldKod200='" & SqlValue(drRow("fldKod200")) & "' "
@@ -231,11 +224,11 @@ Partial Public Class frmMerge
             ' The second pass works on the local snapshot taken before the first pass. Rows
             ' inserted locally during that pass are not visited here.
             For Each drRow In dsCurrent.Tables(nT).Rows
-                strFind1 = fldKod1 + "='" + drRow(fldKod1) + "' "
+                strFind1 = fldKod1 & "='" & SqlValue(drRow(fldKod1)) & "' "
                 strSort1 = ""
                 drTbl = dsCurrent2.Tables(nT1).Select(strFind1, strSort1, DataViewRowState.CurrentRows)
                 If drTbl.Length > 0 OrElse (drTbl1 IsNot Nothing AndAlso drTbl1.Length > 0) Then
-                    strFind1 = fldKod + "='" + drRow(fldKod) + "' and fldKod100='" + drRow("fldKod100") + "' and fldKod200='" + drRow("fldKod200") + "' "
+                    strFind1 = fldKod & "='" & SqlValue(drRow(fldKod)) & "' and fldKod100='" & SqlValue(drRow("fldKod100")) & "' and fldKod200='" & SqlValue(drRow("fldKod200")) & "' "
                     strSort1 = ""
                     drTbl = dsCurrent1.Tables(nT).Select(strFind1, strSort1, DataViewRowState.CurrentRows)
                     ' A local record with no match in the second copy's snapshot is removed
