@@ -46,9 +46,7 @@ Partial Public Class frmMerge
 
             adCh11 = Nothing
             adCh11_i = Nothing
-            ' A non-empty Patch means the other copy is an Access file at that path. Otherwise the
-            ' other copy is a SQL Server database described by t.
-            If t.Patch <> EmptyString Then
+            If TypeOfVersion = "0" Then
                 S_Cos = New OleDbConnection(S_Con)
                 adI_i = New OleDbDataAdapter("select * from " & nT & " ", S_Cos)
                 cmI_i = New OleDbCommandBuilder(adI_i)
@@ -61,6 +59,20 @@ Partial Public Class frmMerge
                 End With
                 adI_i.Fill(dt22, nT)
                 dt22.Clear()
+            Else
+                S_Con_Sql = New SqlConnection(S_Con1)
+                adCh11_i = New SqlDataAdapter("select * from " & nT & " ", S_Con_Sql)
+                cmCh11_i = New SqlCommandBuilder(adCh11_i)
+                adCh11_i.Fill(dtI, nT)
+                With adCh11_i.SelectCommand
+                    .CommandText = "select * from " & nT & " where " & fldKod & "='xxx'"
+                End With
+                adCh11_i.Fill(dt22, nT)
+                dt22.Clear()
+            End If
+            ' A non-empty Patch means the other copy is an Access file at that path. Otherwise the
+            ' other copy is a SQL Server database described by t.
+            If t.Patch <> EmptyString Then
 
                 S_Con_i = "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" & t.Patch.Trim & ";Mode=Share Deny None;Extended Properties='';Jet OLEDB:System database='';Jet OLEDB:Registry Path='';Jet OLEDB:Database Password='';Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password='';Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Without Replica Repair=False;Jet OLEDB:SFP=False"
                 S_Cos_Patch = New OleDbConnection(S_Con_i)
@@ -81,16 +93,6 @@ Partial Public Class frmMerge
                 cmI_Is = New OleDbCommandBuilder(adI_Is)
                 adI_Is.Fill(dtIs, nT2)
             Else
-                S_Con_Sql = New SqlConnection(S_Con1)
-                adCh11_i = New SqlDataAdapter("select * from " & nT & " ", S_Con_Sql)
-                cmCh11_i = New SqlCommandBuilder(adCh11_i)
-                adCh11_i.Fill(dtI, nT)
-                With adCh11_i.SelectCommand
-                    .CommandText = "select * from " & nT & " where " & fldKod & "='xxx'"
-                End With
-                adCh11_i.Fill(dt22, nT)
-                dt22.Clear()
-
                 S_Con_i = set_Con1(t.NameSQL, t.NameUser, t.Pass, t.DataBase)
                 S_Conn = New SqlConnection(S_Con_i)
 
