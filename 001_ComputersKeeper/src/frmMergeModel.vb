@@ -228,7 +228,7 @@ Partial Public Class frmMergeModel
     End Sub
 
     Private Sub trv1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trv1.AfterSelect
-        If Not trv1.SelectedNode Is Nothing Then
+        If Not trv1.SelectedNode Is Nothing AndAlso lsv1.SelectedItems.Count > 0 Then
             Dim str_sql As String
             Dim rc() As DataRow
             Dim rowdata As DataRow
@@ -258,14 +258,14 @@ Partial Public Class frmMergeModel
                           ByVal kod As String, _
                           ByRef cmb As System.Windows.Forms.ComboBox)
         Dim i As Integer = 0
-        While (Not m_s(i) Is Nothing) And i <= m_s.Length - 1
-            i = i + 1
+        While i <= m_s.Length - 1 AndAlso Not m_s(i) Is Nothing
             If m_s(i) = kod Then
                 cmb.SelectedIndex = i
                 Exit Sub
             End If
+            i = i + 1
         End While
-        cmb.SelectedIndex = 0
+        If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
     ' Значение для вставки в текст запроса в одинарных кавычках
