@@ -245,7 +245,7 @@ Public Class frmModel
                 it = New ListViewItem(st, iml1.Images.Count - 1)
                 it.Tag = dr("fldKodQModel")
                 lsv1.Items.Add(it)
-                lsv1.Items(lsv1.Items.Count - 1).Selected = True
+                it.Selected = True
                 lsv1.Select()
                 lsv1.EnsureVisible(it.Index)
             End If
