@@ -174,7 +174,7 @@ Public Class frmMove
     ''' read showQ and showDate afterwards.
     ''' </summary>
     Private Sub sub1()
-        strKodDepot = arrDepot(cmbDepot.SelectedIndex)
+        If cmbDepot.SelectedIndex >= 0 Then strKodDepot = arrDepot(cmbDepot.SelectedIndex)
         showQ = txtQ.Text.Trim
         showNote = txtNote.Text
         showDate = txtDate.Value.ToShortDateString
@@ -358,11 +358,11 @@ Public Class frmMove
                     ' Looks for a row of the same arrival that already sits in the target depot.
                     ' It is loaded into ds_moveSelect1 so that it does not replace the source row
                     ' in ds_move1.
-                    sdaSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' "
+                    sdaSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' AND fldKodMotion<>'" & SqlText(dr.Item("fldKodMotion")) & "' "
                     sdaSelect.Fill(ds_moveSelect1, "tblMotionOutlay")
                 End If
                 If TypeOfVersion = "1" Then
-                    sdaSQLSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' "
+                    sdaSQLSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' AND fldKodMotion<>'" & SqlText(dr.Item("fldKodMotion")) & "' "
                     sdaSQLSelect.Fill(ds_moveSelect1, "tblMotionOutlay")
                 End If
                 If ds_moveSelect1.Tables("tblMotionOutlay").Rows.Count > 0 Then
@@ -398,11 +398,11 @@ Public Class frmMove
                 Catch ex As Exception
                 End Try
                 If TypeOfVersion = "0" Then
-                    sdaSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' "
+                    sdaSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' AND fldKodMotion<>'" & SqlText(dr.Item("fldKodMotion")) & "' "
                     sdaSelect.Fill(ds_moveSelect1, "tblMotionOutlay")
                 End If
                 If TypeOfVersion = "1" Then
-                    sdaSQLSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' "
+                    sdaSQLSelect.SelectCommand.CommandText = "SELECT * FROM tblMotionOutlay WHERE fldKodArrivalOutlay='" & SqlText(st) & "' AND fldKodDepot='" & SqlText(arrDepot(cmbDepot.SelectedIndex)) & "' AND fldKodMotion<>'" & SqlText(dr.Item("fldKodMotion")) & "' "
                     sdaSQLSelect.Fill(ds_moveSelect1, "tblMotionOutlay")
                 End If
                 If ds_moveSelect1.Tables("tblMotionOutlay").Rows.Count > 0 Then
