@@ -116,7 +116,7 @@ Public Class frmP
                 err_t = True
             End If
 
-            If PUs.Trim.Length > 0 Then
+            If Not err_t AndAlso PUs.Trim.Length > 0 Then
                 Try
                     If tran(1, 1, PUs, 4) <> tP.Text.Trim Then
                         MsgBox(s4, MsgBoxStyle.Exclamation, s2)
