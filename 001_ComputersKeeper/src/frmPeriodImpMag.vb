@@ -58,12 +58,14 @@ Public Class frmPeriodImpMag
 
         Dim FPer As New frmPeriod
         FPer.ShowDialog(Me)
+        FPer.Dispose()
         If EnablePeriod = True Then
             ' Each changed value raises ValueChanged and reloads the message list, so any ticked
             ' messages are dropped.
             txtDX1.Value = d_x1Per
             txtDX1.Checked = True
             txtDX2.Value = d_x2Per
+            set_Info()
         End If
         EnablePeriod = False
 
