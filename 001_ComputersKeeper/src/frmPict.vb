@@ -43,4 +43,10 @@ Public Class frmPict
         Me.Width = CInt(Math.Ceiling(Me.Height * k))
 
     End Sub
+
+    Private Sub frmPict_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim img As Image = pct.Image
+        pct.Image = Nothing
+        If img IsNot Nothing Then img.Dispose()
+    End Sub
 End Class
