@@ -190,7 +190,7 @@ Partial Public Class frmPlacing
         'txtNote
         '
         Me.txtNote.Location = New System.Drawing.Point(8, 104)
-        Me.txtNote.MaxLength = 500
+        Me.txtNote.MaxLength = 250
         Me.txtNote.Multiline = True
         Me.txtNote.Name = "txtNote"
         Me.txtNote.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
