@@ -121,11 +121,12 @@ Partial Public Class frmPlacing
     End Sub
 
     Private Sub ok()
+        If Ds_DevicePlacing1.tblDevice.Count = 0 Then Exit Sub
         ' Each selected combo index is turned back into its reference key through the matching
         ' array.
-        Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldKodLiquidate = arrLiquidate(cmbLiquidate.SelectedIndex)
-        Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldKodState = arrState(cmbState.SelectedIndex)
-        Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldKodPlacing = arrPlacing(cmbPlacing.SelectedIndex)
+        If cmbLiquidate.SelectedIndex >= 0 Then Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldKodLiquidate = arrLiquidate(cmbLiquidate.SelectedIndex)
+        If cmbState.SelectedIndex >= 0 Then Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldKodState = arrState(cmbState.SelectedIndex)
+        If cmbPlacing.SelectedIndex >= 0 Then Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldKodPlacing = arrPlacing(cmbPlacing.SelectedIndex)
 
         Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldNote = txtNote.Text
         Ds_DevicePlacing1.tblDevice.Item(Me.BindingContext(Ds_DevicePlacing1, "tblDevice").Position).fldDatePlacing = Add_RecDate(txtDatePlacing)
@@ -140,15 +141,15 @@ Partial Public Class frmPlacing
     ''' </summary>
     Private Sub set_index(ByVal m_s() As String, ByVal kod As String, ByRef cmb As ComboBox)
         Dim i As Integer = 0
-        Do While Not m_s(i) Is Nothing And i <= m_s.Length - 1
-            i = i + 1
+        Do While i <= m_s.Length - 1 AndAlso Not m_s(i) Is Nothing
             If m_s(i) = kod Then
                 cmb.SelectedIndex = i
                 Exit Sub
             End If
+            i = i + 1
         Loop
         ' When no key matches, the first item is shown.
-        cmb.SelectedIndex = 0
+        If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
     Private Sub frmPlacing_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
