@@ -178,7 +178,7 @@ Public Class frmQuery
         Dim litem As ListViewItem = New ListViewItem(strx, 0)
         litem.Tag = dr("fldKodQuery")
         lsv1.Items.Add(litem)
-        lsv1.Items(lsv1.Items.Count - 1).Selected = True
+        litem.Selected = True
         lsv1.Select()
         lsv1.EnsureVisible(litem.Index)
     End Sub
@@ -205,7 +205,7 @@ Public Class frmQuery
                 txtNote.Text = loadText(dr, "fldNote")
                 tUser.Text = loadText(dr, "fldUser")
                 tOperator.Text = loadText(dr, "fldOperator")
-                tChange.Text = dr("fldChange")
+                tChange.Text = loadText(dr, "fldChange")
             Else
                 MsgBox("Запись не найдена, возможно, она была удалена другим сотрудником по сети.", MsgBoxStyle.Information, "Внимание...")
                 Dim z As Integer = lsv1.SelectedItems(0).Index
