@@ -479,6 +479,7 @@ Public Class frmRecycleDevice : Inherits parent
 
         Dim Dlg As New frmPeriod
         Call Dlg.ShowDialog(Me)
+        Dlg.Dispose()
 
         If EnablePeriod Then
             txtD1.Value = d_x1Per
@@ -496,6 +497,7 @@ Public Class frmRecycleDevice : Inherits parent
         ' every refresh would repeat the earlier rows.
         ds.Clear()
         lsvDevice.Items.Clear()
+        iml1.Images.Clear()
         If TypeOfVersion = "0" Then
             If d1.Checked Then
                 ' The ToShortDateString/CDate round-trip drops the time part, so 15.03 14:20
@@ -851,10 +853,16 @@ Public Class frmRecycleDevice : Inherits parent
                 End If
                 cm.Parameters("@fldChange1").Value = CDate(txtD2.Value.ToShortDateString).AddDays(1)
             End If
-            If cm.Connection.State = ConnectionState.Closed Then
-                cm.Connection.Open()
-            End If
-            Dim dk As Boolean = cm.ExecuteNonQuery
+            Dim dk As Boolean
+            Try
+                If cm.Connection.State = ConnectionState.Closed Then
+                    cm.Connection.Open()
+                End If
+                dk = cm.ExecuteNonQuery
+            Finally
+                cm.Connection.Close()
+                cm.Connection.Dispose()
+            End Try
             ' The list is emptied, not reloaded; refresh shows what remains in the table.
             lsvDevice.Items.Clear()
             Cursor = Cursors.Default
