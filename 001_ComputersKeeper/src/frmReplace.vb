@@ -403,7 +403,7 @@ Public Class frmReplace : Inherits parent
     ''' open.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If (cmbFirm.Items.Count > 0) And (cmbShop.Items.Count > 0) And (cmbSite.Items.Count > 0) And (cmbPeople.Items.Count > 0) Then
+        If (cmbFirm.Items.Count > 0) And (cmbShop.Items.Count > 0) And (cmbSite.Items.Count > 0) And (cmbPeople.Items.Count > 0) And (cmbShop1.SelectedIndex >= 0) And (cmbSite1.SelectedIndex >= 0) Then
             If ((arrFirm(cmbFirm.SelectedIndex) <> arrFirm1(cmbFirm1.SelectedIndex)) Or (arrShop(cmbShop.SelectedIndex) <> arrShop1(cmbShop1.SelectedIndex)) Or (arrSite(cmbSite.SelectedIndex) <> arrSite1(cmbSite1.SelectedIndex))) And (cmbFirm.Enabled And cmbShop.Enabled And cmbSite.Enabled) Then
 
                 ' Only the chosen person is fetched again, so Rows(0) is that record and not
@@ -454,7 +454,7 @@ Public Class frmReplace : Inherits parent
     ''' it.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If (cmbFirm.Items.Count > 0) And (cmbShop.Items.Count > 0) And (cmbSite.Items.Count > 0) And (cmbPlace.Items.Count > 0) Then
+        If (cmbFirm.Items.Count > 0) And (cmbShop.Items.Count > 0) And (cmbSite.Items.Count > 0) And (cmbPlace.Items.Count > 0) And (cmbShop1.SelectedIndex >= 0) And (cmbSite1.SelectedIndex >= 0) Then
             If ((arrFirm(cmbFirm.SelectedIndex) <> arrFirm1(cmbFirm1.SelectedIndex)) Or (arrShop(cmbShop.SelectedIndex) <> arrShop1(cmbShop1.SelectedIndex)) Or (arrSite(cmbSite.SelectedIndex) <> arrSite1(cmbSite1.SelectedIndex))) And (cmbFirm.Enabled And cmbShop.Enabled And cmbSite.Enabled) Then
 
                 Ds_replace1.Tables("tblSprPlace").Clear()
@@ -527,14 +527,13 @@ Public Class frmReplace : Inherits parent
                     update_table(Ds_replace1, sdaSQLShop, "tblSprShop", "fldKodShop", dr, 1)
                 End If
 
+
+                ' Sites, places and people are re-pointed by department key alone, whatever
+                ' organization they held before.
+                tblCommand("update tblSite set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' where fldKodShop='" + EscapeQuotes(dr("fldKodShop")) + "' ")
+                tblCommand("update tblSprPlace set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' where fldKodShop='" + EscapeQuotes(dr("fldKodShop")) + "' ")
+                tblCommand("update tblSprPeople set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' where fldKodShop='" + EscapeQuotes(dr("fldKodShop")) + "' ")
             End If
-
-
-            ' Sites, places and people are re-pointed by department key alone, whatever
-            ' organization they held before.
-            tblCommand("update tblSite set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' where fldKodShop='" + EscapeQuotes(dr("fldKodShop")) + "' ")
-            tblCommand("update tblSprPlace set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' where fldKodShop='" + EscapeQuotes(dr("fldKodShop")) + "' ")
-            tblCommand("update tblSprPeople set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' where fldKodShop='" + EscapeQuotes(dr("fldKodShop")) + "' ")
 
             Me.Close()
         End If
@@ -547,7 +546,7 @@ Public Class frmReplace : Inherits parent
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        If (cmbFirm.Items.Count > 0) And (cmbShop.Items.Count > 0) And (cmbSite.Items.Count > 0) Then
+        If (cmbFirm.Items.Count > 0) And (cmbShop.Items.Count > 0) And (cmbSite.Items.Count > 0) And (cmbShop1.SelectedIndex >= 0) Then
             If ((arrFirm(cmbFirm.SelectedIndex) <> arrFirm1(cmbFirm1.SelectedIndex)) Or (arrShop(cmbShop.SelectedIndex) <> arrShop1(cmbShop1.SelectedIndex))) And (cmbFirm.Enabled And cmbShop.Enabled) Then
 
                 Ds_replace1.Tables("tblSite").Clear()
@@ -564,7 +563,7 @@ Public Class frmReplace : Inherits parent
 
                 If Ds_replace1.Tables("tblSite").Rows.Count > 0 Then
                     dr = Ds_replace1.Tables("tblSite").Rows(0)
-                    tblCommand("update tblDevice set fldKodFirm='" & EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex)) & "', fldKodShop='" & EscapeQuotes(arrShop1(cmbShop1.SelectedIndex)) & "'  WHERE fldKodFirm ='" & EscapeQuotes(Trim(arrFirm(cmbFirm.SelectedIndex))) & "'  and fldKodShop='" & EscapeQuotes(arrShop(cmbShop.SelectedIndex).Trim) & "' ")
+                    tblCommand("update tblDevice set fldKodFirm='" & EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex)) & "', fldKodShop='" & EscapeQuotes(arrShop1(cmbShop1.SelectedIndex)) & "'  WHERE fldKodFirm ='" & EscapeQuotes(Trim(arrFirm(cmbFirm.SelectedIndex))) & "'  and fldKodShop='" & EscapeQuotes(arrShop(cmbShop.SelectedIndex).Trim) & "'  and fldKodSite='" & EscapeQuotes(dr("fldKodSite")) & "' ")
 
                     dr("fldKodFirm") = arrFirm1(cmbFirm1.SelectedIndex)
                     dr("fldKodShop") = arrShop1(cmbShop1.SelectedIndex)
@@ -575,11 +574,11 @@ Public Class frmReplace : Inherits parent
                     If TypeOfVersion = "1" Then
                         update_table(Ds_replace1, sdaSQLSite, "tblSite", "fldKodSite", dr, 1)
                     End If
-                End If
 
-                ' Places and people follow by office key alone.
-                tblCommand("update tblSprPlace set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' , fldKodShop='" + EscapeQuotes(arrShop1(cmbShop1.SelectedIndex).Trim) + "'  where fldKodSite='" + EscapeQuotes(dr("fldKodSite")) + "' ")
-                tblCommand("update tblSprPeople set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' , fldKodShop='" + EscapeQuotes(arrShop1(cmbShop1.SelectedIndex).Trim) + "'  where fldKodSite='" + EscapeQuotes(dr("fldKodSite")) + "' ")
+                    ' Places and people follow by office key alone.
+                    tblCommand("update tblSprPlace set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' , fldKodShop='" + EscapeQuotes(arrShop1(cmbShop1.SelectedIndex).Trim) + "'  where fldKodSite='" + EscapeQuotes(dr("fldKodSite")) + "' ")
+                    tblCommand("update tblSprPeople set fldKodFirm='" + EscapeQuotes(arrFirm1(cmbFirm1.SelectedIndex).Trim) + "' , fldKodShop='" + EscapeQuotes(arrShop1(cmbShop1.SelectedIndex).Trim) + "'  where fldKodSite='" + EscapeQuotes(dr("fldKodSite")) + "' ")
+                End If
                 Me.Close()
             End If
         End If
