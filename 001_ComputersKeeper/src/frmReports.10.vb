@@ -175,6 +175,9 @@ Partial Public Class frmReports
             node2.Dialog = node1.Dialog
             node2.KodField = node1.KodField
             node2.Formula = node1.Formula
+            node2.MultiSelect = node1.MultiSelect
+            node2.VList = node1.VList
+            node2.Zag = node1.Zag
 
             ' The position is taken before the original is removed. With the selection at 2 and
             ' the next node at 3, the copy goes in at 4. Removing the original then leaves the
@@ -201,6 +204,9 @@ Partial Public Class frmReports
             node2.Dialog = node1.Dialog
             node2.KodField = node1.KodField
             node2.Formula = node1.Formula
+            node2.MultiSelect = node1.MultiSelect
+            node2.VList = node1.VList
+            node2.Zag = node1.Zag
 
             index = td1.SelectedNode.PrevNode.Index
             ' With the selection at 3, the copy is inserted at 2, pushing the previous node to 3
