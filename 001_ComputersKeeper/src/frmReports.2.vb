@@ -391,7 +391,7 @@ Partial Public Class frmReports
                     Else
                         ' A field is added only once, even if it is checked under several
                         ' branches.
-                        If sFields.IndexOf(Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField))) < 0 Then
+                        If sFields.IndexOf(" " & Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField)) & " As ") < 0 AndAlso sFields.IndexOf("(" & Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField)) & ") As ") < 0 Then
                             sFields += IIf(sFields.Trim.Length = 0, " ", ", ") & IIf(t1.Formula <> "", t1.Formula & "(", "") & Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField)) + IIf(t1.Formula <> "", ")", "") 'Не ошибка. Все верно. Поля в выборке группировать не надо, каждое выводится отдельной строкой
                             ' Aliasing as table_field keeps same-named columns from different
                             ' tables apart in the result.
@@ -427,7 +427,7 @@ Partial Public Class frmReports
                         End If
                         fill_Inner(t1, sInner, sFields, CInt(t1.Tag), trv1, sFrom)
                     Else
-                        If sFields.IndexOf(Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField))) < 0 Then
+                        If sFields.IndexOf(" " & Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField)) & " As ") < 0 AndAlso sFields.IndexOf("(" & Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField)) & ") As ") < 0 Then
                             sFields += IIf(sFields.Trim.Length = 0, " ", ", ") & IIf(t1.Formula <> "", t1.Formula & "(", "") & Arr_TableInfo(CInt(t1.Tag), 0) & "." & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField)) + IIf(t1.Formula <> "", ")", "") 'Не ошибка. Все верно. Поля в выборке группировать не надо, каждое выводится отдельной строкой
                             sFields += " As " + Arr_TableInfo(CInt(t1.Tag), 0) & "_" & Arr_TableInfo(CInt(t1.Tag), CInt(t1.KodField))
                         End If
