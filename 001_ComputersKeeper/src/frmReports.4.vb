@@ -132,10 +132,6 @@ Partial Public Class frmReports
                                         args(0) = Module_main.MakePropertyValue("Hidden", True)
                                         oDoc = oDesk.loadComponentFromUrl(NewFile, "_blank", 0, args)
                                     End If
-                                    ' From here on the old file is gone. It is written again only
-                                    ' by the SaveAs or StoreAsUrl further down, so an exception in
-                                    ' between leaves no file at NameFile.
-                                    System.IO.File.Delete(NameFile)
                                 Else
                                     If Module_main.ToExcel Then
                                         NewSheet1.WorkBooks.Open(fileName:=NameFile, Editable:=True, UpdateLinks:=3)
@@ -312,6 +308,9 @@ Partial Public Class frmReports
                                     tNameFile.Text = NameFile
                                 Else
                                     If Res = True Then
+                                        ' The old file is removed only once the rebuilt document
+                                        ' is ready to be written to NameFile.
+                                        System.IO.File.Delete(NameFile)
                                         If Module_main.ToExcel Then
                                             NewSheet1.activeworkbook.saveas(NameFile)
                                         Else
@@ -363,6 +362,21 @@ Partial Public Class frmReports
             Catch ex As Exception
                 MsgBox(ex.Message)
                 MsgBox(excel, vbCritical)
+            Finally
+                If Module_main.ToExcel AndAlso NewSheet1 IsNot Nothing Then
+                    Try
+                        NewSheet1.quit()
+                    Catch
+                    End Try
+                    NewSheet1 = Nothing
+                End If
+                If oDoc IsNot Nothing Then
+                    Try
+                        oDoc.Close(True)
+                    Catch
+                    End Try
+                    oDoc = Nothing
+                End If
             End Try
             If Exc_Regim Then
                 System.Threading.Thread.CurrentThread.CurrentCulture = OurcCulture
