@@ -77,6 +77,8 @@ Partial Public Class frmReports
                                     MsgBox(exc1.Message)
                                     MsgBox("Excel не найден.", MsgBoxStyle.Critical)
                                 End Try
+                            Else
+                                Throw
                             End If
                         End Try
                         Try
@@ -194,6 +196,8 @@ Partial Public Class frmReports
                             End Try
                         Catch exc As System.Exception
                             MsgBox(exc.Message)
+                        Finally
+                            If Doc IsNot Nothing Then Doc.Close(True)
                         End Try
                     Catch exc As System.Exception
                         MsgBox(exc.Message)
