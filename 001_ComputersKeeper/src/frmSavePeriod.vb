@@ -127,6 +127,7 @@ Public Class frmSavePeriod
         Dim frm As New frmPeriod
 
         frm.ShowDialog(Me)
+        frm.Dispose()
 
         If EnablePeriod Then
 
