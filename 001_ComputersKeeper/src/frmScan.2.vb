@@ -342,7 +342,7 @@ Partial Public Class frmScan
             Dim j As Integer = 0
             ' A row ends at its first empty slot. Slots cleared in job hold Nothing, which VB
             ' treats as equal to "", so the rows written in job end where their names stop.
-            While Arr(i, j) <> ""
+            While i <= m_Arr_Dom AndAlso Arr(i, j) <> ""
                 If i <= m_Arr_Dom And j <= m_Arr_Comp Then
                     node_dom = New TreeNode(Arr(i, j), 2, 2)
 
@@ -425,8 +425,10 @@ Partial Public Class frmScan
 
                 Next
 
+            Catch ex As ThreadAbortException
+                ' A stop (Button3) or closing the form aborts the search; that is no error.
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         Else
@@ -498,8 +500,8 @@ Partial Public Class frmScan
                     If fl Then Continue For
                     While int1 <= int5
                         Do While int2 <= int6 Or IIf(int1 < int5, int2 <= 255, False)
-                            While int3 <= int7 Or IIf(int2 < int6, int3 <= 255, False)
-                                While int4 <= int8 Or IIf(int3 < int7, int4 <= 255, False)
+                            While int3 <= IIf(int1 < int5 Or int2 < int6, 255, int7)
+                                While int4 <= IIf(int1 < int5 Or int2 < int6 Or int3 < int7, 255, int8)
                                     i_Comp += 1
                                     count_comp1 += 1
                                     SyncLock (Me)
@@ -509,15 +511,15 @@ Partial Public Class frmScan
                                     End SyncLock
                                     int4 += 1
                                     ' Past 255 the octet restarts at 0 and the loop hands over to
-                                    ' the next octet up. At the last block (int3 = int7) it stops
-                                    ' at int8 instead.
-                                    If int4 > 255 And int3 < int7 Then
+                                    ' the next octet up. At the last block (all higher octets at
+                                    ' their end values) it stops at int8 instead.
+                                    If int4 > 255 Then
                                         int4 = 0
                                         Exit While
                                     End If
                                 End While
                                 int3 += 1
-                                If int3 > 255 And int2 < int6 Then
+                                If int3 > 255 Then
                                     int3 = 0
                                     Exit While
                                 End If
@@ -567,12 +569,12 @@ Partial Public Class frmScan
     End Sub
 
     ''' <summary>
-    ''' v changes only when p occurs in s, ignoring case. add_S is searched in its upper-case form
-    ''' against s as given; if it is not found, v gets Aut.
+    ''' v changes only when p occurs in s, ignoring case. add_S is searched in s ignoring case
+    ''' as well; if it is not found, v gets Aut.
     ''' </summary>
     Private Sub set_par(ByVal s As String, ByVal p As String, ByRef v As String)
         If s.ToUpper.IndexOf(p.ToUpper) >= 0 Then
-            Dim i As Integer = s.IndexOf(add_S.ToUpper)
+            Dim i As Integer = s.ToUpper.IndexOf(add_S.ToUpper)
             If i >= 0 Then
                 v = s.Substring(i + add_S.Length).Trim
             Else
