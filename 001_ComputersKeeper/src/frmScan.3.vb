@@ -218,9 +218,9 @@ Partial Public Class frmScan
                 For Each oSuitItem In oSuit
                     Dim oProps As PropertyDataCollection = oSuitItem.Properties
 
-                    ' Exact string comparison, case included, so the class GUIDs passed in must
+                    ' Case-insensitive comparison, so the class GUIDs passed in need not
                     ' match the case WMI returns them in.
-                    If Convert.ToString(oProps("ClassGuid").Value) = Name Then
+                    If String.Equals(Convert.ToString(oProps("ClassGuid").Value), Name, StringComparison.OrdinalIgnoreCase) Then
                         ' The section header is written once, and only if at least one device
                         ' matches, so an empty category leaves nothing in the file.
                         If b_OK_0 = False Then zag(n) : b_OK_0 = True
