@@ -123,7 +123,7 @@ Partial Public Class frmScan
               st = "DHCPEnabled"
               Me.Sw.WriteLine(st & Module_main.add_S & oProperties(st).Value.ToString())
               st = "DHCPServer"
-              Me.Sw.WriteLine(st & Module_main.add_S & oProperties(st).Value.ToString())
+              Me.Sw.WriteLine(st & Module_main.add_S & Convert.ToString(oProperties(st).Value))
               st = "DNSHostName"
               Me.Sw.WriteLine(st & Module_main.add_S & oProperties(st).Value.ToString())
               st = "IPAddress"
