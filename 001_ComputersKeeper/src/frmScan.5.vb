@@ -413,6 +413,8 @@ Partial Public Class frmScan
         test4(Arr_LPrin, 20, "Printer", s_pd1, s_pd2)
         test4(Arr_Share, 100, "Share", s_sd1, s_sd2)
         test4(Arr_Prod, m_Prod, "Product", s_pr1, s_pr2)
+        test4(Arr_Pg, m_Pg, "LogicalProgramGroup", s_pg1, s_pg2)
+        test4(Arr_Star, 100, "StartupCommand", s_ps1, s_ps2)
         test4(Arr_Cd, 6, "Device_CDROM", s_cd1, s_cd2)
         test4(Arr_Fl, 3, "Device_Floppy", s_fl1, s_fl2)
         test4(Arr_Mod, 5, "Device_Modem", s_mod1, s_mod2)
