@@ -210,14 +210,28 @@ Partial Public Class frmScan
         Dim kk1 As Integer = kk, comp_Sn1 As String = "", n_File As String _
             , comp_Sn As String
         ' GetTempFileName creates an empty file. J1Handler1 copies it into the results only if it
-        ' has content, and deletes it in either case.
+        ' has content, and deletes it in either case. A job that ends without reporting deletes
+        ' it here.
         n_File = System.IO.Path.GetTempFileName()
-        ' Copied into locals at the start, so that later changes to the form's fields do not
-        ' affect this job.
-        comp_Sn = Me.comp_Sn
-        cfk(comp_Sn, n_File)
-        ' After a stop by closing the form, no completion is reported.
-        If Not End_Scan Then RaiseEvent Complete1(n_File, kk1)
+        Dim reported As Boolean = False
+        Try
+            ' Copied into locals at the start, so that later changes to the form's fields do not
+            ' affect this job.
+            comp_Sn = Me.comp_Sn
+            cfk(comp_Sn, n_File)
+            ' After a stop by closing the form, no completion is reported.
+            If Not End_Scan Then
+                reported = True
+                RaiseEvent Complete1(n_File, kk1)
+            End If
+        Finally
+            ' A stop can leave the writer open on the file, and a failed delete must not end
+            ' the program from this thread.
+            Try
+                If Not reported Then File.Delete(n_File)
+            Catch ex As Exception
+            End Try
+        End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, _
@@ -316,7 +330,7 @@ Partial Public Class frmScan
                 Loop
             End If
             ' Start the pass at the first domain row that has a non-empty first computer. If none
-            ' is found, nothing is scanned and the buttons stay as set above.
+            ' is found, nothing is scanned and the pass ends at once.
             If Arr_dom(C_ArrD_i) <> "" Then
                 C_Arr_i = C_ArrD_i
                 If Arr_comp(C_Arr_i, C_Arr_j) = "" Then
@@ -334,8 +348,14 @@ Partial Public Class frmScan
                     Timer2.Interval = n_tmr * nup2.Value
                     Timer2.Start()
                     ThreadStart1()
+                Else
+                    endOfLan()
                 End If
+            Else
+                endOfLan()
             End If
+        Else
+            endOfLan()
         End If
     End Sub
     Private Sub scan_all1()
@@ -764,7 +784,7 @@ Partial Public Class frmScan
         Lv.Tag = dr("fldKodIP")
 
         lsv1.Items.Add(Lv)
-        lsv1.Items.Item(lsv1.Items.Count - 1).Selected = True
+        Lv.Selected = True
         lsv1.Select()
     End Sub
 
