@@ -300,6 +300,8 @@ Public Class frmSeekEvent
                 End If
             End If
         Catch
+        Finally
+            If Sr IsNot Nothing Then Sr.Close()
         End Try
         pgb1.Value = 0
         Me.Cursor = Cursors.Default
