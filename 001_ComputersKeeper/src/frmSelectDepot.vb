@@ -96,6 +96,7 @@ Public Class frmSelectDepot
         End If
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If cmbDepot.SelectedIndex < 0 Then Exit Sub
         ' The short-date round trip drops the time of day.
         showDate = CDate(txtDate.Value.ToShortDateString)
         enable_Depot = True
