@@ -326,7 +326,13 @@ Public Class frmSetEvent
                     If cmd.Connection.State = ConnectionState.Closed Then cmd.Connection.Open()
                     ' ExecuteScalar returns Nothing only when the query yields no row. Any
                     ' tblEvent row with this fldKodCfkE therefore blocks the delete and shows s5.
-                    If cmd.ExecuteScalar Is Nothing Then
+                    Dim firstVal As Object
+                    Try
+                        firstVal = cmd.ExecuteScalar
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
+                    If firstVal Is Nothing Then
                         dr2 = ds2.Tables(0).Rows(0)
                         ' Delete marks the row as Deleted, unlike Rows.Clear, so update_table
                         ' sends it to the database.
@@ -484,6 +490,7 @@ Public Class frmSetEvent
             fs.Read(b, 0, fs.Length)
             dr3("fldImage") = b
 
+            fs.Position = 0
             iml2.Images.Add(Image.FromStream(fs))
             fs.Close()
             IO.File.Delete(FN)
@@ -546,11 +553,14 @@ Public Class frmSetEvent
                     ' into fldImage.
                     selected_image.Save(FN, System.Drawing.Imaging.ImageFormat.Icon)
                     Dim fs As New IO.FileStream(FN, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                    ReDim b(1500)
-                    fs.Read(b, 0, fs.Length)
-                    ds3.Tables(0).Rows(0)("fldImage") = b
-                    fs.Close()
-                    IO.File.Delete(FN)
+                    Try
+                        ReDim b(Math.Max(1500, CInt(fs.Length) - 1))
+                        fs.Read(b, 0, fs.Length)
+                        ds3.Tables(0).Rows(0)("fldImage") = b
+                    Finally
+                        fs.Close()
+                        IO.File.Delete(FN)
+                    End Try
 
                     Dim ms As New IO.MemoryStream(b)
                     ' The image is replaced at the item's existing index, so no index shifts.
