@@ -175,7 +175,8 @@ Partial Public Class frmSetup
 
     ''' <summary>
     ''' Lists SQL Server instances found on the network through SqlDataSourceEnumerator. Each entry
-    ''' is built from the first two result columns as server\instance.
+    ''' is built from the first two result columns as server\instance, or the server alone when
+    ''' the instance column is empty.
     ''' </summary>
     Private Sub r_sql_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles r_sql.Click
         Cursor = Cursors.WaitCursor
@@ -186,8 +187,12 @@ Partial Public Class frmSetup
             Dim i As Integer
             cmbServer.Items.Clear()
             For i = 0 To table.Rows.Count - 1
-                cmbServer.Items.Add(table.Rows(i).Item(0).ToString & "\" & _
-                    table.Rows(i).Item(1).ToString)
+                If table.Rows(i).Item(1).ToString.Length > 0 Then
+                    cmbServer.Items.Add(table.Rows(i).Item(0).ToString & "\" & _
+                        table.Rows(i).Item(1).ToString)
+                Else
+                    cmbServer.Items.Add(table.Rows(i).Item(0).ToString)
+                End If
             Next i
             ' An empty result leaves the combo empty with no message. Only exceptions are
             ' reported.
