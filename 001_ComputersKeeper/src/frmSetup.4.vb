@@ -17,7 +17,7 @@ Partial Public Class frmSetup
         Dim dr_V As DataRow
         Try
             ' The builder attaches to da_V, so saving through the adapter can generate the INSERT
-            ' from the select. Any failure here or below is swallowed without notice, and the
+            ' from the select. Any failure here or below is shown in a message box, and the
             ' table stays empty.
             cb_V = New SqlCommandBuilder(da_V)
             da_V.Fill(ds_V, "tblSprDop")
@@ -38,12 +38,13 @@ Partial Public Class frmSetup
             End If
 
         Catch exp As Exception
+            MsgBox(exp.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
         End Try
     End Sub
 
     ''' <summary>
     ''' Sets field to def in every row of n_T where it can't be read as an Integer, then saves
-    ''' through update_table with itm. Errors at any step end the method silently.
+    ''' through update_table with itm. Errors at any step end the method with a message box.
     ''' </summary>
     Private Sub test_fieldInt(ByVal sc1 As String, ByVal n_T As String, ByVal itm As String, ByVal field As String, ByVal def As Integer)
         'Проверяем таблицу на наличие поля
@@ -82,6 +83,7 @@ Partial Public Class frmSetup
             ' empty table skips the loop.
             update_table(ds_V, da_V, n_T, itm)
         Catch exp As Exception
+            MsgBox(exp.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
         End Try
     End Sub
 
@@ -138,6 +140,7 @@ Partial Public Class frmSetup
             Next
             update_table(ds_V, da_V, n_T, itm)
         Catch exp As Exception
+            MsgBox(exp.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
         End Try
     End Sub
 
@@ -183,6 +186,7 @@ Partial Public Class frmSetup
             Next
             update_table(ds_V, da_V, n_T, itm)
         Catch exp As Exception
+            MsgBox(exp.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
         End Try
     End Sub
 
