@@ -380,6 +380,7 @@ Partial Public Class frmSetup
         Dim cmd As SqlCommandBuilder
         Dim ds As New DataSet
         Dim flag As Boolean = False
+        Dim failure As Exception = Nothing
         Try
             cmd = New SqlCommandBuilder(da)
             da.Fill(ds, n_T)
@@ -410,10 +411,16 @@ Partial Public Class frmSetup
                     End Try
                 End Try
                 ' Changes are sent row by row inside the loop, not once after it. A failure on one
-                ' row ends the whole scan through the outer Catch.
-                update_table(ds, da, n_T, itm)
+                ' row is kept and the scan goes on with the next row.
+                Try
+                    update_table(ds, da, n_T, itm)
+                Catch ex As Exception
+                    If failure Is Nothing Then failure = ex
+                    ds.Tables(n_T).Rows(i).RejectChanges()
+                End Try
             Next
         Catch ex As Exception
+            failure = ex
         End Try
         ' The follow-up runs only if at least one field was empty or null. Program references
         ' relink makers, tblProgramms gets nothing, and any other table goes to add_Doc.
@@ -427,6 +434,9 @@ Partial Public Class frmSetup
                 add_Doc(sc1)
             End If
 
+        End If
+        If failure IsNot Nothing Then
+            MsgBox(failure.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
         End If
     End Sub
 
