@@ -153,10 +153,10 @@ Partial Public Class frmSetup
     Private Sub frmSetup_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Non-numeric text skips the save, so the previously stored length stays in effect.
         If IsNumeric(tNumber.Text) Then
-            ' Lengths are kept within 1 to 40: above 40 becomes 40, and zero or below becomes 8.
+            ' Lengths are kept within 1 to 40: above 40 becomes 40, and 0.5 or below becomes 8.
             ' For example, "55" is saved as 40 and "-3" as 8.
             If tNumber.Text > 40 Then tNumber.Text = 40
-            If tNumber.Text <= 0 Then tNumber.Text = 8
+            If tNumber.Text <= 0.5 Then tNumber.Text = 8
             ' A fractional entry passes IsNumeric and is rounded here to the nearest even integer
             ' on a tie, so 7.5 becomes 8 and 6.5 becomes 6.
             P_TNumber = CType(tNumber.Text, Integer)
@@ -169,7 +169,7 @@ Partial Public Class frmSetup
         ' number at this point.
         test_int(tNumber)
         If tNumber.Text > 40 Then tNumber.Text = 40
-        If tNumber.Text <= 0 Then tNumber.Text = 8
+        If tNumber.Text <= 0.5 Then tNumber.Text = 8
         P_TNumber = CType(tNumber.Text, Integer)
         SaveSetting(MyName, MySection, name297, P_TNumber)
     End Sub
