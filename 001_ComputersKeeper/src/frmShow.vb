@@ -269,6 +269,7 @@ Public Class frmShow
         If ds.Tables("tblArrivalOutlay").Rows.Count > 0 Then
             Dim s As New frmShowOutlay
             s.ShowDialog(Me)
+            s.Dispose()
         Else
             MsgBox(s1, MsgBoxStyle.Exclamation, s2)
         End If
@@ -281,6 +282,7 @@ Public Class frmShow
         EnablePeriod = False
         Dim f As New frmPeriod
         f.ShowDialog(Me)
+        f.Dispose()
         If EnablePeriod Then
             txt_d_x1.Value = d_x1Per
             txt_d_x1.Checked = True
