@@ -67,7 +67,7 @@ Public Class frmShowArr
             cmSQL1 = New SqlCommandBuilder(daSQL1)
             daSQL1.Fill(ds, "tblTypeOutlay")
 
-            daSQL2 = New SqlDataAdapter("select tblTypeOutlay.fldNameTypeOutlay, tblArrivalOutlay.* from tblArrivalOutlay, tblTypeOutlay where  tblArrivalOutlay.fldKodTypeOutlay = tblTypeOutlay.fldKodTypeOutlay and (tblArrivalOutlay.fldDate >= @fldDate) AND (tblArrivalOutlay.fldDate <= @fldDate1) " & s_USER, cSQL)
+            daSQL2 = New SqlDataAdapter("select tblTypeOutlay.fldNameTypeOutlay, tblArrivalOutlay.* from tblArrivalOutlay, tblTypeOutlay where  tblArrivalOutlay.fldKodTypeOutlay = tblTypeOutlay.fldKodTypeOutlay and (tblArrivalOutlay.fldDate >= @fldDate) AND (tblArrivalOutlay.fldDate <= @fldDate1) " & CStr(IIf(s_USER = "", "", " and tblArrivalOutlay.fldUser='" & Replace(UsName, "'", "''") & "' ")), cSQL)
 
 
             cmSQL2 = New SqlCommandBuilder(daSQL2)
@@ -176,7 +176,7 @@ Public Class frmShowArr
             Me.Close()
 
         Else
-            If MsgBox(s1, MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, s2) = MsgBoxResult.Ok Then
+            If MsgBox(s1, MsgBoxStyle.OkCancel + MsgBoxStyle.Question, s2) = MsgBoxResult.Ok Then
                 Dim fArrivalOutlay As New frmArrivalOutlay
                 fArrivalOutlay.MdiParent = Me.Owner
                 fArrivalOutlay.Show()
@@ -193,6 +193,7 @@ Public Class frmShowArr
         EnablePeriod = False
         Dim f As New frmPeriod
         f.ShowDialog(Me)
+        f.Dispose()
         If EnablePeriod Then
             txt_d_x1.Value = d_x1Per
             ' Ticking the start box makes the chosen start date apply instead of d_Def.
