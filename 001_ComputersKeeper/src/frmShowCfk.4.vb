@@ -240,11 +240,12 @@ Partial Public Class frmShowCfk
         F2 = New FileInfo(f_N)
         Dim S As String
         Dim inFile As StreamReader = F2.OpenText
+        Try
         ' The header layout is fixed. The first line must contain ProgID in any case, the second
         ' is skipped, and the third to fifth carry Version, Date and Time, so the header needs at
         ' least five lines.
         S = inFile.ReadLine()
-        If S.ToUpper.IndexOf(ProgID.ToUpper) >= 0 Then
+        If S IsNot Nothing AndAlso S.ToUpper.IndexOf(ProgID.ToUpper) >= 0 Then
             S = inFile.ReadLine()
             S = inFile.ReadLine()
             ' Each header value is looked for only on its fixed line. If the keyword is not on
@@ -275,14 +276,16 @@ Partial Public Class frmShowCfk
             MsgBox(s3, MsgBoxStyle.Exclamation, s2)
         End If
 
+        Finally
         ' The reader is closed on both the accepted and the rejected header paths.
         inFile.Close()
+        End Try
     End Sub
 
     Private Sub set_par(ByVal s As String, ByVal p As String, ByRef v As String)
         ' The key is matched anywhere in the line and case is ignored, so a key that is part of a
         ' longer word also matches.
-        If s.ToUpper.IndexOf(p.ToUpper) >= 0 Then
+        If s IsNot Nothing AndAlso s.ToUpper.IndexOf(p.ToUpper) >= 0 Then
             Dim v_pos As Integer
             ' The separator is searched for in its upper-case form within the line as written, not
             ' within an upper-cased copy. The value is everything after its first occurrence,
