@@ -190,7 +190,7 @@ Partial Public Class frmShowCfk
             Case "Device_IDE"
                 add_t(s_l101, 1)
             Case "VideoController"
-                add_t(s_l102, 14)
+                add_t(s_l102, 2)
             Case "Device_Floppy"
                 add_t(s_l103, 3)
             Case "SoundDevice"
@@ -479,8 +479,9 @@ Partial Public Class frmShowCfk
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If n_Comp <> "" Then
-            Dim sh As New frmShowChanges
-            sh.ShowDialog(Me)
+            Using sh As New frmShowChanges
+                sh.ShowDialog(Me)
+            End Using
         End If
     End Sub
 
