@@ -95,7 +95,7 @@ Partial Public Class frmShowChanges
                             s = s1.ReadLine
                             ' Files whose first line does not contain ProgID (ignoring case) are
                             ' skipped without reading further.
-                            If s.ToUpper.IndexOf(ProgID.ToUpper) >= 0 Then
+                            If s IsNot Nothing AndAlso s.ToUpper.IndexOf(ProgID.ToUpper) >= 0 Then
                                 While s1.Peek > -1
                                     s = s1.ReadLine.Trim
                                     If s <> "" Then
@@ -119,6 +119,7 @@ Partial Public Class frmShowChanges
                 MsgBox(s6, MsgBoxStyle.Exclamation, s7)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, s7)
         End Try
     End Sub
     Private Sub section(ByVal s1 As String)
@@ -174,6 +175,7 @@ Partial Public Class frmShowChanges
         EnablePeriod = False
         Dim Frm As New frmPeriod
         Frm.ShowDialog(Me)
+        Frm.Dispose()
         If EnablePeriod Then
             d_X1.Value = d_x1Per
             d_X1.Checked = True
@@ -186,6 +188,7 @@ Partial Public Class frmShowChanges
         EnablePeriod = False
         Dim Frm As New frmPeriod
         Frm.ShowDialog(Me)
+        Frm.Dispose()
         If EnablePeriod Then
             c_dx1.Value = d_x1Per
             c_dx1.Checked = True
