@@ -921,8 +921,8 @@ Public Class frmShowDevice
             MenuItem2.Enabled = False
         Else
             item_move.Enabled = True
-            item_Details.Enabled = True
-            MenuItem8.Enabled = True
+            item_Details.Enabled = ArrGlF1(0)
+            MenuItem8.Enabled = ArrGlF1(2)
             MenuItem6.Enabled = True
             item_history.Enabled = True
             itemHistoryMove.Enabled = True
@@ -953,9 +953,16 @@ Public Class frmShowDevice
             enable_update = New SqlCommand("select * from tblSprFirm where fldKodFirm='xxx' ", cSQL)
         End If
         Dim t, tt As MDev
-        For Each t In trv1.Nodes
-            deleMDev(enable_update, t, k, otm, del)
-        Next
+        Try
+            For Each t In trv1.Nodes
+                deleMDev(enable_update, t, k, otm, del)
+            Next
+        Finally
+            If enable_update IsNot Nothing Then
+                enable_update.Connection.Close()
+                enable_update.Dispose()
+            End If
+        End Try
         If k = 0 Then
             lsv1.Items.Clear()
             addMessage("Нет устройств, помеченных на удаление.")
@@ -1348,6 +1355,11 @@ lab1:
                 addMessage(f.Text & " - Устройство не может содержать коплектующие.")
                 Exit Sub
             End If
+            If hasCheckedParent(f) Then
+                lsv1.Items.Clear()
+                addMessage(f.Text & " - Не может быть контейнером, т.к. входит в помеченное устройство.")
+                Exit Sub
+            End If
             If f.Checked = False Then
                 Dim t, tt As MDev
                 For Each t In trv1.Nodes
@@ -1382,6 +1394,15 @@ lab1:
             addMessage("Не выбрано устройство, которое будет контейнером.")
         End If
     End Sub
+    Private Function hasCheckedParent(ByVal t As TreeNode) As Boolean
+        Dim p As TreeNode = t.Parent
+        While p IsNot Nothing
+            If p.Checked = True Then Return True
+            p = p.Parent
+        End While
+        Return False
+    End Function
+
     Private Sub removeNode2(ByRef tt As MDev, ByRef selT As MDev)
         If tt.GetNodeCount(False) > 0 Then
             Dim f, f1 As MDev
