@@ -184,6 +184,7 @@ Public Class frmShowDeviceDepot
     Private Sub trv2_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trv2.AfterSelect
         '----------------------Clear Tree---------------------------
         trv3.Nodes.Clear()
+        iml1.Images.Clear()
         '-----------------------------------------------------------
         '----------------------get Node------------------------------
         If trv2.SelectedNode IsNot Nothing Then
