@@ -318,6 +318,7 @@ Public Class frmShowDevicePeople : Inherits parent
     Private Sub trv2_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trv2.AfterSelect
         ' Cleared first, so selecting a non-employee node leaves the device tree empty.
         trv3.Nodes.Clear()
+        iml1.Images.Clear()
         If trv2.SelectedNode Is Nothing Then Exit Sub
         Dim t As MTr = trv2.SelectedNode
         If t.KodPeople <> "xxx" Then
