@@ -334,6 +334,7 @@ Public Class frmShowDivicePlace
 
     Private Sub trv2_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trv2.AfterSelect
         trv3.Nodes.Clear()
+        iml1.Images.Clear()
         If trv2.SelectedNode IsNot Nothing Then
             Dim n As MTr : n = trv2.SelectedNode
             If n.KodPlace <> "xxx" Then
