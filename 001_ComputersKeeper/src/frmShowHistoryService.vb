@@ -199,6 +199,7 @@ Partial Public Class frmShowHistoryService
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         If lsv1.SelectedItems.Count > 0 Then
             If MsgBox(s8, MsgBoxStyle.Question + MsgBoxStyle.OkCancel, s7) = MsgBoxResult.Ok Then
+                Ds_ShowSeleHistory1.Clear()
                 sdaSeleHistory.SelectCommand.Parameters("fldKodHistory").Value = lsv1.SelectedItems(0).Tag
                 sdaSeleHistory.Fill(Ds_ShowSeleHistory1)
                 If Ds_ShowSeleHistory1.tblHistoryService.Count > 0 Then
