@@ -79,11 +79,11 @@ Partial Class frmShowLicense
             End If
             ' Every firm listed for the user's group is excluded from the licence list.
             For Each dr In ds.Tables("tblGrFirm").Rows
-                s_wh = s_wh + IIf(s_wh <> "", " AND ", "") + " fldKodFirm<>'" + Replace(dr("fldKodFirm").ToString(), "'", "''") + "' "
+                s_wh = s_wh + " AND tblSprFirm.fldKodFirm<>'" + Replace(dr("fldKodFirm").ToString(), "'", "''") + "' "
             Next
         End If
         ' s_whereF is appended to, not reset, so each call adds these conditions again.
-        s_whereF = s_whereF + s_wh + IIf(s_wh <> "", " AND ", "") + SAdd1
+        s_whereF = s_whereF + s_wh + IIf(SAdd1 <> "", " AND ", "") + SAdd1
 
         fill_cmb("select * from tblSprFirm " & SAdd1 & " order by fldName ", "fldName", "fldKodFirm", cmbFirm1, arrFirm1, TypeOfVersion)
         fill_cmb("select * from tblSprPlacing order by fldName ", "fldName", "fldKodPlacing", cmbPlacing, arrPlacing, TypeOfVersion)
