@@ -166,7 +166,7 @@ Partial Public Class frmShowLicense : Inherits parent
         ' Position 0 is never compared, because the index is raised before each test. Index 0 is
         ' what the combo falls back to when no code matches. The search also stops at the first
         ' Nothing entry, so any codes after a gap are never found.
-        Do Until (m_s(a) Is Nothing) Or (a > m_s.Length - 1)
+        Do Until (a >= m_s.Length - 1) OrElse (m_s(a) Is Nothing)
             a = a + 1
             If m_s(a) = kod Then
                 cmb.SelectedIndex = a
