@@ -116,6 +116,7 @@ Public Class frmShowLicenseFilter
         EnablePeriod = False
         Dim f As New frmPeriod
         f.ShowDialog(Me)
+        f.Dispose()
         If EnablePeriod = True Then
             txt_d_x1.Value = d_x1Per
             txt_d_x1.Checked = True
@@ -210,7 +211,7 @@ Public Class frmShowLicenseFilter
         ' filters.
         If ds.Tables("tblTest").Rows.Count = 0 Then
             'сообщение
-            If MsgBox(s3, MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, s2) = MsgBoxResult.Ok Then
+            If MsgBox(s3, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, s2) = MsgBoxResult.Ok Then
                 Dim f2 As New frmShowLicense
                 f2.MdiParent = Owner
                 f2.Show()
