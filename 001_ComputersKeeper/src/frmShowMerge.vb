@@ -96,6 +96,7 @@ Public Class frmShowMerge
         EnablePeriod = False
         Dim frm_per As frmPeriod = New frmPeriod
         frm_per.ShowDialog(Me)
+        frm_per.Dispose()
         If EnablePeriod Then
             t_dx1.Value = d_x1Per
             ' Checked so that refr uses the chosen start date instead of d_Def.
@@ -110,6 +111,7 @@ Public Class frmShowMerge
         EnablePeriod = False
         Dim frm_per As frmPeriod = New frmPeriod
         frm_per.ShowDialog(Me)
+        frm_per.Dispose()
         If EnablePeriod Then
             tt_dx1.Value = d_x1Per
             tt_dx1.Checked = True
@@ -196,7 +198,11 @@ Public Class frmShowMerge
             If cm.Connection.State = ConnectionState.Closed Then cm.Connection.Open()
             ' The list is not reloaded here, so deleted rows stay shown until the log is
             ' refreshed.
-            cm.ExecuteNonQuery()
+            Try
+                cm.ExecuteNonQuery()
+            Finally
+                cm.Connection.Dispose()
+            End Try
         End If
     End Sub
 
