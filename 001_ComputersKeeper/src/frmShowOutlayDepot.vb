@@ -226,7 +226,7 @@ Public Class frmShowOutlayDepot
             Else
                 da2.SelectCommand.Parameters("fldDateMotion").Value = d_Def
             End If
-            da2.SelectCommand.Parameters("fldDateMotion1").Value = txt_d_x2.Value.ToShortDateString
+            da2.SelectCommand.Parameters("fldDateMotion1").Value = CDate(txt_d_x2.Value.ToShortDateString)
             ' The bounds actually used are published in d_x1/d_x2.
             d_x1 = da2.SelectCommand.Parameters("fldDateMotion").Value
             d_x2 = da2.SelectCommand.Parameters("fldDateMotion1").Value
@@ -277,6 +277,7 @@ Public Class frmShowOutlayDepot
         EnablePeriod = False
         Dim frm As New frmPeriod
         frm.ShowDialog(Me)
+        frm.Dispose()
         If EnablePeriod = True Then
             txt_d_x1.Value = d_x1Per
             txt_d_x1.Checked = True
