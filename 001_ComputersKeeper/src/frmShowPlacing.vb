@@ -113,6 +113,8 @@ Public Class frmShowPlacing
         End If
 
         'Заполняем даные полями из AddNoteInDb1.
+        Dim dtPlacing As Date
+        If Date.TryParse(StrShowDatePlacing, dtPlacing) Then txtDatePlacing.Value = dtPlacing
         txtFioPlacing.Text = StrShowFioPlacing
         ' Must run after the combos and arrays are filled, because it looks up codes in those
         ' arrays.
@@ -131,16 +133,16 @@ Public Class frmShowPlacing
     ''' </summary>
     Private Sub set_index(ByVal m_s() As String, ByVal kod As String, ByRef cmb As ComboBox)
         Dim ii As Integer = 0
-        While Not m_s(ii) Is Nothing And ii <= m_s.Length - 1
-            ii = ii + 1
+        While ii <= m_s.Length - 1 AndAlso Not m_s(ii) Is Nothing
             If m_s(ii) = kod Then
                 cmb.SelectedIndex = ii
                 Exit Sub
             End If
+            ii = ii + 1
         End While
 
         ' Falls back to the first item when no code matches.
-        cmb.SelectedIndex = 0
+        If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
     ''' <summary>
@@ -156,10 +158,10 @@ Public Class frmShowPlacing
         'Подготовка к закрытию формы Добавления оборудования
         StrShowDatePlacing = txtDatePlacing.Value.ToShortDateString
         StrShowFioPlacing = txtFioPlacing.Text
-        StrShowKodPlacing = arrPlacing(cmbPlacing.SelectedIndex)
-        StrShowKodState = arrState(cmbState.SelectedIndex)
+        If cmbPlacing.SelectedIndex >= 0 Then StrShowKodPlacing = arrPlacing(cmbPlacing.SelectedIndex)
+        If cmbState.SelectedIndex >= 0 Then StrShowKodState = arrState(cmbState.SelectedIndex)
         StrShowLiquidate = Add_RecDate(txtLiquidate)
-        StrShowKodLiquidate = arrLiquidate(cmbLiquidate.SelectedIndex)
+        If cmbLiquidate.SelectedIndex >= 0 Then StrShowKodLiquidate = arrLiquidate(cmbLiquidate.SelectedIndex)
         StrShowNote = txtNote.Text
 
         ' The check boxes only flag which fields apply; the values above are stored whether or not
