@@ -107,10 +107,10 @@ Public Class frmShowPlan
             txtPrice.Text = dr("fldPrice")           ' стоимость 
             txtHar.Text = dr("fldHar")               ' описание планируемых работ
             txtOperator.Text = dr("fldOperator1")    ' другой исполнитель
-            tNote.Text = dr("tblPlanService.fldNote")                ' примечание
-            tUser.Text = dr("tblPlanService.fldUser")                  ' пользователь
-            tChange.Text = dr("tblPlanService.fldChange")            ' дата модификации
-            tOperator.Text = dr("tblPlanService.fldOperator")           ' последняя операция
+            tNote.Text = dr(If(TypeOfVersion = "1", "fldNote", "tblPlanService.fldNote"))                ' примечание
+            tUser.Text = dr(If(TypeOfVersion = "1", "fldUser", "tblPlanService.fldUser"))                  ' пользователь
+            tChange.Text = dr(If(TypeOfVersion = "1", "fldChange", "tblPlanService.fldChange"))            ' дата модификации
+            tOperator.Text = dr(If(TypeOfVersion = "1", "fldOperator", "tblPlanService.fldOperator"))           ' последняя операция
         Next
 
         Dim txt As String = ""
