@@ -43,7 +43,7 @@ Public Class frmShowSele
         Dim ss As Integer
         For Each rowR In ds.Tables(0).Rows
             For ss = 0 To rowR.ItemArray.Length - 1
-                str1(ss) = rowR(ss)
+                If IsDBNull(rowR(ss)) Then str1(ss) = "" Else str1(ss) = rowR(ss)
             Next
             ' Image index 0 is the pct1 picture added to iml1 in init_comp.
             itm = New ListViewItem(str1, 0)
