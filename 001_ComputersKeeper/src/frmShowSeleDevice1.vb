@@ -153,7 +153,7 @@ Public Class frmShowSeleDevice1
         End If
         trv1.Select()
 
-        If ArrGlF1(0) = True Then
+        If ArrGlF3(0) = True Then
             For Each dr In ds.Tables("tblSprDepot").Rows
                 Dim tn As New TreeNode(dr("fldName"), 0, 0)
                 trv2.Nodes.Add(tn)
