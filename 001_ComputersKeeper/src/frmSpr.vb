@@ -709,6 +709,7 @@ Public Class frmSpr
                 If TypeOfVersion = "1" Then
                     cm = New SqlClient.SqlCommand("select * from " + CurT + " where " + KodT + "='xxx' ", cSQL)
                 End If
+                Try
                 If CurT = "tblSprPlacing" Or _
                     CurT = "tblSprLiquidate" Or _
                     CurT = "tblSprDriver" Or _
@@ -1012,6 +1013,12 @@ Public Class frmSpr
                     End If
                     .ExecuteNonQuery()
                 End With
+                Finally
+                    If cm IsNot Nothing Then
+                        cm.Connection.Close()
+                        cm.Dispose()
+                    End If
+                End Try
 
                 iind = lsv1.SelectedItems(0).Index
                 lsv1.SelectedItems(0).Remove()
@@ -1150,13 +1157,24 @@ Public Class frmSpr
         Catch ex As Exception
         End Try
         Me.Cursor = Cursors.WaitCursor
+        Dim strWhereGlAccess As String = ""
+        If NameGr <> Str_Name_Adm And PEnableShow = False Then
+            strWhereGlAccess = " where fldUser='" & UsName & "' "
+        End If
         If TypeOfVersion = "0" Then
-            da.SelectCommand.CommandText = "select * from " + CurT + " order by " + NameT + " "
+            da.SelectCommand.CommandText = "select * from " + CurT + strWhereGlAccess + " order by " + NameT + " "
             da.Fill(ds)
         End If
         If TypeOfVersion = "1" Then
-            daSQL.SelectCommand.CommandText = "select * from " + CurT + " order by " + NameT + " "
+            daSQL.SelectCommand.CommandText = "select * from " + CurT + strWhereGlAccess + " order by " + NameT + " "
             daSQL.Fill(ds, CurT)
+        End If
+        If (CurT = "tblSprDepot") AndAlso (NameGr <> Str_Name_Adm) Then
+            For Each drExp As DataRow In ds.Tables(0).Select()
+                If dsGr.Tables("tblGrDepot").Select("fldKodDepot = '" + drExp("fldKodDepot") + "'").Length > 0 Then
+                    ds.Tables(0).Rows.Remove(drExp)
+                End If
+            Next
         End If
 
         Export_At_Excel(sxlt, sxlt1, ds, 0, 10, 7, True, False)
