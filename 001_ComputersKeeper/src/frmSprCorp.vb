@@ -114,7 +114,7 @@ Public Class frmSprCorp
                     ' both checks.
                     TMP = scm.CommandText
                     ' Set once; both queries bind it through their single ? placeholder.
-                    scm.Parameters.Item("fldKodCorp").Value = Ds_SprCorp1.tblSprCorp(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Position).fldKodCorp
+                    scm.Parameters.Item("fldKodCorp").Value = CType(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Current, DataRowView).Row("fldKodCorp")
                     If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
                     ' ExecuteScalar returns Nothing when no row matches, so Nothing means no model
                     ' uses this manufacturer.
@@ -123,7 +123,7 @@ Public Class frmSprCorp
                         If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
                         If scm.ExecuteScalar Is Nothing Then
                             ' Delete only marks the row; update_tbl writes it.
-                            Ds_SprCorp1.tblSprCorp(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Position).Delete()
+                            CType(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Current, DataRowView).Row.Delete()
                             update_tbl()
                         End If
                     Else
@@ -135,18 +135,20 @@ Public Class frmSprCorp
                     ' The named parameter stays attached when CommandText changes for the outlay
                     ' check.
                     Dim scm1 As New SqlCommand("SELECT * FROM tblSprModel WHERE fldKodCorp = @fldKodCorp ", odc1)
-                    scm1.Parameters.AddWithValue("@fldKodCorp", Ds_SprCorp1.tblSprCorp(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Position).fldKodCorp)
+                    scm1.Parameters.AddWithValue("@fldKodCorp", CType(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Current, DataRowView).Row("fldKodCorp"))
                     If scm1.Connection.State = ConnectionState.Closed Then scm1.Connection.Open()
                     If scm1.ExecuteScalar Is Nothing Then
                         scm1.CommandText = "SELECT * FROM tblModelOutlay WHERE fldKodCorp = @fldKodCorp "
                         If scm1.Connection.State = ConnectionState.Closed Then scm1.Connection.Open()
                         If scm1.ExecuteScalar Is Nothing Then
-                            Ds_SprCorp1.tblSprCorp(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Position).Delete()
+                            CType(Me.BindingContext(Ds_SprCorp1, "tblSprCorp").Current, DataRowView).Row.Delete()
                             update_tbl()
                         End If
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
                     End If
+                    odc1.Close()
+                    scm1.Dispose()
                 End If
             End If
         Else
@@ -181,6 +183,9 @@ Public Class frmSprCorp
         If fff Then
             If TypeOfVersion = "0" Then
                 update_table(Ds_SprCorp1, sdaSprCorp, "tblSprCorp", "fldKodCorp")
+            End If
+            If TypeOfVersion = "1" Then
+                sdaSQL.Update(Ds_SprCorp1, "tblSprCorp")
             End If
         End If
     End Sub
