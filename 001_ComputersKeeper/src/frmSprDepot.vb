@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On 
 ''' <summary>
 ''' Storage-location list. TypeOfVersion "0" loads and saves through the OLE DB adapter, and "1"
-''' loads through SqlClient.
+''' through SqlClient.
 ''' </summary>
 Public Class frmSprDepot
 
@@ -130,6 +130,7 @@ Public Class frmSprDepot
     Private Sub update_tbl()
         BindingContext(Ds_SprDepot1, "tblSprDepot").EndCurrentEdit()
         If fff Then If TypeOfVersion = "0" Then update_table(Ds_SprDepot1, sdaSprDepot, "tblSprDepot", "fldKodDepot")
+        If fff Then If TypeOfVersion = "1" Then sdaSprDepotSQL.Update(Ds_SprDepot1, "tblSprDepot")
     End Sub
 
     ''' <summary>
