@@ -143,6 +143,7 @@ Partial Public Class frmSprDomain
 					Else
 						MsgBox(s1, MsgBoxStyle.Exclamation, s2)
 					End If
+					s5.Connection.Close()
 				End If
 			End If
 		Else
@@ -153,5 +154,6 @@ Partial Public Class frmSprDomain
 	Private Sub update_tbl()
 		Me.BindingContext(Ds_SprDomain1, "tblDomain").EndCurrentEdit()
 		If fff = True AndAlso TypeOfVersion = "0" Then update_table(Ds_SprDomain1, sdaDomain, "tblDomain", "fldKodDomain")
+		If fff = True AndAlso TypeOfVersion = "1" Then sdaSQL.Update(Ds_SprDomain1, "tblDomain")
 	End Sub
 End Class
