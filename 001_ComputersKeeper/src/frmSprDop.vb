@@ -86,6 +86,7 @@ Public Class frmSprDop
         Me.BindingContext(Ds_SprDop1, "tblSprDop").EndCurrentEdit()
         If fff Then
             If TypeOfVersion = "0" Then update_table(Ds_SprDop1, sdaDop, "tblSprDop", "fldKodAdd")
+            If TypeOfVersion = "1" Then sdaSQL.Update(Ds_SprDop1, "tblSprDop")
         End If
 
     End Sub
@@ -112,8 +113,11 @@ Public Class frmSprDop
                     cm1 = New SqlClient.SqlCommand("SELECT * FROM tblDevice WHERE fldKodAdd=@fldKodAdd ", odc1)
                     cm1.Parameters.AddWithValue("@fldKodAdd", Ds_SprDop1.tblSprDop(Me.BindingContext(Ds_SprDop1, "tblSprDop").Position).fldKodAdd)
                     If cm1.Connection.State = ConnectionState.Closed Then cm1.Connection.Open()
+                    Dim res1 As Object = cm1.ExecuteScalar
+                    cm1.Connection.Close()
+                    cm1.Dispose()
                     ' Same check as the OleDb branch, made through the SqlClient connection.
-                    If (cm1.ExecuteScalar Is Nothing) Then
+                    If (res1 Is Nothing) Then
                         Ds_SprDop1.tblSprDop(Me.BindingContext(Ds_SprDop1, "tblSprDop").Position).Delete()
                         update_tbl()
                     Else
