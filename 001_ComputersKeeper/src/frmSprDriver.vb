@@ -88,13 +88,14 @@ Public Class frmSprDriver
         ' At least one driver must remain, so deletion is refused when one row or fewer is left.
         If Ds_SprDriver1.tblSprDriver.Count > 1 Then
             If MsgBox(s7, MsgBoxStyle.OKCancel + MsgBoxStyle.Question, s6) = MsgBoxResult.OK Then
+                Dim drv As DataRowView = CType(Me.BindingContext(Ds_SprDriver1, "tblSprDriver").Current, DataRowView)
                 If TypeOfVersion = "0" Then
-                    scm.Parameters("fldKodDriver").Value = Ds_SprDriver1.tblSprDriver(Me.BindingContext(Ds_SprDriver1, "tblSprDriver").Position).fldKodDriver
+                    scm.Parameters("fldKodDriver").Value = drv("fldKodDriver")
                     If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
                     ' An empty result means no device refers to this driver code, and only then is
                     ' the row deleted.
                     If scm.ExecuteScalar Is Nothing Then
-                        Ds_SprDriver1.tblSprDriver(Me.BindingContext(Ds_SprDriver1, "tblSprDriver").Position).Delete()
+                        drv.Row.Delete()
                         update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -104,12 +105,19 @@ Public Class frmSprDriver
                     ' This local command hides the form's scm for this block and runs on the SQL
                     ' Server connection.
                     Dim scm As New SqlCommand("SELECT * FROM tblDevice WHERE fldKodDriver=@fldKodDriver", odc1)
-                    scm.Parameters.AddWithValue("@fldKodDriver", Ds_SprDriver1.tblSprDriver(Me.BindingContext(Ds_SprDriver1, "tblSprDriver").Position).fldKodDriver)
+                    scm.Parameters.AddWithValue("@fldKodDriver", drv("fldKodDriver"))
                     If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
                     ' ExecuteScalar returns Nothing only when no device row has this driver code,
                     ' so a driver still in use is never deleted.
-                    If scm.ExecuteScalar Is Nothing Then
-                        Ds_SprDriver1.tblSprDriver(Me.BindingContext(Ds_SprDriver1, "tblSprDriver").Position).Delete()
+                    Dim res As Object
+                    Try
+                        res = scm.ExecuteScalar
+                    Finally
+                        odc1.Close()
+                        scm.Dispose()
+                    End Try
+                    If res Is Nothing Then
+                        drv.Row.Delete()
                         update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -135,6 +143,9 @@ Public Class frmSprDriver
         Me.BindingContext(Ds_SprDriver1, "tblSprDriver").EndCurrentEdit()
         If fff AndAlso TypeOfVersion = "0" Then
             update_table(Ds_SprDriver1, sdaSprDriver, "tblSprDriver", "fldKodDriver")
+        End If
+        If fff AndAlso TypeOfVersion = "1" Then
+            sdaSQL.Update(Ds_SprDriver1, "tblSprDriver")
         End If
     End Sub
 End Class
