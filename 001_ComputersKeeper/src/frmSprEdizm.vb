@@ -121,6 +121,8 @@ Public Class frmSprEdizm
                         update_tbl()
                     Else : MsgBox(s1, MsgBoxStyle.Exclamation, s2)
                     End If
+                    cmd.Connection.Close()
+                    cmd.Dispose()
                 End If
 
             End If
@@ -143,6 +145,9 @@ Public Class frmSprEdizm
         Me.BindingContext(Ds_Edizm1, "tblEdizm").EndCurrentEdit()
         If TypeOfVersion = "0" Then
             Module_main.update_table(Ds_Edizm1, sdaEdizm, "tblEdizm", "fldKodEdizm")
+        End If
+        If TypeOfVersion = "1" Then
+            sdaSQL.Update(Ds_Edizm1, "tblEdizm")
         End If
     End Sub
 
