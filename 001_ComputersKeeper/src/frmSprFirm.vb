@@ -272,6 +272,8 @@ Public Class frmSprFirm
                                 MsgBox(s4, MsgBoxStyle.Exclamation, s3)
 
                             End If
+                            sqlcmd.Dispose()
+                            odc1.Close()
                         End If
                     End If
                 Else
@@ -330,12 +332,15 @@ Public Class frmSprFirm
     End Sub
 
     ''' <summary>
-    ''' Rows are written back only for TypeOfVersion "0" and only when the user has write access.
+    ''' Rows are written back only when the user has write access.
     ''' </summary>
     Private Sub upd()
         If fff = True Then
             If TypeOfVersion = "0" Then
                 update_table(Ds_SprFirmMain1, sdaSprFirm, "tblSprFirm", "fldKodFirm")
+            End If
+            If TypeOfVersion = "1" Then
+                sdaSQL.Update(Ds_SprFirmMain1, "tblSprFirm")
             End If
         End If
     End Sub
