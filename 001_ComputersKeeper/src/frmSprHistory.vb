@@ -233,6 +233,7 @@ Public Class frmSprHistory
             ds1.Tables(0).Clear()
         Catch ex As Exception
         End Try
+        If cmb.SelectedIndex < 0 Then Exit Sub
         dr = ds1.Tables(0).NewRow
         add_tmp(dr, "fldKodHistory")
         dr("fldD1") = Add_RecDate(txtD1)
@@ -365,7 +366,11 @@ Public Class frmSprHistory
                     With ds7
                         ' The command has its own connection, opened here when closed.
                         If .Connection.State = ConnectionState.Closed Then .Connection.Open()
-                        b2 = .ExecuteNonQuery()
+                        Try
+                            b2 = .ExecuteNonQuery()
+                        Finally
+                            .Connection.Dispose()
+                        End Try
                     End With
 
                     lsv2.Items.Clear()
@@ -582,8 +587,10 @@ Public Class frmSprHistory
     End Sub
 
     ''' <summary>
-    ''' MouseDown comes before the check box toggles. fldCheck is therefore written as the inverse
-    ''' of the state at press time, which is the state a click on the box produces.
+    ''' MouseDown comes before the check box toggles. A left press on the box therefore writes
+    ''' fldCheck as the inverse of the state at press time, which is the state the click produces.
+    ''' The second press of a double-click toggles the box wherever it lands, so it writes when it
+    ''' lands off the box and not on the box, where its two toggles cancel.
     ''' </summary>
     Private Sub lsv2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lsv2.MouseDown
         mListViewItem = lsv2.GetItemAt(e.X, e.Y)
@@ -601,7 +608,7 @@ Public Class frmSprHistory
                 set_select(daSQL3.SelectCommand, "select * from tblHistoryServicePeople where fldKodHistoryServicePeople=@p0 ", mListViewItem.Tag)
                 daSQL3.Fill(ds2, "tblHistoryServicePeople")
             End If
-            If (ds2.Tables(0).Rows.Count > 0) Then
+            If (ds2.Tables(0).Rows.Count > 0) AndAlso e.Button = MouseButtons.Left AndAlso (e.Clicks > 1 Xor lsv2.HitTest(e.X, e.Y).Location = ListViewHitTestLocations.StateImage) Then
                 ds2.Tables(0).Rows(0).Item("fldCheck") = Not (mListViewItem.Checked)
                 If TypeOfVersion = "0" Then update_table(ds2, da3, "tblHistoryServicePeople", "fldKodHistoryServicePeople", ds2.Tables(0).Rows(0), False, 1)
                 If TypeOfVersion = "1" Then update_table(ds2, daSQL3, "tblHistoryServicePeople", "fldKodHistoryServicePeople", ds2.Tables(0).Rows(0), 1)
@@ -640,7 +647,7 @@ Public Class frmSprHistory
                     dr = ds1.Tables(0).Rows(0)
                     dr("fldD1") = Add_RecDate(txtD1)
                     dr("fldD2") = Add_RecDate(txtD2)
-                    dr("fldKodService") = arr(cmb.SelectedIndex)
+                    If cmb.SelectedIndex >= 0 Then dr("fldKodService") = arr(cmb.SelectedIndex)
                     If txtOperator.Text = "" Then dr("fldOperator1") = "?" Else dr("fldOperator1") = txtOperator.Text
                     dr("fldNote") = tNote.Text
                     dr("fldHar") = txtHar.Text
@@ -700,6 +707,7 @@ Public Class frmSprHistory
                     MsgBox("Плановые работы не найдены.", MsgBoxStyle.Information, "Внимание ...")
                 End If
             End With
+            cm_frm.Connection.Dispose()
         End If
     End Sub
 End Class
