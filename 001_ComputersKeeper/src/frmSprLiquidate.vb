@@ -108,7 +108,7 @@ Public Class frmSprLiquidate
             If MsgBox(s7, MsgBoxStyle.OKCancel + MsgBoxStyle.Question, s6) = MsgBoxResult.Ok Then
                 If Module_main.TypeOfVersion = "0" Then
                     'Check using Kind in tbl Used
-                    Me.scm.Parameters("fldKodLiquidate").Value = Me.Ds_SprLiquidate1.tblSprLiquidate(Me.BindingContext(Me.Ds_SprLiquidate1, "tblSprliquidate").Position).fldKodLiquidate
+                    Me.scm.Parameters("fldKodLiquidate").Value = cur_row()("fldKodLiquidate")
                     ' Opening an already open connection throws, so it is opened only when closed.
                     If Me.scm.Connection.State = ConnectionState.Closed Then Me.scm.Connection.Open()
                     ' ExecuteScalar returns Nothing only when no device row uses this code. A
@@ -116,7 +116,7 @@ Public Class frmSprLiquidate
                     ' the delete.
                     If Me.scm.ExecuteScalar() Is Nothing Then
                         'In Device table object is not using - it is possible to delete
-                        Me.Ds_SprLiquidate1.tblSprLiquidate(Me.BindingContext(Me.Ds_SprLiquidate1, "tblSprliquidate").Position).Delete()
+                        cur_row().Delete()
                         update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -125,11 +125,18 @@ Public Class frmSprLiquidate
                 If Module_main.TypeOfVersion = "1" Then
                     Dim cmd1 As SqlClient.SqlCommand
                     cmd1 = New SqlClient.SqlCommand("SELECT * FROM tblDevice WHERE fldKodLiquidate=@fldKodLiquidate ", odc1)
-                    cmd1.Parameters.AddWithValue("@fldKodLiquidate", Me.Ds_SprLiquidate1.tblSprLiquidate(Me.BindingContext(Me.Ds_SprLiquidate1, "tblSprliquidate").Position).fldKodLiquidate)
+                    cmd1.Parameters.AddWithValue("@fldKodLiquidate", cur_row()("fldKodLiquidate"))
                     If cmd1.Connection.State = ConnectionState.Closed Then cmd1.Connection.Open()
-                    If cmd1.ExecuteScalar() Is Nothing Then
+                    Dim used1 As Object
+                    Try
+                        used1 = cmd1.ExecuteScalar()
+                    Finally
+                        cmd1.Connection.Close()
+                        cmd1.Dispose()
+                    End Try
+                    If used1 Is Nothing Then
                         'In Device table object is not using - it is possible to delete
-                        Me.Ds_SprLiquidate1.tblSprLiquidate(Me.BindingContext(Me.Ds_SprLiquidate1, "tblSprliquidate").Position).Delete()
+                        cur_row().Delete()
                         update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -143,10 +150,14 @@ Public Class frmSprLiquidate
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' Only the current row is stamped with the operator's name before saving.
-        Me.Ds_SprLiquidate1.tblSprLiquidate(Me.BindingContext(Me.Ds_SprLiquidate1, "tblSprliquidate").Position).fldOperator = Module_main.user_fio
+        cur_row()("fldOperator") = Module_main.user_fio
         update_tbl()
         Me.Close()
     End Sub
+
+    Private Function cur_row() As DataRow
+        Return CType(Me.BindingContext(Me.Ds_SprLiquidate1, "tblSprliquidate").Current, DataRowView).Row
+    End Function
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
@@ -162,6 +173,9 @@ Public Class frmSprLiquidate
         If fff = True Then
             If Module_main.TypeOfVersion = "0" Then
                 Module_main.update_table(Me.Ds_SprLiquidate1, Me.sdaSprLiquidate, "tblSprLiquidate", "fldKodLiquidate")
+            End If
+            If Module_main.TypeOfVersion = "1" Then
+                sdaSQL.Update(Me.Ds_SprLiquidate1, "tblSprliquidate")
             End If
         End If
     End Sub
