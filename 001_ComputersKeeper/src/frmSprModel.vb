@@ -289,10 +289,10 @@ Class frmSprModel
         Dim fs1 As System.IO.FileStream
         Dim byte_ico As Byte()
 
-        ' The stored value is always 1501 bytes, with zeros after the file content. A file longer
-        ' than 1501 bytes makes Read throw.
-        ReDim byte_ico(1500)
+        ' The stored value is at least 1501 bytes, with zeros after the file content. A file longer
+        ' than 1501 bytes is stored at its own length.
         fs1 = New System.IO.FileStream(tmp_fn, IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
+        ReDim byte_ico(Math.Max(1500, CInt(fs1.Length) - 1))
         fs1.Read(byte_ico, 0, fs1.Length)
         Ds_SprModel1.tblSprType.Item(Me.BindingContext.Item(Ds_SprModel1, "tblSprType").Position).fldIcoType = byte_ico
         fs1.Close()
@@ -422,8 +422,8 @@ Class frmSprModel
         Dim byte_ico As Byte()
 
 
-        ReDim byte_ico(1500)
         fs1 = New System.IO.FileStream(tmp_fn, IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
+        ReDim byte_ico(Math.Max(1500, CInt(fs1.Length) - 1))
         fs1.Read(byte_ico, 0, fs1.Length)
         Ds_SprModel1.tblSprModel.Item(Me.BindingContext.Item(Ds_SprModel1, "tblSprModel").Position).fldIcoModel = byte_ico
         fs1.Close()
@@ -452,7 +452,7 @@ Class frmSprModel
 
         control(True)
 
-        If Ds_SprModel1.tblSprModel.Count > 0 Then
+        If Ds_SprModel1.tblSprModel.Count > 0 AndAlso cmbCorp.SelectedIndex >= 0 Then
             ' The manufacturer comes from the combo through arrCorp.
             Ds_SprModel1.tblSprModel.Item(Me.BindingContext.Item(Ds_SprModel1, "tblSprModel").Position).fldKodCorp = arrCorp(cmbCorp.SelectedIndex)
         End If
@@ -472,7 +472,7 @@ Class frmSprModel
     ''' </summary>
     Private Sub updateModel()
 
-        If Ds_SprModel1.tblSprModel.Count > 0 Then
+        If Ds_SprModel1.tblSprModel.Count > 0 AndAlso cmbCorp.SelectedIndex >= 0 Then
             Ds_SprModel1.tblSprModel.Item(Me.BindingContext.Item(Ds_SprModel1, "tblSprModel").Position).fldKodCorp = arrCorp(cmbCorp.SelectedIndex)
         End If
         Me.BindingContext.Item(Ds_SprModel1, "tblSprModel").EndCurrentEdit()
@@ -501,7 +501,7 @@ Class frmSprModel
                 End If
 
             Else
-                If trvType.SelectedNode.Tag = Ds_SprModel1.tblSprType(Me.BindingContext.Item(Ds_SprModel1, "tblSprType").Position).fldKodType Then
+                If trvType.SelectedNode.Parent.Tag = Ds_SprModel1.tblSprType(Me.BindingContext.Item(Ds_SprModel1, "tblSprType").Position).fldKodType Then
                     trvType.SelectedNode.Parent.Text = txtNameType.Text
                 End If
             End If
@@ -602,14 +602,14 @@ Class frmSprModel
                     intInd = trvType.SelectedNode.Parent.ImageIndex
                 End If
                 Dim tmp_fn As String = System.IO.Path.GetTempFileName
-                ' Saved in icon format, so the stored bytes are an icon file (limited to 1501
-                ' bytes as in subAdd).
+                ' Saved in icon format, so the stored bytes are an icon file (padded to at least
+                ' 1501 bytes as in subAdd).
                 selected_image.Save(tmp_fn, System.Drawing.Imaging.ImageFormat.Icon)
 
                 Dim fs1 As System.IO.FileStream
                 Dim byte_ico As Byte()
                 fs1 = New System.IO.FileStream(tmp_fn, IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
-                ReDim byte_ico(1500)
+                ReDim byte_ico(Math.Max(1500, CInt(fs1.Length) - 1))
                 fs1.Read(byte_ico, 0, fs1.Length)
                 Ds_SprModel1.tblSprType(Me.BindingContext.Item(Ds_SprModel1, "tblSprType").Position).fldIcoType = byte_ico
                 fs1.Close()
@@ -640,7 +640,7 @@ Class frmSprModel
                 Dim fs1 As System.IO.FileStream
                 Dim byte_ico As Byte()
                 fs1 = New System.IO.FileStream(tmp_fn, IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
-                ReDim byte_ico(1500)
+                ReDim byte_ico(Math.Max(1500, CInt(fs1.Length) - 1))
                 fs1.Read(byte_ico, 0, fs1.Length)
                 Ds_SprModel1.tblSprmodel(Me.BindingContext.Item(Ds_SprModel1, "tblSprModel").Position).fldIcoModel = byte_ico
                 fs1.Close()
