@@ -291,7 +291,7 @@ Partial Public Class frmSprModelNew
                     ' Unless NameGr is Str_Name_Adm or the user is the record's fldUser (case and
                     ' outer spaces ignored), save and icon change need PEnableMod and delete needs
                     ' PEnableDele. All of these stay within the access flags.
-                    If NameGr <> Str_Name_Adm And Not loadText(dr, "fldUser").ToString.ToUpper.Trim = UsName.ToUpper.Trim Then
+                    If NameGr <> Str_Name_Adm And Not loadText(dr, "fldUser").ToString.ToUpper.Trim = If(UsName, "").ToUpper.Trim Then
                         If Not PEnableMod Then
                             btnSaveModel.Enabled = False : btnImg1.Enabled = False
                         Else
@@ -339,7 +339,7 @@ Partial Public Class frmSprModelNew
                     tUser.Text = loadText(dr, "fldUser")
                     tChange.Text = loadText(dr, "fldChange")
                     tOperator.Text = loadText(dr, "fldOperator")
-                    If NameGr <> Str_Name_Adm And Not loadText(dr, "fldUser").ToString.ToUpper.Trim = UsName.ToUpper.Trim Then
+                    If NameGr <> Str_Name_Adm And Not loadText(dr, "fldUser").ToString.ToUpper.Trim = If(UsName, "").ToUpper.Trim Then
                         If Not PEnableMod Then
                             btnSaveModel.Enabled = False : btnImg1.Enabled = False
                         Else
@@ -440,8 +440,8 @@ Partial Public Class frmSprModelNew
                     dr("fldNameModel") = txtNameModel.Text : dr("fldNote") = txtNoteModel.Text : dr("fldNFile") = txtNFile.Text : dr("fldCapacity") = txtCapacity.Text
                     ' The maker and unit codes come from the parallel arrays at each combo's
                     ' selected index.
-                    dr("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex)
-                    dr("fldKodEdizm") = arrEdizm(cmbEdizm.SelectedIndex)
+                    If cmbCorp.SelectedIndex >= 0 Then : dr("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex) : End If
+                    If cmbEdizm.SelectedIndex >= 0 Then : dr("fldKodEdizm") = arrEdizm(cmbEdizm.SelectedIndex) : End If
                     If TypeOfVersion = "0" Then : update_table(ds, da1, "tblSprModel", "fldKodModel", dr, True, 1) : End If
                     If TypeOfVersion = "1" Then : update_table(ds, daSQL1, "tblSprModel", "fldKodModel", dr, 1) : End If
                     sss.setName(dr) : tUser.Text = dr("fldUser") : tChange.Text = dr("fldChange") : tOperator.Text = dr("fldOperator")
@@ -503,7 +503,7 @@ Partial Public Class frmSprModelNew
             Else : dr1("fldKodType") = "xxx"
             End If
             dr1("fldNote") = txtNoteModel.Text : dr1("fldNFile") = txtNFile.Text
-            dr1("fldKodEdizm") = "xxx" : dr1("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex) : dr1("fldKodEdizm") = arrEdizm(cmbEdizm.SelectedIndex)
+            dr1("fldKodEdizm") = "xxx" : dr1("fldKodCorp") = If(cmbCorp.SelectedIndex < 0, "xxx", arrCorp(cmbCorp.SelectedIndex)) : dr1("fldKodEdizm") = If(cmbEdizm.SelectedIndex < 0, "xxx", arrEdizm(cmbEdizm.SelectedIndex))
             dr1("fldCapacity") = 0 : dr1("fldKompl") = False : dr1("fldCheck1") = False
             ' Add icon
             ssttrr = System.IO.Path.GetTempFileName()
@@ -559,7 +559,13 @@ Partial Public Class frmSprModelNew
                         Else : ssttrr = f_Name
                         End If
                         Dim ss As New System.IO.FileStream(ssttrr, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
-                        ss.Read(m_byte, 0, CInt(ss.Length))
+                        Try
+                            If ss.Length > m_byte.Length Then : ReDim m_byte(CInt(ss.Length) - 1) : End If
+                            ss.Read(m_byte, 0, CInt(ss.Length))
+                        Catch
+                            ss.Close() : If f_Name = "" Then : System.IO.File.Delete(ssttrr) : End If
+                            Throw
+                        End Try
                         dr("fldIcoType") = m_byte : ss.Close()
                         If TypeOfVersion = "0" Then : update_table(ds, da, "tblSprType", "fldKodType", dr, False, 1) : End If
                         If TypeOfVersion = "1" Then : update_table(ds, daSQL, "tblSprType", "fldKodType", dr, 1) : End If
@@ -597,7 +603,13 @@ Partial Public Class frmSprModelNew
                         Else : ssttrr = f_Name
                         End If
                         Dim ss As New System.IO.FileStream(ssttrr, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
-                        ss.Read(m_byte, 0, CInt(ss.Length))
+                        Try
+                            If ss.Length > m_byte.Length Then : ReDim m_byte(CInt(ss.Length) - 1) : End If
+                            ss.Read(m_byte, 0, CInt(ss.Length))
+                        Catch
+                            ss.Close() : If f_Name = "" Then : System.IO.File.Delete(ssttrr) : End If
+                            Throw
+                        End Try
                         dr("fldIcoModel") = m_byte : ss.Close()
                         If TypeOfVersion = "0" Then : update_table(ds, da1, "tblSprModel", "fldKodModel", dr, True, 1) : End If
                         If TypeOfVersion = "1" Then : update_table(ds, daSQL1, "tblSprModel", "fldKodModel", dr, 1) : End If
@@ -709,7 +721,7 @@ Partial Public Class frmSprModelNew
         Dim m_byte(1500) As Byte
         dr("fldNameModel") = EmptyString : dr("fldNote") = EmptyString : dr("fldNFile") = EmptyString
         ' Maker and unit default to the current combo selections.
-        dr("fldKodEdizm") = arrEdizm(cmbEdizm.SelectedIndex) : dr("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex)
+        dr("fldKodEdizm") = If(cmbEdizm.SelectedIndex < 0, "xxx", arrEdizm(cmbEdizm.SelectedIndex)) : dr("fldKodCorp") = If(cmbCorp.SelectedIndex < 0, "xxx", arrCorp(cmbCorp.SelectedIndex))
         dr("fldCapacity") = 0 : dr("fldKompl") = False : dr("fldCheck1") = False
         Dim sInd As Integer
         If s.KodType <> "xxx" Then : dr("fldKodType") = s.KodType : sInd = s.ImageIndex : sPred = s
