@@ -19,6 +19,7 @@ Public Class frmSprModelOutlay
     Private iml1 As ImageList
     Private f As Boolean = False
     Private mySelectedNode As TreeNode
+    Private blnModelShown As Boolean = False
     ''' <summary>
     ''' arrCorp(i) holds the code of cmbCorp item i, and arrEdizm(i) the code of cmbEdizm item i.
     ''' There are 2001 slots, so more rows than that raise IndexOutOfRangeException while loading.
@@ -251,12 +252,12 @@ Public Class frmSprModelOutlay
 
     ' *********************************************************************************
     Private Sub updateModel()
-        If Ds_SprOutlay1.tblModelOutlay.Count > 0 Then
+        If Ds_SprOutlay1.tblModelOutlay.Count > 0 AndAlso blnModelShown Then
             ' The combos are not bound, so the chosen producer and unit codes are copied into the
             ' current row through the parallel arrays before the edit is committed. An empty table
             ' has no current row, hence the Count check.
-            Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodCorp = arrCorp(cmbCorp.SelectedIndex)
-            Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodEdizm = arrEdizm(cmbEdizm.SelectedIndex)
+            If cmbCorp.SelectedIndex >= 0 Then Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodCorp = arrCorp(cmbCorp.SelectedIndex)
+            If cmbEdizm.SelectedIndex >= 0 Then Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodEdizm = arrEdizm(cmbEdizm.SelectedIndex)
         End If
         BindingContext(Ds_SprOutlay1, "tblModelOutlay").EndCurrentEdit()
         Module_main.update_table(Ds_SprOutlay1, sdaModelOutlay, "tblModelOutlay", "fldKodModelOutlay")
@@ -280,7 +281,7 @@ Public Class frmSprModelOutlay
                     trvType.SelectedNode.Text = txtNameType.Text
                 End If
             Else
-                If trvType.SelectedNode.Tag = Ds_SprOutlay1.tblTypeOutlay.Item(BindingContext(Ds_SprOutlay1, "tblTypeOutlay").Position).fldKodTypeOutlay Then
+                If trvType.SelectedNode.Parent.Tag = Ds_SprOutlay1.tblTypeOutlay.Item(BindingContext(Ds_SprOutlay1, "tblTypeOutlay").Position).fldKodTypeOutlay Then
                     trvType.SelectedNode.Parent.Text = txtNameType.Text
                 End If
             End If
@@ -336,6 +337,7 @@ Public Class frmSprModelOutlay
                 Next
                 set_index(arrCorp, Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodCorp, cmbCorp)
                 set_index(arrEdizm, Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodEdizm, cmbEdizm)
+                blnModelShown = True
             End If
         Else : MsgBox(s4, MsgBoxStyle.Exclamation, s2) : tct1.SelectedIndex = 0
         End If
@@ -407,13 +409,16 @@ Public Class frmSprModelOutlay
             Dim fstr1 As FileStream
             fstr1 = New FileStream(path1, FileMode.Open, FileAccess.Read)
             Dim ms1() As Byte
-            ' Same 1501-byte limit on the saved icon file as in subAdd.
-            ReDim ms1(1500)
-            fstr1.Read(ms1, 0, CType(fstr1.Length, Integer))
+            ' At least 1501 bytes as in subAdd, and the whole file when the saved icon is larger.
+            ReDim ms1(Math.Max(1500, CType(fstr1.Length, Integer) - 1))
+            Try
+                fstr1.Read(ms1, 0, CType(fstr1.Length, Integer))
+            Finally
+                fstr1.Close()
+                File.Delete(path1)
+            End Try
             Ds_SprOutlay1.tblTypeOutlay.Item(BindingContext(Ds_SprOutlay1, "tblTypeOutlay").Position).fldIcoTypeOutlay = ms1
-            fstr1.Close()
             Dim mstr As MemoryStream
-            File.Delete(path1)
             mstr = New MemoryStream(Ds_SprOutlay1.tblTypeOutlay.Item(BindingContext(Ds_SprOutlay1, "tblTypeOutlay").Position).fldIcoTypeOutlay)
             ' Assigning by index keeps the node's ImageIndex pointing at the new image.
             iml1.Images.Item(intInd) = Image.FromStream(mstr)
@@ -473,8 +478,8 @@ Public Class frmSprModelOutlay
         End If
         control(True)
         If Ds_SprOutlay1.tblModelOutlay.Count > 0 Then
-            Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodCorp = arrCorp(cmbCorp.SelectedIndex)
-            Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodEdizm = arrEdizm(cmbEdizm.SelectedIndex)
+            If cmbCorp.SelectedIndex >= 0 Then Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodCorp = arrCorp(cmbCorp.SelectedIndex)
+            If cmbEdizm.SelectedIndex >= 0 Then Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldKodEdizm = arrEdizm(cmbEdizm.SelectedIndex)
         End If
         'автоматическое обновление новой модели
         BindingContext(Ds_SprOutlay1, "tblModelOutlay").EndCurrentEdit()
@@ -486,14 +491,23 @@ Public Class frmSprModelOutlay
         If Not (trvType.SelectedNode Is Nothing) Then
             If Not (trvType.SelectedNode.Parent Is Nothing) Then
                 scModel.Parameters.Item("fldKodModelOutlay").Value = trvType.SelectedNode.Tag
-                ' The connection is opened only when it is closed.
-                If scModel.Connection.State = ConnectionState.Closed Then scModel.Connection.Open()
+                ' The connection is opened only when it is closed, and then closed after the query.
+                Dim blnOpened As Boolean = (scModel.Connection.State = ConnectionState.Closed)
+                If blnOpened Then scModel.Connection.Open()
+                Dim objRes As Object
+                Try
+                    objRes = scModel.ExecuteScalar
+                Finally
+                    If blnOpened Then scModel.Connection.Close()
+                End Try
                 ' A Nothing result means no receipt row refers to this model. Only then is the row
                 ' deleted and saved.
-                If scModel.ExecuteScalar Is Nothing Then
+                If objRes Is Nothing Then
+                    subsprmodel()
                     Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).Delete()
                     BindingContext(Ds_SprOutlay1, "tblModelOutlay").EndCurrentEdit()
                     Module_main.update_table(Ds_SprOutlay1, sdaModelOutlay, "tblModelOutlay", "fldKodModelOutlay")
+                    blnModelShown = False
                     trvType.SelectedNode.Remove()
                     ' After Remove the tree selects another node. If that node is a type,
                     ' selection moves to its last model, or the model editors are disabled when it
@@ -527,13 +541,16 @@ Public Class frmSprModelOutlay
             Dim fstr1 As FileStream
             fstr1 = New FileStream(path1, FileMode.Open, FileAccess.Read)
             Dim ms1() As Byte
-            ' Same 1501-byte limit on the saved icon file as in subAdd.
-            ReDim ms1(1500)
-            fstr1.Read(ms1, 0, CType(fstr1.Length, Integer))
+            ' At least 1501 bytes as in subAdd, and the whole file when the saved icon is larger.
+            ReDim ms1(Math.Max(1500, CType(fstr1.Length, Integer) - 1))
+            Try
+                fstr1.Read(ms1, 0, CType(fstr1.Length, Integer))
+            Finally
+                fstr1.Close()
+                File.Delete(path1)
+            End Try
             Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldIcoModelOutlay = ms1
-            fstr1.Close()
             Dim mstr As MemoryStream
-            File.Delete(path1)
             mstr = New MemoryStream(Ds_SprOutlay1.tblModelOutlay.Item(BindingContext(Ds_SprOutlay1, "tblModelOutlay").Position).fldIcoModelOutlay)
             iml1.Images.Item(intInd) = Image.FromStream(mstr)
             updateModel()
