@@ -379,7 +379,7 @@ Public Class frmSprModelOutlayNew
                 Exit Sub
             End If
         End While
-        cmb.SelectedIndex = 0
+        If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
     ''' <summary>
@@ -544,7 +544,7 @@ Public Class frmSprModelOutlayNew
                 dr("fldNFile") = txtNFile.Text
                 ' Saves the code that sits at the combo position. This relies on cmbCorp and
                 ' arrCorp staying aligned.
-                dr("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex)
+                If cmbCorp.SelectedIndex >= 0 Then dr("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex)
 
                 If TypeOfVersion = "0" Then
                     update_table(ds, da1, "tblModelOutlay", "fldKodModelOutlay", dr, True, 1)
@@ -643,7 +643,7 @@ Public Class frmSprModelOutlayNew
             dr1("fldNote") = txtNoteModel.Text
             dr1("fldNFile") = txtNFile.Text
             dr1("fldKodEdizm") = "xxx"
-            dr1("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex)
+            dr1("fldKodCorp") = If(cmbCorp.SelectedIndex < 0, "xxx", arrCorp(cmbCorp.SelectedIndex))
 
             '***************************************************************************************************
             '*** Готовим рисунок ...
@@ -728,6 +728,7 @@ Public Class frmSprModelOutlayNew
             If s.ExecuteScalar <> "" Then
                 MsgBox("Запись не может быть удалена, т.к. в данном типе" & vbCr & _
                         "есть виды товаров. Удалите сначала их.", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Внимание ...")
+                s.Connection.Close()
                 Exit Sub
             Else
                 ' setMagazineDele runs before the delete statement, while the row still exists.
@@ -748,6 +749,7 @@ Public Class frmSprModelOutlayNew
             If s.ExecuteScalar <> "" Then
                 MsgBox("Запись не может быть удалена, т.к. в картотеке поступлений" & vbCr & _
                         "есть такие виды товаров. Удалите сначала их.", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Внимание ...")
+                s.Connection.Close()
                 Exit Sub
             Else
 
@@ -759,6 +761,7 @@ Public Class frmSprModelOutlayNew
                 t.Remove()
             End If
         End If
+        s.Connection.Close()
 
     End Sub
 
@@ -804,6 +807,7 @@ Public Class frmSprModelOutlayNew
                             s = f_Name
                         End If
                         Dim F2 As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
+                        If F2.Length > barr.Length Then ReDim barr(CType(F2.Length(), System.Int32) - 1)
                         F2.Read(barr, 0, CType(F2.Length(), System.Int32))
 
                         dr("fldIcoTypeOutlay") = barr
@@ -866,11 +870,14 @@ Public Class frmSprModelOutlayNew
                             s = f_Name
                         End If
                         Dim F2 As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
-                        F2.Read(barr, 0, CType(F2.Length(), System.Int32))
+                        If F2.Length > barr.Length Then ReDim barr(CType(F2.Length(), System.Int32) - 1)
+                        Try
+                            F2.Read(barr, 0, CType(F2.Length(), System.Int32))
 
-                        dr("fldIcoModelOutlay") = barr
-
-                        F2.Close()
+                            dr("fldIcoModelOutlay") = barr
+                        Finally
+                            F2.Close()
+                        End Try
 
                         If TypeOfVersion = "0" Then
                             update_table(ds, da1, "tblModelOutlay", "fldKodModelOutlay", dr, True, 1)
@@ -1002,7 +1009,7 @@ Public Class frmSprModelOutlayNew
             dr3("fldKodEdizm") = "xxx"
             ' Takes the manufacturer currently shown in the combo. The row is saved right away, so
             ' this becomes its stored value.
-            dr3("fldKodCorp") = arrCorp(cmbCorp.SelectedIndex)
+            dr3("fldKodCorp") = If(cmbCorp.SelectedIndex < 0, "xxx", arrCorp(cmbCorp.SelectedIndex))
 
             If node1.KodType <> "xxx" Then
                 dr3("fldKodTypeOutlay") = node1.KodType
