@@ -99,6 +99,9 @@ Partial Public Class frmSprPeople
                 updatePeople()
             End If
             Ds_selectPeople11.tblSprPeople.Clear()
+            If selInd >= lsv1.Items.Count Then
+                Exit Sub
+            End If
             If TypeOfVersion = "0" Then
                 sdaSelectPeople.SelectCommand.Parameters("fldKodFirm").Value = Trim(arrFirm(cmbFirm.SelectedIndex))
                 sdaSelectPeople.SelectCommand.Parameters("fldKodShop").Value = Trim(arrShop(cmbShop.SelectedIndex))
@@ -252,15 +255,18 @@ Partial Public Class frmSprPeople
             tempfile = System.IO.Path.GetTempFileName
             selected_image.Save(tempfile, System.Drawing.Imaging.ImageFormat.Icon)
             fls = New FileStream(tempfile, FileMode.OpenOrCreate, FileAccess.Read)
-            ' ReDim (1500) gives 1501 bytes (0..1500). The icon file must be no longer than that,
-            ' and a shorter file leaves the rest as zeros in fldIco.
-            ReDim filebyte(1500)
-            fls.Read(filebyte, 0, fls.Length)
-            Ds_selectPeople11.tblSprPeople(Me.BindingContext(Ds_selectPeople11, "tblSprPeople").Position).fldoperator = user_fio
-            Ds_selectPeople11.tblSprPeople(Me.BindingContext(Ds_selectPeople11, "tblSprPeople").Position).fldIco = filebyte
-            il.Images(j) = Image.FromStream(fls)
-            fls.Close()
-            File.Delete(tempfile)
+            Try
+                ' ReDim (1500) gives 1501 bytes (0..1500). The icon file must be no longer than that,
+                ' and a shorter file leaves the rest as zeros in fldIco.
+                ReDim filebyte(1500)
+                fls.Read(filebyte, 0, fls.Length)
+                Ds_selectPeople11.tblSprPeople(Me.BindingContext(Ds_selectPeople11, "tblSprPeople").Position).fldoperator = user_fio
+                Ds_selectPeople11.tblSprPeople(Me.BindingContext(Ds_selectPeople11, "tblSprPeople").Position).fldIco = filebyte
+                il.Images(j) = Image.FromStream(New MemoryStream(filebyte, 0, CInt(fls.Length)))
+            Finally
+                fls.Close()
+                File.Delete(tempfile)
+            End Try
             updatePeople()
             lsv1.Refresh()
         End If
