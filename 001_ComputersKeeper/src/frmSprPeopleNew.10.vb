@@ -13,8 +13,8 @@ Partial Public Class frmSprPeopleNew
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim selNode As MTr
         Dim I As Integer
-        ' b runs from index 0 to 1500, so it holds 1501 bytes. The icon column always receives
-        ' this whole array, whatever the file's length.
+        ' b starts with 1501 bytes and is resized to the file's length before each read, so the
+        ' icon column receives exactly the bytes of the file.
         Dim b(1500) As Byte
         Dim fs As FileStream
         Dim fd As String = ""
@@ -65,7 +65,14 @@ Partial Public Class frmSprPeopleNew
                         End If
 
                         fs = New FileStream(fd, FileMode.OpenOrCreate, FileAccess.Read)
-                        fs.Read(b, 0, fs.Length)
+                        Try
+                            ReDim b(CInt(fs.Length) - 1)
+                            fs.Read(b, 0, b.Length)
+                        Catch
+                            fs.Close()
+                            If f_Name = "" Then File.Delete(fd)
+                            Throw
+                        End Try
                         ' The row gets the byte array, not a path, so the icon is stored in the
                         ' database itself.
                         dr.Item("fldIconFirm") = b
@@ -138,7 +145,14 @@ Partial Public Class frmSprPeopleNew
                             fd = f_Name
                         End If
                         fs = New FileStream(fd, FileMode.OpenOrCreate, FileAccess.Read)
-                        fs.Read(b, 0, fs.Length)
+                        Try
+                            ReDim b(CInt(fs.Length) - 1)
+                            fs.Read(b, 0, b.Length)
+                        Catch
+                            fs.Close()
+                            If f_Name = "" Then File.Delete(fd)
+                            Throw
+                        End Try
                         dr.Item("fldIcoShop") = b
                         fs.Close()
                         'обновить запись
@@ -196,7 +210,14 @@ Partial Public Class frmSprPeopleNew
                             fd = f_Name
                         End If
                         fs = New FileStream(fd, FileMode.OpenOrCreate, FileAccess.Read)
-                        fs.Read(b, 0, fs.Length)
+                        Try
+                            ReDim b(CInt(fs.Length) - 1)
+                            fs.Read(b, 0, b.Length)
+                        Catch
+                            fs.Close()
+                            If f_Name = "" Then File.Delete(fd)
+                            Throw
+                        End Try
                         dr.Item("fldIconSite") = b
                         fs.Close()
                         'обновить запись
@@ -253,7 +274,14 @@ Partial Public Class frmSprPeopleNew
                             fd = f_Name
                         End If
                         fs = New FileStream(fd, FileMode.OpenOrCreate, FileAccess.Read)
-                        fs.Read(b, 0, fs.Length)
+                        Try
+                            ReDim b(CInt(fs.Length) - 1)
+                            fs.Read(b, 0, b.Length)
+                        Catch
+                            fs.Close()
+                            If f_Name = "" Then File.Delete(fd)
+                            Throw
+                        End Try
                         dr.Item("fldIco") = b
                         fs.Close()
 
@@ -312,7 +340,14 @@ Partial Public Class frmSprPeopleNew
                             fd = f_Name
                         End If
                         fs = New FileStream(fd, FileMode.OpenOrCreate, FileAccess.Read)
-                        fs.Read(b, 0, fs.Length)
+                        Try
+                            ReDim b(CInt(fs.Length) - 1)
+                            fs.Read(b, 0, b.Length)
+                        Catch
+                            fs.Close()
+                            If f_Name = "" Then File.Delete(fd)
+                            Throw
+                        End Try
                         dr.Item("fldIconPlace") = b
                         fs.Close()
                         'обновить запись
@@ -363,12 +398,12 @@ Partial Public Class frmSprPeopleNew
     ''' </summary>
     Private Sub set_index(ByVal m_s() As String, ByVal kod As String, ByRef cmb As ComboBox)
         Dim I As Integer = 0
-        While Not (m_s(I) Is Nothing) And I <= m_s.Length - 1
-            I = I + 1
+        While I <= m_s.Length - 1 AndAlso Not (m_s(I) Is Nothing)
             If m_s(I) = kod Then
                 cmb.SelectedIndex = I
                 Exit Sub
             End If
+            I = I + 1
         End While
         cmb.SelectedIndex = 0
     End Sub
