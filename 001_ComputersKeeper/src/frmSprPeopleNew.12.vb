@@ -12,8 +12,7 @@ Partial Public Class frmSprPeopleNew
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         Dim dr As DataRow
         Dim mt As MTr
-        ' bff holds 1501 bytes (indices 0 to 1500). The saved icon file must not be longer, and
-        ' the whole buffer, zero tail included, is stored in the row.
+        ' bff is resized to the saved icon file's length, so the row gets exactly its bytes.
         Dim bff(1500) As Byte
         Dim mt1 As MTr = Nothing
         If Not (trv1.SelectedNode Is Nothing) Then
@@ -52,14 +51,21 @@ Partial Public Class frmSprPeopleNew
                     ' The picture's bytes are obtained by saving it to a temporary file and
                     ' reading that back. The file is deleted once read.
                     Dim s As String = Path.GetTempFileName()
-                    pct2.Image.Save(s)
-                    Dim fs As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
-                    With fs
-                        .Read(bff, 0, .Length)
-                        dr("fldIcoShop") = bff
-                    End With
-                    fs.Close()
-                    File.Delete(s)
+                    Try
+                        pct2.Image.Save(s)
+                        Dim fs As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
+                        Try
+                            With fs
+                                ReDim bff(CInt(.Length) - 1)
+                                .Read(bff, 0, .Length)
+                                dr("fldIcoShop") = bff
+                            End With
+                        Finally
+                            fs.Close()
+                        End Try
+                    Finally
+                        File.Delete(s)
+                    End Try
                     iml.Images.Add(pct2.Image)
                     add_Row(ds, dr, "tblSprShop", "fldKodShop")
                     If TypeOfVersion = "0" Then
@@ -132,14 +138,21 @@ Partial Public Class frmSprPeopleNew
                 dr("fldNFile2") = EmptyString
 
                 Dim s As String = Path.GetTempFileName()
-                pct3.Image.Save(s)
-                Dim fs As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
-                With fs
-                    .Read(bff, 0, .Length)
-                    dr("fldIconSite") = bff
-                End With
-                fs.Close()
-                File.Delete(s)
+                Try
+                    pct3.Image.Save(s)
+                    Dim fs As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
+                    Try
+                        With fs
+                            ReDim bff(CInt(.Length) - 1)
+                            .Read(bff, 0, .Length)
+                            dr("fldIconSite") = bff
+                        End With
+                    Finally
+                        fs.Close()
+                    End Try
+                Finally
+                    File.Delete(s)
+                End Try
                 iml.Images.Add(pct3.Image)
                 add_Row(ds, dr, "tblSite", "fldKodSite")
                 If TypeOfVersion = "0" Then
@@ -267,14 +280,21 @@ Partial Public Class frmSprPeopleNew
                     dr("fldKodFamilyStatus") = s_KodFamilyStatus.Trim()
 
                     Dim s As String = Path.GetTempFileName()
-                    pct4.Image.Save(s)
-                    Dim fs As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
-                    With fs
-                        .Read(bff, 0, .Length)
-                        dr("fldIco") = bff
-                    End With
-                    fs.Close()
-                    File.Delete(s)
+                    Try
+                        pct4.Image.Save(s)
+                        Dim fs As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
+                        Try
+                            With fs
+                                ReDim bff(CInt(.Length) - 1)
+                                .Read(bff, 0, .Length)
+                                dr("fldIco") = bff
+                            End With
+                        Finally
+                            fs.Close()
+                        End Try
+                    Finally
+                        File.Delete(s)
+                    End Try
                     iml.Images.Add(pct4.Image)
                     add_Row(ds, dr, "tblSprPeople", "fldKodPeople")
                     If TypeOfVersion = "0" Then
