@@ -320,8 +320,14 @@ Partial Public Class frmSprPeopleNew
                 addMessage(selT.Text & " - Устройство не может содержать коплектующие.")
                 Exit Sub
             End If
-            ' The target may not be checked itself, or it would be moved into itself.
-            If Not selT.Checked Then
+            ' Neither the target nor any of its parents may be checked, or a device would be moved
+            ' into itself or into one of its own components.
+            Dim ancT As TreeNode = selT.Parent
+            Do While Not ancT Is Nothing
+                If ancT.Checked Then Exit Do
+                ancT = ancT.Parent
+            Loop
+            If Not selT.Checked AndAlso ancT Is Nothing Then
                 For Each mytNode In Me.trv1dev.Nodes
                     inmoveMDev(mytNode, myCount, StartPl, selT.KodDevice)
                 Next
