@@ -27,11 +27,11 @@ Partial Public Class frmSprPeopleNew
             ' The copy is built from the source row, so dsDev is cleared first to leave Tables(0)
             ' holding only this query's result; Tables(0) is taken to be the table just filled by
             ' either adapter.
-            daDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel, tblSprDepot where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(CStr(t.Tag), "'", "''") & "' "
+            daDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(CStr(t.Tag), "'", "''") & "' "
             daDev.Fill(dsDev)
         End If
         If TypeOfVersion = "1" Then
-            daSQLDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel, tblSprDepot where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(CStr(t.Tag), "'", "''") & "' "
+            daSQLDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(CStr(t.Tag), "'", "''") & "' "
             daSQLDev.Fill(dsDev, "tblDevice")
         End If
         If dsDev.Tables(0).Rows.Count > 0 Then
