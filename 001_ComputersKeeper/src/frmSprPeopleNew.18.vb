@@ -53,10 +53,16 @@ Partial Public Class frmSprPeopleNew
                 If com.Connection.State = ConnectionState.Closed Then
                     com.Connection.Open()
                 End If
+                Dim res As Object = Nothing
+                Try
+                    res = com.ExecuteScalar
+                Finally
+                    com.Connection.Close()
+                End Try
                 ' When no link row exists, ExecuteScalar returns Nothing, which Visual Basic's
                 ' late-bound "=" treats as equal to "". So a new link is added only when this pair
                 ' is not already stored.
-                If com.ExecuteScalar = "" Then
+                If res = "" Then
 
                     If TypeOfVersion = "0" Then
                         ' The 'xxx' filter is only there to give the table its columns in the
@@ -150,7 +156,11 @@ Partial Public Class frmSprPeopleNew
                 If com.Connection.State = ConnectionState.Closed Then
                     com.Connection.Open()
                 End If
-                com.ExecuteNonQuery()
+                Try
+                    com.ExecuteNonQuery()
+                Finally
+                    com.Connection.Close()
+                End Try
                 ' The node is removed only after the delete ran without throwing, so the tree
                 ' never loses a link that is still stored.
                 trvPeopleService.SelectedNode.Remove()
