@@ -42,13 +42,14 @@ Partial Public Class frmSprPeopleNew
 
                 End Try
 
+                If cmbPost.SelectedIndex < 0 Then Exit Sub
                 dr = ds.Tables("tblWorkBook").NewRow
                 ' add_tmp runs before the fields are set. The key it puts in fldKodWorkBook is
                 ' used by add_Row and update_table below.
                 add_tmp(dr, "fldKodWorkBook")
                 dr("fldDate1") = Add_RecDate(txtD1W)
                 dr("fldDate2") = Add_RecDate(txtD2W)
-                ' With nothing selected in cmbPost, SelectedIndex is -1 and this index throws.
+                ' With nothing selected in cmbPost, SelectedIndex is -1, so nothing is saved.
                 dr("fldKodPost") = arrPost(cmbPost.SelectedIndex)
                 dr("fldNoteW") = txtNoteW.Text
                 dr("fldCompany") = txtCompany.Text
@@ -71,7 +72,7 @@ Partial Public Class frmSprPeopleNew
                 ' The Tag holds the row key. Edit, delete and reload find the record by it.
                 lviNewMemberW.Tag = dr("fldKodWorkBook")
                 lsvWorkBook.Items.Add(lviNewMemberW)
-                lsvWorkBook.Items(lsvWorkBook.Items.Count - 1).Selected = True
+                lviNewMemberW.Selected = True
                 lsvWorkBook.Select()
             End If
         End If
@@ -311,7 +312,9 @@ Partial Public Class frmSprPeopleNew
                     End If
                     ' When no row matches, ExecuteScalar returns Nothing, and VB compares Nothing
                     ' equal to "".
-                    If cmd.ExecuteScalar = "" Then
+                    Dim found As Object = cmd.ExecuteScalar
+                    cmd.Connection.Dispose()
+                    If found = "" Then
                         If TypeOfVersion = "0" Then
                             ' As with tblWorkBook, this fill only provides the columns. Its rows
                             ' are cleared before NewRow.
@@ -420,6 +423,7 @@ Partial Public Class frmSprPeopleNew
                     cmd.Connection.Open()
                 End If
                 cmd.ExecuteNonQuery()
+                cmd.Connection.Dispose()
                 ' The node is removed only after ExecuteNonQuery returns. If the delete throws,
                 ' the tree keeps the node.
                 trvPlaceService.SelectedNode.Remove()
