@@ -80,6 +80,10 @@ Partial Public Class frmSprPeopleNew
 
             If MyNode.KodPeople <> "xxx" Then
 
+                If cmbDocuments.SelectedIndex < 0 Then
+                    MsgBox("Выберите тип документа.", MsgBoxStyle.Exclamation, "Внимание ...")
+                    Exit Sub
+                End If
                 If TypeOfVersion = "0" Then
                     ' The key 'xxx' is not expected to match a row. The Fill is there so
                     ' tblDocuments exists with its columns before NewRow is called.
