@@ -399,7 +399,7 @@ Partial Public Class frmSprPeopleNew
                     "(EXISTS (SELECT * FROM ((tblSprPlace INNER JOIN tblDevice on tblSprPlace.fldKodPlace=tblDevice.fldKodPlace) INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType) INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprFirm.fldKodFirm=tblSprPlace.fldKodFirm and " + _
                     "(" + strWhere + "))) "
-                    If EnablePeople Then da1.SelectCommand.CommandText = da1.SelectCommand.CommandText + " WHERE " + _
+                    If EnablePeople Then da1.SelectCommand.CommandText = da1.SelectCommand.CommandText + IIf(EnablePlace, " OR ", " WHERE ") + _
                     "(EXISTS (SELECT * FROM ((tblSprPeople INNER JOIN tblDevice on tblSprPeople.fldKodPeople=tblDevice.fldKodPeople) INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType) INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprFirm.fldKodFirm=tblSprPeople.fldKodFirm and " + _
                     "(" + strWhere + "))) "
@@ -439,7 +439,7 @@ Partial Public Class frmSprPeopleNew
                     "(EXISTS (SELECT * FROM ((tblSprPlace INNER JOIN tblDevice on tblSprPlace.fldKodPlace=tblDevice.fldKodPlace) INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType) INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprShop.fldKodShop=tblSprPlace.fldKodShop and " + _
                     "(" + strWhere + "))) "
-                    If EnablePeople Then da2.SelectCommand.CommandText = da2.SelectCommand.CommandText + " WHERE " + _
+                    If EnablePeople Then da2.SelectCommand.CommandText = da2.SelectCommand.CommandText + IIf(EnablePlace, " OR ", " WHERE ") + _
                     "(EXISTS (SELECT * FROM ((tblSprPeople INNER JOIN tblDevice on tblSprPeople.fldKodPeople=tblDevice.fldKodPeople) INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType) INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprShop.fldKodShop=tblSprPeople.fldKodShop and " + _
                     "(" + strWhere + "))) "
@@ -478,7 +478,7 @@ Partial Public Class frmSprPeopleNew
                     "(EXISTS (SELECT * FROM ((tblSprPlace INNER JOIN tblDevice on tblSprPlace.fldKodPlace=tblDevice.fldKodPlace) INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType) INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSite.fldKodSite=tblSprPlace.fldKodSite and " + _
                     "(" + strWhere + "))) "
-                    If EnablePeople Then da3.SelectCommand.CommandText = da3.SelectCommand.CommandText + " WHERE " + _
+                    If EnablePeople Then da3.SelectCommand.CommandText = da3.SelectCommand.CommandText + IIf(EnablePlace, " OR ", " WHERE ") + _
                     "(EXISTS (SELECT * FROM ((tblSprPeople INNER JOIN tblDevice on tblSprPeople.fldKodPeople=tblDevice.fldKodPeople) INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType) INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSite.fldKodSite=tblSprPeople.fldKodSite and " + _
                     "(" + strWhere + "))) "
@@ -712,7 +712,7 @@ Partial Public Class frmSprPeopleNew
                     "(EXISTS (SELECT * FROM tblSprPlace INNER JOIN tblDevice on tblSprPlace.fldKodPlace=tblDevice.fldKodPlace INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprFirm.fldKodFirm=tblSprPlace.fldKodFirm and " + _
                     "(" + strWhere + "))) "
-                    If EnablePeople Then daSQL1.SelectCommand.CommandText = daSQL1.SelectCommand.CommandText + " WHERE " + _
+                    If EnablePeople Then daSQL1.SelectCommand.CommandText = daSQL1.SelectCommand.CommandText + IIf(EnablePlace, " OR ", " WHERE ") + _
                     "(EXISTS (SELECT * FROM tblSprPeople INNER JOIN tblDevice on tblSprPeople.fldKodPeople=tblDevice.fldKodPeople INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprFirm.fldKodFirm=tblSprPeople.fldKodFirm and " + _
                     "(" + strWhere + "))) "
@@ -755,7 +755,7 @@ Partial Public Class frmSprPeopleNew
                     "(EXISTS (SELECT * FROM tblSprPlace INNER JOIN tblDevice on tblSprPlace.fldKodPlace=tblDevice.fldKodPlace INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprShop.fldKodShop=tblSprPlace.fldKodShop and " + _
                     "(" + strWhere + "))) "
-                    If EnablePeople Then daSQL2.SelectCommand.CommandText = daSQL2.SelectCommand.CommandText + " WHERE " + _
+                    If EnablePeople Then daSQL2.SelectCommand.CommandText = daSQL2.SelectCommand.CommandText + IIf(EnablePlace, " OR ", " WHERE ") + _
                     "(EXISTS (SELECT * FROM tblSprPeople INNER JOIN tblDevice on tblSprPeople.fldKodPeople=tblDevice.fldKodPeople INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSprShop.fldKodShop=tblSprPeople.fldKodShop and " + _
                     "(" + strWhere + "))) "
@@ -798,7 +798,7 @@ Partial Public Class frmSprPeopleNew
                     "(EXISTS (SELECT * FROM tblSprPlace INNER JOIN tblDevice on tblSprPlace.fldKodPlace=tblDevice.fldKodPlace INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSite.fldKodSite=tblSprPlace.fldKodSite and " + _
                     "(" + strWhere + "))) "
-                    If EnablePeople Then daSQL3.SelectCommand.CommandText = daSQL3.SelectCommand.CommandText + " WHERE " + _
+                    If EnablePeople Then daSQL3.SelectCommand.CommandText = daSQL3.SelectCommand.CommandText + IIf(EnablePlace, " OR ", " WHERE ") + _
                     "(EXISTS (SELECT * FROM tblSprPeople INNER JOIN tblDevice on tblSprPeople.fldKodPeople=tblDevice.fldKodPeople INNER JOIN tblSprType ON tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel ON tblDevice.fldKodModel=tblSprModel.fldKodModel WHERE " + _
                     "tblSite.fldKodSite=tblSprPeople.fldKodSite and " + _
                     "(" + strWhere + "))) "
@@ -807,7 +807,7 @@ Partial Public Class frmSprPeopleNew
                 daSQL3.SelectCommand.CommandText = _
                 " SELECT tblSite.* FROM " + _
                 "tblsite WHERE " + _
-                "(fldKodShop IN (SELECT tblSprshop.fldKodShop FROM tblSprFirm, tblSprShop, tblDevice," + IIf(FbMol = True, " tblDeviceMolPeople,", "") + IIf(FbService = True, " tblDeviceServicePeople,", "") + _
+                "(fldKodSite IN (SELECT tblDevice.fldKodSite FROM tblSprFirm, tblSprShop, tblDevice," + IIf(FbMol = True, " tblDeviceMolPeople,", "") + IIf(FbService = True, " tblDeviceServicePeople,", "") + _
                 " tblSprType, tblSprModel where " + _
                 "  tblSprFirm.fldKodFirm=tblDevice.fldKodFirm and tbldevice.fldKodShop=tblSprShop.fldKodShop" + _
                 " and tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel " + _
@@ -1015,7 +1015,7 @@ Partial Public Class frmSprPeopleNew
             daSQLPost = New SqlClient.SqlDataAdapter("select * from tblSprPost order by fldName ", cSQL)
             cbSQLPost = New SqlClient.SqlCommandBuilder(daSQLPost)
 
-            daSQLDoc = New SqlClient.SqlDataAdapter("select * from tblDocumnets where fldKodPeople='xxx' ", cSQL)
+            daSQLDoc = New SqlClient.SqlDataAdapter("select * from tblDocuments where fldKodPeople='xxx' ", cSQL)
             cbSQLDoc = New SqlClient.SqlCommandBuilder(daSQLDoc)
 
             daSQLDocuments = New SqlClient.SqlDataAdapter("select * from tblSprDocuments order by fldName ", cSQL)
