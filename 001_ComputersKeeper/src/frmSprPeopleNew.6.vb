@@ -237,6 +237,7 @@ Partial Public Class frmSprPeopleNew
                         daSQL6.Fill(ds, "tblAddPlace")
                     End If
                     trv3.Nodes.Clear()
+                    iml3.Images.Clear()
                     ' Slot 0 of ArrGlAddPlace gates the list. When it is False, the tree stays
                     ' empty even though rows were loaded.
                     If ArrGlAddPlace(0) = True Then
@@ -263,7 +264,7 @@ Partial Public Class frmSprPeopleNew
                             ' Tag holds the link row key, fldKodAddPlace. KodPlace holds the
                             ' workplace key. These are two different values.
                             ntr.Tag = dr("fldKodAddPlace")
-                            ' iml3 is never cleared here, so images build up across refreshes. The
+                            ' iml3 is cleared before the loop, so it holds only these icons. The
                             ' node points at the image just added, at index Count - 1. For
                             ' example, with 5 images already present the new node uses index 5.
                             ntr.ImageIndex = iml3.Images.Count - 1
@@ -593,6 +594,7 @@ Partial Public Class frmSprPeopleNew
                         daSQL7.Fill(ds, "tblAddPeople")
                     End If
                     TreeView1.Nodes.Clear()
+                    iml3P.Images.Clear()
                     If ArrGlAddPeople(0) = True Then
                         For Each dr In ds.Tables("tblAddPeople").Rows
                             Dim ntr As New MTr
@@ -610,7 +612,7 @@ Partial Public Class frmSprPeopleNew
                             Dim strm As MemoryStream = New MemoryStream(CType(dr("fldIco"), Byte()))
                             iml3P.Images.Add(Image.FromStream(strm))
                             ntr.Tag = dr("fldKodAddPeople")
-                            ' iml3P grows on every refresh in the same way. Count - 1 is the index
+                            ' iml3P is cleared before the loop in the same way. Count - 1 is the index
                             ' of the icon added on the line above.
                             ntr.ImageIndex = iml3P.Images.Count - 1
                             ntr.SelectedImageIndex = iml3P.Images.Count - 1
