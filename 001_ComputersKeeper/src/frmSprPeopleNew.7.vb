@@ -196,7 +196,9 @@ Partial Public Class frmSprPeopleNew
         If sc.Connection.State = ConnectionState.Closed Then
             sc.Connection.Open()
         End If
-        sexec = sc.ExecuteScalar
+        Dim res As Object = sc.ExecuteScalar
+        If IsDBNull(res) Then res = Nothing
+        sexec = res
         ' VB compares Nothing equal to "", so an empty or Nothing scalar adds no label and no line
         ' break.
         If sexec <> "" Then
@@ -465,7 +467,9 @@ Partial Public Class frmSprPeopleNew
         Dim s As String = User_Pictures + "\" + txt.Text
         If System.IO.File.Exists(s) Then
             Try
-                im = Image.FromFile(s)
+                Using fileIm As Image = Image.FromFile(s)
+                    im = New Bitmap(fileIm)
+                End Using
                 ' The 16-pixel margin keeps the picture inside the group box border. Images larger
                 ' than that are stretched; smaller ones are centred.
                 If im.Width > gr.Width - 16 Or im.Height > gr.Height - 16 Then
@@ -486,9 +490,12 @@ Partial Public Class frmSprPeopleNew
                     pct.Height = CInt(Math.Round(pct.Width * k, 0))
                 End If
 
+                Dim oldIm As Image = pct.Image
                 pct.Image = im
+                If oldIm IsNot Nothing Then oldIm.Dispose()
                 pct.Visible = True
             Catch ex As Exception
+                pct.Visible = False
             End Try
         Else
             ' With no file on disk the picture box is hidden rather than cleared.
