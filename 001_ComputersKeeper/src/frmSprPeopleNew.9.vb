@@ -279,10 +279,14 @@ Partial Public Class frmSprPeopleNew
                 Dim tmpFile As String = System.IO.Path.GetTempFileName
                 pct1.Image.Save(tmpFile)
                 Dim fs As New System.IO.FileStream(tmpFile, System.IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                fs.Read(bytes, 0, fs.Length)
-                drM.Item("fldIconFirm") = bytes
-                fs.Close()
-                File.Delete(tmpFile)
+                Try
+                    ReDim bytes(CInt(fs.Length) - 1)
+                    fs.Read(bytes, 0, fs.Length)
+                    drM.Item("fldIconFirm") = bytes
+                Finally
+                    fs.Close()
+                    File.Delete(tmpFile)
+                End Try
 
                 ' The image must be added before Count is read below, because Count - 1 is the
                 ' index of this icon.
@@ -316,10 +320,14 @@ Partial Public Class frmSprPeopleNew
 
                 pct2.Image.Save(tmpFile)
                 Dim fs As New System.IO.FileStream(tmpFile, System.IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                fs.Read(bytes, 0, fs.Length)
-                drM.Item("fldIcoShop") = bytes
-                fs.Close()
-                File.Delete(tmpFile)
+                Try
+                    ReDim bytes(CInt(fs.Length) - 1)
+                    fs.Read(bytes, 0, fs.Length)
+                    drM.Item("fldIcoShop") = bytes
+                Finally
+                    fs.Close()
+                    File.Delete(tmpFile)
+                End Try
                 iml.Images.Add(pct2.Image)
                 add_Row(ds, drM, "tblSprShop", "fldKodShop")
 
@@ -348,10 +356,14 @@ Partial Public Class frmSprPeopleNew
 
                 pct3.Image.Save(tmpFile)
                 Dim fs As New System.IO.FileStream(tmpFile, System.IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                fs.Read(bytes, 0, fs.Length)
-                drM.Item("fldIconSite") = bytes
-                fs.Close()
-                File.Delete(tmpFile)
+                Try
+                    ReDim bytes(CInt(fs.Length) - 1)
+                    fs.Read(bytes, 0, fs.Length)
+                    drM.Item("fldIconSite") = bytes
+                Finally
+                    fs.Close()
+                    File.Delete(tmpFile)
+                End Try
 
 
                 iml.Images.Add(pct3.Image)
@@ -409,10 +421,14 @@ Partial Public Class frmSprPeopleNew
                     Dim tmpFile As String = System.IO.Path.GetTempFileName
                     pct4.Image.Save(tmpFile)
                     Dim fs As New System.IO.FileStream(tmpFile, System.IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                    fs.Read(bytes, 0, fs.Length)
-                    drM.Item("fldIco") = bytes
-                    fs.Close()
-                    File.Delete(tmpFile)
+                    Try
+                        ReDim bytes(CInt(fs.Length) - 1)
+                        fs.Read(bytes, 0, fs.Length)
+                        drM.Item("fldIco") = bytes
+                    Finally
+                        fs.Close()
+                        File.Delete(tmpFile)
+                    End Try
 
                     iml.Images.Add(pct4.Image)
                     add_Row(ds, drM, "tblSprPeople", "fldKodPeople")
@@ -465,10 +481,14 @@ Partial Public Class frmSprPeopleNew
                     Dim tmpFile As String = System.IO.Path.GetTempFileName
                     pct5.Image.Save(tmpFile)
                     Dim fs As New System.IO.FileStream(tmpFile, System.IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                    fs.Read(bytes, 0, fs.Length)
-                    drM.Item("fldIconPlace") = bytes
-                    fs.Close()
-                    File.Delete(tmpFile)
+                    Try
+                        ReDim bytes(CInt(fs.Length) - 1)
+                        fs.Read(bytes, 0, fs.Length)
+                        drM.Item("fldIconPlace") = bytes
+                    Finally
+                        fs.Close()
+                        File.Delete(tmpFile)
+                    End Try
 
                     iml.Images.Add(pct5.Image)
                     add_Row(ds, drM, "tblSprPlace", "fldKodPlace")
