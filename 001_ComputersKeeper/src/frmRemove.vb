@@ -75,12 +75,12 @@ Public Class frmRemove
             Dim i As Integer
             ' Browsing the network for servers can take a while, hence the wait cursor. Columns 0
             ' and 1 of the enumerator's table are server name and instance name, joined with a
-            ' backslash.
+            ' backslash; a default instance has no instance name and no backslash.
             Dim instance As Sql.SqlDataSourceEnumerator = Sql.SqlDataSourceEnumerator.Instance
             Dim dt As DataTable = instance.GetDataSources
             cmbServer.Items.Clear()
             For i = 0 To dt.Rows.Count - 1
-                cmbServer.Items.Add(dt.Rows(i)(0).ToString + "\" + dt.Rows(i)(1).ToString)
+                cmbServer.Items.Add(dt.Rows(i)(0).ToString + IIf(dt.Rows(i)(1).ToString = "", "", "\" + dt.Rows(i)(1).ToString))
             Next
             If cmbServer.Items.Count > 0 Then
                 cmbServer.SelectedIndex = 0
@@ -547,6 +547,7 @@ Public Class frmRemove
         Dim i As Integer
         Dim s As String
         Dim fl As Boolean = False
+        Dim failure As Exception = Nothing
         Try
             Dim cm1 As New SqlCommandBuilder(daConn1)
             daConn1.Fill(dt1, n_T)
@@ -569,9 +570,15 @@ Public Class frmRemove
                     Catch ex1 As Exception
                     End Try
                 End Try
-                update_table(dt1, daConn1, n_T, itm)
+                Try
+                    update_table(dt1, daConn1, n_T, itm)
+                Catch ex As Exception
+                    If failure Is Nothing Then failure = ex
+                    dt1.Tables(n_T).Rows(i).RejectChanges()
+                End Try
             Next
         Catch ex As Exception
+            failure = ex
         End Try
         ' fl records that at least one row was filled. The follow-up step is chosen by table name.
         If fl Then
@@ -584,6 +591,7 @@ Public Class frmRemove
                 End If
             End If
         End If
+        If failure IsNot Nothing Then MsgBox(failure.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
     End Sub
 
     ''' <summary>
@@ -672,7 +680,7 @@ Public Class frmRemove
     ''' <summary>
     ''' Fills a new reference-key column with the key from the first row of the reference table.
     ''' Only values that cannot be read as a String, such as DBNull, are replaced. An empty
-    ''' reference table throws at Rows(0); that is swallowed and nothing is saved.
+    ''' reference table throws at Rows(0); that is shown in a message and nothing is saved.
     ''' </summary>
     Private Sub test_field1(ByVal sc1 As String, ByVal n_T As String, ByVal itm As String, ByVal field As String, ByVal n_T1 As String, ByVal itm1 As String)
         Dim daConn1 As New SqlDataAdapter("select * from " & n_T & " ", New SqlConnection(sc1))
@@ -702,6 +710,7 @@ Public Class frmRemove
             Next
             update_table(dt1, daConn1, n_T, itm)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
         End Try
     End Sub
 
