@@ -237,7 +237,7 @@ Partial Public Class frmSetup
                 update_table(ds, dataAdapt, n_T, itm)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Ошибка ...")
         End Try
 
     End Sub
