@@ -83,10 +83,11 @@ Partial Public Class Form1
         ' This local hides the field s1, so the missing-file message text is left untouched.
         Dim s1 As String
         Dim sr As System.IO.StreamReader = F2.OpenText()
+        Try
         s1 = sr.ReadLine()
 
         ' Header match is a case-insensitive substring test; on failure nothing else is read.
-        If s1.ToUpper.IndexOf(ProgID.ToUpper) >= 0 Then
+        If s1 IsNot Nothing AndAlso s1.ToUpper.IndexOf(ProgID.ToUpper) >= 0 Then
 
             ' Line two is skipped, so version comes from line three, date from four, time from
             ' five.
@@ -114,7 +115,9 @@ Partial Public Class Form1
         Else
             MsgBox(s3, MsgBoxStyle.Exclamation, s2)
         End If
+        Finally
         sr.Close()
+        End Try
 
     End Sub
 
@@ -123,7 +126,7 @@ Partial Public Class Form1
     ''' add_S is not.
     ''' </summary>
     Private Sub set_par(ByVal s As String, ByVal p As String, ByRef v As String)
-        If s.ToUpper.IndexOf(p.ToUpper) >= 0 Then
+        If s IsNot Nothing AndAlso s.ToUpper.IndexOf(p.ToUpper) >= 0 Then
             Dim i As Integer = s.IndexOf(add_S.ToUpper)
             If i >= 0 Then
                 v = s.Substring(i + add_S.Length).Trim

@@ -174,7 +174,7 @@ Partial Public Class Form1
             Case "Device_IDE"
                 add_t(s_l101, 1)
             Case "VideoController"
-                add_t(s_l102, 14)
+                add_t(s_l102, 2)
             Case "Device_Floppy"
                 add_t(s_l103, 3)
             Case "SoundDevice"
