@@ -653,9 +653,14 @@ Public Class frmTree
     Private Sub item_move_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles item_move.Click
 
         If Not t_drop Is Nothing Then
-            ' A device cannot be dropped onto itself. Only the row of the selected target is
+            ' A device cannot be dropped onto itself or one of its parts. Only the row of the selected target is
             ' checked for fldKompl.
             If Not trv2.SelectedNode Is Nothing And trv2.SelectedNode.Tag <> t_drop.Tag Then
+                Dim p As TreeNode = trv2.SelectedNode
+                Do While Not p Is Nothing AndAlso Not p Is t_drop
+                    p = p.Parent
+                Loop
+                If Not p Is Nothing Then Exit Sub
                 Try
                     ' Tables(0) does not exist before the first Fill of ds8, so the exception is
                     ' ignored.
