@@ -368,13 +368,13 @@ Public Class CardsTests
         Save(f.trvType, two, f.txtNameModel, "LaserJet 1018", f.btnSaveModel)
         f.trvType.SelectedNode = one
         InDialog(Of frmIcon)(Sub() f.btnImg1.PerformClick(), Sub(d) d.btnSelect.PerformClick())
-        Dim shown As Drawing.Image = Nothing
+        Dim shown As Integer = 0
         InDialog(Of frmPict)(Sub() f.btnShow.PerformClick(),
                              Sub(d)
-                                 shown = d.pct.Image
+                                 shown = d.pct.Image.Width
                                  d.Close()
                              End Sub)
-        Assert.Equal(40, shown.Width)
+        Assert.Equal(40, shown)
         f.trvType.SelectedNode = type
         Assert.Contains("есть модели устройств", Answer(Sub() f.btnDelModel.PerformClick()).Last)
         f.trvType.SelectedNode = two
