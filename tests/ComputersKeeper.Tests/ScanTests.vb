@@ -97,6 +97,16 @@ Public Class ScanTests
         Assert.Equal("Acme HDD", v.l_Drive.Items(0).Text)
         Assert.Equal({"Office", "Browser"}, v.l_prod.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
         Assert.Equal({"explorer.exe", "shell.exe"}, v.l_proc.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray)
+        ' An empty file (a scan cut short) is named as not recognised, and the view still opens.
+        File.WriteAllText(Path.Combine(Cfk_dir, "PC1.cfk"), "")
+        Dim said As String = Nothing
+        v = Nothing
+        Modal(AddressOf f.Button4.PerformClick, Sub(o)
+                                                    If o.GetType.Name = "MessageBoxForm" Then said = CStr(o.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)) : Ok(o)
+                                                    If TypeOf o Is frmShowCfk Then v = o : o.Close()
+                                                End Sub)
+        Assert.Equal("Формат файла не опознан.", said)
+        Assert.NotNull(v)
         f.Close()
     End Sub
 

@@ -348,6 +348,13 @@ Public Class SearchTests
         Next
         Assert.Equal(2, f.lsv1.Items.Count)
         Assert.Equal("2", tblCommand1("select count(*) from tblImportPar, tblImportGr, tblCfk where tblImportPar.fldKodGr=tblImportGr.fldKodGr and tblImportGr.fldKodCfk=tblCfk.fldKodCfk and tblCfk.fldName='Отчёт B' and tblImportGr.fldNameGr='Мониторы'"))
+        ' The group captured (Захватить объект) and moved (Переместить в контейнер) into itself stays where it was.
+        Dim mon As TreeNode = f.trv2.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Мониторы")
+        f.trv2.SelectedNode = mon
+        f.MenuItem1.PerformClick()
+        f.item_move.PerformClick()
+        Assert.Contains(mon, f.trv2.Nodes.Cast(Of TreeNode))
+        Assert.Equal("xxx", tblCommand1("select fldKodGr1 from tblImportGr where fldNameGr='Мониторы'"))
         m.Close()
     End Sub
 
