@@ -36,7 +36,7 @@ Partial Public Class frmMerge
                 Dim drs() As DataRow
                 Dim strCon As String
 
-                If .Patch <> EmptyString Then
+                If TypeOfVersion = "0" Then
                     Dim CN As New OleDbConnection(S_Con)
                     dadd = New OleDbDataAdapter("select * from " + nT + " ", CN)
                     cbadd = New OleDbCommandBuilder(dadd)
@@ -47,7 +47,17 @@ Partial Public Class frmMerge
                     dadd.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
                     dadd.Fill(dsalter, nT)
                     dsalter.Clear()
-
+                End If
+                If TypeOfVersion = "1" Then
+                    Dim CN As New SqlConnection(S_Con1)
+                    da = New SqlDataAdapter("select * from " + nT + " ", CN)
+                    cb = New SqlCommandBuilder(da)
+                    da.Fill(ds, nT)
+                    da.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
+                    da.Fill(dsalter, nT)
+                    dsalter.Clear()
+                End If
+                If .Patch <> EmptyString Then
                     ' Data Source is the trimmed t.Patch; the other settings are fixed.
                     strCon = "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" + .Patch.Trim + ";Mode=Share Deny None;Extended Properties='';Jet OLEDB:System database='';Jet OLEDB:Registry Path='';Jet OLEDB:Database Password='';Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password='';Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Without Replica Repair=False;Jet OLEDB:SFP=False"
                     Dim CN1 As New OleDbConnection(strCon)
@@ -58,14 +68,6 @@ Partial Public Class frmMerge
                     dalter.Fill(dsadd, nT)
                     dsadd.Clear()
                 Else
-                    Dim CN As New SqlConnection(S_Con1)
-                    da = New SqlDataAdapter("select * from " + nT + " ", CN)
-                    cb = New SqlCommandBuilder(da)
-                    da.Fill(ds, nT)
-                    da.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
-                    da.Fill(dsalter, nT)
-                    dsalter.Clear()
-
                     strCon = set_Con1(.NameSQL, .NameUser, .Pass, .DataBase)
                     Dim CN1 As New SqlConnection(strCon)
                     dare = New SqlDataAdapter("select * from " + nT + " ", CN1)
@@ -191,7 +193,7 @@ Partial Public Class frmMerge
                 Dim drs() As DataRow
                 Dim strCon As String
 
-                If .Patch <> EmptyString Then
+                If TypeOfVersion = "0" Then
                     Dim CN As New OleDbConnection(S_Con)
                     dadd = New OleDbDataAdapter("select * from " + nT + " ", CN)
                     cbadd = New OleDbCommandBuilder(dadd)
@@ -199,7 +201,17 @@ Partial Public Class frmMerge
                     dadd.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
                     dadd.Fill(dsalter, nT)
                     dsalter.Clear()
-
+                End If
+                If TypeOfVersion = "1" Then
+                    Dim CN As New SqlConnection(S_Con1)
+                    da = New SqlDataAdapter("select * from " + nT + " ", CN)
+                    cb = New SqlCommandBuilder(da)
+                    da.Fill(ds, nT)
+                    da.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
+                    da.Fill(dsalter, nT)
+                    dsalter.Clear()
+                End If
+                If .Patch <> EmptyString Then
                     strCon = "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" + .Patch.Trim + ";Mode=Share Deny None;Extended Properties='';Jet OLEDB:System database='';Jet OLEDB:Registry Path='';Jet OLEDB:Database Password='';Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password='';Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Without Replica Repair=False;Jet OLEDB:SFP=False"
                     Dim CN1 As New OleDbConnection(strCon)
                     dalter = New OleDbDataAdapter("select * from " + nT + " ", CN1)
@@ -214,14 +226,6 @@ Partial Public Class frmMerge
                     cbShip = New OleDbCommandBuilder(dShip)
                     dShip.Fill(ds1, nT1)
                 Else
-                    Dim CN As New SqlConnection(S_Con1)
-                    da = New SqlDataAdapter("select * from " + nT + " ", CN)
-                    cb = New SqlCommandBuilder(da)
-                    da.Fill(ds, nT)
-                    da.SelectCommand.CommandText = "select * from " + nT + " where " + fldKod + "='xxx'"
-                    da.Fill(dsalter, nT)
-                    dsalter.Clear()
-
                     strCon = set_Con1(.NameSQL, .NameUser, .Pass, .DataBase)
                     Dim CN1 As New SqlConnection(strCon)
                     dare = New SqlDataAdapter("select * from " + nT + " ", CN1)
