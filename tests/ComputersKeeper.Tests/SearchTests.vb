@@ -250,6 +250,25 @@ Public Class SearchTests
         m.Close()
     End Sub
 
+    ' A tick put on a database that is not the selected one is kept for the next opening.
+    <Fact>
+    Public Sub MergeKeepsTheTickOfADatabaseThatIsNotSelected()
+        TestDb.Fresh()
+        For Each k As String In {"a", "b"}
+            tblCommand("insert into tblFiles (fldKodFiles, fldChecked, fldPatch, fldNameSQL, fldNameUser, fldPass, fldDataBase, fldNT) values ('" & k & "', 0, '" & Path.Combine(Cur_Dir, k, name_Data) & "', '', '', '', '', 0)")
+        Next
+        Dim m As Form = Mdi()
+        Dim f As New frmMerge With {.MdiParent = m}
+        f.Show()
+        f.trv1.SelectedNode = f.trv1.Nodes(0)
+        f.trv1.Nodes(1).Checked = True
+        f.Close()
+        f = New frmMerge With {.MdiParent = m}
+        f.Show()
+        Assert.Equal({False, True}, f.trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Checked).ToArray)
+        m.Close()
+    End Sub
+
     <Fact>
     Public Sub SqlServerSourceAsksForItsServerAndAddsNothingWhenCancelled()
         TestDb.Fresh()
@@ -289,7 +308,38 @@ Public Class SearchTests
         f.Button1.PerformClick()
         Assert.Equal("m1", tblCommand1("select fldKodModel from tblDevice where fldKodDevice='d1'"))
         Assert.Equal("m1,m3", String.Join(",", {"m1", "m2", "m3"}.Where(Function(k) tblCommand1("select fldKodModel from tblSprModel where fldKodModel='" & k & "'") = k)))
+        ' With no kind of device chosen, choosing a model fails nothing.
+        f.lsv1.SelectedItems.Clear()
+        f.trv1.SelectedNode = n("HP 2020")
+        Assert.Same(n("HP 2020"), f.trv1.SelectedNode)
         m.Close()
+    End Sub
+
+    ' Devices from an import file (frmImport's "To compare devices") of a new kind but of a model already listed are added
+    ' with that model, and no second model of the same name is made.
+    <Fact>
+    Public Sub ImportedDeviceOfANewKindTakesTheModelAlreadyListed()
+        TestDb.Fresh()
+        Org()
+        Person("e1", "Иванов И.И.")
+        tblCommand(Icon("tblSprType", "fldKodType, fldNameType", "'t1', 'Принтер'", "fldIcoType"))
+        Model("m1", "t1", "HP 1010", 0)
+        strKodPlace = "xxx" : strKodPeople = "e1" : strKodDepot = "xxx"
+        strKodFirm = "1" : strKodShop = "s1" : strKodSite = "t1"
+        PKodSupplier = "1" : PKodPayer = "1" : PKodAdd = "1" : PKodPlacing = "1" : PKodState = "1" : PKodDriver = "1" : PKodLiquidate = "1"
+        PDatePost = Today : PDatePlacing = Today
+        ImgProg = New ImageList
+        ImgProg.Images.Add(New Drawing.Bitmap(16, 16))
+        ProgTree = New TreeView
+        ProgTree.Nodes.Add(New MytreeNode With {.Text = "HP 1010", .NameCorp = "HP", .NameType = "МФУ", .NameModel = "HP 1010", .SerNom = "S-9", .Note = "", .ImageIndex = 0})
+        Dim m As Form = Mdi()
+        Dim f As New frmCompareDevice With {.MdiParent = m}
+        f.Show()
+        f.MenuItem3.PerformClick()
+        Assert.Equal("m1", tblCommand1("select fldKodModel from tblDevice where fldSerNom='S-9'"))
+        Assert.Equal("1", tblCommand1("select count(*) from tblSprModel where fldNameModel='HP 1010'"))
+        m.Close()
+        ProgTree = Nothing : ImgProg = Nothing
     End Sub
 
     <Fact>
