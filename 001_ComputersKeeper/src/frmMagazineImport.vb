@@ -432,17 +432,21 @@ Public Class frmMagazineImport
                 End If
                 strSQL.Parameters("@fldChange1").Value = CDate(d_x2F).AddDays(1)
             End If
-            If strSQL.Connection.State = ConnectionState.Closed Then strSQL.Connection.Open()
-            strSQL.ExecuteNonQuery()
+            Try
+                If strSQL.Connection.State = ConnectionState.Closed Then strSQL.Connection.Open()
+                strSQL.ExecuteNonQuery()
 
-            If TypeOfVersion = "0" Then
-                strSQL.commandtext = "DELETE * FROM tblImportMag WHERE fldChange>=? and fldChange<? " & s_whereF
-            End If
-            If TypeOfVersion = "1" Then
-                strSQL.commandtext = "DELETE FROM tblImportMag WHERE fldChange>=@fldChange and fldChange<@fldChange1 " & s_whereF
-            End If
-            If strSQL.Connection.State = ConnectionState.Closed Then strSQL.Connection.Open()
-            strSQL.ExecuteNonQuery()
+                If TypeOfVersion = "0" Then
+                    strSQL.commandtext = "DELETE * FROM tblImportMag WHERE fldChange>=? and fldChange<? " & s_whereF
+                End If
+                If TypeOfVersion = "1" Then
+                    strSQL.commandtext = "DELETE FROM tblImportMag WHERE fldChange>=@fldChange and fldChange<@fldChange1 " & s_whereF
+                End If
+                If strSQL.Connection.State = ConnectionState.Closed Then strSQL.Connection.Open()
+                strSQL.ExecuteNonQuery()
+            Finally
+                strSQL.Connection.Dispose()
+            End Try
 
             SetMagazine(SDele, "Журнал регистрации", "")
             SetMagazine(SDele, "Список объектов импорта", "")
