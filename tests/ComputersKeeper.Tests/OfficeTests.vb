@@ -271,6 +271,28 @@ Public Class OfficeTests
         End Using
     End Sub
 
+    ' A workplace whose import file Excel cannot open: the import says so and adds nothing to it, not even the
+    ' devices of the workplace read before it.
+    <Fact>
+    Public Sub GeneralImportOfAnUnreadableFileSaysSoAndAddsNothing()
+        GeneralImportAddsTheDevicesAndProgramsOfAnXlsFile(False, "?", True)
+        tblCommand("insert into tblSprPlace (fldKodPlace, fldKodFirm, fldKodShop, fldKodSite, fldName, fldE, fldNFileI) values ('W2', '1', 'SH', 'ST', 'Место 2', 1, 'pc2.xls')")
+        File.WriteAllText(Path.Combine(Cfk_dir, "pc2.xls"), "no workbook")
+        Dim msgs As List(Of String) = Answer(DialogResult.OK, Sub()
+                                                                  Using f As New frmImportMag
+                                                                      f.Show()
+                                                                      f.Button1.PerformClick()
+                                                                      Dim t As Date = Now.AddSeconds(30)
+                                                                      While Not f.Button1.Enabled AndAlso Now < t
+                                                                          Application.DoEvents()
+                                                                          Threading.Thread.Sleep(20)
+                                                                      End While
+                                                                  End Using
+                                                              End Sub)
+        Assert.Single(msgs)
+        Assert.Equal("", tblCommand1("select ifnull(group_concat(fldSerNom), '') from tblDevice where fldKodPlace='W2'"))
+    End Sub
+
     <Fact>
     Public Sub CompressionReplacesTheDatabaseWithACompactedCopy()
         Prepare(True)

@@ -52,19 +52,23 @@ Public Class ScanTests
     <Fact>
     Public Sub ScanOfTheNetworkWritesCfkFilesAndASecondScanAppendsTheChanges()
         Fresh()
+        ' A CD drive (WMI gives class GUIDs in lower case) and a startup item.
+        File.AppendAllText(Path.Combine(wmi, "PC1.wmi"), String.Join(vbLf, {"", "[Win32_PnPEntity]", "Name = Acme DVD", "ClassGuid = {4d36e965-e325-11ce-bfc1-08002be10318}", "[Win32_StartupCommand]", "Name = Updater", "Command = upd.exe", ""}))
         Dim f As frmScan = OpenScan()
         Assert.Equal({"OFFICE", "WORKGROUP"}, f.viewPC.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).OrderBy(Function(n) n).ToArray)
         ScanAll(f)
         Dim s As String = File.ReadAllText(Path.Combine(Cfk_dir, "PC1.cfk"))
+        Assert.Contains("Name = Acme DVD", s)
         Assert.StartsWith(ProgID, s)
         Assert.Contains("---------------[DiskDrive]", s)
         Assert.Contains("Size = 476941", s)
         Assert.Contains("IPAddress = 127.0.0.2", s)
         Assert.DoesNotContain("[" & c_Sect & "]", s)
         Assert.True(File.Exists(Path.Combine(Cfk_dir, "PC3.cfk")))
-        File.WriteAllText(Path.Combine(wmi, "PC1.wmi"), File.ReadAllText(Path.Combine(wmi, "PC1.wmi")).Replace("Acme HDD", "Acme SSD").Replace("Browser", "Editor"))
+        File.WriteAllText(Path.Combine(wmi, "PC1.wmi"), File.ReadAllText(Path.Combine(wmi, "PC1.wmi")).Replace("Acme HDD", "Acme SSD").Replace("Browser", "Editor").Replace("Updater", "Agent"))
         ScanAll(f)
         s = File.ReadAllText(Path.Combine(Cfk_dir, "PC1.cfk"))
+        Assert.Contains("Добавление в Startup name - Agent", s)
         Assert.Contains("[" & c_Sect & "]", s)
         Assert.Contains("Не найден дисковод Acme HDD", s)
         Assert.Contains("Установлена программа Editor", s)
@@ -205,6 +209,27 @@ Public Class ScanTests
         m.Close()
     End Sub
 
+    ' A program named longer than the 150 characters stored keeps its record over the next imports.
+    <Fact>
+    Public Sub ProgramWithALongNameKeepsItsRecordOverImports()
+        ImportAddsScannedDevicesAndProgramsToAWorkplace()
+        File.WriteAllText(Path.Combine(wmi, "PC1.wmi"), File.ReadAllText(Path.Combine(wmi, "PC1.wmi")).Replace("Name = Browser", "Name = " & New String("x"c, 160)))
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        f.Close()
+        Dim keys As New List(Of String)
+        For i As Integer = 1 To 2
+            Dim m As New frmImportMag
+            m.Show()
+            m.Button1.PerformClick()
+            WaitFor(Function() m.Button1.Enabled)
+            m.Close()
+            keys.Add(tblCommand1("select group_concat(fldKodProg) from tblProgramms, tblSprProgramms where tblProgramms.fldKodPlace='T1' and tblProgramms.fldKodProgramm=tblSprProgramms.fldKodProgramm and fldNameProg like 'xxxxx%'"))
+        Next
+        Assert.DoesNotContain(",", keys(0))
+        Assert.Equal(keys(0), keys(1))
+    End Sub
+
     ' Answers the program's question (MsgBox) with OK.
     Private Shared Sub Ok(ByVal o As Form)
         If o.GetType.Name = "MessageBoxForm" Then o.DialogResult = DialogResult.OK
@@ -257,6 +282,29 @@ Public Class ScanTests
         Assert.Null(tblCommand1("select fldKodIP from tblIP"))
         f.Close()
         Assert.True(CBool(GetSetting(MyName, MySection, name162)))
+    End Sub
+
+    ' A range that passes the end of the second octet lists every address in it.
+    <Fact>
+    Public Sub IpRangeOverTheSecondOctetListsEveryAddress()
+        Fresh()
+        tblCommand("insert into tblIP (fldKodIP, fldNameIP, fldIP, fldIP1, fldIP2, fldIP3, fldIP4, fldIP5, fldIP6, fldIP7, fldIP8) values ('R1', 'Диапазон', 1, '127', '0', '255', '255', '127', '1', '0', '0')")
+        Dim f As frmScan = OpenScan()
+        f.checkIPFix.Checked = True
+        ScanAll(f)
+        Assert.Equal({"127.0.255.255", "127.1.0.0"}, f.viewPC.Nodes(0).Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray)
+        f.Close()
+    End Sub
+
+    ' A network scan that finds no computer ends and gives the buttons back.
+    <Fact>
+    Public Sub ScanOfANetworkWithNoComputerEnds()
+        Fresh()
+        For Each w As String In Directory.GetFiles(wmi) : File.Delete(w) : Next
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        Assert.True(f.Button2.Enabled)
+        f.Close()
     End Sub
 
     ' Auto-rescan: the switch and the hours are kept for the next opening, and a timer tick after that many hours scans.
