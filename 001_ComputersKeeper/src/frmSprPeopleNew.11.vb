@@ -527,10 +527,14 @@ Partial Public Class frmSprPeopleNew
 
         Me.pct1.Image.Save(nf)
         Dim fs As IO.FileStream = New IO.FileStream(nf, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-        fs.Read(TByte, 0, fs.Length)
-        recordNew.Item("fldIconFirm") = TByte
-        fs.Close()
-        IO.File.Delete(nf)
+        Try
+            ReDim TByte(CInt(fs.Length) - 1)
+            fs.Read(TByte, 0, fs.Length)
+            recordNew.Item("fldIconFirm") = TByte
+        Finally
+            fs.Close()
+            IO.File.Delete(nf)
+        End Try
         iml.Images.Add(pct1.Image)
 
         add_Row1(ds, recordNew, 0, "fldKodFirm")
