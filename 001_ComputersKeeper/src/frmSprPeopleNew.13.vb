@@ -114,15 +114,19 @@ Partial Public Class frmSprPeopleNew
                     Me.dr("fldKodDomain") = ost.Trim
 
                     ' The icon reaches the byte array through a temporary file, which is deleted
-                    ' afterwards. arr_byte holds 1501 bytes (0 to 1500), and the column always
-                    ' receives the full array, zero-padded past the end of the file.
+                    ' afterwards. arr_byte is resized to the file's length, so the column receives
+                    ' exactly the file's bytes.
                     ost = System.IO.Path.GetTempFileName
                     Me.pct5.Image.Save(ost)
                     Dim fstr As New System.IO.FileStream(ost, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                    fstr.Read(arr_byte, 0, fstr.Length)
-                    Me.dr("fldIconPlace") = arr_byte
-                    fstr.Close()
-                    System.IO.File.Delete(ost)
+                    Try
+                        ReDim arr_byte(CInt(fstr.Length) - 1)
+                        fstr.Read(arr_byte, 0, fstr.Length)
+                        Me.dr("fldIconPlace") = arr_byte
+                    Finally
+                        fstr.Close()
+                        System.IO.File.Delete(ost)
+                    End Try
 
                     Me.iml.Images.Add(Me.pct5.Image)
 
