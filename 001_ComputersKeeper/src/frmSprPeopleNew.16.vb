@@ -32,11 +32,11 @@ Partial Public Class frmSprPeopleNew
             ' Quotes in the code are doubled so it stays one string literal, e.g. A'1 becomes
             ' A''1. TypeOfVersion "0" reads through OleDb and "1" through SqlClient; any other
             ' value runs no query.
-            daDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel, tblSprDepot where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(td.KodDevice, "'", "''") & "' "
+            daDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(td.KodDevice, "'", "''") & "' "
             daDev.Fill(dsDev)
         End If
         If TypeOfVersion = "1" Then
-            daSQLDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel, tblSprDepot where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(td.KodDevice, "'", "''") & "' "
+            daSQLDev.SelectCommand.CommandText = "select tblDevice.*,tblSprType.*,tblSprModel.* from tblDevice, tblSprType, tblSprModel where tblDevice.fldKodType=tblSprType.fldKodType and tblDevice.fldKodModel=tblSprModel.fldKodModel  and tblDevice.fldKodDevice='" & Replace(td.KodDevice, "'", "''") & "' "
             daSQLDev.Fill(dsDev, "tblDevice")
         End If
         ' Only the first matching row is used. This handler copies the device record alone, not
