@@ -114,6 +114,7 @@ Partial Public Class frmSprPeopleNew
                 Catch ex As Exception
                 End Try
 
+                If cmbTypeHoliday.SelectedIndex < 0 Then Exit Sub
                 dr = ds.Tables("tblHoliday").NewRow
 
                 add_tmp(dr, "fldKodHoliday")
@@ -121,8 +122,7 @@ Partial Public Class frmSprPeopleNew
                 dr("fldDate2") = Add_RecDate(txtD2H)
 
                 ' arrTypeHoliday holds the type codes in combo item order, the same mapping
-                ' set_index uses when loading. A SelectedIndex of -1 (no type chosen) raises
-                ' IndexOutOfRangeException.
+                ' set_index uses when loading. With no type chosen nothing is saved.
                 dr("fldKodTypeHoliday") = arrTypeHoliday(cmbTypeHoliday.SelectedIndex)
                 dr("fldNoteH") = txtNoteH.Text
 
@@ -327,14 +327,15 @@ Partial Public Class frmSprPeopleNew
                 Catch ex As Exception
                 End Try
 
+                If cmbTypeTraining.SelectedIndex < 0 Then Exit Sub
                 dr = ds.Tables("tblTraining").NewRow
 
                 add_tmp(dr, "fldKodTraining")
                 dr("fldDate1") = Add_RecDate(txtD1T)
                 dr("fldDate2") = Add_RecDate(txtD2T)
 
-                ' arrTypeTraining must follow the combo item order. A SelectedIndex of -1 raises
-                ' IndexOutOfRangeException.
+                ' arrTypeTraining must follow the combo item order. With no type chosen nothing
+                ' is saved.
                 dr("fldKodTypeTraining") = arrTypeTraining(cmbTypeTraining.SelectedIndex)
                 dr("fldNoteT") = txtNoteT.Text
 
