@@ -124,6 +124,32 @@ Public Class CardsTests
         f.Close()
     End Sub
 
+    ' Иконка организации: a picture file of more than 1501 bytes, as most .ico files are, is stored whole.
+    <Fact>
+    Public Sub FirmIconFromALargerFileIsStoredWhole()
+        SignIn()
+        tblCommand("update tblSprFirm set fldName='ООО Ромашка' where fldKodFirm='1'")
+        Dim file As String = Path.GetTempFileName
+        Dim r As New Random(1)
+        Using b As New Drawing.Bitmap(32, 32)
+            For x As Integer = 0 To 31
+                For y As Integer = 0 To 31
+                    b.SetPixel(x, y, Drawing.Color.FromArgb(255, r.Next(256), r.Next(256), r.Next(256)))
+                Next
+            Next
+            b.Save(file, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim f As frmSprPeopleNew = StaffCard()
+        f.trv1.SelectedNode = f.trv1.Nodes(0)
+        InDialog(Of frmIcon)(Sub() f.Button5.PerformClick(), Sub(d)
+                                                                 f_Name = file
+                                                                 d.btnSelect.PerformClick()
+                                                             End Sub)
+        f.Close()
+        Assert.True(New FileInfo(file).Length > 1501)
+        Assert.Equal(CStr(New FileInfo(file).Length), tblCommand1("select length(fldIconFirm) from tblSprFirm where fldKodFirm='1'"))
+    End Sub
+
     Private Shared Sub Raise(ByVal f As Form, ByVal handler As String)
         f.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
     End Sub
