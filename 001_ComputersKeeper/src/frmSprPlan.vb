@@ -663,9 +663,9 @@ Public Class frmSprPlan
                 daSQL3.Fill(ds2, "tblPlanServicePeople")
             End If
 
-            If ds2.Tables(0).Rows.Count > 0 Then
-                ' MouseDown runs before the ListView flips the check box, so the value written is
-                ' the opposite of Checked at the moment of the press.
+            If ds2.Tables(0).Rows.Count > 0 AndAlso e.Button = MouseButtons.Left AndAlso (e.Clicks > 1 Xor lsv2.HitTest(e.X, e.Y).Location = ListViewHitTestLocations.StateImage) Then
+                ' MouseDown runs before the ListView flips the check box, so the value written for a
+                ' press on the box is the opposite of Checked at the moment of the press.
                 ds2.Tables(0).Rows(0)("fldCheck") = Not mListViewItem.Checked
                 If TypeOfVersion = "0" Then update_table(ds2, da3, "tblPlanServicePeople", "fldKodPlanServicePeople", ds2.Tables(0).Rows(0), False, 1)
                 If TypeOfVersion = "1" Then update_table(ds2, daSQL3, "tblPlanServicePeople", "fldKodPlanServicePeople", ds2.Tables(0).Rows(0), 1)
