@@ -459,13 +459,16 @@ Public Class frmSprSupplierNew
         Catch ex As Exception
         End Try
         Cursor = Cursors.WaitCursor
+        ' As in the list, users who are neither in the admin group nor granted PEnableShow export
+        ' only their own suppliers.
+        Dim flt As String = ""
+        If (NameGr <> Str_Name_Adm) And (Not PEnableShow) Then flt = " where fldUser='" & QuoteSql(UsName) & "' "
         If TypeOfVersion = "0" Then
-            ' Unlike the list, the export reads every supplier, whatever its fldUser.
-            da.SelectCommand.CommandText = "select * from tblSprSupplier order by fldName "
+            da.SelectCommand.CommandText = "select * from tblSprSupplier " & flt & " order by fldName "
             da.Fill(ds)
         End If
         If TypeOfVersion = "1" Then
-            daSQL.SelectCommand.CommandText = "select * from tblSprSupplier order by fldName "
+            daSQL.SelectCommand.CommandText = "select * from tblSprSupplier " & flt & " order by fldName "
             daSQL.Fill(ds, "tblSprSupplier")
         End If
         Export_At_Excel("SprSupplier.xlt", "Supplier", ds, 0, 10, 7, True, False)
