@@ -53,7 +53,7 @@ Public Class frmSprPrograms
 
         ' Without admin group or PEnableShow, the list holds only the user's own rows. Quotes are
         ' doubled so a name containing an apostrophe stays inside the literal.
-        If Not NameGr = Str_Name_Adm And Not PEnableShow Then str = " and fldUser='" & Replace(UsName, "'", "''") & "' "
+        If Not NameGr = Str_Name_Adm And Not PEnableShow Then str = " and tblSprProgramms.fldUser='" & Replace(UsName, "'", "''") & "' "
 
         If TypeOfVersion = "0" Then
 
@@ -598,16 +598,17 @@ Public Class frmSprPrograms
 
         Dim fl As String = "SprProgram.xlt", ws As String = "Program"
         Me.Cursor = Cursors.WaitCursor
+        ' As in the list, users without admin group or PEnableShow export only their own rows.
+        Dim str As String = ""
+        If Not NameGr = Str_Name_Adm And Not PEnableShow Then str = " and tblSprProgramms.fldUser='" & Replace(UsName, "'", "''") & "' "
         If TypeOfVersion = "0" Then
-            ' This join has no fldUser filter, so the export holds all rows, not only those
-            ' listed. The target table already has its schema, and Fill adds the joined name
-            ' columns to it.
-            da.SelectCommand.CommandText = "select tblSprProgramms.*, tblSprCorp.fldName as fldNameCorp,  tblTypeProgram.fldName as fldNameType from tblSprProgramms, tblTypeProgram, tblSprCorp WHERE tblSprProgramms.fldKodTypeProgram=tblTypeProgram.fldKodTypeProgram AND tblSprProgramms.fldKodCorp=tblSprCorp.fldKodCorp"
+            ' The target table already has its schema, and Fill adds the joined name columns to it.
+            da.SelectCommand.CommandText = "select tblSprProgramms.*, tblSprCorp.fldName as fldNameCorp,  tblTypeProgram.fldName as fldNameType from tblSprProgramms, tblTypeProgram, tblSprCorp WHERE tblSprProgramms.fldKodTypeProgram=tblTypeProgram.fldKodTypeProgram AND tblSprProgramms.fldKodCorp=tblSprCorp.fldKodCorp" & str
             da.Fill(ds, tbl)
         End If
 
         If TypeOfVersion = "1" Then
-            daSQL.SelectCommand.CommandText = "select tblSprProgramms.*, tblSprCorp.fldName as fldNameCorp,  tblTypeProgram.fldName as fldNameType from tblSprProgramms, tblTypeProgram, tblSprCorp WHERE tblSprProgramms.fldKodTypeProgram=tblTypeProgram.fldKodTypeProgram AND tblSprProgramms.fldKodCorp=tblSprCorp.fldKodCorp"
+            daSQL.SelectCommand.CommandText = "select tblSprProgramms.*, tblSprCorp.fldName as fldNameCorp,  tblTypeProgram.fldName as fldNameType from tblSprProgramms, tblTypeProgram, tblSprCorp WHERE tblSprProgramms.fldKodTypeProgram=tblTypeProgram.fldKodTypeProgram AND tblSprProgramms.fldKodCorp=tblSprCorp.fldKodCorp" & str
             daSQL.Fill(ds, tbl)
         End If
 
