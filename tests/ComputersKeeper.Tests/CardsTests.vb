@@ -402,6 +402,14 @@ Public Class CardsTests
                              End Sub)
         Assert.Equal(40, shown)
         f.trvType.SelectedNode = type
+        ' An own icon file larger than 1501 bytes is kept whole.
+        Dim big As String = Path.Combine(ImageDevices, "big.bmp")
+        Using b As New Drawing.Bitmap(40, 30) : b.Save(big, Drawing.Imaging.ImageFormat.Bmp) : End Using
+        InDialog(Of frmIcon)(Sub() f.btnImg1.PerformClick(),
+                             Sub(d)
+                                 f_Name = big : d.btnSelect.PerformClick()
+                             End Sub)
+        Assert.Equal(New FileInfo(big).Length, CLng(tblCommand1("select length(fldIcoType) from tblSprType where fldNameType='Принтеры'")))
         Assert.Contains("есть модели устройств", Answer(Sub() f.btnDelModel.PerformClick()).Last)
         f.trvType.SelectedNode = two
         Answer(Sub() f.btnDelModel.PerformClick())
