@@ -378,12 +378,17 @@ Public Class DevicesTests
                                      CType(Ctl(h, "txtPrice"), TextBox).Text = "500"
                                      CType(Ctl(h, "txtPay"), TextBox).Text = "0"
                                      Run(h, "Button3_Click")
-                                     people = CType(Ctl(h, "lsv2"), ListView).Items.Count
+                                     Dim lsv2 As ListView = Ctl(h, "lsv2")
+                                     people = lsv2.Items.Count
+                                     ' A press on the technician's text, beside his check box, leaves him not done.
+                                     Dim r As Drawing.Rectangle = lsv2.Items(0).Bounds
+                                     Run(h, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 1, r.X + 40, r.Y + 2, 0))
                                      h.Close()
                                  End Sub)
         Run(fd, "item_history_Click")
         fd.Close()
         Assert.Equal(1, people)
+        Assert.Equal("0", Q("select count(*) from tblHistoryServicePeople where fldCheck<>0"))
         Assert.Equal("500", Q("select fldPrice from tblHistoryService where fldKodDevice='d1' and fldHar='Замена вентилятора'"))
         Assert.Equal("sp1", Q("select fldKodServicePeople from tblHistoryServicePeople"))
     End Sub

@@ -257,6 +257,8 @@ Public Class ServiceTests
                            ticked.Add(lsv2.Items(0).Checked)
                            Dim r As Drawing.Rectangle = lsv2.Items(0).Bounds
                            If i = 1 Then Run(p, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
+                           ' A press on the text beside the box changes nothing.
+                           If i = 2 Then Run(p, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 1, r.X + 40, r.Y + 2, 0))
                        End Sub)
         Next
         Assert.Equal({False, True}, ticked)
