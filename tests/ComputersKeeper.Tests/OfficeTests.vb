@@ -73,6 +73,27 @@ Public Class OfficeTests
         Assert.Contains(rows, Function(r) r.Contains("Ремонт|после поломки"))
     End Sub
 
+    ' A user outside the admin group who may not see all records exports only his own, as his list shows.
+    <Fact>
+    Public Sub DirectoryExportKeepsToTheUsersOwnRecords()
+        Prepare(True)
+        For Each r As String In {"'2', 'Ремонт', 'tester'", "'3', 'Списание', 'other'"}
+            tblCommand("insert into tblSprPlacing (fldKodPlacing, fldName, fldUser, fldNote, fldOperator, fldChange) values (" & r & ", '', '', '2024-01-01 00:00:00')")
+        Next
+        SprNameTable = "tblSprPlacing"
+        NameGr = "Бухгалтерия" : KodGr = "g2" : UsName = "tester" : PEnableShow = False
+        Try
+            Using f As New frmSpr
+                Run(f, "Button4_Click")
+            End Using
+        Finally
+            NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = True
+        End Try
+        Dim rows As String() = Sheet("Placing")
+        Assert.Contains(rows, Function(r) r.Contains("Ремонт"))
+        Assert.DoesNotContain(rows, Function(r) r.Contains("Списание"))
+    End Sub
+
     <Theory, InlineData(True), InlineData(False)>
     Public Sub DeviceListExportListsTheDepotsDevices(ByVal excel As Boolean)
         Prepare(excel)
