@@ -155,7 +155,7 @@ Partial Public Class frmArrival
         'txtNote
         '
         Me.txtNote.Location = New System.Drawing.Point(216, 400)
-        Me.txtNote.MaxLength = 500
+        Me.txtNote.MaxLength = 250
         Me.txtNote.Multiline = True
         Me.txtNote.Name = "txtNote"
         Me.txtNote.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
