@@ -423,7 +423,7 @@ Partial Class frmArrivalOutlay
         'txtNote
         '
         Me.txtNote.Location = New System.Drawing.Point(280, 72)
-        Me.txtNote.MaxLength = 500
+        Me.txtNote.MaxLength = 255
         Me.txtNote.Multiline = True
         Me.txtNote.Name = "txtNote"
         Me.txtNote.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
