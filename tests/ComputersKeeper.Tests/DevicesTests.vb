@@ -433,4 +433,19 @@ Public Class DevicesTests
         Assert.Equal("2500", Q("select fldPrice from tblDevice"))
     End Sub
 
+    ' Issue 31: with no supplier in the list the supplier box stays empty, and a device is still added to the depot.
+    <Fact>
+    Public Sub DepotFormAddsADeviceWhenNoSupplierIsListed()
+        Setup()
+        tblCommand("delete from tblSprSupplier")
+        strKodDepot = "1" : strWhere = " tbldevice.fldkoddepot='1' "
+        Dim f As New frmArrival
+        f.Show()
+        OnOpen(Of frmSprModelNew)(Sub(m) PickModel(m, "LCD 19"))
+        Run(f, "btnType_Click")
+        Run(f, "btnAdd_Click")
+        f.Close() : strWhere = ""
+        Assert.Equal("M2|1", Q("select fldKodModel || '|' || fldKodDepot from tblDevice"))
+    End Sub
+
 End Class

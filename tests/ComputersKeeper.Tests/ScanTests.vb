@@ -165,6 +165,28 @@ Public Class ScanTests
         k.Close()
     End Sub
 
+    ' Issue 31: an event's icon changed (btn_Img) to a 48x48 picture from frmIcon is kept whole in tblEvent.
+    <Fact>
+    Public Sub EventIconIsChanged()
+        Fresh()
+        Dim s As New frmSetEvent
+        s.Show()
+        s.btnAdd.PerformClick()
+        s.tName.Text = "Конфигурации" : s.tf.Text = "cfk" : s.tRasd1.Text = add_B & add_S1
+        s.btnOk.PerformClick()
+        s.btn_Add.PerformClick()
+        s.lsv2.Items(0).Selected = True
+        Dim pic As New Drawing.Bitmap(48, 48)
+        For x = 0 To 47 : For y = 0 To 47 : pic.SetPixel(x, y, Drawing.Color.FromArgb((x * 37 + y * 11) Mod 256, (x * 7 + y * 53) Mod 256, (x * y * 13) Mod 256)) : Next : Next
+        OnOpen(Of frmIcon)(Sub(i)
+                               i.btnSelect.Image = pic
+                               i.btnSelect.PerformClick()
+                           End Sub)
+        s.btn_Img.PerformClick()
+        s.Close()
+        Assert.True(CInt(tblCommand1("select length(fldImage) from tblEvent")) > 1501)
+    End Sub
+
     ' Настройка импорта данных (frmCfk): the .cfk format, a disk group (type by default, model from "Model") and a program group;
     ' Общий импорт (frmImportMag) then adds the scanned disk and programs to the workplace whose file is PC1.cfk.
     <Fact>
