@@ -222,6 +222,30 @@ Public Class GoodsTests
         fo.Close()
     End Sub
 
+    ' Issue 31: a whole batch moved to the depot it already sits in is not offered a merge with itself and keeps its quantity.
+    <Fact>
+    Public Sub StockMovedToItsOwnDepotIsKept()
+        Seed()
+        Batch("MO1", "1", 10, "D1", "xxx", "xxx", "xxx")
+        strKodDepot = "xxx"
+        Dim fd As New frmShowOutlayDepot
+        fd.Show(mdi)
+        fd.trv1.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Картриджи").Checked = True
+        fd.trv2.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Главный склад").Checked = True
+        fd.txt_d_x1.Value = Today.AddDays(-7) : fd.txt_d_x1.Checked = True : fd.txt_d_x2.Value = Today
+        fd.Button1.PerformClick()
+        Dim fo As frmOutlayDepot = mdi.MdiChildren.OfType(Of frmOutlayDepot).Single
+        OnOpen(Of frmMove)(Sub(m)
+                               m.cmbDepot.SelectedIndex = m.cmbDepot.Items.IndexOf("Главный склад")
+                               m.Depot.PerformClick()
+                           End Sub)
+        fo.lsv1.Items(0).Selected = True
+        fo.ItemMove.PerformClick()
+        Assert.Null(failed)
+        Assert.Equal("10", Q("select fldQMotion from tblMotionOutlay where fldKodDepot='D1'"))
+        fo.Close()
+    End Sub
+
     ' Goods issued: the lists of a workplace, an employee and a device (frmShow → frmShowOutlay), with a kind that has
     ' none at first; a move from the workplace to a depot and a requisition; a depot's list opened from a card.
     <Fact>
