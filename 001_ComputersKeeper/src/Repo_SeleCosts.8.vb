@@ -7,6 +7,7 @@ Partial Public Class repo_SeleCosts
         EnablePeriod = False
         Dim form As New frmPeriod
         form.ShowDialog(Me)
+        form.Dispose()
         If EnablePeriod = True Then
             ' Each assignment raises ValueChanged, so the payer list can reload once per changed
             ' date.
