@@ -117,6 +117,7 @@ Partial Public Class frmSeleDialog
             EnablePeriod = False
             Dim frm As New frmPeriod
             frm.ShowDialog(ff)
+            frm.Dispose()
             If EnablePeriod = True Then
                 tbx_tbn1.tbx1.Value = d_x1Per : tbx_tbn1.tbx1.Checked = True
                 tbx_tbn2.tbx1.Value = d_x2Per
