@@ -15,6 +15,7 @@ Partial Public Class repo_SeleCostsAll
         Module_main.EnablePeriod = False
         Dim oForm As New frmPeriod
         oForm.ShowDialog(Me)
+        oForm.Dispose()
         If Module_main.EnablePeriod Then
             txt_d_x1_r.Value = Module_main.d_x1Per
             txt_d_x1_r.Checked = True
@@ -30,6 +31,7 @@ Partial Public Class repo_SeleCostsAll
         Module_main.EnablePeriod = False
         Dim oForm As New frmPeriod
         oForm.ShowDialog(Me)
+        oForm.Dispose()
         If Module_main.EnablePeriod Then
             d_x1.Value = Module_main.d_x1Per
             d_x1.Checked = True
