@@ -7,6 +7,7 @@ Partial Public Class repo_SeleCostsOutlay
         EnablePeriod = False
         Dim frm As New frmPeriod
         frm.ShowDialog(Me)
+        frm.Dispose()
         If EnablePeriod Then
             ' Each Value change here raises ValueChanged, so one period pick can reload the payer
             ' list twice.
@@ -21,6 +22,7 @@ Partial Public Class repo_SeleCostsOutlay
         EnablePeriod = False
         Dim frm As New frmPeriod
         frm.ShowDialog(Me)
+        frm.Dispose()
         If EnablePeriod Then
             txt_d_x1_r.Value = d_x1Per
             txt_d_x1_r.Checked = True
