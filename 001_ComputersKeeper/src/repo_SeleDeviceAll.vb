@@ -683,6 +683,7 @@ Public Class repo_SeleDeviceAll
         Dim frm As New frmPeriod
         'Show the form in the application, with the main form as its parent
         frm.ShowDialog(Me)
+        frm.Dispose()
         If EnablePeriod = True Then
             ' Assigning the pickers raises ValueChanged, so a confirmed period reloads the
             ' suppliers and everything below them.
@@ -707,6 +708,7 @@ Public Class repo_SeleDeviceAll
         Dim frm As New frmPeriod
         'Show the form in the application, with the main form as its parent
         frm.ShowDialog(Me)
+        frm.Dispose()
         If EnablePeriod = True Then
             ' No handler is attached to the installation pickers, so nothing reloads here.
             txt_d_x1_r.Value = d_x1Per
