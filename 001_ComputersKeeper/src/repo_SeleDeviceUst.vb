@@ -1250,6 +1250,7 @@ Public Class repo_SeleDeviceUst
         EnablePeriod = False
         Dim f As New frmPeriod
         f.ShowDialog(Me)
+        f.Dispose()
         If EnablePeriod Then
             ' Only applied when EnablePeriod is True after the dialog. Each assignment that
             ' changes a picker runs its ValueChanged handler, which refills the lists.
