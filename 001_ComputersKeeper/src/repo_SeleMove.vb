@@ -1169,6 +1169,7 @@ Public Class repo_SeleMove
 
         Dim objfrmPeriod As New frmPeriod
         objfrmPeriod.ShowDialog(Me)
+        objfrmPeriod.Dispose()
         If EnablePeriod Then
             ' Each assignment that changes a value raises ValueChanged and rebuilds the lists.
             ' Value is set before Checked, so if d_x1 was unchecked, the first rebuild still uses
