@@ -426,6 +426,7 @@ Public Class repo_SeleOutlayRas
         EnablePeriod = False
         Dim frmPer As New frmPeriod
         frmPer.ShowDialog(Me)
+        frmPer.Dispose()
 
         If EnablePeriod Then
             txt_d_x1.Value = d_x1Per
