@@ -13,6 +13,7 @@ Partial Public Class repo_SeleService
         Dim f As New frmPeriod
 
         f.ShowDialog(Me)
+        f.Dispose()
         If EnablePeriod Then
             ' Each Value change raises ValueChanged, which reruns init_prog. Applying a new period
             ' can therefore run it twice, once for each date.
