@@ -356,6 +356,7 @@ Public Class repo_SeleOutlay
         EnablePeriod = False
         Dim fdate As New frmPeriod
         fdate.ShowDialog(Me)
+        fdate.Dispose()
         If EnablePeriod = True Then
             txt_d_x1.Value = d_x1Per
             ' Checking the start box makes the chosen start date take effect instead of d_Def.
@@ -371,6 +372,7 @@ Public Class repo_SeleOutlay
         EnablePeriod = False
         Dim fdate As New frmPeriod
         fdate.ShowDialog(Me)
+        fdate.Dispose()
         If EnablePeriod = True Then
             txt_d_x1_r.Value = d_x1Per
             txt_d_x1_r.Checked = True
