@@ -1281,6 +1281,7 @@ Public Class repo_seleProgramms
         EnablePeriod = False
         Dim frmPeriod As New frmPeriod
         frmPeriod.ShowDialog(Me)
+        frmPeriod.Dispose()
         If EnablePeriod Then
             ' Each assignment that changes a picker value fires its ValueChanged handler and
             ' refills the chain from init_prog.
