@@ -203,7 +203,7 @@ Partial Module Module_main
                         Loop
 
                         'вставляем строки с данными с новой строки
-                        If First_Str <> 0 And Last_Str <> 0 Then
+                        If Yupi Then
 
                             ' The block height minus one. For rows 5 to 6, l = 1, so each further
                             ' list row moves the block down by 2 rows.
