@@ -136,7 +136,7 @@ Partial Public Class repo_SeleCostsAll : Inherits parent
                                 Next
                             Next
                         Next
-                        If iz <> 0 And iw <> 0 Then
+                        If Tr Then
                             ' j now holds the block height minus one. For example, iz = 3 and iw =
                             ' 5 give 2, a three-row block.
                             j = iw - iz
