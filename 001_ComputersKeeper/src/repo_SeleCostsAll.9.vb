@@ -232,9 +232,8 @@ Partial Public Class repo_SeleCostsAll
                             End While
                             j = j + 1
                         End While
-                        ' A zero in either value means no field name was found, so no data is
-                        ' written.
-                        If str1 <> 0 And str2 <> 0 Then
+                        ' Is1 stays False when no field name was found, so no data is written.
+                        If Is1 Then
                             Dim count_row As Integer = str2 - str1
                             ' Each record is written into the current block. If more records
                             ' follow, the block is copied just below it, and the next record
