@@ -94,6 +94,27 @@ Public Class OfficeTests
         Assert.DoesNotContain(rows, Function(r) r.Contains("Списание"))
     End Sub
 
+    ' With OpenOffice rows count from 0: a template whose markers stand on the sheet's top row is filled too.
+    <Fact>
+    Public Sub DirectoryExportFillsATemplateWhoseMarkersStandOnTheTopRow()
+        Prepare(False)
+        XLT_Dir = Path.Combine(Docs, "XLT")
+        Directory.CreateDirectory(XLT_Dir)
+        Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
+        Dim top As IRow = wb.CreateSheet("Placing").CreateRow(0)
+        top.CreateCell(0).SetCellValue("fldName")
+        top.CreateCell(1).SetCellValue("fldNote")
+        Using s As New FileStream(Path.Combine(XLT_Dir, "SprPlacing.xlt"), FileMode.Create) : wb.Write(s) : End Using
+        tblCommand("insert into tblSprPlacing (fldKodPlacing, fldName, fldNote, fldOperator, fldUser, fldChange) values ('2', 'Ремонт', 'после поломки', '', 'tester', '2024-01-01 00:00:00')")
+        SprNameTable = "tblSprPlacing"
+        Assert.Empty(Answer(DialogResult.OK, Sub()
+                                                 Using f As New frmSpr
+                                                     Run(f, "Button4_Click")
+                                                 End Using
+                                             End Sub))
+        Assert.Contains("Ремонт|после поломки", Sheet("Placing"))
+    End Sub
+
     <Theory, InlineData(True), InlineData(False)>
     Public Sub DeviceListExportListsTheDepotsDevices(ByVal excel As Boolean)
         Prepare(excel)

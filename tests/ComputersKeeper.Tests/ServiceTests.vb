@@ -72,6 +72,8 @@ Public Class ServiceTests
                               Run(h, "btnSave_Click")
                               lsv.SelectedItems.Cast(Of ListViewItem).ToList.ForEach(Sub(i) i.Selected = False)
                               lsv.Items(1).Selected = True
+                              ' Another user changes that record while it is being deleted.
+                              AddHandler h.sdaSeleHistory.RowUpdating, Sub() tblCommand("update tblHistoryService set fldNote='другой' where fldHar='Замена БП' and fldNote=''")
                               Answer(DialogResult.OK)
                               Run(h, "btnDel_Click")
                           End Sub)
