@@ -267,6 +267,7 @@ Partial Public Class frmDevicePeople
 
     Private Sub add_device()
         Ds_SelectDevicePeople1.tblDevice.Clear()
+        iml2.Images.Clear()
         strKodPeople = trv1.SelectedNode.Tag
         sdaDevice.SelectCommand.Parameters("fldKodPeople").Value = trv1.SelectedNode.Tag
         sdaDevice.Fill(Ds_SelectDevicePeople1)

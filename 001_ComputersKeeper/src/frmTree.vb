@@ -521,6 +521,7 @@ Public Class frmTree
         Dim t1 As TreeNode
 
         SelDev = Nothing
+        iml2.Images.Clear()
         If ds7.Tables(0).Rows.Count > 0 Then
             trv2.Nodes.Clear()
             trv2.Enabled = True
