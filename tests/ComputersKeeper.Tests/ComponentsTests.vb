@@ -136,18 +136,20 @@ Public Class ComponentsTests
         Assert.Equal("p1|xxx|xxx", Holder("d1"))
     End Sub
 
-    ' Rules the tree's moves rest on: only a device marked as a container takes another; a component is not moved on
-    ' its own (the tree says why) but is first taken out of its container (Убрать из контейнера).
+    ' Rules the tree's moves rest on: only a device marked as a container takes another, and not one of its own
+    ' components; a component is not moved on its own (the tree says why) but is first taken out of its container
+    ' (Убрать из контейнера).
     <Fact>
     Public Sub OnlyAContainerTakesADeviceAndAComponentLeavesItBeforeMoving()
         Setup()
-        Dev("d1", "M1", "1", "xxx", "xxx", "xxx", True) : Dev("d2", "M2", "1", "xxx", "xxx") : Dev("d3", "M2", "1", "xxx", "xxx")
+        Dev("d1", "M1", "1", "xxx", "xxx", "xxx", True) : Dev("d2", "M2", "1", "xxx", "xxx") : Dev("d3", "M2", "1", "xxx", "xxx", "xxx", True)
         tblCommand("update tblDevice set fldKodDevice1='d1' where fldKodDevice='d3'")
         strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDevice = "xxx"
         Dim f As frmTree = Tree(Function(n) n.KodDepot = "1")
         Dim trv2 As TreeView = Ctl(f, "trv2")
         trv2.SelectedNode = Node(trv2, "d1") : Run(f, "MenuItem1_Click")
         trv2.SelectedNode = Node(trv2, "d2") : Run(f, "item_move_Click")
+        trv2.SelectedNode = Node(trv2, "d3") : ClosingPlacing(f, "item_move_Click") ' nor into its own component
         Assert.Equal("xxx", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d1'"))
         trv2.SelectedNode = Node(trv2, "d3")
         Dim seen As List(Of String) = Said()
@@ -159,6 +161,49 @@ Public Class ComponentsTests
         Assert.Null(Failure)
         Assert.Equal("xxx", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d3'"))
         Assert.Equal("xxx|xxx|1", Holder("d3"))
+    End Sub
+
+    ' Runs the item with a timer that closes any placing dialog it opens (none should), then closes the timer.
+    Private Shared Sub ClosingPlacing(ByVal f As Form, ByVal item As String)
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    For Each p As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is frmPlacing OrElse TypeOf x Is frmShowPlacing).ToArray
+                                        p.Close()
+                                    Next
+                                End Sub
+            tm.Start()
+            Run(f, item)
+        End Using
+    End Sub
+
+    ' A container is not put into its own component: on На складах (frmShowDevice, the container ticked) the form
+    ' says why, and in the workplace's form (frmDevicePlace, the container taken); both devices stay as they were.
+    <Fact>
+    Public Sub AContainerIsNotPutIntoItsOwnComponent()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx", "xxx", True) : Dev("d3", "M1", "1", "xxx", "xxx", "d1", True)
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDepot = "1" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        Node(trv1, "d1").Checked = True
+        trv1.SelectedNode = Node(trv1, "d3")
+        ClosingPlacing(fd, "item_move_Click")
+        Assert.EndsWith(" - Не может быть контейнером, т.к. входит в помеченное устройство.", CType(Ctl(fd, "lsv1"), ListView).Items(0).Text)
+        fd.Close()
+        tblCommand("update tblDevice set fldKodDepot='xxx', fldKodPlace='p1'")
+        Dim f As frmTree = Tree(Function(n) n.KodPlace = "p1")
+        OnOpen(Of frmDevicePlace)(Sub(d)
+                                      Dim trv2 As TreeView = Ctl(d, "trv2")
+                                      trv2.SelectedNode = Node(trv2, "d1") : Run(d, "MenuItem1_Click")
+                                      trv2.SelectedNode = Node(trv2, "d3")
+                                      ClosingPlacing(d, "item_move_Click")
+                                      d.Close()
+                                  End Sub)
+        Run(f, "MenuItem6_Click")
+        f.Close()
+        Assert.Null(Failure)
+        Assert.Equal("xxx|d1", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d1'") & "|" & Q("select fldKodDevice1 from tblDevice where fldKodDevice='d3'"))
     End Sub
 
 End Class
