@@ -70,6 +70,8 @@ Public Class ServiceTests
                               Run(h, "btnModify_Click")
                               SetText(h, "txtHar", "Чистка и смазка", "txtOperator", "Петров")
                               Run(h, "btnSave_Click")
+                              Run(h, "btnModify_Click") ' opened again and cancelled: the delete below still takes the second record
+                              Run(h, "BtnCancel_Click")
                               lsv.SelectedItems.Cast(Of ListViewItem).ToList.ForEach(Sub(i) i.Selected = False)
                               lsv.Items(1).Selected = True
                               ' Another user changes that record while it is being deleted.
