@@ -358,6 +358,16 @@ Public Class CardsTests
         l.Close()
         Answer(Sub() InDialog(Of frmShowLicenseFilter)(Sub() Call New frmShowLicenseFilter().ShowDialog(m), Sub(d) d.Button1.PerformClick()))
         Assert.Equal({"Пакет на двоих"}, Names(m.MdiChildren.OfType(Of frmShowLicense).Single.lsv1))
+        ' A group that may see every user's licences but not one other firm's still gets this firm's list.
+        tblCommand("insert into tblGrTables (fldKodGrTables, fldKodGr, fldItemName, fldItemRead, fldItemE) values ('b1', 'g2', 'tblLicense', 1, 1)")
+        tblCommand("insert into tblGrFirm (fldKodGrFirm, fldKodGr, fldKodFirm) values ('b1', 'g2', 'f2')")
+        Dim show As Boolean = PEnableShow
+        NameGr = "Бухгалтерия" : KodGr = "g2" : PEnableShow = True
+        Try
+            Assert.Equal({"Пакет на двоих"}, Names(Kid(New frmShowLicense).lsv1))
+        Finally
+            NameGr = Str_Name_Adm : KodGr = "1" : PEnableShow = show
+        End Try
     End Sub
 
     Private Shared Sub Save(ByVal trv As TreeView, ByVal n As TreeNode, ByVal box As TextBox, ByVal name As String, ByVal save As Button)
