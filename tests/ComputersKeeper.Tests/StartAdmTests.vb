@@ -176,7 +176,8 @@ Public Class StartAdmTests
         Assert.Equal("п#а#р#о#л#ь#", PUs)
     End Sub
 
-    ' The main window with the journal flags on: Помощь › Журнал регистрации (frmFilter → frmMagazine) lists the login,
+    ' The main window with the journal flags on: Помощь › Журнал регистрации (frmFilter → frmMagazine, both users ticked,
+    ' one with a hyphen in the name) lists the login and that user's entry,
     ' Помощь › Активные пользователи (frmMagazine with TypeShowJur) the session; Окно lists both windows and arranges them;
     ' closing the window ends the session in the journal and in tblActiveUsers.
     <Fact>
@@ -185,10 +186,12 @@ Public Class StartAdmTests
         BEnter = True : BEnterMenu = True : BExit = True : PRadioValue = "1" ' journal flags on, default period today
         Dim m As main = LogIn("Администратор", "")
         m.Show()
+        tblCommand("insert into tblMagazine (fldKodMagazine, fldEvent, fldObject, fldAddition, fldChange, fldUser, fldOperator) values ('m1', 'Вход', '', '', '" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "', 'Анна-Мария', 'PC1\anna')")
         Dim tm As New Timer With {.Interval = 300}
         AddHandler tm.Tick, Sub()
                                 For Each d As frmFilter In Application.OpenForms.OfType(Of frmFilter).ToArray
                                     tm.Stop()
+                                    For Each n As TreeNode In d.trv1.Nodes : n.Checked = True : Next
                                     d.Button4.PerformClick()
                                 Next
                             End Sub
@@ -200,6 +203,7 @@ Public Class StartAdmTests
         Assert.Equal(2, j.Length)
         Assert.True(j(0).Button1.Visible)
         Assert.Contains(j(0).lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter And i.SubItems(0).Text = "Администратор")
+        Assert.Contains(j(0).lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(0).Text = "Анна-Мария")
         Assert.Contains(j(1).lsv1.Items.Cast(Of ListViewItem), Function(i) i.SubItems(3).Text = SEnter)
         Assert.EndsWith("Активные пользователи", j(1).Text)
         Item(m, "Окно", "Каскадом").PerformClick()
@@ -208,7 +212,7 @@ Public Class StartAdmTests
         m.Close()
         Assert.Equal("0", tblCommand1("select count(*) from tblActiveUsers"))
         Assert.Equal("1", tblCommand1("select count(*) from tblMagazine where fldEvent='" & SExit & "'"))
-        BEnter = False : BEnterMenu = False : BExit = False
+        BEnter = False : BEnterMenu = False : BExit = False : s_where = ""
     End Sub
 
     ' Установки › Проверка базы: empty text fields are filled with EmptyString.
