@@ -371,7 +371,7 @@ Public Class DevicesTests
         fd.Show()
         Dim trv1 As TreeView = Ctl(fd, "trv1")
         trv1.SelectedNode = trv1.Nodes(0)
-        Dim people As Integer = -1
+        Dim people As Integer = -1, afterPress As String = "", afterDouble As String = ""
         Answer(DialogResult.OK)
         OnOpen(Of frmSprHistory)(Sub(h)
                                      CType(Ctl(h, "txtHar"), TextBox).Text = "Замена вентилятора"
@@ -383,12 +383,17 @@ Public Class DevicesTests
                                      ' A press on the technician's text, beside his check box, leaves him not done.
                                      Dim r As Drawing.Rectangle = lsv2.Items(0).Bounds
                                      Run(h, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 1, r.X + 40, r.Y + 2, 0))
+                                     afterPress = Q("select count(*) from tblHistoryServicePeople where fldCheck<>0")
+                                     ' The second press of a double-click there ticks the box, and so marks him done.
+                                     Run(h, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 2, r.X + 40, r.Y + 2, 0))
+                                     afterDouble = Q("select count(*) from tblHistoryServicePeople where fldCheck<>0")
                                      h.Close()
                                  End Sub)
         Run(fd, "item_history_Click")
         fd.Close()
         Assert.Equal(1, people)
-        Assert.Equal("0", Q("select count(*) from tblHistoryServicePeople where fldCheck<>0"))
+        Assert.Equal("0", afterPress)
+        Assert.Equal("1", afterDouble)
         Assert.Equal("500", Q("select fldPrice from tblHistoryService where fldKodDevice='d1' and fldHar='Замена вентилятора'"))
         Assert.Equal("sp1", Q("select fldKodServicePeople from tblHistoryServicePeople"))
     End Sub
