@@ -157,6 +157,29 @@ Module Module_main
         If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
+    ''' <summary>
+    ''' True when n is t or lies under t, so t may not be moved into n.
+    ''' </summary>
+    Public Function isInside(ByVal n As TreeNode, ByVal t As TreeNode) As Boolean
+        Do While n IsNot Nothing
+            If n Is t Then Return True
+            n = n.Parent
+        Loop
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' A program name in the form the imports store it: apostrophes as spaces, at most 150
+    ''' characters, trimmed.
+    ''' </summary>
+    Public Function StoredName(ByVal s As String) As String
+        Dim n As String = s.Trim.Replace("'", " ")
+        If n.Length > 150 Then
+            n = n.Substring(0, 150)
+        End If
+        Return n.Trim
+    End Function
+
     Public Sub ShowSprXX(ByVal nametable As String, ByVal kod As String, ByVal SOrd As String, ByRef f As Form, ByRef txt As String)
 
         PEnableSprSele = True

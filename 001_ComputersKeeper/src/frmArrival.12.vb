@@ -211,14 +211,6 @@ Partial Public Class frmArrival
         End If
     End Sub
 
-    Private Function isInside(ByVal n As TreeNode, ByVal t As TreeNode) As Boolean
-        Do While n IsNot Nothing
-            If n Is t Then Return True
-            n = n.Parent
-        Loop
-        Return False
-    End Function
-
     Private Sub ContextMenu1_Popup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
         ' Move is offered only after a node has been marked with MenuItem1.
         If t_drop Is Nothing Then

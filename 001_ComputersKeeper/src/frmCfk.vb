@@ -598,11 +598,7 @@ Public Class frmCfk
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles item_move.Click
         If Not (t_drop Is Nothing) AndAlso Not (trv2.SelectedNode Is Nothing) Then
             Dim t_target As TreeNode = trv2.SelectedNode
-            Dim t_up As TreeNode = t_target
-            While Not (t_up Is Nothing) AndAlso Not (t_up Is t_drop)
-                t_up = t_up.Parent
-            End While
-            If Not (t_up Is Nothing) Then Exit Sub
+            If isInside(t_target, t_drop) Then Exit Sub
             ' A TreeNode can belong to only one collection, so it is removed before Nodes.Add.
             ' Adding a node that is still attached throws.
             t_drop.Remove()

@@ -212,7 +212,7 @@ Public Class frmCompareProg
                 ' A program counts as recorded when the node text, in the form the save stores it
                 ' (apostrophes as spaces, at most 150 characters), equals the name in list column 1.
                 ' The comparison is case-sensitive, and one list row matches any number of nodes.
-                If Strings.Left(it.SubItems(1).Text.Trim.Replace("'", " "), 150).Trim = Strings.Left(mnod.Text.Trim.Replace("'", " "), 150).Trim Then
+                If StoredName(it.SubItems(1).Text) = StoredName(mnod.Text) Then
                     flagL = True
                     Exit For
                 End If
@@ -231,7 +231,7 @@ Public Class frmCompareProg
         For Each it In lsv1.Items
             flagL = False
             For Each mnod As MytreeNode In trv1.Nodes
-                If Strings.Left(it.SubItems(1).Text.Trim.Replace("'", " "), 150).Trim = Strings.Left(mnod.Text.Trim.Replace("'", " "), 150).Trim Then
+                If StoredName(it.SubItems(1).Text) = StoredName(mnod.Text) Then
                     flagL = True
                     Exit For
                 End If

@@ -414,11 +414,7 @@ Partial Public Class frmDevicePeople
         If Not t_drop Is Nothing _
            AndAlso Not trv2.SelectedNode Is Nothing _
            AndAlso trv2.SelectedNode.Tag <> t_drop.Tag Then
-            Dim p As TreeNode = trv2.SelectedNode
-            Do While Not p Is Nothing AndAlso Not p Is t_drop
-                p = p.Parent
-            Loop
-            If Not p Is Nothing Then Exit Sub
+            If isInside(trv2.SelectedNode, t_drop) Then Exit Sub
 
             Ds_SelectDevicePeopleM1.tblDevice.Clear()
             sdaSelectDevice.SelectCommand.Parameters("fldKodDevice").Value = Trim(trv2.SelectedNode.Tag)

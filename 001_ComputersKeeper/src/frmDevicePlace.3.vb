@@ -388,11 +388,7 @@ Partial Public Class frmDevicePlace
 
         If Not trv2.SelectedNode Is Nothing AndAlso trv2.SelectedNode.Tag <> t_drop.Tag Then
             Dim complset As Boolean
-            Dim p As TreeNode = trv2.SelectedNode
-            Do While Not p Is Nothing AndAlso Not p Is t_drop
-                p = p.Parent
-            Loop
-            If Not p Is Nothing Then Exit Sub
+            If isInside(trv2.SelectedNode, t_drop) Then Exit Sub
             Ds_SelectDevicePlaceM1.tblDevice.Clear()
             sdaSelectDevice.SelectCommand.Parameters("fldKodDevice").Value = Trim(trv2.SelectedNode.Tag)
             sdaSelectDevice.Fill(Ds_SelectDevicePlaceM1)

@@ -153,13 +153,6 @@ Partial Public Class frmImportMag
             Call dele_P(trv3, lsv1)
         End If
     End Sub
-    Private Function StoredName(ByVal s As String) As String
-        Dim n As String = s.Trim.Replace("'", " ")
-        If n.Length > 150 Then
-            n = n.Substring(0, 150)
-        End If
-        Return n.Trim
-    End Function
     ''' <summary>
     ''' Adds the checked nodes of trv2 to the database, then removes them from the tree. Unchecked
     ''' nodes stay.

@@ -657,11 +657,7 @@ Public Class frmTree
             ' A device cannot be dropped onto itself or one of its parts. Only the row of the selected target is
             ' checked for fldKompl.
             If Not trv2.SelectedNode Is Nothing And trv2.SelectedNode.Tag <> t_drop.Tag Then
-                Dim p As TreeNode = trv2.SelectedNode
-                Do While Not p Is Nothing AndAlso Not p Is t_drop
-                    p = p.Parent
-                Loop
-                If Not p Is Nothing Then Exit Sub
+                If isInside(trv2.SelectedNode, t_drop) Then Exit Sub
                 Try
                     ' Tables(0) does not exist before the first Fill of ds8, so the exception is
                     ' ignored.
