@@ -98,14 +98,14 @@ Public Class frmSprPlacing
             If MsgBox(s7, MsgBoxStyle.Question Or MsgBoxStyle.OKCancel, s3) = MsgBoxResult.Ok Then
 
                 If TypeOfVersion = "0" Then
-                    scm.Parameters("fldKodPlacing").Value = Ds_SprPlacing1.tblSprPlacing.Item(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Position).fldKodPlacing
+                    scm.Parameters("fldKodPlacing").Value = CType(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Current, DataRowView)("fldKodPlacing")
                     ' The connection is opened only when closed and is left open for later calls.
                     If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
                     ' ExecuteScalar returns Nothing only when no device row has this code, so any
                     ' match blocks the delete.
                     If scm.ExecuteScalar Is Nothing Then
                         ' Delete only marks the row; it leaves the database in update_tbl.
-                        Ds_SprPlacing1.tblSprPlacing.Item(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Position).Delete()
+                        CType(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Current, DataRowView).Delete()
                         Call update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -117,10 +117,10 @@ Public Class frmSprPlacing
                     ' the server database.
                     Dim cmd As New SqlClient.SqlCommand("SELECT * FROM tblDevice WHERE fldKodPlacing=@fldKodPlacing ", odc1)
                     cmd.Parameters.AddWithValue("@fldKodPlacing", _
-                    Ds_SprPlacing1.tblSprPlacing.Item(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Position).fldKodPlacing)
+                    CType(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Current, DataRowView)("fldKodPlacing"))
                     If cmd.Connection.State = ConnectionState.Closed Then cmd.Connection.Open()
                     If cmd.ExecuteScalar Is Nothing Then
-                        Ds_SprPlacing1.tblSprPlacing.Item(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Position).Delete()
+                        CType(Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").Current, DataRowView).Delete()
                         Call update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -146,6 +146,9 @@ Public Class frmSprPlacing
         Me.BindingContext(Ds_SprPlacing1, "tblSprPlacing").EndCurrentEdit()
         If fff And TypeOfVersion = "0" Then
             Call Module_main.update_table(Ds_SprPlacing1, sdaSprPlacing, "tblSprPlacing", "fldKodPlacing")
+        End If
+        If fff And TypeOfVersion = "1" Then
+            sdaSQL.Update(Ds_SprPlacing1, "tblSprPlacing")
         End If
     End Sub
 End Class
