@@ -81,7 +81,7 @@ Public Class frmSprProgramms
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' The current user is recorded as the operator of the edited row before it is saved.
-        Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position).fldOperator = user_fio
+        Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblSprProgramms").Position).fldOperator = user_fio
         update_tbl()
         Close()
     End Sub
@@ -94,12 +94,12 @@ Public Class frmSprProgramms
         BindingContext(Ds_Programms1, "tblSprProgramms").AddNew()
         ' The new row is committed first so Position points at it for the lines below.
         BindingContext(Ds_Programms1, "tblSprProgramms").EndCurrentEdit()
-        add_tmp(Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position), "fldKodProgramm")
-        Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position).fldOperator = user_fio
-        BindingContext(Ds_Programms1, "tblsprProgramms").EndCurrentEdit()
+        add_tmp(Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblSprProgramms").Position), "fldKodProgramm")
+        Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblSprProgramms").Position).fldOperator = user_fio
+        BindingContext(Ds_Programms1, "tblSprProgramms").EndCurrentEdit()
         If fff = True Then
             If TypeOfVersion = "0" Then
-                update_table(Ds_Programms1, sdaSprProgramms, "tblSprProgramms", "fldKodProgramm", Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position))
+                update_table(Ds_Programms1, sdaSprProgramms, "tblSprProgramms", "fldKodProgramm", Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblSprProgramms").Position))
             End If
         End If
     End Sub
@@ -129,9 +129,12 @@ Public Class frmSprProgramms
                     If cm.Connection.State = ConnectionState.Closed Then
                         cm.Connection.Open()
                     End If
+                    Dim r As Object = cm.ExecuteScalar
+                    odc1.Close()
+                    cm.Dispose()
                     ' Same reference check as the desktop branch, run against the server
                     ' connection.
-                    If IsNothing(cm.ExecuteScalar) = True Then
+                    If IsNothing(r) = True Then
                         Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position).Delete()
                         update_tbl()
                     Else
@@ -145,11 +148,14 @@ Public Class frmSprProgramms
     End Sub
 
     Private Sub update_tbl()
-        BindingContext(Ds_Programms1, "tblsprProgramms").EndCurrentEdit()
+        BindingContext(Ds_Programms1, "tblSprProgramms").EndCurrentEdit()
         If fff = True Then
             If TypeOfVersion = "0" Then
-                ' Changes are written only with write access and only in the desktop version.
+                ' Changes are written only with write access.
                 update_table(Ds_Programms1, sdaSprProgramms, "tblSprProgramms", "fldKodProgramm")
+            End If
+            If TypeOfVersion = "1" Then
+                sdaSQL.Update(Ds_Programms1, "tblSprProgramms")
             End If
         End If
     End Sub
