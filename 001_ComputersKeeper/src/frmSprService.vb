@@ -107,7 +107,10 @@ Public Class frmSprService
 					Dim dat As New SqlClient.SqlCommand("SELECT fldKodHistory FROM tblHistoryService WHERE fldKodService=@fldKodService ", odc1)
 					dat.Parameters.AddWithValue("@fldKodService", Ds_SprService1.tblSprService.Item(Me.BindingContext(Ds_SprService1, "tblSprService").Position).fldKodService)
 					If dat.Connection.State = ConnectionState.Closed Then dat.Connection.Open()
-					If dat.ExecuteScalar Is Nothing Then
+					Dim res As Object = dat.ExecuteScalar
+					dat.Connection.Close()
+					dat.Dispose()
+					If res Is Nothing Then
 						Ds_SprService1.tblSprService.Item(Me.BindingContext(Ds_SprService1, "tblSprService").Position).Delete()
 						update_tbl()
 					Else
@@ -137,6 +140,9 @@ Public Class frmSprService
 		If fff Then
 			If TypeOfVersion = "0" Then
 				update_table(Ds_SprService1, sdaSprService, "tblSprService", "fldKodService")
+			End If
+			If TypeOfVersion = "1" Then
+				sdaSQL.Update(Ds_SprService1, "tblSprService")
 			End If
 		End If
 	End Sub
