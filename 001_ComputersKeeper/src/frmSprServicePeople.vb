@@ -111,7 +111,7 @@ Public Class frmSprServicePeople
 
             da1 = New OleDbDataAdapter("select * from tblSprPeople where fldKodPeople='xxx'", c1)
             cm1 = New OleDbCommandBuilder(da1)
-            da.Fill(ds, "tblSprPeople")
+            da1.Fill(ds, "tblSprPeople")
         End If
 
         If TypeOfVersion = "1" Then
@@ -343,7 +343,11 @@ Public Class frmSprServicePeople
                 cmd.Connection.Open()
             End If
 
-            rez = cmd.ExecuteScalar()
+            Try
+                rez = cmd.ExecuteScalar()
+            Finally
+                cmd.Connection.Dispose()
+            End Try
 
             ' ExecuteScalar gives Nothing when no row matches, and VB compares Nothing as equal to
             ' "", so this branch runs only when the employee has no service entry yet.
@@ -527,6 +531,7 @@ Public Class frmSprServicePeople
                         tChange.Text = ""
                     End If
                 End If
+                cmd.Connection.Dispose()
             End If
         End If
         lsv1.Select()
