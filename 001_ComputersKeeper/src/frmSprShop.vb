@@ -120,7 +120,7 @@ Public Class frmSprShop
         Else
             ' Отсутствует хотя бы одна организация
             MsgBox(s1, MsgBoxStyle.Exclamation, s2)
-            Close()
+            AddHandler Me.Load, AddressOf close_on_load
         End If
         ' Setting the index raises SelectedValueChanged, which loads the divisions, so this must
         ' come after the SQL adapters are created.
@@ -131,6 +131,9 @@ Public Class frmSprShop
         ' btnImg_Click stores an image only when enable_select is True after frmIcon closes, so it
         ' starts False.
         enable_select = False
+    End Sub
+    Private Sub close_on_load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Close()
     End Sub
     ''' <summary>
     ''' True enables the text boxes and disables list, combo and buttons; False does the reverse.
@@ -162,22 +165,27 @@ Public Class frmSprShop
                 Dim fls As String = IO.Path.GetTempFileName
                 Module_main.selected_image.Save(fls, Imaging.ImageFormat.Icon)
                 Dim fs As New IO.FileStream(fls, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-                ' The whole 1501-byte array, zero padding included, is stored in fldIcoShop; the
-                ' icon file must not be longer than the buffer.
-                Dim arrFoto(1500) As Byte
-                fs.Read(arrFoto, 0, CInt(fs.Length))
-                ' The row at the binding position is the one bound to the text boxes.
-                Ds_SprShopSelect1.tblSprShop.Item(BindingContext(Ds_SprShopSelect1, "tblSprShop").Position).fldIcoShop = arrFoto
-                fs.Close()
-                IO.File.Delete(fls)
+                Try
+                    ' The whole array, at least 1501 bytes with zero padding, is stored in
+                    ' fldIcoShop.
+                    Dim arrFoto(Math.Max(1500, CInt(fs.Length) - 1)) As Byte
+                    fs.Read(arrFoto, 0, CInt(fs.Length))
+                    ' The row at the binding position is the one bound to the text boxes.
+                    Ds_SprShopSelect1.tblSprShop.Item(BindingContext(Ds_SprShopSelect1, "tblSprShop").Position).fldIcoShop = arrFoto
+                Finally
+                    fs.Close()
+                    IO.File.Delete(fls)
+                End Try
                 ' Update
                 update_shop()
                 ' обновляем ImageList из временного файла
-                il.Images.Item(lsv1.SelectedItems(0).ImageIndex) = Module_main.selected_image
+                il.Images.Add(Module_main.selected_image)
+                lsv1.SelectedItems(0).ImageIndex = il.Images.Count - 1
                 lsv1.Refresh()
                 lsv1.Select()
             End If
             enable_select = False
+            ofi.Dispose()
         End If
     End Sub
 
@@ -241,14 +249,15 @@ Public Class frmSprShop
             Dim sTxt As String = r1("fldName")
             Dim sTxt1 As String = r1("fldAdr")
             sTxt += IIf(sTxt1 <> "", ", " + sTxt1, "")
-            Dim lv1 As New ListViewItem(sTxt, il.Images.Count - 1)
+            Dim lv1 As New ListViewItem(sTxt, 0)
             lv1.Tag = r1("fldKodShop")
             lsv1.Items.Add(lv1)
             add_Row(Ds_SprShopSelect1, r1, "tblSprShop", "fldKodShop")
             BindingContext(Ds_SprShopSelect1, "tblSprShop").EndCurrentEdit()
-            ' The new row is written at once only with fff set and the OleDb back end.
+            ' The new row is written at once only with fff set.
             If fff Then If TypeOfVersion = "0" Then update_table(Ds_SprShopSelect1, _
                 sdaSelect, "tblSprShop", "fldKodShop", r1)
+            If fff Then If TypeOfVersion = "1" Then sdaSQLSelect.Update(Ds_SprShopSelect1, "tblSprShop")
             ' Selecting lv1 below reloads the row from the database by its Tag.
             Ds_SprShopSelect1.Clear()
             lv1.Selected = True
@@ -295,6 +304,7 @@ Public Class frmSprShop
                     Else
                         MsgBox(s3, MsgBoxStyle.Exclamation, s2)
                     End If
+                    cm1.Connection.Close()
                 End If
                 ' Reselects a neighbour: deleting item 1 of 3 selects the new item 1, deleting
                 ' item 2 of 3 selects item 1.
@@ -373,12 +383,13 @@ Public Class frmSprShop
     End Sub
     ''' <summary>
     ''' EndCurrentEdit pushes the text box values into the bound row; the row is written only with
-    ''' fff set and the OleDb back end.
+    ''' fff set.
     ''' </summary>
     Private Sub update_shop()
         BindingContext(Ds_SprShopSelect1, "tblSprShop").EndCurrentEdit()
         If fff Then If TypeOfVersion = "0" Then update_table( _
             Ds_SprShopSelect1, sdaSelect, "tblSprShop", "fldKodShop")
+        If fff Then If TypeOfVersion = "1" Then sdaSQLSelect.Update(Ds_SprShopSelect1, "tblSprShop")
     End Sub
     ''' <summary>
     ''' Unlike control, touches only the text boxes, leaving list, combo and buttons as they are.
