@@ -121,7 +121,7 @@ Public Class frmSprSite
         Else
             ' With no organization there is nothing to list, so the form closes.
             MsgBox(s1, MsgBoxStyle.Exclamation, s2)
-            Me.Close()
+            AddHandler Me.Load, AddressOf CloseOnLoad
         End If
         ' Setting the index raises cmbFirm_SelectedValueChanged, which loads divisions and
         ' departments. arrFirm must already be filled.
@@ -217,6 +217,9 @@ Public Class frmSprSite
     Private Sub err()
         MsgBox(Me.s3, MsgBoxStyle.Exclamation, Me.s2)
     End Sub
+    Private Sub CloseOnLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
     Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         If cmbFirm.Items.Count > 0 Then
             ' Saves the current department before its row is cleared for the new one.
@@ -249,10 +252,13 @@ Public Class frmSprSite
             lsv1.Items.Add(itm)
             Module_main.add_Row(Ds_SiteSelect1, nr, "tblSite", "fldKodSite")
             Me.BindingContext(Ds_SiteSelect1, "tblSite").EndCurrentEdit()
-            ' The new row is written at once only with write access on the Access store.
+            ' The new row is written at once only with write access.
             If fff Then
                 If TypeOfVersion = "0" Then
                     Module_main.update_table(Ds_SiteSelect1, sdaSelect, "tblSite", "fldKodSite", nr)
+                End If
+                If TypeOfVersion = "1" Then
+                    sdaSQLSelect.Update(Ds_SiteSelect1, "tblSite")
                 End If
             End If
             Ds_SiteSelect1.Clear()
@@ -317,13 +323,17 @@ Public Class frmSprSite
                     ' carries a value.
                     scm8.Parameters.AddWithValue("@fldKodSite", lsv1.SelectedItems(0).Tag & "")
                     If scm8.Connection.State = ConnectionState.Closed Then scm8.Connection.Open()
-                    If Len(scm8.ExecuteScalar) = 0 Then
+                    Dim n8 As Integer = Len(scm8.ExecuteScalar)
+                    scm8.Dispose()
+                    If n8 = 0 Then
                         Dim scm9 As New SqlClient.SqlCommand("SELECT * FROM tblSprPeople WHERE fldKodFirm=@fldKodFirm AND fldKodShop=@fldKodShop AND fldKodSite=@fldKodSite ", odc1)
                         scm9.Parameters.AddWithValue("@fldKodFirm", Trim(arrFirm(cmbFirm.SelectedIndex)))
                         scm9.Parameters.AddWithValue("@fldKodShop", Trim(arrShop(cmbShop.SelectedIndex)))
                         scm9.Parameters.AddWithValue("@fldKodSite", lsv1.SelectedItems(0).Tag & "")
                         If scm9.Connection.State = ConnectionState.Closed Then scm9.Connection.Open()
-                        If Len(scm9.ExecuteScalar) = 0 Then
+                        Dim n9 As Integer = Len(scm9.ExecuteScalar)
+                        scm9.Dispose()
+                        If n9 = 0 Then
                             Dim ind As Integer = lsv1.SelectedItems(0).Index
                             Ds_SiteSelect1.tblSite(Me.BindingContext(Ds_SiteSelect1, "tblSite").Position).Delete()
                             update_site()
@@ -343,6 +353,7 @@ Public Class frmSprSite
                     Else
                         MsgBox(Me.s6, MsgBoxStyle.Exclamation, Me.s2)
                     End If
+                    odc1.Close()
                     lsv1.Select()
                 End If
 
@@ -394,10 +405,13 @@ Public Class frmSprSite
         ' EndCurrentEdit pushes the value still being typed in a bound text box into the row.
         ' Without it the last edit is not saved.
         Me.BindingContext(Ds_SiteSelect1, "tblSite").EndCurrentEdit()
-        ' Writes happen only with write access on tblSite and only for the Access store.
+        ' Writes happen only with write access on tblSite.
         If fff Then
             If TypeOfVersion = "0" Then
                 Module_main.update_table(Ds_SiteSelect1, sdaSelect, "tblSite", "fldKodSite")
+            End If
+            If TypeOfVersion = "1" Then
+                sdaSQLSelect.Update(Ds_SiteSelect1, "tblSite")
             End If
         End If
 
