@@ -22,7 +22,7 @@ Partial Public Class frmSprState
 
     Private Sub init_comp()
         ' Access("tblSprState") decides both whether the edit buttons show and whether changes are
-        ' written back to the Access file.
+        ' written back to the database.
         fff = Access("tblSprState")
         btnAdd.Visible = fff
         btnDel.Visible = fff
@@ -89,10 +89,10 @@ Partial Public Class frmSprState
 
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         ' At least one state must always remain.
-        If Ds_SprState1.tblSprState.Count > 1 Then
+        If BindingContext(Ds_SprState1, "tblSprState").Count > 1 Then
             If MsgBox(s7, MsgBoxStyle.OKCancel + MsgBoxStyle.Question, s6) = MsgBoxResult.Ok Then
                 If TypeOfVersion = "0" Then
-                    scm.Parameters("fldKodState").Value = Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position).fldKodState
+                    scm.Parameters("fldKodState").Value = CType(BindingContext(Ds_SprState1, "tblSprState").Current, DataRowView)("fldKodState")
 
                     ' Opened only when closed, since opening an already open connection throws.
                     If scm.Connection.State = ConnectionState.Closed Then
@@ -101,7 +101,7 @@ Partial Public Class frmSprState
 
                     ' Nothing means no device row uses this state, so it may be deleted.
                     If scm.ExecuteScalar Is Nothing Then
-                        Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position).Delete()
+                        CType(BindingContext(Ds_SprState1, "tblSprState").Current, DataRowView).Delete()
                         update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -110,7 +110,7 @@ Partial Public Class frmSprState
 
                 If TypeOfVersion = "1" Then
                     Dim cm As New SqlClient.SqlCommand("SELECT * FROM tblDevice WHERE fldKodState=@fldKodState ", odc1)
-                    cm.Parameters.AddWithValue("@fldKodState", Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position).fldKodState)
+                    cm.Parameters.AddWithValue("@fldKodState", CType(BindingContext(Ds_SprState1, "tblSprState").Current, DataRowView)("fldKodState"))
 
                     ' Opened only when closed, since opening an already open connection throws.
                     If cm.Connection.State = ConnectionState.Closed Then
@@ -119,11 +119,13 @@ Partial Public Class frmSprState
 
                     ' Nothing means no device row uses this state, so it may be deleted.
                     If cm.ExecuteScalar Is Nothing Then
-                        Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position).Delete()
+                        CType(BindingContext(Ds_SprState1, "tblSprState").Current, DataRowView).Delete()
                         update_tbl()
                     Else
                         MsgBox(s1, MsgBoxStyle.Exclamation, s2)
                     End If
+                    cm.Dispose()
+                    odc1.Close()
                 End If
             End If
         Else
@@ -147,6 +149,10 @@ Partial Public Class frmSprState
 
         If fff And TypeOfVersion = "0" Then
             update_table(Ds_SprState1, sdaSprState, "tblSprState", "fldKodState")
+        End If
+
+        If fff And TypeOfVersion = "1" Then
+            sdaSQL.Update(Ds_SprState1, "tblSprState")
         End If
     End Sub
 
