@@ -90,7 +90,7 @@ Partial Public Class frmSprSupplier
             If MsgBox(s7, MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, s6) = MsgBoxResult.Ok Then
                 If TypeOfVersion = "0" Then
                     Dim str As String = scm.CommandText
-                    scm.Parameters("fldKodSupplier").Value = Ds_SprSupplier1.tblSprSupplier(Me.BindingContext(Ds_SprSupplier1, "tblSprSupplier").Position).fldKodSupplier
+                    scm.Parameters("fldKodSupplier").Value = cur_row()("fldKodSupplier")
                     If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
                     ' ExecuteScalar returns Nothing when no row matches. Deletion goes ahead only
                     ' if neither table refers to the supplier.
@@ -100,7 +100,7 @@ Partial Public Class frmSprSupplier
                         scm.CommandText = " SELECT * FROM tblDevice WHERE fldKodSupplier=? "
                         If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
                         If scm.ExecuteScalar Is Nothing Then
-                            Ds_SprSupplier1.tblSprSupplier(Me.BindingContext(Ds_SprSupplier1, "tblSprSupplier").Position).Delete()
+                            cur_row().Delete()
                             update_tbl()
                         Else : MsgBox(s1, MsgBoxStyle.Exclamation, s2)
                         End If
@@ -112,7 +112,7 @@ Partial Public Class frmSprSupplier
                 End If
                 If TypeOfVersion = "1" Then
                     Dim tsc As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT * FROM tblArrivalOutlay WHERE fldKodSupplier = @kod ", odc1)
-                    tsc.Parameters.AddWithValue("@kod", Ds_SprSupplier1.tblSprSupplier(Me.BindingContext(Ds_SprSupplier1, "tblSprSupplier").Position).fldKodSupplier)
+                    tsc.Parameters.AddWithValue("@kod", cur_row()("fldKodSupplier"))
                     If tsc.Connection.State = ConnectionState.Closed Then tsc.Connection.Open()
                     If tsc.ExecuteScalar Is Nothing Then
                         ' @kod stays on tsc when the text changes, so the tblDevice check reuses
@@ -120,12 +120,14 @@ Partial Public Class frmSprSupplier
                         tsc.CommandText = " SELECT * FROM tblDevice WHERE fldKodSupplier = @kod "
                         If tsc.Connection.State = ConnectionState.Closed Then tsc.Connection.Open()
                         If tsc.ExecuteScalar Is Nothing Then
-                            Ds_SprSupplier1.tblSprSupplier(Me.BindingContext(Ds_SprSupplier1, "tblSprSupplier").Position).Delete()
+                            cur_row().Delete()
                             update_tbl()
                         Else : MsgBox(s1, MsgBoxStyle.Exclamation, s2)
                         End If
                     Else : MsgBox(s3, MsgBoxStyle.Exclamation, s2)
                     End If
+                    tsc.Connection.Close()
+                    tsc.Dispose()
                 End If
 
             End If
@@ -135,7 +137,7 @@ Partial Public Class frmSprSupplier
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' Stamps the current user on the row before it is saved.
-        Ds_SprSupplier1.tblSprSupplier(Me.BindingContext(Ds_SprSupplier1, "tblSprSupplier").Position).fldOperator = user_fio
+        cur_row()("fldOperator") = user_fio
         update_tbl()
         Me.Close()
     End Sub
@@ -148,6 +150,11 @@ Partial Public Class frmSprSupplier
         ' be written.
         Me.BindingContext(Ds_SprSupplier1, "tblSprSupplier").EndCurrentEdit()
         If fff And TypeOfVersion = "0" Then update_table(Ds_SprSupplier1, sdaSprSupplier, "tblSprSupplier", "fldKodSupplier")
+        If fff And TypeOfVersion = "1" Then sdaSQL.Update(Ds_SprSupplier1, "tblSprSupplier")
     End Sub
+
+    Private Function cur_row() As DataRow
+        Return CType(Me.BindingContext(Ds_SprSupplier1, "tblSprSupplier").Current, DataRowView).Row
+    End Function
 
 End Class
