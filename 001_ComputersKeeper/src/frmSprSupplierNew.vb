@@ -367,6 +367,7 @@ Public Class frmSprSupplierNew
                             End If
                         End If
                     End If
+                    csb.Connection.Dispose()
                 End If
             End If
         End If
