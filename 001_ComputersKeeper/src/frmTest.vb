@@ -177,6 +177,7 @@ Public Class frmTest
 
         ' Exactly one branch runs for "0" or "1". For any other value the DataSet stays empty,
         ' Tables.Item(0) fails inside the Try, and the table is left untouched.
+        Try
         If TypeOfVersion = "0" Then
             sConnection = New OleDbConnection(S_Con)
             relaAdapter = New OleDbDataAdapter("select * from " & t & " ", sConnection)
@@ -196,9 +197,8 @@ Public Class frmTest
             restore1.Fill(dsDataSet, t)
         End If
 
-        ' Any error here, including saving, is swallowed, so that table keeps its old data and the
+        ' Any error, from the fill above to saving, is swallowed, so that table keeps its old data and the
         ' check moves on to the next table.
-        Try
             'получаем из таблицы строчки
             'получаем текущую строку
             'получаем из таблицы колонки
