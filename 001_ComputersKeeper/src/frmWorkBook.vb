@@ -108,6 +108,7 @@ Public Class frmWorkBook
             MyRow("fldDate2") = Add_RecDate(txtDateUv)
             ' The position code is read by combo index, so cmbPost items and ArrPost must stay in
             ' the same order.
+            If cmbPost.SelectedIndex < 0 Then Exit Sub
             MyRow("fldKodPost") = ArrPost(cmbPost.SelectedIndex)
             MyRow("fldCompany") = txtCompany.Text
             MyRow("fldNoteW") = txtNoteW.Text
