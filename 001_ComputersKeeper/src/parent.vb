@@ -151,6 +151,14 @@ Public Class parent
     Private Sub Form_TimerTick(ByVal sender As Object, ByVal e As EventArgs)
         Me.Refresh()
     End Sub
+    Private Sub parent_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Disposed
+        If form_timer IsNot Nothing Then
+            form_timer.Stop()
+            RemoveHandler form_timer.Tick, AddressOf Form_TimerTick
+            form_timer.Dispose()
+            form_timer = Nothing
+        End If
+    End Sub
     ''' <summary>
     ''' Runs in Closing, before it is known whether another handler cancels the close.
     ''' </summary>
