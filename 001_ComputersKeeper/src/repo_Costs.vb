@@ -418,7 +418,8 @@ Public Class repo_Costs
 
 
                     Try
-                        ' With no matching firm, s(4) is not assigned here.
+                        ' With no matching firm, s(4) stays empty.
+                        s(4) = ""
                         If Ds_repo_SeleCosts1.Tables(1).Rows.Count > 0 Then
                             s(4) = Ds_repo_SeleCosts1.Tables(1).Rows(0).Item("fldNameFirm")
                         End If
@@ -506,8 +507,8 @@ Public Class repo_Costs
                     s(10) = s_S
 
 
-                    s(11) = Ds_repo_SeleCosts1.Tables(0).Rows(i).Item("fldNameDop")
-                    s(12) = Ds_repo_SeleCosts1.Tables(0).Rows(i).Item("fldNote")
+                    s(11) = Convert.ToString(Ds_repo_SeleCosts1.Tables(0).Rows(i).Item("fldNameDop"))
+                    s(12) = Convert.ToString(Ds_repo_SeleCosts1.Tables(0).Rows(i).Item("fldNote"))
 
                     ' The constructor copies the strings into subitems, so refilling s for the
                     ' next row leaves this item unchanged.
