@@ -110,6 +110,7 @@ Public Class repo_CostsOutlay
             s21 = " - in device"
 
             s22 = "Date of output"
+            s23 = "Position"
 
         End If
 
@@ -524,6 +525,8 @@ Public Class repo_CostsOutlay
                     If Ds_repo_SeleCostsOutlayR1.Tables(1).Rows.Count > 0 Then
                         ' Only the first matching firm row is used.
                         s(3) = Ds_repo_SeleCostsOutlayR1.Tables(1).Rows(0).Item("fldNameFirm")
+                    Else
+                        s(3) = ""
                     End If
 
                     ' Sum for the quantity issued, rounded to 2 decimals. For example, price
