@@ -456,14 +456,15 @@ Partial Public Class repo_SeleCertificateInput
             "odModel AS Expr1, tblSprSupplier.fldKodSupplier AS Expr2, tblSprType.fldKodType A" & _
             "S Expr3 FROM tblDevice INNER JOIN tblSprSupplier ON tblDevice.fldKodSupplier = tb" & _
             "lSprSupplier.fldKodSupplier, tblSprModel, tblSprType WHERE (tblDevice.fldKodDevic" & _
-            "e = ?)"
+            "e = ?) AND (tblDevice.fldKodModel = tblSprModel.fldKodModel) AND (tblDevice.fldK" & _
+            "odType = tblSprType.fldKodType)"
         Me.OleDbSelectCommand2.Connection = Me.OleDbConnection1
         Me.OleDbSelectCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("fldKodDevice", System.Data.OleDb.OleDbType.VarWChar, 20, "fldKodDevice"))
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\net_p" & _
-            "roj\Computers Keeper\Computers Keeper.mdb;Mode=Share Deny None;Extended Propertie" & _
+        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=Computers" & _
+            " Keeper.mdb;Mode=Share Deny None;Extended Propertie" & _
             "s="""";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Database P" & _
             "assword="""";Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Gl" & _
             "obal Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Databa" & _
@@ -485,7 +486,9 @@ Partial Public Class repo_SeleCertificateInput
             "ace.fldNote, tblSprPlace.fldIconPlace, tblSprPlace.fldHar, tblSprPlace.fldAdr, tb" & _
             "lSite.fldKodSite AS Expr1, tblSprFirm.fldKodFirm AS Expr2, tblSprShop.fldKodShop " & _
             "AS Expr3 FROM tblSprPlace INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSp" & _
-            "rShop.fldKodShop, tblSite, tblSprFirm WHERE (tblSprPlace.fldKodPlace = ?)"
+            "rShop.fldKodShop, tblSite, tblSprFirm WHERE (tblSprPlace.fldKodPlace = ?) AND (tb" & _
+            "lSprPlace.fldKodSite = tblSite.fldKodSite) AND (tblSprPlace.fldKodFirm = tblSprF" & _
+            "irm.fldKodFirm)"
         Me.OleDbSelectCommand3.Connection = Me.OleDbConnection1
         Me.OleDbSelectCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("fldKodPlace", System.Data.OleDb.OleDbType.VarWChar, 20, "fldKodPlace"))
         '
@@ -504,7 +507,8 @@ Partial Public Class repo_SeleCertificateInput
             "tblSprPeople.fldDol, tblSprPeople.fldKodPlace, tblSite.fldKodSite AS Expr1, tblSp" & _
             "rFirm.fldKodFirm AS Expr2, tblSprShop.fldKodShop AS Expr3 FROM tblSprPeople INNER" & _
             " JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop, tblSprFirm, " & _
-            "tblSite WHERE (tblSprPeople.fldKodPeople = ?)"
+            "tblSite WHERE (tblSprPeople.fldKodPeople = ?) AND (tblSprPeople.fldKodSite = tblS" & _
+            "ite.fldKodSite) AND (tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm)"
         Me.OleDbSelectCommand4.Connection = Me.OleDbConnection1
         Me.OleDbSelectCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("fldKodPeople", System.Data.OleDb.OleDbType.VarWChar, 20, "fldKodPeople"))
         '
@@ -903,7 +907,7 @@ Partial Public Class repo_SeleCertificateInput
         'basisT
         '
         Me.basisT.Location = New System.Drawing.Point(152, 176)
-        Me.basisT.MaxLength = 200
+        Me.basisT.MaxLength = 80
         Me.basisT.Name = "basisT"
         Me.basisT.Size = New System.Drawing.Size(208, 20)
         Me.basisT.TabIndex = 38
