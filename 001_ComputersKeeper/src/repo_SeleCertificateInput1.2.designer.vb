@@ -515,7 +515,7 @@ Partial Public Class repo_SeleCertificateInput1
         'Har2
         '
         Me.Har2.Location = New System.Drawing.Point(608, 208)
-        Me.Har2.MaxLength = 60
+        Me.Har2.MaxLength = 20
         Me.Har2.Name = "Har2"
         Me.Har2.Size = New System.Drawing.Size(144, 20)
         Me.Har2.TabIndex = 29
@@ -550,7 +550,7 @@ Partial Public Class repo_SeleCertificateInput1
         'Dor
         '
         Me.Dor.Location = New System.Drawing.Point(128, 288)
-        Me.Dor.MaxLength = 40
+        Me.Dor.MaxLength = 20
         Me.Dor.Name = "Dor"
         Me.Dor.Size = New System.Drawing.Size(152, 20)
         Me.Dor.TabIndex = 42
@@ -1213,7 +1213,8 @@ Partial Public Class repo_SeleCertificateInput1
         "d, tblSprModel.fldKodModel AS Expr1, tblSprSupplier.fldKodSupplier AS Expr2, tbl" & _
         "SprType.fldKodType AS Expr3 FROM tblDevice INNER JOIN tblSprSupplier ON tblDevic" & _
         "e.fldKodSupplier = tblSprSupplier.fldKodSupplier, tblSprModel, tblSprType WHERE " & _
-        "(tblDevice.fldKodDevice = ?)"
+        "(tblDevice.fldKodModel = tblSprModel.fldKodModel) AND (tblDevice.fldKodType = " & _
+        "tblSprType.fldKodType) AND (tblDevice.fldKodDevice = ?)"
         Me.OleDbSelectCommand2.Connection = Me.odc
         Me.OleDbSelectCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("fldKodDevice", System.Data.OleDb.OleDbType.VarWChar, 20, "fldKodDevice"))
         '
