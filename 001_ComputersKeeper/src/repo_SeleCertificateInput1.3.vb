@@ -17,6 +17,8 @@ Partial Public Class repo_SeleCertificateInput1
                     xls.WorkBooks.Open(xlt_dir & "\oc01.xlt")
                 Catch ex As Exception
                     MsgBox("Шаблон oc01.xlt не найден.", MsgBoxStyle.Critical)
+                    xls.Quit()
+                    Exit Sub
                 End Try
 
 
