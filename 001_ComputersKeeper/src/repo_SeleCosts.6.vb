@@ -260,6 +260,8 @@ Partial Public Class repo_SeleCosts
                 ' Both only decide whether an " or " goes before the next part.
                 For i = 0 To trv1.GetNodeCount(False) - 1
                     sExecM = ""
+                    sSort_s = ""
+                    j = 0
                     If trv1.Nodes.Item(i).Checked = True Then
                         CountChTp = CountChTp + 1
                         CountChM = CountChM + 1
