@@ -4,11 +4,12 @@ Partial Public Class repo_SeleCosts
     ''' <summary>
     ''' Exports the devices posted between the chosen dates to a new Excel workbook, one row per
     ''' device, with a totals row under the two price columns. Excel is driven through late binding
-    ''' on Object, and the outer Catch swallows any failure.
+    ''' on Object, and the outer Catch reports any failure and closes Excel.
     ''' </summary>
     Private Sub add_excel()
+        Dim oEx As Object = Nothing
         Try
-            Dim oEx As Object = CreateObject("Excel.Application") 'создаем обьект Excel
+            oEx = CreateObject("Excel.Application") 'создаем обьект Excel
             ' s20 is shown when no Excel object was created.
             If Not oEx Is Nothing Then
                 Me.Cursor = Cursors.WaitCursor
@@ -193,10 +194,10 @@ Partial Public Class repo_SeleCosts
                             oEx.ActiveSheet.cells(i2 + 2, 10) = Ds_repo_SeleCosts1.tblDevice(i2).Item("fldNote")
                         Next i2
                     Catch ex As Exception
-
+                        Throw
                     End Try
-                    ' Runs even if the row loop stopped early, because that loop's Catch is empty,
-                    ' and the sums still cover DCount rows. If the assignment throws, for example
+                    ' Runs only after the row loop wrote every row, since that loop's Catch passes
+                    ' the error on. If the assignment throws, for example
                     ' when the formula passes Excel's length limit, the totals are left out and
                     ' the sheet is still shown.
                     Try
@@ -238,7 +239,13 @@ Partial Public Class repo_SeleCosts
 
             End If
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
+            If Not oEx Is Nothing Then
+                oEx.DisplayAlerts = False
+                oEx.Quit()
+                ReleaseComObject(oEx)
+            End If
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
