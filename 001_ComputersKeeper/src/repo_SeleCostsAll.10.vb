@@ -150,6 +150,13 @@ Partial Public Class repo_SeleCostsAll : Inherits parent
                                                 Call SetCellValue(als, CStr(CInt(ForStr(i1, 3))), CStr(iz + CInt(ForStr(i1, 2))), Ds.Tables.Item(N_Table).Rows(jtem).Item(ForStr(i1, 0)))
                                             End If
                                         Catch ex3 As Exception
+                                            ' A value that cannot be written leaves the cell empty
+                                            ' rather than holding the previous record's value.
+                                            If glav Then
+                                                ex.ActiveSheet.Cells(iz + CInt(ForStr(i1, 2)), CInt(ForStr(i1, 3))).value = ""
+                                            Else
+                                                Call SetCellValue(als, CStr(CInt(ForStr(i1, 3))), CStr(iz + CInt(ForStr(i1, 2))), "")
+                                            End If
                                         End Try
                                     End If
                                 Next
