@@ -99,6 +99,7 @@ Partial Public Class repo_SeleCostsAll
         End If
     End Sub
     Private Sub cmb_shop_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_shop.SelectedValueChanged
+        If cmb_shop.SelectedIndex < 0 Then Exit Sub
         ' The old sites are cleared before Fill for the same reason.
         If ds.Tables.Contains("tblSite") = True Then ds.Tables("tblSite").Rows.Clear()
         cmb_site.Items.Clear()
