@@ -68,9 +68,9 @@ Partial Public Class repo_SeleCostsAll
                     '*********************
                     ' получаем  тип товара 
                     '*********************
+                    s_ = ""
+                    i_t2 = 0
                     If trvDevice.Nodes(i_t1).GetNodeCount(False) > 0 Then
-                        s_ = ""
-                        i_t2 = 0
                         For i = 0 To trvDevice.Nodes(i_t1).GetNodeCount(False) - 1
                             If trvDevice.Nodes(i_t1).Nodes(i).Checked = True Then
                                 i_t2 = i_t2 + 1
@@ -253,9 +253,9 @@ Partial Public Class repo_SeleCostsAll
                     '*********************
                     ' получаем  тип товара 
                     '*********************
+                    s_ = ""
+                    i_t2 = 0
                     If trvOutlay.Nodes(i_t1).GetNodeCount(False) > 0 Then
-                        s_ = ""
-                        i_t2 = 0
                         For i = 0 To trvOutlay.Nodes(i_t1).GetNodeCount(False) - 1
                             If trvOutlay.Nodes(i_t1).Nodes(i).Checked = True Then
                                 i_t2 = i_t2 + 1
