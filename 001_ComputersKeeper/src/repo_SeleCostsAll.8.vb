@@ -296,7 +296,7 @@ Partial Public Class repo_SeleCostsAll
                 "tblModelOutlay ON tblArrivalOutlay.fldKodModelOutlay = tblModelOutlay.fldKodModelOutlay " & _
                 "INNER JOIN tblSprDop ON tblArrivalOutlay.fldKodAdd = tblSprDop.fldKodAdd " & _
                 "LEFT OUTER JOIN tblSprPlace ON tblMotionOutlay.fldKodPlace = tblSprPlace.fldKodPlace " & _
-                "RIGHT OUTER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop " & _
+                "LEFT OUTER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop " & _
                 "WHERE tblMotionOutlay.fldKodPeople='xxx' AND tblArrivalOutlay.fldBillNom='?' AND " & _
                 "(tblArrivalOutlay.fldDate >= @fldDate2) AND (tblArrivalOutlay.fldDate <= @fldDate3) AND " & _
                 "(tblMotionOutlay.fldDateMotion>=@fldDateMotion2) AND " & _
