@@ -39,6 +39,7 @@ Partial Public Class repo_SeleCostsOutlay
         Dim tmp, lChild As String
         Dim i As Integer
         trv1.Nodes.Clear()
+        iml1.Images.Clear()
         Ds_repo_SeleCostsOutlay1.tblTypeOutlay.Clear()
 
         If txt_d_x1.Checked Then
@@ -199,6 +200,8 @@ Partial Public Class repo_SeleCostsOutlay
                 ' ticked models under an unticked type add only (models).
                 For i = 0 To trv1.GetNodeCount(False) - 1
                     s3 = ""
+                    a = ""
+                    n_checked_Node_2 = 0
                     If trv1.Nodes(i).Checked Then
 
                         n_checked_Node_1 = n_checked_Node_1 + 1 'Количество чекнутых Тип нодов
