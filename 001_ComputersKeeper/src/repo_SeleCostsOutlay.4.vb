@@ -365,6 +365,14 @@ Partial Public Class repo_SeleCostsOutlay
                 MsgBox(s20, MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            If currApp IsNot Nothing Then
+                Try
+                    currApp.DisplayAlerts = False
+                    currApp.Quit()
+                Catch
+                End Try
+            End If
             MsgBox(s20, MsgBoxStyle.Critical)
         End Try
     End Sub
