@@ -177,12 +177,12 @@ Public Class repo_SeleDeactivating
             ' If no device matches, every box keeps its saved value.
             If ds.Tables("tblDevice").Rows.Count > 0 Then
 
-                s_Inv = Trim(ds.Tables("tblDevice").Rows(0).Item("fldInvNom"))
+                s_Inv = ds.Tables("tblDevice").Rows(0).Item("fldInvNom").ToString.Trim
                 ' Inventory and serial number replace the saved ones only when not blank. Type,
                 ' model, state and price below are always overwritten.
                 If (s_Inv <> "") Then txtInv2.Text = s_Inv.Trim
                 '---------------------------------
-                s_ser = Trim(ds.Tables("tblDevice").Rows(0).Item("fldSerNom"))
+                s_ser = ds.Tables("tblDevice").Rows(0).Item("fldSerNom").ToString.Trim
                 If (s_ser <> "") Then txtSn2.Text = s_ser.Trim
                 '--------------------
                 txtN1.Text = ds.Tables("tblDevice").Rows(0).Item("fldNameType").ToString.Trim
