@@ -127,7 +127,7 @@ Public Class repo_SeleDeviceAll
 
             sdaSQLSupp = New SqlDataAdapter("SELECT MAX(tblSprSupplier.fldName) AS fldNameSupplier " & _
   "FROM tblDevice INNER JOIN tblSprSupplier ON tblDevice.fldKodSupplier = tblSprSupplier.fldKodSupplier " & _
-  "WHERE (tblDevice.fldDatePost >= @fldDatePost) AND (tblDevice.fldDatePost <= @fldDatePost1) GROUP BY tblSprSupplier.fldName ", odc1)
+  "WHERE (tblDevice.fldDatePost >= @fldDatePost) AND (tblDevice.fldDatePost <= @fldDatePost1) " & sAdd & " GROUP BY tblSprSupplier.fldName ", odc1)
             cb1 = New SqlCommandBuilder(sdaSQLSupp)
             'Период поддержки
             sdaSQLSupp.SelectCommand.Parameters.Add("@fldDatePost", SqlDbType.DateTime)
