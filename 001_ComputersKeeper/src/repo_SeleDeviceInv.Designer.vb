@@ -350,8 +350,8 @@ Partial Class repo_SeleDeviceInv
         '
         'OleDbSelectCommand1
         '
-        Me.OleDbSelectCommand1.CommandText = "SELECT MAX(tblSprFirm.fldName) AS fldNameFirm FROM tblSprFirm, tblSprPlace, tblDe" & _
-        "vice GROUP BY tblSprFirm.fldName"
+        Me.OleDbSelectCommand1.CommandText = "SELECT MAX(tblSprFirm.fldName) AS fldNameFirm FROM tblSprFirm" & _
+        " GROUP BY tblSprFirm.fldName"
         Me.OleDbSelectCommand1.Connection = Me.odc
         '
         'odc
