@@ -22,6 +22,8 @@ Public Class repo_SeleDeviceInv
     Dim ArrState(1000000) As String
 
     Dim iml1 As New ImageList
+    ' Bitmaps currently held by iml1; they are released when the tree is rebuilt.
+    Dim imlOwned As New System.Collections.Generic.List(Of Image)
     Dim drarray() As DataRow
     Dim sdaGrFirm As OleDb.OleDbDataAdapter
     Dim sdaGrDepot As OleDb.OleDbDataAdapter
@@ -619,6 +621,10 @@ Public Class repo_SeleDeviceInv
         ' number box.
         trv1.Nodes.Clear()
         iml1.Images.Clear()
+        For Each imOld As Image In imlOwned
+            imOld.Dispose()
+        Next
+        imlOwned.Clear()
         Dim tn_trv1, tn_trv2 As TreeNode
 
         Dim dr, dr_model As DataRow
@@ -859,7 +865,11 @@ Public Class repo_SeleDeviceInv
 
                 Dim b() As Byte
                 b = dr.Item("fldIcoType")
-                Dim img As Image = Image.FromStream(New MemoryStream(b))
+                Dim img As Image
+                Using ms As New MemoryStream(b), src As Image = Image.FromStream(ms)
+                    img = New Bitmap(src)
+                End Using
+                imlOwned.Add(img)
                 iml1.Images.Add(img)
 
                 ' Each icon is added just before its node, so Images.Count - 1 is the index of
@@ -876,7 +886,11 @@ Public Class repo_SeleDeviceInv
 
                         Dim b_model() As Byte
                         b_model = dr_model.Item("fldIcoModel")
-                        Dim img_model As Image = Image.FromStream(New MemoryStream(b_model))
+                        Dim img_model As Image
+                        Using ms_model As New MemoryStream(b_model), src_model As Image = Image.FromStream(ms_model)
+                            img_model = New Bitmap(src_model)
+                        End Using
+                        imlOwned.Add(img_model)
                         iml1.Images.Add(img_model)
 
                         tn_trv2 = New TreeNode(dr_model.Item("fldNameModel"), iml1.Images.Count - 1, iml1.Images.Count - 1)
