@@ -504,7 +504,7 @@
         '
         'OleDbSelectCommand6
         '
-        Me.OleDbSelectCommand6.CommandText = "SELECT fldNameType AS fldNameType FROM tblSprType WHERE (cdate(tbldevice.flddatep" & _
+        Me.OleDbSelectCommand6.CommandText = "SELECT DISTINCT fldNameType AS fldNameType FROM tblSprType, tblDevice WHERE (cdate(tbldevice.flddatep" & _
             "lacing) >= ?) AND (cdate(tbldevice.flddateplacing) <= ?) OR (cdate(tbldevice.fldd" & _
             "ateplacing) >= ?) AND (cdate(tbldevice.flddateplacing) <= ?) OR (cdate(tbldevice" & _
             ".flddateplacing) >= ?) AND (cdate(tbldevice.flddateplacing) <= ?)"
@@ -553,7 +553,7 @@
         '
         'OleDbSelectCommand7
         '
-        Me.OleDbSelectCommand7.CommandText = "SELECT fldNameModel AS fldNameModel FROM tblSprModel WHERE (cdate(tbldevice.fldda" & _
+        Me.OleDbSelectCommand7.CommandText = "SELECT DISTINCT fldNameModel AS fldNameModel FROM tblSprModel, tblDevice WHERE (cdate(tbldevice.fldda" & _
             "teplacing) >= ?) AND (cdate(tbldevice.flddateplacing) <= ?) OR (cdate(tbldevice." & _
             "flddateplacing) >= ?) AND (cdate(tbldevice.flddateplacing) <= ?) OR (cdate(tblde" & _
             "vice.flddateplacing) >= ?) AND (cdate(tbldevice.flddateplacing) <= ?)"
