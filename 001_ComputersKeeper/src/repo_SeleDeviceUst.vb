@@ -136,7 +136,7 @@ Public Class repo_SeleDeviceUst
                 For Each drGr In dsGr.Tables("tblGrDepot").Rows
                     sAdd = sAdd + IIf(sAdd <> "", " and ", "") + " tblDevice.fldKodDepot<>'" + QuoteSqlText(drGr("fldKodDepot")) + "' "
                 Next
-                If sAdd <> "" Then sAdd = " and " + sAdd
+                If sAdd <> "" AndAlso Not sAdd.StartsWith(" and ") Then sAdd = " and " + sAdd
 
             End If
 
