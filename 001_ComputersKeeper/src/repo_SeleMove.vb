@@ -1001,6 +1001,8 @@ Public Class repo_SeleMove
                 ' tblSprType.fldNameType='A' or ( tblSprModel.fldNameModel='b1')".
                 For i_type = 0 To trv1.GetNodeCount(False) - 1
                     sType = ""
+                    sModel = ""
+                    i = 0
                     If trv1.Nodes(i_type).Checked Then
                         GGG = GGG + 1
                         MMM = MMM + 1
