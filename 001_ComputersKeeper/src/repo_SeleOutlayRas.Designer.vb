@@ -249,7 +249,7 @@ Partial Class repo_SeleOutlayRas
         '
         'OleDbSelectCommand2
         '
-        Me.OleDbSelectCommand2.CommandText = "SELECT tblModelOutlay.fldNameModelOutlay AS fldNameModelOutlay, tblTypelOutlay.fl" & _
+        Me.OleDbSelectCommand2.CommandText = "SELECT tblModelOutlay.fldNameModelOutlay AS fldNameModelOutlay, tblTypeOutlay.fl" & _
             "dNameTypeOutlay AS fldNameTypeOutlay FROM tblModelOutlay, tblMotionOutlay, tblTy" & _
             "peOutlay WHERE (tblMotionOutlay.fldDateMotion >= ?) AND (tblMotionOutlay.fldDate" & _
             "Motion <= ?)"
