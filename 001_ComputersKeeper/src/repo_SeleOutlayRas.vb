@@ -317,6 +317,8 @@ Public Class repo_SeleOutlayRas
 
                 For i = 0 To trv1.GetNodeCount(False) - 1
                     cs_temp_and = ""
+                    cs1_2 = ""
+                    j = 0
                     If trv1.Nodes(i).Checked Then
                         l_temp += 1
                         l_temp_corr += 1
