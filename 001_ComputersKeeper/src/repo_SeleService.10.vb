@@ -166,9 +166,8 @@ Partial Public Class repo_SeleService
              "WHERE (tblHistoryService.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) " & sAdd
             End If
 
-            ' This form keeps only records whose fldD1..fldD2 span lies wholly inside the chosen
-            ' range. With a range of day 5 to day 20, a record running from day 18 to day 22 is
-            ' left out.
+            ' This form keeps records whose fldD1..fldD2 span overlaps the chosen range. With a
+            ' range of day 5 to day 20, a record running from day 18 to day 22 is kept.
             If TypeOfVersion = "1" Then
                 sdaSQLAll.SelectCommand.CommandText = "SELECT MAX(tblSprService.fldNameService) as fldNameService, '1' as k " &
             "FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier " &
@@ -179,7 +178,7 @@ Partial Public Class repo_SeleService
             "INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm " &
             "INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop " &
             "INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite " &
-            "WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) " & sAdd
+            "WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) " & sAdd
             End If
 
             ' Clauses appended at this point narrow only part one, because they must come before
@@ -329,7 +328,7 @@ Partial Public Class repo_SeleService
                 "INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm " &
                 "INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop " &
                 "INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite " &
-                "WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " & sAdd
+                "WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " & sAdd
             End If
           
             ' The person filter exists only in part two and sWhere2.
@@ -432,7 +431,7 @@ Partial Public Class repo_SeleService
                 "INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice " &
                 "INNER JOIN tblSprService ON tblHistoryService.fldKodService = tblSprService.fldKodService " &
                 "INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot " &
-                "WHERE (tblHistoryService.fldD1 >= @fldD12) AND (tblHistoryService.fldD2 <= @fldD22) " & sAdd1
+                "WHERE (tblHistoryService.fldD1 <= @fldD22) AND (tblHistoryService.fldD2 >= @fldD12) " & sAdd1
             End If
           
             ' The depot filter exists only in part three and sWhere3.
