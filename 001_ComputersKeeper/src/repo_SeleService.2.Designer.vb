@@ -453,7 +453,9 @@ Partial Class repo_SeleService
             "m, tblDevice.fldKodDevice FROM tblDevice, tblSprType, tblSprModel, tblHistoryServ" & _
             "ice WHERE (tblHistoryService.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) AND (" & _
             "tblHistoryService.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) AND (tblHistoryS" & _
-            "ervice.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) GROUP BY tblDevice.fldKodDe" & _
+            "ervice.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) AND (tblHistoryService.fldK" & _
+            "odDevice = tblDevice.fldKodDevice) AND (tblDevice.fldKodType = tblSprType.fldKodT" & _
+            "ype) AND (tblDevice.fldKodModel = tblSprModel.fldKodModel) GROUP BY tblDevice.fldKodDe" & _
             "vice"
         Me.OleDbSelectCommand9.Connection = Me.odc
         Me.OleDbSelectCommand9.Parameters.Add(New System.Data.OleDb.OleDbParameter("fldD1", System.Data.OleDb.OleDbType.DBDate, 0, "fldD1"))
