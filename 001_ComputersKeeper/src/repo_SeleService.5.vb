@@ -73,9 +73,9 @@ Partial Public Class repo_SeleService
             sdaSupp.SelectCommand.CommandText = "SELECT '1' AS k, max(tblSprSupplier.fldName) as fldName FROM (((((tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier) INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice) INNER JOIN tblSprPlace ON tblDevice.fldKodPlace = tblSprPlace.fldKodPlace) INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm) INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop) INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite WHERE (tblHistoryService.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) " + sAdd
         End If
         If TypeOfVersion = "1" Then
-            ' On SQL Server, a service record counts only if its whole span, from fldD1 to fldD2,
-            ' lies inside the chosen range.
-            sdaSQLSupp.SelectCommand.CommandText = "SELECT '1' AS k, max(tblSprSupplier.fldName) as fldName FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprPlace ON tblDevice.fldKodPlace = tblSprPlace.fldKodPlace INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) " + sAdd
+            ' On SQL Server, a service record counts if its span, from fldD1 to fldD2, overlaps
+            ' the chosen range.
+            sdaSQLSupp.SelectCommand.CommandText = "SELECT '1' AS k, max(tblSprSupplier.fldName) as fldName FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprPlace ON tblDevice.fldKodPlace = tblSprPlace.fldKodPlace INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) " + sAdd
         End If
         ' The place filter applies only to this first, place-based branch. The person and depot
         ' branches still add suppliers when a place is chosen.
@@ -122,7 +122,7 @@ Partial Public Class repo_SeleService
         End If
         If TypeOfVersion = "1" Then
             sdaSQLSupp.SelectCommand.CommandText = sdaSQLSupp.SelectCommand.CommandText + " GROUP BY tblSprSupplier.fldName "
-            sdaSQLSupp.SelectCommand.CommandText = sdaSQLSupp.SelectCommand.CommandText + "UNION SELECT '1' AS k, max(tblSprSupplier.fldName) as fldName FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprPeople ON tblDevice.fldKodPeople = tblSprPeople.fldKodPeople INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " + sAdd
+            sdaSQLSupp.SelectCommand.CommandText = sdaSQLSupp.SelectCommand.CommandText + "UNION SELECT '1' AS k, max(tblSprSupplier.fldName) as fldName FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprPeople ON tblDevice.fldKodPeople = tblSprPeople.fldKodPeople INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " + sAdd
         End If
         ' The employee filter exists only in this person-based branch, matched on fldFio.
         If s5 <> s Then
@@ -165,7 +165,7 @@ Partial Public Class repo_SeleService
         End If
         If TypeOfVersion = "1" Then
             sdaSQLSupp.SelectCommand.CommandText = sdaSQLSupp.SelectCommand.CommandText + " GROUP BY tblSprSupplier.fldName "
-            sdaSQLSupp.SelectCommand.CommandText = sdaSQLSupp.SelectCommand.CommandText + "UNION SELECT '1' AS k, max(tblSprSupplier.fldName) as fldName FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot WHERE (tblHistoryService.fldD1 >= @fldD12) AND (tblHistoryService.fldD2 <= @fldD22) " + sAdd1
+            sdaSQLSupp.SelectCommand.CommandText = sdaSQLSupp.SelectCommand.CommandText + "UNION SELECT '1' AS k, max(tblSprSupplier.fldName) as fldName FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot WHERE (tblHistoryService.fldD1 <= @fldD22) AND (tblHistoryService.fldD2 >= @fldD12) " + sAdd1
         End If
         If s6 <> s Then
             If TypeOfVersion = "0" Then
