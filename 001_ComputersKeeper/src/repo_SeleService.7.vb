@@ -109,11 +109,11 @@ Partial Public Class repo_SeleService
                                       "WHERE (tblHistoryService.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) " & sAdd
         End If
         If TypeOfVersion = "1" Then
-            ' Here a service record counts only if its whole span lies in the window. For example,
-            ' with a window of 1–31 March, a record from 5 to 10 March matches, but one from 25
-            ' March to 2 April does not.
+            ' Here a service record counts if its span overlaps the window. For example, with a
+            ' window of 1–31 March, a record from 5 to 10 March matches, and so does one from 25
+            ' March to 2 April.
             sdaSQLDevice.SelectCommand.CommandText = "SELECT MAX(tblSprType.fldNameType) AS NameType, tblDevice.fldKodDevice, MAX(tblSprModel.fldNameModel) AS NameModel, MAX(tblDevice.fldInvNom) AS InvNom, MAX(tblDevice.fldSerNom) AS SerNom FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblSprType on tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel on tblDevice.fldKodModel=tblSprModel.fldKodModel INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprPlace ON tblDevice.fldKodPlace = tblSprPlace.fldKodPlace INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite " & _
-                                                         "WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) " & sAdd
+                                                         "WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) " & sAdd
         End If
         ' A value equal to s adds no condition. The filters are appended straight after the
         ' current branch's WHERE, so they must come before that branch's GROUP BY is added.
@@ -179,7 +179,7 @@ Partial Public Class repo_SeleService
             sdaSQLDevice.SelectCommand.CommandText &= " GROUP BY tblDevice.fldKodDevice"
 
             sdaSQLDevice.SelectCommand.CommandText &= " UNION SELECT MAX(tblSprType.fldNameType) AS NameType, tblDevice.fldKodDevice, MAX(tblSprModel.fldNameModel) AS NameModel, MAX(tblDevice.fldInvNom) AS InvNom, MAX(tblDevice.fldSerNom) AS SerNom FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblSprType on tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel on tblDevice.fldKodModel=tblSprModel.fldKodModel INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprPeople ON tblDevice.fldKodPeople = tblSprPeople.fldKodPeople INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite " & _
-                                                         "WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " & sAdd
+                                                         "WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " & sAdd
         End If
 
         ' Person, firm, shop and site filters in this branch go through tblSprPeople, so they
@@ -245,7 +245,7 @@ Partial Public Class repo_SeleService
             sdaSQLDevice.SelectCommand.CommandText &= " GROUP BY tblDevice.fldKodDevice"
 
             sdaSQLDevice.SelectCommand.CommandText &= " UNION SELECT MAX(tblSprType.fldNameType) AS NameType, tblDevice.fldKodDevice, MAX(tblSprModel.fldNameModel) AS NameModel, MAX(tblDevice.fldInvNom) AS InvNom, MAX(tblDevice.fldSerNom) AS SerNom  FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier INNER JOIN tblSprType on tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN tblSprModel on tblDevice.fldKodModel=tblSprModel.fldKodModel INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot " & _
-                                                         "WHERE (tblHistoryService.fldD1 >= @fldD12) AND (tblHistoryService.fldD2 <= @fldD22) " & sAdd1
+                                                         "WHERE (tblHistoryService.fldD1 <= @fldD22) AND (tblHistoryService.fldD2 >= @fldD12) " & sAdd1
         End If
 
         ' The depot branch joins no firm, shop or site tables, so only depot, supplier and type
