@@ -152,7 +152,7 @@ Partial Public Class repo_SeleService
 
         If TypeOfVersion = "1" Then
             ' Same first branch for SqlClient, which needs no parentheses around the joins. Its
-            ' date test compares the stored range against the period with >= and <= as written.
+            ' date test keeps a service whose stored range overlaps the period.
             sdaSQLService.SelectCommand.CommandText = "SELECT MAX(tblSprService.fldNameService) as fldNameService, '1' as k " & _
                "FROM tblSprSupplier INNER JOIN tblDevice ON tblSprSupplier.fldKodSupplier=tblDevice.fldKodSupplier " & _
                "INNER JOIN tblSprType on tblDevice.fldKodType=tblSprType.fldKodType " & _
@@ -162,7 +162,7 @@ Partial Public Class repo_SeleService
                "INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm " & _
                "INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop " & _
                "INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite " & _
-               "WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) " & sAdd
+               "WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) " & sAdd
         End If
 
         ' Every condition appended from here on belongs to the branch whose text was added last.
@@ -276,7 +276,7 @@ Partial Public Class repo_SeleService
                "INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm " & _
                "INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop " & _
                "INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite " & _
-               "WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " & sAdd
+               "WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " & sAdd
         End If
 
         ' The user filter exists only in this branch.
@@ -380,7 +380,7 @@ Partial Public Class repo_SeleService
                "INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice " & _
                "INNER JOIN tblSprService ON tblHistoryService.fldKodService = tblSprService.fldKodService " & _
                "INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot " & _
-               "WHERE (tblHistoryService.fldD1 >= @fldD12) AND (tblHistoryService.fldD2 <= @fldD22) " & sAdd1
+               "WHERE (tblHistoryService.fldD1 <= @fldD22) AND (tblHistoryService.fldD2 >= @fldD12) " & sAdd1
         End If
 
 
