@@ -294,12 +294,13 @@ Partial Public Class repo_harDevice
         ReDim col(iii, 2)
         i = 0
         col(i, 0) = "fldNameType"
-        ' This needs at least one row in tblDevice and a non-null fldNameType. With no row,
-        ' Item(0) throws, and CStr of DBNull throws InvalidCastException.
-        col(i, 2) = CStr(Ds_repo_harDevice1.Tables.Item("tblDevice").Rows.Item(0).Item("fldNameType"))
+        ' This needs at least one row in tblDevice. With no row there is nothing to export, and a
+        ' null name becomes an empty string.
+        If Ds_repo_harDevice1.Tables.Item("tblDevice").Rows.Count = 0 Then Exit Sub
+        col(i, 2) = Convert.ToString(Ds_repo_harDevice1.Tables.Item("tblDevice").Rows.Item(0).Item("fldNameType"))
         i += 1
         col(i, 0) = "fldNameModel"
-        col(i, 2) = CStr(Ds_repo_harDevice1.Tables.Item("tblDevice").Rows.Item(0).Item("fldNameModel"))
+        col(i, 2) = Convert.ToString(Ds_repo_harDevice1.Tables.Item("tblDevice").Rows.Item(0).Item("fldNameModel"))
         Me.Cursor = Cursors.WaitCursor
         Call Export_At_Excel("DeviceHar.xlt", "Device", Me.Ds_repo_harDevice1, "tblDevice", 24, 12, True, 24, 12, col, iii, False)
         Me.Cursor = Cursors.Default
