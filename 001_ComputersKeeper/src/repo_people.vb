@@ -213,7 +213,8 @@ Public Class repo_people
         Dim rel(k, 2) As String
 
         rel(0, 0) = "Fio"
-        ' Needs at least one loaded row. For an employee with no devices, Rows(0) throws.
+        ' Needs at least one loaded row. For an employee with no devices, there is nothing to export.
+        If Ds_repo_people1.Tables(0).Rows.Count = 0 Then Exit Sub
         rel(0, 2) = Ds_repo_people1.Tables(0).Rows(0)("fldFio")
         rel(1, 0) = "Dol"
         rel(1, 2) = Ds_repo_people1.Tables(0).Rows(0)("fldDol")
@@ -223,10 +224,11 @@ Public Class repo_people
         rel(2, 2) = Ds_repo_people1.Tables(0).Rows(0)("fldName") + " - " + Ds_repo_people1.Tables(0).Rows(0)("Expr1") + " - " + Ds_repo_people1.Tables(0).Rows(0)("fldNameSite")
 
         Dim rkndel As DataRow
+        Dim dsExp As DataSet = Ds_repo_people1.Copy()
 
         If eckb1 = False Then
 
-            For Each rkndel In Ds_repo_people1.Tables(0).Rows
+            For Each rkndel In dsExp.Tables(0).Rows
 
                 ' Rows are only marked Deleted here, so the For Each keeps walking the collection.
                 ' With eckb1 False, only rows whose fldKodDevice1 is "xxx" are kept.
@@ -237,12 +239,12 @@ Public Class repo_people
             Next
         End If
 
-        ' Commits the deletions so the marked rows leave the table before export. This is the same
-        ' dataset the report is bound to.
-        Ds_repo_people1.AcceptChanges()
+        ' Commits the deletions so the marked rows leave the table before export. This is a copy
+        ' of the dataset the report is bound to.
+        dsExp.AcceptChanges()
 
         Me.Cursor = Cursors.WaitCursor
-        Module_main.Export_At_Excel("People.xlt", "People", Ds_repo_people1, "tblDevice", 12, 12, True, 12, 12, rel, k, False)
+        Module_main.Export_At_Excel("People.xlt", "People", dsExp, "tblDevice", 12, 12, True, 12, 12, rel, k, False)
         Me.Cursor = Cursors.Default
 
     End Sub
