@@ -235,6 +235,7 @@ Public Class repo_place
   ''' come from the first device row.
   ''' </summary>
   Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    If Ds_Repo_Device1.Tables(0).Rows.Count = 0 Then Exit Sub
     Dim colcount As Integer = 6
     Dim str_hdr(colcount, 2) As String
     str_hdr(0, 0) = "NamePlace"
