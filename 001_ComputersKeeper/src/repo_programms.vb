@@ -290,8 +290,8 @@ Public Class repo_programms
         app_par(d, pfd, "s4", s4, cv, rp)
 
         app_par(d, pfd, "s14", s14, cv, rp)
-        app_par(d, pfd, "s5", s14, cv, rp)
-        app_par(d, pfd, "s15", s14, cv, rp)
+        app_par(d, pfd, "s5", s5, cv, rp)
+        app_par(d, pfd, "s15", s15, cv, rp)
 
         app_par_sub(d, pfd, "s6", s6, cv, rp, "rp_programms_sub2")
         app_par_sub(d, pfd, "s7", s7, cv, rp, "rp_programms_sub2")
