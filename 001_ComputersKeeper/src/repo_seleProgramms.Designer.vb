@@ -77,7 +77,7 @@ Partial Class repo_seleProgramms
         '
         Me.OleDbSelectCommand1.CommandText = "SELECT COUNT(tblSprProgramms.fldNameProg) AS k, tblSprProgramms.fldNameProg FROM " & _
             "tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblP" & _
-            "rogramms.fldKodProgramm, tblSprPlace, tblSprFirm, tblSprShop, tblSite WHERE (tblP" & _
+            "rogramms.fldKodProgramm WHERE (tblP" & _
             "rogramms.fldDateSetup >= ?) AND (tblProgramms.fldDateSetup <= ?) AND (tblProgram" & _
             "ms.fldDateSetup >= ?) AND (tblProgramms.fldDateSetup <= ?) GROUP BY tblSprProgram" & _
             "ms.fldNameProg"
