@@ -521,12 +521,12 @@ Public Class repo_seleProgramms
 
         If TypeOfVersion = "0" Then
             s_s = sdaSite.SelectCommand.CommandText
-            sdaSite.SelectCommand.CommandText = "SELECT tblSite.fldNameSite as fldNameSite FROM ((((tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm) INNER JOIN tblSprPlace ON tblProgramms.fldKodPlace = tblSprPlace.fldKodPlace) INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm) INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite) INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= ?) AND (tblProgramms.fldDateSetup <= ?) "
+            sdaSite.SelectCommand.CommandText = "SELECT tblSite.fldNameSite as fldNameSite FROM ((((tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm) INNER JOIN tblSprPlace ON tblProgramms.fldKodPlace = tblSprPlace.fldKodPlace) INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm) INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite) INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= ?) AND (tblProgramms.fldDateSetup <= ?) " & sAdd & ""
         End If
 
         If TypeOfVersion = "1" Then
             s_s = sdaSQLSite.SelectCommand.CommandText
-            sdaSQLSite.SelectCommand.CommandText = "SELECT tblSite.fldNameSite as fldNameSite FROM tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm INNER JOIN tblSprPlace ON tblProgramms.fldKodPlace = tblSprPlace.fldKodPlace INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= @fldDateSetup) AND (tblProgramms.fldDateSetup <= @fldDateSetup1) "
+            sdaSQLSite.SelectCommand.CommandText = "SELECT tblSite.fldNameSite as fldNameSite FROM tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm INNER JOIN tblSprPlace ON tblProgramms.fldKodPlace = tblSprPlace.fldKodPlace INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= @fldDateSetup) AND (tblProgramms.fldDateSetup <= @fldDateSetup1) " & sAdd & ""
         End If
 
 
@@ -562,12 +562,12 @@ Public Class repo_seleProgramms
 
         If TypeOfVersion = "0" Then
             sdaSite.SelectCommand.CommandText = sdaSite.SelectCommand.CommandText + " GROUP BY tblSite.fldNameSite"
-            sdaSite.SelectCommand.CommandText = sdaSite.SelectCommand.CommandText + " UNION SELECT tblSite.fldNameSite as fldNameSite FROM ((((tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm) INNER JOIN tblSprPeople ON tblProgramms.fldKodPeople = tblSprPeople.fldKodPeople) INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm) INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite) INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= ?) AND (tblProgramms.fldDateSetup <= ?) "
+            sdaSite.SelectCommand.CommandText = sdaSite.SelectCommand.CommandText + " UNION SELECT tblSite.fldNameSite as fldNameSite FROM ((((tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm) INNER JOIN tblSprPeople ON tblProgramms.fldKodPeople = tblSprPeople.fldKodPeople) INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm) INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite) INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= ?) AND (tblProgramms.fldDateSetup <= ?) " & sAdd & ""
         End If
 
         If TypeOfVersion = "1" Then
             sdaSQLSite.SelectCommand.CommandText = sdaSQLSite.SelectCommand.CommandText + " GROUP BY tblSite.fldNameSite"
-            sdaSQLSite.SelectCommand.CommandText = sdaSQLSite.SelectCommand.CommandText + " UNION SELECT tblSite.fldNameSite as fldNameSite FROM tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm INNER JOIN tblSprPeople ON tblProgramms.fldKodPeople = tblSprPeople.fldKodPeople INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= @fldDateSetup2) AND (tblProgramms.fldDateSetup <= @fldDateSetup3) "
+            sdaSQLSite.SelectCommand.CommandText = sdaSQLSite.SelectCommand.CommandText + " UNION SELECT tblSite.fldNameSite as fldNameSite FROM tblSprProgramms INNER JOIN tblProgramms ON tblSprProgramms.fldKodProgramm = tblProgramms.fldKodProgramm INNER JOIN tblSprPeople ON tblProgramms.fldKodPeople = tblSprPeople.fldKodPeople INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop WHERE (tblProgramms.fldDateSetup >= @fldDateSetup2) AND (tblProgramms.fldDateSetup <= @fldDateSetup3) " & sAdd & ""
         End If
 
         If s_p <> s Then
