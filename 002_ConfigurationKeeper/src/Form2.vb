@@ -49,7 +49,13 @@ Public Class Form2
 
     Protected Sub jobHandler(ByVal v As Integer, ByVal kk1 As Integer)
         ' Complete is raised on the worker thread, so the update is passed to the UI thread.
-        Me.BeginInvoke(New JHandler(AddressOf J1Handler), New Object() {v, kk1})
+        Try
+            Me.BeginInvoke(New JHandler(AddressOf J1Handler), New Object() {v, kk1})
+        Catch ex As ObjectDisposedException
+            ' The form was closed while the worker was running; nothing to update.
+        Catch ex As InvalidOperationException
+            ' The form's handle is gone; nothing to update.
+        End Try
     End Sub
 
     Sub ThreadStart()
