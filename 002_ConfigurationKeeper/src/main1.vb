@@ -129,7 +129,8 @@ Public Class main1
                     rk_C2 = rk_C1.OpenSubKey(b, False)
                     h = rk_C2.GetSubKeyNames()
                     For Each c In h
-                        cn = rk_C2.OpenSubKey(c, False).GetValue("ClassGUID")
+                        Dim rk_C3 As RegistryKey = rk_C2.OpenSubKey(c, False)
+                        cn = rk_C3.GetValue("ClassGUID")
                         ' Devices under the Root enumerator are skipped for these two classes. The
                         ' same classes from other enumerators are still listed.
                         If Not (a = "Root" And cn = "{4D36E972-E325-11CE-BFC1-08002BE10318}") _
@@ -143,9 +144,11 @@ Public Class main1
 
                             If j >= 0 Then
                                 ' Only instances with a Control subkey are listed.
-                                If rk_C2.OpenSubKey(c, False).OpenSubKey("Control", False) IsNot Nothing Then
-                                    m = rk_C2.OpenSubKey(c, False).GetValue("DeviceDesc")
-                                    o = rk_C2.OpenSubKey(c, False).GetValue("FriendlyName")
+                                Dim rk_Ct As RegistryKey = rk_C3.OpenSubKey("Control", False)
+                                If rk_Ct IsNot Nothing Then
+                                    rk_Ct.Close()
+                                    m = rk_C3.GetValue("DeviceDesc")
+                                    o = rk_C3.GetValue("FriendlyName")
                                     ' Assigning "" when the value is Nothing turns a missing value
                                     ' into an empty string, so the Length test below does not
                                     ' throw on Nothing.
@@ -154,16 +157,22 @@ Public Class main1
                                     If o.Length > m.Length Then m = o
                                     ' The default value of the class key names the group node that
                                     ' the device is filed under.
-                                    s = rk_X.OpenSubKey(cn, False).GetValue("")
-                                    v = rk_X.OpenSubKey(cn, False).GetValue("Mfg")
+                                    Dim rk_X1 As RegistryKey = rk_X.OpenSubKey(cn, False)
+                                    s = rk_X1.GetValue("")
+                                    v = rk_X1.GetValue("Mfg")
+                                    rk_X1.Close()
                                     add_tree(s, m, k(j))
                                 End If
                             End If
                         End If
+                        rk_C3.Close()
                     Next
+                    rk_C2.Close()
                 Next
+                rk_C1.Close()
             End If
         Next
+        rk_C.Close() : rk_X.Close()
     End Sub
 
     Private Sub add_tree(ByVal t As String, ByVal m As String, ByVal k As Integer)
@@ -362,10 +371,13 @@ Public Class main1
         Dim Searcher As ManagementObjectSearcher = _
           New ManagementObjectSearcher(oSearch)
         Dim WmiObject As ManagementObject
-        For Each WmiObject In Searcher.Get()
+        Dim oResults As ManagementObjectCollection = Searcher.Get()
+        For Each WmiObject In oResults
             ' Each memory module gets its own node, and Capacity is shown unformatted.
             add_t(p, WmiObject.Item("Capacity").ToString, 13)
+            WmiObject.Dispose()
         Next
+        oResults.Dispose() : Searcher.Dispose()
 
 
         Dim objMC As New ManagementClass("\\.\Root\Cimv2:Win32_NetworkAdapterConfiguration")
@@ -382,7 +394,9 @@ Public Class main1
                 Catch e As Exception
                 End Try
             Next
+            objMO.Dispose()
         Next
+        objMOC.Dispose() : objMC.Dispose()
     End Sub
 
 

@@ -27,6 +27,9 @@ Namespace Global.System.Management
             Dim w() As String = q.QueryString.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
             Return ManagementObjectCollection.Read(".", w(Array.FindIndex(w, Function(x) x.ToLower = "from") + 1))
         End Function
+        ''' <summary>Nothing is held open: the file is read whole.</summary>
+        Public Sub Dispose()
+        End Sub
     End Class
 
     ''' <summary>Path "\\host\Root\Cimv2:Class".</summary>
@@ -39,6 +42,9 @@ Namespace Global.System.Management
         Public Function GetInstances() As ManagementObjectCollection
             Return ManagementObjectCollection.Read(host, cls)
         End Function
+        ''' <summary>Nothing is held open: the file is read whole.</summary>
+        Public Sub Dispose()
+        End Sub
     End Class
 
     Public Class ManagementObjectCollection
@@ -65,6 +71,9 @@ Namespace Global.System.Management
             Next
             Return c
         End Function
+        ''' <summary>Nothing is held open: the file is read whole.</summary>
+        Public Sub Dispose()
+        End Sub
     End Class
 
     Public Class ManagementObject
@@ -74,6 +83,9 @@ Namespace Global.System.Management
                 Return Properties(name).Value
             End Get
         End Property
+        ''' <summary>Nothing is held open: the file is read whole.</summary>
+        Public Sub Dispose()
+        End Sub
     End Class
 
     ''' <summary>Property names, as in WMI, are matched without regard to case.</summary>
