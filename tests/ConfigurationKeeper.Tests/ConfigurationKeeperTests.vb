@@ -93,4 +93,15 @@ Public Class ConfigurationKeeperTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Form2ClosedDuringTheCountLetsTheCountEnd()
+        Dim f As New Form2
+        f.Show()
+        C(f, "t1").Text = "5"
+        f.Close()
+        f.Otm = True
+        f.job() ' what the count's thread runs last, after its window is gone
+        Assert.True(f.IsDisposed)
+    End Sub
+
 End Class
