@@ -656,7 +656,7 @@ Public Class frmTree
         If Not t_drop Is Nothing Then
             ' A device cannot be dropped onto itself or one of its parts. Only the row of the selected target is
             ' checked for fldKompl.
-            If Not trv2.SelectedNode Is Nothing And trv2.SelectedNode.Tag <> t_drop.Tag Then
+            If Not trv2.SelectedNode Is Nothing AndAlso trv2.SelectedNode.Tag <> t_drop.Tag Then
                 If isInside(trv2.SelectedNode, t_drop) Then Exit Sub
                 Try
                     ' Tables(0) does not exist before the first Fill of ds8, so the exception is
@@ -885,6 +885,7 @@ Public Class frmTree
                 c.Open()
             End If
             Dim st_exp As Object = cm.ExecuteScalar
+            c.Close()
             If st_exp Is Nothing Then
                 MsgBox(sm4, MsgBoxStyle.Exclamation, sm2)
             Else
@@ -905,6 +906,7 @@ Public Class frmTree
                 c.Open()
             End If
             Dim st_exp As Object = cm.ExecuteScalar
+            c.Close()
             If st_exp Is Nothing Then
                 If MsgBox(sm6, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sm2) = MsgBoxResult.Ok Then
                     Dim frm As New frmShowHistoryService
@@ -928,6 +930,7 @@ Public Class frmTree
                 c.Open()
             End If
             Dim st_exp As Object = cm.ExecuteScalar
+            c.Close()
             If Not st_exp Is Nothing Then
                 Dim frm As New frmShowHistoryMove
                 frm.ShowDialog(Me)
@@ -1015,6 +1018,7 @@ Public Class frmTree
                 Else
                     MsgBox(sm8, MsgBoxStyle.Exclamation, sm2)
                 End If
+                c.Close()
 
             Else
                 MsgBox(sm9, MsgBoxStyle.Exclamation, sm2)
@@ -1232,6 +1236,7 @@ Public Class frmTree
             cm.Connection.Open()
         End If
         Dim kodPlace As String = cm.ExecuteScalar
+        c.Close()
         ' ExecuteScalar gives Nothing when the employee row is missing, and VB compares Nothing as
         ' equal to "". The dialog therefore opens only when a workplace code came back.
         If kodPlace <> "" Then
@@ -1256,6 +1261,7 @@ Public Class frmTree
             cm.Connection.Open()
         End If
         Dim kodPeople As String = cm.ExecuteScalar
+        c.Close()
         ' A missing workplace row gives Nothing, which VB compares as equal to "", so the dialog
         ' opens only when an employee code came back.
         If kodPeople <> "" Then
@@ -1350,6 +1356,7 @@ Public Class frmTree
                 c.Open()
             End If
             Dim st_exp As Object = cm.ExecuteScalar
+            c.Close()
             If st_exp Is Nothing Then
                 MsgBox(sm4, MsgBoxStyle.Exclamation, sm2)
             Else
