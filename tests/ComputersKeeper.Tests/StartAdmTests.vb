@@ -229,6 +229,21 @@ Public Class StartAdmTests
         Assert.Equal("1", tblCommand1("select count(*) from tblSprCorp where fldKodCorp='1' and fldNote is not null"))
     End Sub
 
+    ' Issue 33: a database without one of the checked tables (tblDomain, the first) is still checked to the end.
+    <Fact>
+    Public Sub DatabaseCheckGoesOnPastAMissingTable()
+        TestDb.Fresh()
+        tblCommandC("drop table tblDomain", S_Con, S_Con1)
+        tblCommandC("update tblSprCorp set fldNote=null where fldKodCorp='1'", S_Con, S_Con1)
+        Dim tm As Timer = AnswerOk()
+        Dim f As New frmTest
+        f.Show()
+        f.Button1.PerformClick()
+        tm.Stop()
+        Assert.Equal({"Выполнить проверку данных?", "Проверка завершена."}, Asked.ToArray)
+        Assert.Equal("1", tblCommand1("select count(*) from tblSprCorp where fldKodCorp='1' and fldNote is not null"))
+    End Sub
+
     ' Установки › Настройка программы: a journal flag, a display field, inventory numbering with a length out of range
     ' (55, kept within 40) and the VAT rate are saved and read back by the next start.
     <Fact>
