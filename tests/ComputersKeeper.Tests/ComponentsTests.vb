@@ -163,6 +163,24 @@ Public Class ComponentsTests
         Assert.Equal("xxx|xxx|1", Holder("d3"))
     End Sub
 
+    ' Issue 33: the device taken (Захватить обьект) is deleted, the last of its holder, so no device is selected;
+    ' Переместить в контейнер then does nothing.
+    <Fact>
+    Public Sub TreeMoveWithNoDeviceSelectedDoesNothing()
+        Setup()
+        Dev("d1", "M1", "1", "xxx", "xxx")
+        strKodPlace = "xxx" : strKodPeople = "xxx" : strKodDevice = "xxx"
+        Dim f As frmTree = Tree(Function(n) n.KodDepot = "1")
+        Dim trv2 As TreeView = Ctl(f, "trv2")
+        trv2.SelectedNode = Node(trv2, "d1") : Run(f, "MenuItem1_Click")
+        Answer(DialogResult.OK)
+        Run(f, "MenuItem5_Click")
+        Assert.Null(trv2.SelectedNode)
+        Run(f, "item_move_Click")
+        f.Close()
+        Assert.Equal("0", Q("select count(*) from tblDevice"))
+    End Sub
+
     ' Runs the item with a timer that closes any placing dialog it opens (none should), then closes the timer.
     Private Shared Sub ClosingPlacing(ByVal f As Form, ByVal item As String)
         Using tm As New Timer With {.Interval = 100}
