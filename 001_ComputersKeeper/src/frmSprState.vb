@@ -76,14 +76,14 @@ Partial Public Class frmSprState
         ' Commits the new row into the table, so indexing by Position below finds it.
         BindingContext(Ds_SprState1, "tblSprState").EndCurrentEdit()
 
-        add_tmp(Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position), "fldKodState")
+        add_tmp(Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblSprState").Position), "fldKodState")
 
-        Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position).fldOperator = user_fio
-        BindingContext(Ds_SprState1, "tblsprstate").EndCurrentEdit()
+        Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblSprState").Position).fldOperator = user_fio
+        BindingContext(Ds_SprState1, "tblSprState").EndCurrentEdit()
 
 
         If fff And TypeOfVersion = "0" Then
-            update_table(Ds_SprState1, sdaSprState, "tblSprState", "fldKodState", Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position))
+            update_table(Ds_SprState1, sdaSprState, "tblSprState", "fldKodState", Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblSprState").Position))
         End If
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class frmSprState
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Ds_SprState1.tblSprState(BindingContext(Ds_SprState1, "tblsprstate").Position).fldOperator = user_fio
+        CType(BindingContext(Ds_SprState1, "tblSprState").Current, DataRowView)("fldOperator") = user_fio
         update_tbl()
         Me.Close()
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class frmSprState
 
     Private Sub update_tbl()
         ' Pushes pending text box edits into the row before it is written.
-        BindingContext(Ds_SprState1, "tblsprstate").EndCurrentEdit()
+        BindingContext(Ds_SprState1, "tblSprState").EndCurrentEdit()
 
         If fff And TypeOfVersion = "0" Then
             update_table(Ds_SprState1, sdaSprState, "tblSprState", "fldKodState")
