@@ -246,8 +246,8 @@ Public Class frmSprSite
             s += IIf(ss <> "", ", " + ss, "")
             ss = nr.Item("fldPhone")
             s += IIf(ss <> "", ", " + ss, "")
-            ' The last image is pct1's picture, the only one in il.
-            itm = New ListViewItem(s, il.Images.Count - 1)
+            ' Image 0 is pct1's picture.
+            itm = New ListViewItem(s, 0)
             itm.Tag = nr.Item("fldKodSite")
             lsv1.Items.Add(itm)
             Module_main.add_Row(Ds_SiteSelect1, nr, "tblSite", "fldKodSite")
@@ -375,20 +375,25 @@ Public Class frmSprSite
                 selected_image.Save(tf, System.Drawing.Imaging.ImageFormat.Icon)
 
                 Dim fs As New FileStream(tf, FileMode.OpenOrCreate, FileAccess.Read)
-                ' The buffer holds 1501 bytes; a larger icon file makes Read throw, and a smaller
-                ' one leaves trailing zeros in the stored bytes.
-                ReDim pict_bytes(1500)
-                fs.Read(pict_bytes, 0, fs.Length)
-                Ds_SiteSelect1.tblSite(Me.BindingContext(Ds_SiteSelect1, "tblSite").Position).fldIconSite = pict_bytes
-                fs.Close()
-                System.IO.File.Delete(tf)
+                Try
+                    ' The buffer holds at least 1501 bytes; a smaller icon file leaves trailing
+                    ' zeros in the stored bytes.
+                    ReDim pict_bytes(Math.Max(1500, CInt(fs.Length) - 1))
+                    fs.Read(pict_bytes, 0, fs.Length)
+                    Ds_SiteSelect1.tblSite(Me.BindingContext(Ds_SiteSelect1, "tblSite").Position).fldIconSite = pict_bytes
+                Finally
+                    fs.Close()
+                    System.IO.File.Delete(tf)
+                End Try
                 update_site()
-                il.Images(lsv1.SelectedItems(0).ImageIndex) = selected_image
+                il.Images.Add(selected_image)
+                lsv1.SelectedItems(0).ImageIndex = il.Images.Count - 1
                 lsv1.Refresh()
                 lsv1.Select()
             End If
             ' Cleared so a choice from this dialog is not applied again later.
             enable_select = False
+            frm.Dispose()
         End If
     End Sub
     ''' <summary>
