@@ -19,6 +19,8 @@ Public Class repo_SeleDeviceAll
     Dim cb4 As SqlCommandBuilder
     Dim cb5 As SqlCommandBuilder
     Dim iml1 As New ImageList
+    ' Bitmaps currently held by iml1; they are released when the tree is rebuilt.
+    Dim imlOwned As New System.Collections.Generic.List(Of Image)
     Dim sdaGrFirm As OleDbDataAdapter
     Dim sdaGrDepot As OleDbDataAdapter
     Dim cmGrFirm As OleDbCommandBuilder
@@ -413,6 +415,10 @@ Public Class repo_SeleDeviceAll
         ' Images are cleared together with the nodes, so image indexes restart at 0 and match the
         ' nodes added below.
         iml1.Images.Clear()
+        For Each imOld As Image In imlOwned
+            imOld.Dispose()
+        Next
+        imlOwned.Clear()
 
         'Очищаем переменные
         Ds_repo_SeleDeviceAll1.tblSprModel.Clear()
@@ -457,7 +463,10 @@ Public Class repo_SeleDeviceAll
         If Ds_repo_SeleDeviceAll1.tblSprType.Count > 0 Then
             For Each dr In Ds_repo_SeleDeviceAll1.Tables("tblSprType").Rows
                 '==========
-                iml1.Images.Add(Image.FromStream(New IO.MemoryStream(CType(dr("fldIcoType"), Byte()))))
+                Using ms As New IO.MemoryStream(CType(dr("fldIcoType"), Byte())), src As Image = Image.FromStream(ms)
+                    imlOwned.Add(New Bitmap(src))
+                End Using
+                iml1.Images.Add(imlOwned(imlOwned.Count - 1))
                 ' The icon was just appended, so its index is Count - 1.
                 drTreeTypeNode = New TreeNode(dr("fldNameType"), iml1.Images.Count - 1, iml1.Images.Count - 1)
                 sType = "fldKodType = '" + dr("fldKodType") + "'"
@@ -466,7 +475,10 @@ Public Class repo_SeleDeviceAll
                 chlTypeRows = Ds_repo_SeleDeviceAll1.Tables("tblSprModel").Select(sType, "fldNameModel", DataViewRowState.CurrentRows)
                 For Each chlTypeRow As DataRow In chlTypeRows
 
-                    iml1.Images.Add(Image.FromStream(New IO.MemoryStream(CType(chlTypeRow("fldIcoModel"), Byte()))))
+                    Using ms As New IO.MemoryStream(CType(chlTypeRow("fldIcoModel"), Byte())), src As Image = Image.FromStream(ms)
+                        imlOwned.Add(New Bitmap(src))
+                    End Using
+                    iml1.Images.Add(imlOwned(imlOwned.Count - 1))
                     drTreeModelNode = New TreeNode(chlTypeRow("fldNameModel"), iml1.Images.Count - 1, iml1.Images.Count - 1)
                     drTreeTypeNode.Nodes.Add(drTreeModelNode)
 
