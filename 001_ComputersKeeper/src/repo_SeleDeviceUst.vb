@@ -19,6 +19,8 @@ Public Class repo_SeleDeviceUst
     Dim s2 As String = "По Вашему запросу ничего не найдено."
     Dim drarray() As DataRow
     Dim iml1 As New ImageList
+    ' Bitmaps currently held by iml1; they are released when the tree is rebuilt.
+    Dim imlOwned As New System.Collections.Generic.List(Of Image)
     ''' <summary>
     ''' Codes are stored by combo row. More rows than an array holds raise IndexOutOfRangeException
     ''' while the combo is filled.
@@ -687,6 +689,10 @@ Public Class repo_SeleDeviceUst
         ' restarts at index 0 on every rebuild.
         trv1.Nodes.Clear()
         iml1.Images.Clear()
+        For Each imOld As Image In imlOwned
+            imOld.Dispose()
+        Next
+        imlOwned.Clear()
         Ds_repo_SeleDeviceUst1.tblSprType.Clear()
 
         Dim r As DataRow
@@ -964,8 +970,12 @@ Public Class repo_SeleDeviceUst
 
                 ' Each image is added just before its node, so Images.Count - 1 is that image's
                 ' index. A DBNull in fldIcoType makes the CType throw InvalidCastException. Bytes
-                ' that are not an image make Image.FromStream throw.
-                iml1.Images.Add(Image.FromStream(New System.IO.MemoryStream(CType(r("fldIcoType"), Byte()))))
+                ' that are not an image make Image.FromStream throw. The icon is copied, so its
+                ' stream can be closed.
+                Using ms As New System.IO.MemoryStream(CType(r("fldIcoType"), Byte())), src As Image = Image.FromStream(ms)
+                    imlOwned.Add(New Bitmap(src))
+                End Using
+                iml1.Images.Add(imlOwned(imlOwned.Count - 1))
                 Dim node As New TreeNode(Trim(CType(r("fldNameType"), String)), iml1.Images.Count - 1, iml1.Images.Count - 1)
                 ' DataTable.Select filter; quotes in the code are doubled here as in SQL. Models
                 ' attach only to the type whose code they carry, sorted by name. A model whose
@@ -975,7 +985,10 @@ Public Class repo_SeleDeviceUst
                 drarray = Ds_repo_SeleDeviceUst1.tblSprModel.Select(z1, z2, DataViewRowState.CurrentRows)
                 If drarray.Length > 0 Then
                     For Each dr In drarray
-                        iml1.Images.Add(Image.FromStream(New System.IO.MemoryStream(CType(dr("fldIcoModel"), Byte()))))
+                        Using ms As New System.IO.MemoryStream(CType(dr("fldIcoModel"), Byte())), src As Image = Image.FromStream(ms)
+                            imlOwned.Add(New Bitmap(src))
+                        End Using
+                        iml1.Images.Add(imlOwned(imlOwned.Count - 1))
                         Dim node1 As New TreeNode(CType(dr("fldNameModel"), String), iml1.Images.Count - 1, iml1.Images.Count - 1)
                         node.Nodes.Add(node1)
                     Next
