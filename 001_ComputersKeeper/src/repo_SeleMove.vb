@@ -13,6 +13,8 @@ Public Class repo_SeleMove
     Dim drarray() As DataRow
 
     Dim iml1 As New ImageList
+    ' Bitmaps currently held by iml1; they are released when the tree is rebuilt.
+    Dim imlOwned As New System.Collections.Generic.List(Of Image)
     Dim cb1, cb2, cb3, cb4, cb5, cb6, cb7, cb8 As SqlCommandBuilder
     Dim odc1 As SqlConnection
     Dim sdaSQLFirm, sdaSQLShop, sdaSQLSite, sdaSQLPlace, sdaSQLPeople, sdaSQLDepot, sdaSQLType, sdaSQLModel As SqlDataAdapter
@@ -279,6 +281,10 @@ Public Class repo_SeleMove
 
             Me.trv1.Nodes.Clear()
             Me.iml1.Images.Clear()
+            For Each imOld As Image In imlOwned
+                imOld.Dispose()
+            Next
+            imlOwned.Clear()
 
         End If
     End Sub
@@ -797,6 +803,10 @@ Public Class repo_SeleMove
         Dim TreeNode1 As TreeNode, TreeNode2 As TreeNode
         trv1.Nodes.Clear()
         Me.iml1.Images.Clear()
+        For Each imOld As Image In imlOwned
+            imOld.Dispose()
+        Next
+        imlOwned.Clear()
 
         Ds_repo_SeleMove1.tblSprType.Clear()
         If TypeOfVersion = "0" Then
@@ -940,10 +950,12 @@ Public Class repo_SeleMove
             For Each dr In Ds_repo_SeleMove1.tblSprType.Rows
                 ' Each type and model adds one image, and its node takes index Count - 1. Nodes
                 ' and images stay paired only while iml1 is cleared together with trv1.Nodes. The
-                ' MemoryStream stays open because an Image made by FromStream needs its stream for
-                ' its whole lifetime. fldIcoType must hold bytes, since DBNull cannot be cast to
-                ' Byte().
-                Me.iml1.Images.Add(System.Drawing.Image.FromStream(New System.IO.MemoryStream(CType(dr("fldIcoType"), Byte()))))
+                ' icon is copied, so its MemoryStream can be closed. fldIcoType must hold bytes,
+                ' since DBNull cannot be cast to Byte().
+                Using ms As New System.IO.MemoryStream(CType(dr("fldIcoType"), Byte())), src As Image = System.Drawing.Image.FromStream(ms)
+                    imlOwned.Add(New Bitmap(src))
+                End Using
+                Me.iml1.Images.Add(imlOwned(imlOwned.Count - 1))
                 TreeNode1 = New TreeNode(Trim(dr("fldNameType")), iml1.Images.Count - 1, iml1.Images.Count - 1)
                 rwFilter = "fldKodType = '" + dr("fldKodType") + "'"
                 sortOrder = "fldNameModel"
@@ -952,7 +964,10 @@ Public Class repo_SeleMove
                 drarray = Ds_repo_SeleMove1.tblSprModel.Select(rwFilter, sortOrder, DataViewRowState.CurrentRows)
                 If drarray.Length > 0 Then
                     For Each drw In drarray
-                        Me.iml1.Images.Add(System.Drawing.Image.FromStream(New System.IO.MemoryStream(CType(drw("fldIcoModel"), Byte()))))
+                        Using ms As New System.IO.MemoryStream(CType(drw("fldIcoModel"), Byte())), src As Image = System.Drawing.Image.FromStream(ms)
+                            imlOwned.Add(New Bitmap(src))
+                        End Using
+                        Me.iml1.Images.Add(imlOwned(imlOwned.Count - 1))
                         TreeNode2 = New TreeNode(drw("fldNameModel"), iml1.Images.Count - 1, iml1.Images.Count - 1)
 
                         TreeNode1.Nodes.Add(TreeNode2)
