@@ -19,6 +19,8 @@ Public Class repo_SeleOutlayRas
     Private cb1 As System.Data.SqlClient.SqlCommandBuilder
     Private cb2 As System.Data.SqlClient.SqlCommandBuilder
     Dim iml1 As New ImageList
+    ' Bitmaps currently held by iml1; they are released when the tree is rebuilt.
+    Dim imlOwned As New System.Collections.Generic.List(Of Image)
 
 #Region " Конструктор "
     Public Sub New()
@@ -129,6 +131,10 @@ Public Class repo_SeleOutlayRas
         ' refilled together.
         trv1.Nodes.Clear()
         iml1.Images.Clear()
+        For Each imOld As Image In imlOwned
+            imOld.Dispose()
+        Next
+        imlOwned.Clear()
 
         ' Fill appends rows, so without this a rebuild would list every type twice.
         Ds_repo_SeleOutlayRas1.tblTypeOutlay.Clear()
@@ -240,9 +246,12 @@ Public Class repo_SeleOutlayRas
         'Работа процедуры
         If Ds_repo_SeleOutlayRas1.tblTypeOutlay.Count > 0 Then
             For Each drp In Ds_repo_SeleOutlayRas1.Tables("tblTypeOutlay").Rows
-                ' The MemoryStream is left open because Image.FromStream needs its stream for the
-                ' lifetime of the image. A DBNull icon makes the Byte() cast throw.
-                iml1.Images.Add(Image.FromStream(New MemoryStream(CType(drp.Item("fldIcoTypeOutlay"), Byte()))))
+                ' The icon is copied, so its MemoryStream can be closed. A DBNull icon makes the
+                ' Byte() cast throw.
+                Using ms As New MemoryStream(CType(drp.Item("fldIcoTypeOutlay"), Byte())), src As Image = Image.FromStream(ms)
+                    imlOwned.Add(New Bitmap(src))
+                End Using
+                iml1.Images.Add(imlOwned(imlOwned.Count - 1))
 
                 ' Count - 1 is the index of the icon just added, used for both the normal and the
                 ' selected state.
@@ -260,7 +269,10 @@ Public Class repo_SeleOutlayRas
                     For Each drc In drarray
 
 
-                        iml1.Images.Add(Image.FromStream(New MemoryStream(CType(drc.Item("fldIcoModelOutlay"), Byte()))))
+                        Using ms As New MemoryStream(CType(drc.Item("fldIcoModelOutlay"), Byte())), src As Image = Image.FromStream(ms)
+                            imlOwned.Add(New Bitmap(src))
+                        End Using
+                        iml1.Images.Add(imlOwned(imlOwned.Count - 1))
 
                         tn2 = New TreeNode((drc.Item("fldNameModelOutlay")), iml1.Images.Count - 1, iml1.Images.Count - 1)
 
