@@ -104,11 +104,30 @@ Public Class repo_SeleMove
                 '********************** выборка по группе*********************************
             End If
         End If
-        ' sAdd is only built in the "0" branch above, so on this path it stays empty and no group
-        ' restriction applies.
         If TypeOfVersion = "1" Then
 
             odc1 = New SqlClient.SqlConnection(S_Con1)
+
+            ' The same group exclusions as on the "0" path, read from SQL Server.
+            If NameGr <> Str_Name_Adm Then
+                sdaSQLGrFirm = New SqlDataAdapter("select * from tblGrFirm where fldKodGr=@fldKodGr ", odc1)
+                sdaSQLGrFirm.SelectCommand.Parameters.AddWithValue("@fldKodGr", KodGr)
+                cmSQLGrFirm = New SqlCommandBuilder(sdaSQLGrFirm)
+                sdaSQLGrFirm.Fill(dsGr, "tblGrFirm")
+                For Each drGr In dsGr.Tables("tblGrFirm").Rows
+                    sAdd = sAdd + IIf(sAdd <> "", " and ", "") + " tblHistoryMove.fldKodFirm<>'" + drGr.Item("fldKodFirm") + "' "
+                    sAdd = sAdd + IIf(sAdd <> "", " and ", "") + " tblDevice.fldKodFirm<>'" + drGr.Item("fldKodFirm") + "' "
+                Next
+                sdaSQLGrDepot = New SqlDataAdapter("select * from tblGrDepot where fldKodGr=@fldKodGr ", odc1)
+                sdaSQLGrDepot.SelectCommand.Parameters.AddWithValue("@fldKodGr", KodGr)
+                cmSQLGrDepot = New SqlCommandBuilder(sdaSQLGrDepot)
+                sdaSQLGrDepot.Fill(dsGr, "tblGrDepot")
+                For Each drGr In dsGr.Tables("tblGrDepot").Rows
+                    sAdd = sAdd + IIf(sAdd <> "", " and ", "") + " tblHistoryMove.fldKodDepot<>'" + drGr.Item("fldKodDepot") + "' "
+                    sAdd = sAdd + IIf(sAdd <> "", " and ", "") + " tblDevice.fldKodDepot<>'" + drGr.Item("fldKodDepot") + "' "
+                Next
+                If sAdd <> "" Then sAdd = " and " & sAdd
+            End If
 
             ' init_firm replaces this command text before each Fill. Only the parameters declared
             ' here carry over.
