@@ -83,7 +83,7 @@ Public Class repo_SeleOutlayRas
             sdaSQLType.SelectCommand.Parameters.Add("@fldDateMotion1", SqlDbType.DateTime)
 
             sdaSQLModel = New System.Data.SqlClient.SqlDataAdapter("SELECT tblModelOutlay.fldNameModelOutlay AS fldNameModelOutlay, " & _
-                                                                   "tblTypelOutlay.fldNameTypeOutlay AS fldNameTypeOutlay " & _
+                                                                   "tblTypeOutlay.fldNameTypeOutlay AS fldNameTypeOutlay " & _
                                                                    "FROM tblModelOutlay, " & _
                                                                    "tblMotionOutlay, " & _
                                                                    "tblTypeOutlay " & _
