@@ -203,6 +203,20 @@ Public Class OfficeTests
         Assert.Equal("Петров П.П.", tblCommand1("select fldFio from tblDeactivating"))
     End Sub
 
+    ' A device with no inventory or serial number (NULL in the database) still opens its act; the boxes keep
+    ' the saved numbers.
+    <Fact>
+    Public Sub WriteOffActOpensForADeviceWithoutNumbers()
+        Prepare(True)
+        tblCommand("update tblDevice set fldInvNom = null, fldSerNom = null where fldKodDevice = 'D2'")
+        strKodDevice = "D2"
+        Dim a As repo_SeleDeactivating = Nothing
+        Answer(DialogResult.OK, Sub() a = New repo_SeleDeactivating)
+        Assert.Equal("LaserJet", Ctl(a, "txtN2").Text)
+        Assert.Equal("", Ctl(a, "txtInv2").Text)
+        a.Dispose()
+    End Sub
+
     ' The act of 21.01.2003 is written through Excel whatever ToExcel says (the code has no OpenOffice branch).
     <Fact>
     Public Sub Os1ActFillsOc01()
