@@ -172,6 +172,28 @@ Public Class ReportsTests
         NothingShown(Report(New repo_SeleOutlayRas, "repo_OutlayRas", "Button4", Jan1, Jan31))
     End Sub
 
+    ' The same for goods: a type whose goods were received under a model of another type has no models in the
+    ' tree, and ticked after a model of the type before it, it still brings its own issues.
+    <Fact>
+    Public Sub GoodsIssuedOfATickedTypeWithoutModels()
+        Seed()
+        tblCommand("insert into tblTypeOutlay (fldKodTypeOutlay, fldNameTypeOutlay, fldIcoTypeOutlay) select 'TO2', 'Тонер', fldIcoTypeOutlay from tblTypeOutlay where fldKodTypeOutlay = 'TO1'")
+        tblCommand("insert into tblModelOutlay (fldKodModelOutlay, fldNameModelOutlay, fldKodTypeOutlay, fldKodCorp, fldKodEdizm, fldIcoModelOutlay) select 'MO2', 'TN-2075', 'TO1', '1', '1', fldIcoModelOutlay from tblModelOutlay where fldKodModelOutlay = 'MO1'")
+        Dim cols As String = "fldKodSupplier, fldBillNom, fldBillDate, fldPrice, fldKodEdizm, fldQuantity, fldSum, fldDate, fldKodDepot, fldRest, fldKodPayer, fldKodAdd, fldPayNom, fldPayDate, fldWayBillNom, fldWayBillDate, fldCourseU, fldPriceU, fldNote"
+        tblCommand("insert into tblArrivalOutlay (fldKodArrivalOutlay, fldKodTypeOutlay, fldKodModelOutlay, " & cols & ") select 'A2', 'TO2', 'MO2', " & cols & " from tblArrivalOutlay where fldKodArrivalOutlay = 'A1'")
+        tblCommand("insert into tblMotionOutlay (fldKodMotion, fldKodArrivalOutlay, fldDateMotion, fldKodPlace, fldKodPeople, fldKodDepot, fldKodDevice, fldQMotion, fldSMotion, fldNote, fldOperator) values ('MT2', 'A2', '2024-03-22 00:00:00', 'P1', 'xxx', 'xxx', 'xxx', 2, 1000, '', 'tester')")
+        Dim tick As Action(Of Form) = Sub(f)
+                                          Dim trv1 As TreeView = CType(f.Controls.Find("trv1", True)(0), TreeView)
+                                          Assert.Equal({"Картриджи", "Тонер"}, trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                                          Assert.Empty(trv1.Nodes(1).Nodes)
+                                          trv1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "CE285A").Checked = True
+                                          trv1.Nodes(1).Checked = True
+                                      End Sub
+        Dim t As String = Report(New repo_SeleOutlayRas, "repo_OutlayRas", "Button4", March1, March31, tick)
+        Assert.Contains("[tblMotionOutlay] 2", t)
+        Assert.Contains("| P1 | xxx | xxx | xxx | 2 |", t)
+    End Sub
+
     ' Also fills the typed DataSets ds_repo_deviceAll (count and sum per bill and model) and
     ' ds_repo_deviceAllAll (the devices, subreport "device").
     <Fact>
@@ -203,6 +225,30 @@ Public Class ReportsTests
         Assert.Contains("[tblHistoryMove] 1" & vbLf, t)
         Assert.Contains("15.03.2024 |  |  |  | Альфа | Цех | Участок |   | Бухгалтерия |", t)
         NothingShown(Report(New repo_SeleMove, "repo_move", "Button6", Jan1, Jan31))
+    End Sub
+
+    ' A type whose only device has a model filed under another type gets no models in the tree. Ticked after a
+    ' model of the type before it, it still brings its own moves.
+    <Fact>
+    Public Sub DeviceMovesOfATickedTypeWithoutModels()
+        Seed()
+        tblCommand("insert into tblSprType (fldKodType, fldNameType, fldIcoType) select 'TY2', 'Сканер', fldIcoType from tblSprType where fldKodType = 'TY1'")
+        tblCommand("insert into tblSprModel (fldKodModel, fldNameModel, fldKodType, fldKodCorp, fldKodEdizm, fldIcoModel) select 'M2', 'ScanJet', 'TY1', '1', '1', fldIcoModel from tblSprModel where fldKodModel = 'M1'")
+        Dim cols As String = "fldKodPlace, fldKodPeople, fldKodDepot, fldKodDevice1, fldKodState, fldKodSupplier, fldKodPlacing, fldKodLiquidate, fldKodDriver, fldDatePost, fldDatePlacing, fldBillNom, fldBillDate, fldPrice, fldKodPayer, fldKodAdd, fldKodFirm, fldKodShop, fldKodSite, fldPayDate, fldPayNom, fldWayBillDate, fldWayBillNom, fldCourseU, fldPriceU, fldFioPlacing, fldNote"
+        tblCommand("insert into tblDevice (fldKodDevice, fldSerNom, fldInvNom, fldKodType, fldKodModel, " & cols & ") select 'DV4', 'SN4', 'ISN4', 'TY2', 'M2', " & cols & " from tblDevice where fldKodDevice = 'DV1'")
+        tblCommand("insert into tblHistoryMove (fldKodMove, fldKodDevice, fldKodDevice1, fldDatePlacing, fldKodPlace, fldKodPeople, fldKodDepot, fldKodFirm, fldKodShop, fldKodSite, fldKodPlacing, fldKodState, fldTypeMove) values ('H2', 'DV4', 'xxx', '16.03.2024', 'P1', 'xxx', 'xxx', 'F1', 'S1', 'T1', '1', '1', 0)")
+        Dim tick As Action(Of Form) = Sub(f)
+                                          Dim trv1 As TreeView = CType(f.Controls.Find("trv1", True)(0), TreeView)
+                                          Assert.Equal({"Принтер", "Сканер"}, trv1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                                          Assert.Empty(trv1.Nodes(1).Nodes)
+                                          trv1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "LaserJet").Checked = True
+                                          trv1.Nodes(1).Checked = True
+                                      End Sub
+        Dim t As String = Report(New repo_SeleMove, "repo_move", "Button6", March1, March31, tick)
+        ' The report's own device list, before its subreports.
+        Dim listed As String = t.Substring(0, t.IndexOf(vbLf & "r2" & vbLf))
+        Assert.Contains("[tblDevice] 2" & vbLf, listed)
+        Assert.Contains("| SN4 |", listed)
     End Sub
 
     <Fact>
