@@ -547,6 +547,8 @@ Public Class repo_SeleDeviceAll
                 k = 0 : j = 0
                 For n = 0 To trv1.GetNodeCount(False) - 1
                     strSqlTree = ""
+                    strSql_Like = ""
+                    i = 0
                     If trv1.Nodes(n).Checked Then
                         k = k + 1 : j = j + 1
                         strSqlTree = strSqlTree & " tblSprType.fldNameType='" & Replace(trv1.Nodes(n).Text, "'", "''") & "'"
