@@ -1022,6 +1022,8 @@ Public Class repo_SeleDeviceUst
                 ' gives ((A) and ( m1 or m2)) or B.
                 For i = 0 To trv1.GetNodeCount(False) - 1
                     Dim s_where1 As String = ""
+                    s_where1_s = ""
+                    i_Model = 0
                     If trv1.Nodes(i).Checked Then
                         i_Type = i_Type + 1
                         k = k + 1
