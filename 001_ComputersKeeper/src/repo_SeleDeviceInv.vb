@@ -941,6 +941,8 @@ Public Class repo_SeleDeviceInv
 
                 For i = 0 To trv1.GetNodeCount(False) - 1
                     s_ = ""
+                    s_res_trv_s = ""
+                    j = 0
 
                     If trv1.Nodes(i).Checked = True Then
                         kol_s = kol_s + 1
