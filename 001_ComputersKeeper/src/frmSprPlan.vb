@@ -232,6 +232,8 @@ Public Class frmSprPlan
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
+        If cmb.SelectedIndex < 0 Then Exit Sub
+
         ' The table is cleared and the select is narrowed to a key, so ds1 holds only the new row
         ' when update_table runs.
         If TypeOfVersion = "0" Then da2.SelectCommand.CommandText = "select * from tblPlanService where fldKodPlan='xxx' "
@@ -446,6 +448,8 @@ Public Class frmSprPlan
                 End If
 
             End If
+
+            cmd.Connection.Dispose()
 
         End If
 
