@@ -91,12 +91,12 @@ Public Class frmSprService
 		If Ds_SprService1.tblSprService.Count > 1 Then
 			If MsgBox(s7, MsgBoxStyle.Question + MsgBoxStyle.OKCancel, s6) = MsgBoxResult.OK Then
 				If TypeOfVersion = "0" Then
-					scm.Parameters("fldKodService").Value = Ds_SprService1.tblSprService.Item(Me.BindingContext(Ds_SprService1, "tblSprService").Position).fldKodService
+					scm.Parameters("fldKodService").Value = CType(Me.BindingContext(Ds_SprService1, "tblSprService").Current, DataRowView)("fldKodService")
 					If scm.Connection.State = ConnectionState.Closed Then scm.Connection.Open()
 					' ExecuteScalar returns Nothing only when no history row uses this kind, so a
 					' single referencing row blocks the delete.
 					If scm.ExecuteScalar Is Nothing Then
-						Ds_SprService1.tblSprService.Item(Me.BindingContext(Ds_SprService1, "tblSprService").Position).Delete()
+						CType(Me.BindingContext(Ds_SprService1, "tblSprService").Current, DataRowView).Delete()
 						update_tbl()
 					Else
 						MsgBox(s1, MsgBoxStyle.Exclamation, s2)
@@ -105,13 +105,13 @@ Public Class frmSprService
 				If TypeOfVersion = "1" Then
 					' Same check as scm, with a named parameter for the SQL engine.
 					Dim dat As New SqlClient.SqlCommand("SELECT fldKodHistory FROM tblHistoryService WHERE fldKodService=@fldKodService ", odc1)
-					dat.Parameters.AddWithValue("@fldKodService", Ds_SprService1.tblSprService.Item(Me.BindingContext(Ds_SprService1, "tblSprService").Position).fldKodService)
+					dat.Parameters.AddWithValue("@fldKodService", CType(Me.BindingContext(Ds_SprService1, "tblSprService").Current, DataRowView)("fldKodService"))
 					If dat.Connection.State = ConnectionState.Closed Then dat.Connection.Open()
 					Dim res As Object = dat.ExecuteScalar
 					dat.Connection.Close()
 					dat.Dispose()
 					If res Is Nothing Then
-						Ds_SprService1.tblSprService.Item(Me.BindingContext(Ds_SprService1, "tblSprService").Position).Delete()
+						CType(Me.BindingContext(Ds_SprService1, "tblSprService").Current, DataRowView).Delete()
 						update_tbl()
 					Else
 						MsgBox(s1, MsgBoxStyle.Exclamation, s2)
