@@ -110,14 +110,14 @@ Public Class frmSprProgramms
             ' Style 1 + 32 shows OK and Cancel with a question icon, and a result of 1 means OK.
             If MsgBox(s7, 1 + 32, s6) = 1 Then
                 If TypeOfVersion = "0" Then
-                    scm.Parameters("fldKodProgramm").Value = Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position).fldKodProgramm
+                    scm.Parameters("fldKodProgramm").Value = CType(BindingContext(Ds_Programms1, "tblSprProgramms").Current, DataRowView)("fldKodProgramm")
                     If scm.Connection.State = ConnectionState.Closed Then
                         scm.Connection.Open()
                     End If
                     ' ExecuteScalar returns Nothing when no row in tblProgramms references this
                     ' code, so the program is deleted only when no computer uses it.
                     If IsNothing(scm.ExecuteScalar) = True Then
-                        Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position).Delete()
+                        CType(BindingContext(Ds_Programms1, "tblSprProgramms").Current, DataRowView).Delete()
                         update_tbl()
                     Else
                         MsgBox(s3, MsgBoxStyle.Exclamation, s2)
@@ -125,7 +125,7 @@ Public Class frmSprProgramms
                 End If
                 If TypeOfVersion = "1" Then
                     Dim cm As New SqlCommand("SELECT * FROM tblProgramms WHERE fldKodProgramm=@kod ", odc1)
-                    cm.Parameters.AddWithValue("@kod", Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position).fldKodProgramm)
+                    cm.Parameters.AddWithValue("@kod", CType(BindingContext(Ds_Programms1, "tblSprProgramms").Current, DataRowView)("fldKodProgramm"))
                     If cm.Connection.State = ConnectionState.Closed Then
                         cm.Connection.Open()
                     End If
@@ -135,7 +135,7 @@ Public Class frmSprProgramms
                     ' Same reference check as the desktop branch, run against the server
                     ' connection.
                     If IsNothing(r) = True Then
-                        Ds_Programms1.tblSprProgramms(BindingContext(Ds_Programms1, "tblsprProgramms").Position).Delete()
+                        CType(BindingContext(Ds_Programms1, "tblSprProgramms").Current, DataRowView).Delete()
                         update_tbl()
                     Else
                         MsgBox(s3, MsgBoxStyle.Exclamation, s2)
