@@ -124,7 +124,7 @@ Public Class frmSprMol
             da.SelectCommand.CommandText = "select * from tblSprMolPeople where fldKodMol='xxx'"
             da1 = New OleDbDataAdapter("select * from tblSprPeople where fldKodPeople='xxx'", c1)
             cm1 = New OleDbCommandBuilder(da1)
-            da.Fill(ds, "tblSprPeople")
+            da1.Fill(ds, "tblSprPeople")
         End If
 
         If (TypeOfVersion = "1") Then
@@ -600,6 +600,7 @@ Public Class frmSprMol
                 MsgBox("Этот сотрудник уже есть в данном списке.", _
                        MsgBoxStyle.Information, "Внимание ...")
             End If
+            cm.Connection.Dispose()
         End If
 
     End Sub
@@ -689,6 +690,7 @@ Public Class frmSprMol
                         tChange.Text = ""
                     End If
                 End If
+                cm.Connection.Dispose()
             End If
         End If
         lsv1.Select()
