@@ -176,6 +176,7 @@ Partial Public Class repo_SeleCosts
     ''' Rebuilds the site list from the current firm, shop and payer keys plus the date range.
     ''' </summary>
     Private Sub cmb_shop_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_shop.SelectedValueChanged
+        If cmb_shop.SelectedIndex < 0 Then Exit Sub
         Ds_repo_SeleCosts1.tblSite.Clear()
         cmb_site.Items.Clear()
         Dim i As Integer
