@@ -264,6 +264,21 @@ Public Class ReportsTests
         NothingShown(Report(New repo_SeleCosts, "repo_Costs", Nothing, Nothing, Nothing, pick(Jan1, Jan31)))
     End Sub
 
+    ' A device with no note and one whose payer is no firm are listed too, the latter with no payer (repo_Costs).
+    <Fact>
+    Public Sub DeviceCostsListDevicesWithoutNoteOrPayer()
+        Seed()
+        tblCommand("update tblDevice set fldNote=NULL where fldKodDevice='DV1'")
+        tblCommand("update tblDevice set fldKodPayer='xxx' where fldKodDevice='DV2'")
+        Dim pick As Action(Of Form) = Sub(f)
+                                          Dim a As DateTimePicker = f.Controls.Find("d_x1", True)(0), b As DateTimePicker = f.Controls.Find("d_x2", True)(0)
+                                          a.Value = March1 : a.Checked = True : b.Value = March31
+                                      End Sub
+        Dim t As String = Report(New repo_SeleCosts, "repo_Costs", Nothing, Nothing, Nothing, pick)
+        Assert.Contains("Принтер ( LaserJet ) | SN1 | ISN1 | 05.03.2024 | Альфа | 1000", t)
+        Assert.Contains("Принтер ( LaserJet ) | SN2 | ISN2 | 05.03.2024 |  | 1000", t)
+    End Sub
+
     <Fact>
     Public Sub GoodsCosts()
         Seed()
