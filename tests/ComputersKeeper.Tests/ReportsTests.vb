@@ -289,6 +289,18 @@ Public Class ReportsTests
         NothingShown(Report(New repo_SeleCostsOutlay, "repo_CostsOutlay", "Button8", Jan1, Jan31, issued))
     End Sub
 
+    ' Goods bought with no firm as payer, issued after goods that had one, are listed with no payer (repo_CostsOutlay).
+    <Fact>
+    Public Sub GoodsCostsShowNoPayerForGoodsWhosePayerIsNoFirm()
+        Seed()
+        tblCommand("insert into tblArrivalOutlay (fldKodArrivalOutlay, fldKodTypeOutlay, fldKodModelOutlay, fldKodSupplier, fldBillNom, fldBillDate, fldPrice, fldKodEdizm, fldQuantity, fldSum, fldDate, fldKodDepot, fldRest, fldKodPayer, fldKodAdd, fldPayNom, fldPayDate, fldWayBillNom, fldWayBillDate, fldCourseU, fldPriceU, fldNote) " &
+                   "select 'A2', fldKodTypeOutlay, fldKodModelOutlay, fldKodSupplier, fldBillNom, fldBillDate, fldPrice, fldKodEdizm, fldQuantity, fldSum, fldDate, fldKodDepot, fldRest, 'xxx', fldKodAdd, fldPayNom, fldPayDate, fldWayBillNom, fldWayBillDate, fldCourseU, fldPriceU, fldNote from tblArrivalOutlay where fldKodArrivalOutlay='A1'")
+        tblCommand("insert into tblMotionOutlay (fldKodMotion, fldKodArrivalOutlay, fldDateMotion, fldKodPlace, fldKodPeople, fldKodDepot, fldKodDevice, fldQMotion, fldSMotion, fldNote, fldOperator) values ('MT2', 'A2', '2024-03-22 00:00:00', 'P1', 'xxx', 'xxx', 'xxx', 1, 500, '', 'tester')")
+        Dim t As String = Report(New repo_SeleCostsOutlay, "repo_CostsOutlay", "Button8", March1, March31, Sub(f) Click(f, "Button6"))
+        Assert.Equal("Картриджи ( CE285A ) | 06.03.2024 | 21.03.2024 | Альфа | 500 | 1 | 500 | Альфа-Цех-Участок | Бухгалтерия |  |  | " & vbLf &
+                     "Картриджи ( CE285A ) | 06.03.2024 | 22.03.2024 |  | 500 | 1 | 500 | Альфа-Цех-Участок | Бухгалтерия |  |  | ", t)
+    End Sub
+
     ' frmShowDevice sets the device, then shows repo_SeleDevice.
     <Fact>
     Public Sub DeviceCard()
