@@ -135,17 +135,17 @@ Partial Public Class repo_SeleService
                                                + "tblSprPlace ON tblSprFirm.fldKodFirm = tblSprPlace.fldKodFirm INNER JOIN " _
                                                + "tblDevice ON tblSprPlace.fldKodPlace = tblDevice.fldKodPlace INNER JOIN " _
                                                + "tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice " _
-                                               + "WHERE (tblHistoryService.fldD1>=@fldD1) AND (tblHistoryService.fldD2<=@fldD2) " + sAdd + " group by tblsprfirm.fldname ", Me.odc1)
+                                               + "WHERE (tblHistoryService.fldD1<=@fldD2) AND (tblHistoryService.fldD2>=@fldD1) " + sAdd + " group by tblsprfirm.fldname ", Me.odc1)
 
             ' Server form of the employee path. Its own names @fldD11 and @fldD21 mean all four
             ' parameters below need values before Fill, and each half can be given different
-            ' dates. Here a record qualifies only when fldD1 is on or after @fldD1 and fldD2 is on
-            ' or before @fldD2.
+            ' dates. Here a record qualifies when fldD1 is on or before @fldD2 and fldD2 is on or
+            ' after @fldD1.
             Me.sdaSQLFirm.SelectCommand.CommandText = sdaSQLFirm.SelectCommand.CommandText + " UNION SELECT max(tblSprFirm.fldName) as fldName, '1' as k FROM tblSprFirm INNER JOIN " _
                                                + "tblSprPeople ON tblSprFirm.fldKodFirm = tblSprPeople.fldKodFirm INNER JOIN " _
                                                + "tblDevice ON tblSprPeople.fldKodPeople = tblDevice.fldKodPeople INNER JOIN " _
                                                + "tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice " _
-                                               + "WHERE (tblHistoryService.fldD1>=@fldD11) AND (tblHistoryService.fldD2<=@fldD21) " + sAdd + " group by tblsprfirm.fldname "
+                                               + "WHERE (tblHistoryService.fldD1<=@fldD21) AND (tblHistoryService.fldD2>=@fldD11) " + sAdd + " group by tblsprfirm.fldname "
 
 
             cb1 = New SqlCommandBuilder(Me.sdaSQLFirm)
