@@ -97,7 +97,7 @@ Partial Public Class repo_SeleService
             sdaDepot.SelectCommand.CommandText = "SELECT tblSprDepot.fldName, COUNT(tblSprDepot.fldKodDepot) AS k FROM (tblHistoryService INNER JOIN tblDevice ON tblHistoryService.fldKodDevice = tblDevice.fldKodDevice) INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot WHERE (tblHistoryService.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) " & sAdd1 & " GROUP BY tblSprDepot.fldName"
         End If
         If TypeOfVersion = "1" Then
-            sdaSQLDepot.SelectCommand.CommandText = "SELECT tblSprDepot.fldName, COUNT(tblSprDepot.fldKodDepot) AS k FROM tblHistoryService INNER JOIN tblDevice ON tblHistoryService.fldKodDevice = tblDevice.fldKodDevice INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot WHERE (tblHistoryService.fldD1>=@fldD1) AND (tblHistoryService.fldD2<=@fldD2) " & sAdd1 & " GROUP BY tblSprDepot.fldName"
+            sdaSQLDepot.SelectCommand.CommandText = "SELECT tblSprDepot.fldName, COUNT(tblSprDepot.fldKodDepot) AS k FROM tblHistoryService INNER JOIN tblDevice ON tblHistoryService.fldKodDevice = tblDevice.fldKodDevice INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot WHERE (tblHistoryService.fldD1<=@fldD2) AND (tblHistoryService.fldD2>=@fldD1) " & sAdd1 & " GROUP BY tblSprDepot.fldName"
 
         End If
 
@@ -212,7 +212,7 @@ Partial Public Class repo_SeleService
             sdaShop.SelectCommand.CommandText = "SELECT max(tblSprShop.fldName) as fldName, '1' as k FROM (((tblSprShop INNER JOIN tblSprPlace ON tblSprShop.fldKodShop = tblSprPlace.fldKodShop) INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm=tblSprFirm.fldKodFirm) INNER JOIN tblDevice ON tblSprPlace.fldKodPlace = tblDevice.fldKodPlace) INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 <= ?) AND (tblHistoryService.fldD2 >= ?) " & sAdd
         End If
         If TypeOfVersion = "1" Then
-            sdaSQLShop.SelectCommand.CommandText = "SELECT max(tblSprShop.fldName) as fldName, '1' as k FROM tblSprShop INNER JOIN tblSprPlace ON tblSprShop.fldKodShop = tblSprPlace.fldKodShop INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPlace.fldKodPlace = tblDevice.fldKodPlace INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) " & sAdd
+            sdaSQLShop.SelectCommand.CommandText = "SELECT max(tblSprShop.fldName) as fldName, '1' as k FROM tblSprShop INNER JOIN tblSprPlace ON tblSprShop.fldKodShop = tblSprPlace.fldKodShop INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPlace.fldKodPlace = tblDevice.fldKodPlace INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) " & sAdd
         End If
         ' m equal to s means the leading entry is selected, so no firm condition is added.
         If m <> s Then
@@ -238,7 +238,7 @@ Partial Public Class repo_SeleService
             sdaSQLShop.SelectCommand.CommandText = sdaSQLShop.SelectCommand.CommandText & " group by tblSprShop.fldName "
             ' The second SELECT uses @fldD11 and @fldD21, so each half of the UNION has its own
             ' pair of date parameters. Both pairs are set to the same dates above.
-            sdaSQLShop.SelectCommand.CommandText = sdaSQLShop.SelectCommand.CommandText & "UNION SELECT max(tblSprShop.fldName) as fldName, '1' as k FROM tblSprShop INNER JOIN tblSprPeople ON tblSprShop.fldKodShop = tblSprPeople.fldKodShop INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPeople.fldKodPeople = tblDevice.fldKodPeople INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " & sAdd
+            sdaSQLShop.SelectCommand.CommandText = sdaSQLShop.SelectCommand.CommandText & "UNION SELECT max(tblSprShop.fldName) as fldName, '1' as k FROM tblSprShop INNER JOIN tblSprPeople ON tblSprShop.fldKodShop = tblSprPeople.fldKodShop INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPeople.fldKodPeople = tblDevice.fldKodPeople INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " & sAdd
         End If
         ' The firm filter is repeated for the second SELECT of the UNION.
         If m <> s Then
@@ -330,7 +330,7 @@ Partial Public Class repo_SeleService
 
         End If
         If TypeOfVersion = "1" Then
-            sdaSQLSite.SelectCommand.CommandText = "SELECT max(tblSite.fldNameSite) as fldNameSite, '1' as k FROM tblSite INNER JOIN tblSprPlace ON tblSite.fldKodSite=tblSprPlace.fldKodSite INNER JOIN tblSprShop ON tblSprPlace.fldKodShop=tblSprShop.fldKodShop INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPlace.fldKodPlace = tblDevice.fldKodPlace INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) " & sAdd
+            sdaSQLSite.SelectCommand.CommandText = "SELECT max(tblSite.fldNameSite) as fldNameSite, '1' as k FROM tblSite INNER JOIN tblSprPlace ON tblSite.fldKodSite=tblSprPlace.fldKodSite INNER JOIN tblSprShop ON tblSprPlace.fldKodShop=tblSprShop.fldKodShop INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPlace.fldKodPlace = tblDevice.fldKodPlace INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) " & sAdd
         End If
         If m <> s Then
             If TypeOfVersion = "0" Then
@@ -359,7 +359,7 @@ Partial Public Class repo_SeleService
         End If
         If TypeOfVersion = "1" Then
             sdaSQLSite.SelectCommand.CommandText = sdaSQLSite.SelectCommand.CommandText & " GROUP BY tblSite.fldNameSite"
-            sdaSQLSite.SelectCommand.CommandText = sdaSQLSite.SelectCommand.CommandText & " UNION SELECT max(tblSite.fldNameSite) as fldNameSite, '1' as k FROM tblSite INNER JOIN tblSprPeople ON tblSite.fldKodSite=tblSprPeople.fldKodSite INNER JOIN tblSprShop ON tblSprPeople.fldKodShop=tblSprShop.fldKodShop INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPeople.fldKodPeople = tblDevice.fldKodPeople INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " & sAdd
+            sdaSQLSite.SelectCommand.CommandText = sdaSQLSite.SelectCommand.CommandText & " UNION SELECT max(tblSite.fldNameSite) as fldNameSite, '1' as k FROM tblSite INNER JOIN tblSprPeople ON tblSite.fldKodSite=tblSprPeople.fldKodSite INNER JOIN tblSprShop ON tblSprPeople.fldKodShop=tblSprShop.fldKodShop INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm=tblSprFirm.fldKodFirm INNER JOIN tblDevice ON tblSprPeople.fldKodPeople = tblDevice.fldKodPeople INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " & sAdd
 
         End If
         If m <> s Then
