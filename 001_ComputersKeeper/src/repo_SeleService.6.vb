@@ -108,7 +108,7 @@ Partial Public Class repo_SeleService
                     "INNER JOIN tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm " &
                     "INNER JOIN tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop " &
                     "INNER JOIN tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite " &
-                    "WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) " & sAdd
+                    "WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) " & sAdd
         End If
         ' Each filter must be appended here, after its branch's WHERE and before that branch's
         ' GROUP BY. If it were added after the next UNION, it would bind to the wrong branch.
@@ -159,7 +159,7 @@ Partial Public Class repo_SeleService
                     "INNER JOIN tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm " &
                     "INNER JOIN tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop " &
                     "INNER JOIN tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite " &
-                    "WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " & sAdd
+                    "WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " & sAdd
         End If
         ' The person filter applies only to this branch. The place filter applies only to the
         ' first, and the depot filter only to the third.
@@ -201,7 +201,7 @@ Partial Public Class repo_SeleService
                     "INNER JOIN tblSprType on tblDevice.fldKodType=tblSprType.fldKodType " &
                     "INNER JOIN tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice " &
                     "INNER JOIN tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot " &
-                    "WHERE (tblHistoryService.fldD1 >= @fldD12) AND (tblHistoryService.fldD2 <= @fldD22) " & sAdd1
+                    "WHERE (tblHistoryService.fldD1 <= @fldD22) AND (tblHistoryService.fldD2 >= @fldD12) " & sAdd1
         End If
         If sDepot <> s Then
             If TypeOfVersion = "0" Then sdaType.SelectCommand.CommandText += " AND (tblSprDepot.fldName = '" & Replace(sDepot, "'", "''") & "') "
