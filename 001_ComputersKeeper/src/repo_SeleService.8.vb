@@ -133,8 +133,8 @@ Partial Public Class repo_SeleService
             & sAdd
         End If
         If TypeOfVersion = "1" Then
-            ' The SQL Server text keeps only records whose whole span fldD1..fldD2 lies inside the
-            ' chosen period. Each unioned part has its own named date pair: @fldD1/@fldD2 here,
+            ' The SQL Server text keeps records whose span fldD1..fldD2 overlaps the chosen
+            ' period. Each unioned part has its own named date pair: @fldD1/@fldD2 here,
             ' then @fldD11/@fldD21 and @fldD12/@fldD22.
             sdaSQLOperator.SelectCommand.CommandText = ("SELECT " & "'" & "1" & "'" & " AS k, " + _
                 "MAX(tblHistoryService.fldOperator1) AS fldOperator " + _
@@ -146,7 +146,7 @@ Partial Public Class repo_SeleService
             "tblSprFirm ON tblSprPlace.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN " + _
             "tblSprShop ON tblSprPlace.fldKodShop = tblSprShop.fldKodShop INNER JOIN " + _
             "tblSite ON tblSprPlace.fldKodSite = tblSite.fldKodSite " + _
-            "WHERE (tblHistoryService.fldD1 >= @fldD1) AND (tblHistoryService.fldD2 <= @fldD2) ") _
+            "WHERE (tblHistoryService.fldD1 <= @fldD2) AND (tblHistoryService.fldD2 >= @fldD1) ") _
             & sAdd
         End If
 
@@ -242,7 +242,7 @@ Partial Public Class repo_SeleService
             "tblSprFirm ON tblSprPeople.fldKodFirm = tblSprFirm.fldKodFirm INNER JOIN " + _
             "tblSprShop ON tblSprPeople.fldKodShop = tblSprShop.fldKodShop INNER JOIN " + _
             "tblSite ON tblSprPeople.fldKodSite = tblSite.fldKodSite " + _
-            "WHERE (tblHistoryService.fldD1 >= @fldD11) AND (tblHistoryService.fldD2 <= @fldD21) " _
+            "WHERE (tblHistoryService.fldD1 <= @fldD21) AND (tblHistoryService.fldD2 >= @fldD11) " _
             & sAdd
         End If
         ' In the person part, firm, shop and site are matched through tblSprPeople instead of
@@ -330,7 +330,7 @@ Partial Public Class repo_SeleService
             "tblSprType on tblDevice.fldKodType=tblSprType.fldKodType INNER JOIN " + _
             "tblHistoryService ON tblDevice.fldKodDevice = tblHistoryService.fldKodDevice INNER JOIN " + _
             "tblSprDepot ON tblDevice.fldKodDepot = tblSprDepot.fldKodDepot " + _
-            "WHERE (tblHistoryService.fldD1 >= @fldD12) AND (tblHistoryService.fldD2 <= @fldD22) " _
+            "WHERE (tblHistoryService.fldD1 <= @fldD22) AND (tblHistoryService.fldD2 >= @fldD12) " _
             & sAdd1
         End If
 
