@@ -257,19 +257,19 @@ Public Class repo_place
 
     ' When eckb1 is False, only rows whose fldKodDevice1 is "xxx" are kept for export. Delete only
     ' marks rows from Fill as deleted, so the For Each over Rows can go on.
+    Dim dsExp As DataSet = Me.Ds_Repo_Device1.Copy()
     If Not eckb1 Then
-      For Each dr As DataRow In Me.Ds_Repo_Device1.Tables(0).Rows
+      For Each dr As DataRow In dsExp.Tables(0).Rows
         If dr.Item("fldKodDevice1") <> "xxx" Then
           dr.Delete()
         End If
       Next
     End If
-    ' This removes the marked rows from Ds_Repo_Device1 for the rest of the form's life, so a
-    ' later export starts from the reduced set.
-    Me.Ds_Repo_Device1.AcceptChanges()
+    ' This removes the marked rows from the copy only; the report keeps every row.
+    dsExp.AcceptChanges()
 
     Me.Cursor = Cursors.WaitCursor
-    Export_At_Excel("WorkPlace.xlt", "Place", Ds_Repo_Device1, "tblDevice", 12, 12, True, 12, 12, str_hdr, colcount, False)
+    Export_At_Excel("WorkPlace.xlt", "Place", dsExp, "tblDevice", 12, 12, True, 12, 12, str_hdr, colcount, False)
 
     Me.Cursor = Cursors.Default
   End Sub
