@@ -135,6 +135,15 @@ Public Class ReportsTests
         NothingShown(Report(New repo_seleProgramms, "repo_programms", "Button4", Jan1, Jan31))
     End Sub
 
+    ' The report's labels of the employee and the workplace a program is set up for.
+    <Fact>
+    Public Sub ProgramsReportLabelsTheEmployeeAndTheWorkplace()
+        Seed()
+        Dim t As String = Report(New repo_seleProgramms, "repo_programms", "Button4", March1, March31)
+        Assert.Contains("s5 = Сотрудник - " & vbLf, t.Replace(vbCr, ""))
+        Assert.Contains("s15 = Раб.место - " & vbLf, t.Replace(vbCr, ""))
+    End Sub
+
     <Fact>
     Public Sub ServiceOfThePeriod()
         Seed()
