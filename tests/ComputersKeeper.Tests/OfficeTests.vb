@@ -363,4 +363,29 @@ Public Class OfficeTests
         Assert.Equal("SN-2", tblCommand1("select fldSerNom from tblDevice where fldKodDevice='D2'"))
     End Sub
 
+    ' The list of an employee's (or a workplace's) devices, components left out, exported twice from its report
+    ' window, where its only device is a component of another: each export writes its sheet.
+    <Theory, InlineData("repo_people", "fldKodPeople"), InlineData("repo_place", "fldKodPlace")>
+    Public Sub DeviceListOfAnEmployeeOrWorkplaceExportsAgain(ByVal report As String, ByVal holder As String)
+        Prepare(True)
+        For Each s As String In {
+            "insert into tblSprFirm (fldKodFirm, fldName) values ('F1', 'Альфа')",
+            "insert into tblSprShop (fldKodShop, fldName, fldKodFirm) values ('S1', 'Цех', 'F1')",
+            "insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm) values ('T1', 'Участок', 'S1', 'F1')",
+            "insert into tblSprPlace (fldKodPlace, fldName, fldNetName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldKodDomain, fldHar, fldAdr) values ('P1', 'Бухгалтерия', 'PC1', 'F1', 'S1', 'T1', 'xxx', '1', '', '')",
+            "insert into tblSprPeople (fldKodPeople, fldFio, fldDol, fldKodFirm, fldKodShop, fldKodSite, fldKodPlace, fldKodDomain) values ('E1', 'Иванов', 'Инженер', 'F1', 'S1', 'T1', 'xxx', '1')",
+            "update tblDevice set fldKodDevice1 = 'D2', fldKodDepot = 'xxx', " & holder & " = '" & If(holder = "fldKodPeople", "E1", "P1") & "' where fldKodDevice = 'D1'"}
+            tblCommand(s)
+        Next
+        strKodPeople = "E1" : strKodPlace = "P1" : eckb1 = False
+        Using f As Form = CType(Activator.CreateInstance(GetType(Module_main).Assembly.GetType("Computers_Keeper." & report)), Form)
+            f.Show()
+            For n As Integer = 1 To 2
+                Run(f, "MenuItem1_Click")
+                Application.RaiseIdle(EventArgs.Empty)
+                Assert.Equal(n, Directory.GetFiles(Docs, "*.xls").Length)
+            Next
+        End Using
+    End Sub
+
 End Class
