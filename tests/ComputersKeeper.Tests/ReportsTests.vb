@@ -144,6 +144,33 @@ Public Class ReportsTests
         Assert.Contains("s15 = Раб.место - " & vbLf, t.Replace(vbCr, ""))
     End Sub
 
+    ' A group barred from one firm, every firm chosen: a division name both firms use lists the other firm's sections only.
+    <Fact>
+    Public Sub ProgramsFilterListsNoSectionOfABarredFirm()
+        Seed()
+        For Each s As String In {
+            "insert into tblSprFirm (fldKodFirm, fldName) values ('F2', 'Бета')",
+            "insert into tblSprShop (fldKodShop, fldName, fldKodFirm) values ('S2', 'Цех', 'F2')",
+            "insert into tblSite (fldKodSite, fldNameSite, fldKodShop, fldKodFirm) values ('T2', 'Отдел', 'S2', 'F2')",
+            "insert into tblSprPlace (fldKodPlace, fldName, fldNetName, fldKodFirm, fldKodShop, fldKodSite, fldKodPeople, fldKodDomain, fldHar, fldAdr) values ('P2', 'Касса', 'PC2', 'F2', 'S2', 'T2', 'xxx', '1', '', '')",
+            "insert into tblProgramms (fldKodProg, fldKodProgramm, fldKodPlace, fldKodPeople, fldDateSetup) values ('PG2', 'PR1', 'P2', 'xxx', '2024-03-13 00:00:00')",
+            "insert into tblGrFirm (fldKodGrFirm, fldKodGr, fldKodFirm) values ('b1', 'g2', 'F1')"}
+            tblCommand(s)
+        Next
+        Dim sites As String() = Nothing
+        NameGr = "Бухгалтерия" : KodGr = "g2"
+        Try
+            Report(New repo_seleProgramms, "repo_programms", "Button4", March1, March31,
+                   Sub(f)
+                       CType(f.Controls.Find("cmb_shop", True)(0), ComboBox).SelectedItem = "Цех"
+                       sites = CType(f.Controls.Find("cmb_site", True)(0), ComboBox).Items.Cast(Of String).ToArray
+                   End Sub)
+        Finally
+            NameGr = Str_Name_Adm : KodGr = "1"
+        End Try
+        Assert.Equal({"Все", "Отдел"}, sites)
+    End Sub
+
     <Fact>
     Public Sub ServiceOfThePeriod()
         Seed()
