@@ -666,4 +666,25 @@ Module Module_main
     End Sub
 
 
+    ''' <summary>
+    ''' Adds a copy of the icon in b to iml and keeps the copy in owned, so the icon's stream is
+    ''' closed at once and ClearIcons releases the copy when the tree is rebuilt. The icon's index
+    ''' is iml.Images.Count - 1.
+    ''' </summary>
+    Public Sub AddIcon(ByVal iml As ImageList, ByVal owned As List(Of Image), ByVal b As Byte())
+        Using ms As New System.IO.MemoryStream(b), src As Image = Image.FromStream(ms)
+            owned.Add(New Bitmap(src))
+        End Using
+        iml.Images.Add(owned(owned.Count - 1))
+    End Sub
+
+    ''' <summary>Empties iml and releases the icons that AddIcon kept in owned.</summary>
+    Public Sub ClearIcons(ByVal iml As ImageList, ByVal owned As List(Of Image))
+        iml.Images.Clear()
+        For Each im As Image In owned
+            im.Dispose()
+        Next
+        owned.Clear()
+    End Sub
+
 End Module

@@ -414,11 +414,7 @@ Public Class repo_SeleDeviceAll
         trv1.Nodes.Clear()
         ' Images are cleared together with the nodes, so image indexes restart at 0 and match the
         ' nodes added below.
-        iml1.Images.Clear()
-        For Each imOld As Image In imlOwned
-            imOld.Dispose()
-        Next
-        imlOwned.Clear()
+        ClearIcons(iml1, imlOwned)
 
         'Очищаем переменные
         Ds_repo_SeleDeviceAll1.tblSprModel.Clear()
@@ -463,10 +459,7 @@ Public Class repo_SeleDeviceAll
         If Ds_repo_SeleDeviceAll1.tblSprType.Count > 0 Then
             For Each dr In Ds_repo_SeleDeviceAll1.Tables("tblSprType").Rows
                 '==========
-                Using ms As New IO.MemoryStream(CType(dr("fldIcoType"), Byte())), src As Image = Image.FromStream(ms)
-                    imlOwned.Add(New Bitmap(src))
-                End Using
-                iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                AddIcon(iml1, imlOwned, CType(dr("fldIcoType"), Byte()))
                 ' The icon was just appended, so its index is Count - 1.
                 drTreeTypeNode = New TreeNode(dr("fldNameType"), iml1.Images.Count - 1, iml1.Images.Count - 1)
                 sType = "fldKodType = '" + dr("fldKodType") + "'"
@@ -475,10 +468,7 @@ Public Class repo_SeleDeviceAll
                 chlTypeRows = Ds_repo_SeleDeviceAll1.Tables("tblSprModel").Select(sType, "fldNameModel", DataViewRowState.CurrentRows)
                 For Each chlTypeRow As DataRow In chlTypeRows
 
-                    Using ms As New IO.MemoryStream(CType(chlTypeRow("fldIcoModel"), Byte())), src As Image = Image.FromStream(ms)
-                        imlOwned.Add(New Bitmap(src))
-                    End Using
-                    iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                    AddIcon(iml1, imlOwned, CType(chlTypeRow("fldIcoModel"), Byte()))
                     drTreeModelNode = New TreeNode(chlTypeRow("fldNameModel"), iml1.Images.Count - 1, iml1.Images.Count - 1)
                     drTreeTypeNode.Nodes.Add(drTreeModelNode)
 

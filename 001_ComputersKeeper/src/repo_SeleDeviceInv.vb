@@ -620,11 +620,7 @@ Public Class repo_SeleDeviceInv
         ' Rebuilding drops every check mark the user set, including when focus merely leaves a
         ' number box.
         trv1.Nodes.Clear()
-        iml1.Images.Clear()
-        For Each imOld As Image In imlOwned
-            imOld.Dispose()
-        Next
-        imlOwned.Clear()
+        ClearIcons(iml1, imlOwned)
         Dim tn_trv1, tn_trv2 As TreeNode
 
         Dim dr, dr_model As DataRow
@@ -865,12 +861,7 @@ Public Class repo_SeleDeviceInv
 
                 Dim b() As Byte
                 b = dr.Item("fldIcoType")
-                Dim img As Image
-                Using ms As New MemoryStream(b), src As Image = Image.FromStream(ms)
-                    img = New Bitmap(src)
-                End Using
-                imlOwned.Add(img)
-                iml1.Images.Add(img)
+                AddIcon(iml1, imlOwned, b)
 
                 ' Each icon is added just before its node, so Images.Count - 1 is the index of
                 ' that node's own image. Clearing iml1 first keeps the indices in step with the
@@ -886,12 +877,7 @@ Public Class repo_SeleDeviceInv
 
                         Dim b_model() As Byte
                         b_model = dr_model.Item("fldIcoModel")
-                        Dim img_model As Image
-                        Using ms_model As New MemoryStream(b_model), src_model As Image = Image.FromStream(ms_model)
-                            img_model = New Bitmap(src_model)
-                        End Using
-                        imlOwned.Add(img_model)
-                        iml1.Images.Add(img_model)
+                        AddIcon(iml1, imlOwned, b_model)
 
                         tn_trv2 = New TreeNode(dr_model.Item("fldNameModel"), iml1.Images.Count - 1, iml1.Images.Count - 1)
                         tn_trv1.Nodes.Add(tn_trv2)

@@ -688,11 +688,7 @@ Public Class repo_SeleDeviceUst
         ' Nodes go before images so no node is left pointing at a removed image. The image list
         ' restarts at index 0 on every rebuild.
         trv1.Nodes.Clear()
-        iml1.Images.Clear()
-        For Each imOld As Image In imlOwned
-            imOld.Dispose()
-        Next
-        imlOwned.Clear()
+        ClearIcons(iml1, imlOwned)
         Ds_repo_SeleDeviceUst1.tblSprType.Clear()
 
         Dim r As DataRow
@@ -972,10 +968,7 @@ Public Class repo_SeleDeviceUst
                 ' index. A DBNull in fldIcoType makes the CType throw InvalidCastException. Bytes
                 ' that are not an image make Image.FromStream throw. The icon is copied, so its
                 ' stream can be closed.
-                Using ms As New System.IO.MemoryStream(CType(r("fldIcoType"), Byte())), src As Image = Image.FromStream(ms)
-                    imlOwned.Add(New Bitmap(src))
-                End Using
-                iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                AddIcon(iml1, imlOwned, CType(r("fldIcoType"), Byte()))
                 Dim node As New TreeNode(Trim(CType(r("fldNameType"), String)), iml1.Images.Count - 1, iml1.Images.Count - 1)
                 ' DataTable.Select filter; quotes in the code are doubled here as in SQL. Models
                 ' attach only to the type whose code they carry, sorted by name. A model whose
@@ -985,10 +978,7 @@ Public Class repo_SeleDeviceUst
                 drarray = Ds_repo_SeleDeviceUst1.tblSprModel.Select(z1, z2, DataViewRowState.CurrentRows)
                 If drarray.Length > 0 Then
                     For Each dr In drarray
-                        Using ms As New System.IO.MemoryStream(CType(dr("fldIcoModel"), Byte())), src As Image = Image.FromStream(ms)
-                            imlOwned.Add(New Bitmap(src))
-                        End Using
-                        iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                        AddIcon(iml1, imlOwned, CType(dr("fldIcoModel"), Byte()))
                         Dim node1 As New TreeNode(CType(dr("fldNameModel"), String), iml1.Images.Count - 1, iml1.Images.Count - 1)
                         node.Nodes.Add(node1)
                     Next

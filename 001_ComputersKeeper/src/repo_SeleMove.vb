@@ -299,11 +299,7 @@ Public Class repo_SeleMove
             Me.cmb_people.Enabled = False
 
             Me.trv1.Nodes.Clear()
-            Me.iml1.Images.Clear()
-            For Each imOld As Image In imlOwned
-                imOld.Dispose()
-            Next
-            imlOwned.Clear()
+            ClearIcons(iml1, imlOwned)
 
         End If
     End Sub
@@ -821,11 +817,7 @@ Public Class repo_SeleMove
 
         Dim TreeNode1 As TreeNode, TreeNode2 As TreeNode
         trv1.Nodes.Clear()
-        Me.iml1.Images.Clear()
-        For Each imOld As Image In imlOwned
-            imOld.Dispose()
-        Next
-        imlOwned.Clear()
+        ClearIcons(iml1, imlOwned)
 
         Ds_repo_SeleMove1.tblSprType.Clear()
         If TypeOfVersion = "0" Then
@@ -971,10 +963,7 @@ Public Class repo_SeleMove
                 ' and images stay paired only while iml1 is cleared together with trv1.Nodes. The
                 ' icon is copied, so its MemoryStream can be closed. fldIcoType must hold bytes,
                 ' since DBNull cannot be cast to Byte().
-                Using ms As New System.IO.MemoryStream(CType(dr("fldIcoType"), Byte())), src As Image = System.Drawing.Image.FromStream(ms)
-                    imlOwned.Add(New Bitmap(src))
-                End Using
-                Me.iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                AddIcon(iml1, imlOwned, CType(dr("fldIcoType"), Byte()))
                 TreeNode1 = New TreeNode(Trim(dr("fldNameType")), iml1.Images.Count - 1, iml1.Images.Count - 1)
                 rwFilter = "fldKodType = '" + dr("fldKodType") + "'"
                 sortOrder = "fldNameModel"
@@ -983,10 +972,7 @@ Public Class repo_SeleMove
                 drarray = Ds_repo_SeleMove1.tblSprModel.Select(rwFilter, sortOrder, DataViewRowState.CurrentRows)
                 If drarray.Length > 0 Then
                     For Each drw In drarray
-                        Using ms As New System.IO.MemoryStream(CType(drw("fldIcoModel"), Byte())), src As Image = System.Drawing.Image.FromStream(ms)
-                            imlOwned.Add(New Bitmap(src))
-                        End Using
-                        Me.iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                        AddIcon(iml1, imlOwned, CType(drw("fldIcoModel"), Byte()))
                         TreeNode2 = New TreeNode(drw("fldNameModel"), iml1.Images.Count - 1, iml1.Images.Count - 1)
 
                         TreeNode1.Nodes.Add(TreeNode2)

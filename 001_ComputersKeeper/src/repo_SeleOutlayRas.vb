@@ -130,11 +130,7 @@ Public Class repo_SeleOutlayRas
         ' Node image indexes are positions in iml1, so the tree and the image list are cleared and
         ' refilled together.
         trv1.Nodes.Clear()
-        iml1.Images.Clear()
-        For Each imOld As Image In imlOwned
-            imOld.Dispose()
-        Next
-        imlOwned.Clear()
+        ClearIcons(iml1, imlOwned)
 
         ' Fill appends rows, so without this a rebuild would list every type twice.
         Ds_repo_SeleOutlayRas1.tblTypeOutlay.Clear()
@@ -248,10 +244,7 @@ Public Class repo_SeleOutlayRas
             For Each drp In Ds_repo_SeleOutlayRas1.Tables("tblTypeOutlay").Rows
                 ' The icon is copied, so its MemoryStream can be closed. A DBNull icon makes the
                 ' Byte() cast throw.
-                Using ms As New MemoryStream(CType(drp.Item("fldIcoTypeOutlay"), Byte())), src As Image = Image.FromStream(ms)
-                    imlOwned.Add(New Bitmap(src))
-                End Using
-                iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                AddIcon(iml1, imlOwned, CType(drp.Item("fldIcoTypeOutlay"), Byte()))
 
                 ' Count - 1 is the index of the icon just added, used for both the normal and the
                 ' selected state.
@@ -269,10 +262,7 @@ Public Class repo_SeleOutlayRas
                     For Each drc In drarray
 
 
-                        Using ms As New MemoryStream(CType(drc.Item("fldIcoModelOutlay"), Byte())), src As Image = Image.FromStream(ms)
-                            imlOwned.Add(New Bitmap(src))
-                        End Using
-                        iml1.Images.Add(imlOwned(imlOwned.Count - 1))
+                        AddIcon(iml1, imlOwned, CType(drc.Item("fldIcoModelOutlay"), Byte()))
 
                         tn2 = New TreeNode((drc.Item("fldNameModelOutlay")), iml1.Images.Count - 1, iml1.Images.Count - 1)
 
