@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Issue 13, jobs 1 and 3: components put into a container (a depot's devices form and the device tree), and the
+' Components put into a container (a depot's devices form and the device tree), and the
 ' workplace and employee forms the tree opens (frmDevicePlace, frmDevicePeople).
 <Collection("db")>
 Public Class ComponentsTests
@@ -43,7 +43,7 @@ Public Class ComponentsTests
         Run(f, item)
     End Sub
 
-    ' Job 1: a depot's devices (frmArrival, as the device tree opens it): a system unit added as a container and a
+    ' A depot's devices (frmArrival, as the device tree opens it): a system unit added as a container and a
     ' monitor; the monitor is put into the unit and is its component after reopening.
     <Fact>
     Public Sub DepotFormPutsADeviceIntoAContainer()
@@ -81,7 +81,7 @@ Public Class ComponentsTests
         Return f
     End Function
 
-    ' Job 3: Дерево устройств: a depot's monitor is put into its system unit and shows under it after reopening.
+    ' Дерево устройств: a depot's monitor is put into its system unit and shows under it after reopening.
     <Fact>
     Public Sub TreeAttachesADeviceToAContainer()
         Setup()
@@ -112,7 +112,7 @@ Public Class ComponentsTests
                End Sub
     End Function
 
-    ' Job 3: the tree's Рабочее место (frmDevicePlace) lists the workplace's devices and gives one to the employee;
+    ' The tree's Рабочее место (frmDevicePlace) lists the workplace's devices and gives one to the employee;
     ' its Сотрудник (frmDevicePeople) lists the employee's device and hands it in to the depot.
     <Fact>
     Public Sub WorkplaceAndEmployeeFormsListAndMoveTheirDevices()
@@ -163,7 +163,7 @@ Public Class ComponentsTests
         Assert.Equal("xxx|xxx|1", Holder("d3"))
     End Sub
 
-    ' Issue 33: the device taken (Захватить обьект) is deleted, the last of its holder, so no device is selected;
+    ' The device taken (Захватить обьект) is deleted, the last of its holder, so no device is selected;
     ' Переместить в контейнер then does nothing.
     <Fact>
     Public Sub TreeMoveWithNoDeviceSelectedDoesNothing()

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Issue 13: devices in depots, at workplaces and with employees, the device tree, moves, history, service, acts and
+' Devices in depots, at workplaces and with employees, the device tree, moves, history, service, acts and
 ' the recycle bin, driven through the forms as the main window's menu opens them.
 <Collection("db")>
 Public Class DevicesTests
@@ -26,7 +26,7 @@ Public Class DevicesTests
         Return Application.OpenForms.OfType(Of T).Last
     End Function
 
-    ' Job 1: На складах → frmShowDevice: add a device, fill its details, clone it, delete to the recycle bin.
+    ' На складах → frmShowDevice: add a device, fill its details, clone it, delete to the recycle bin.
     <Fact>
     Public Sub DepotDevicesAreAddedDetailedClonedAndDeleted()
         Setup()
@@ -100,7 +100,7 @@ Public Class DevicesTests
         End Try
     End Sub
 
-    ' Job 7: Корзина устройств: one deleted device is restored to its depot, the other deleted for good.
+    ' Корзина устройств: one deleted device is restored to its depot, the other deleted for good.
     <Fact>
     Public Sub RecycleBinRestoresAndPurges()
         Setup()
@@ -125,7 +125,7 @@ Public Class DevicesTests
         Assert.Equal("0", Q("select count(*) from tblRecycleDevice"))
     End Sub
 
-    ' Job 7 with two devices at once: the workplace's and the employee's devices, deleted to the bin, are restored
+    ' Корзина устройств with two devices at once: the workplace's and the employee's devices, deleted to the bin, are restored
     ' together to where they were, then (deleted again) purged together; each time the list empties and the bin,
     ' reopened, is empty.
     <Fact>
@@ -157,7 +157,7 @@ Public Class DevicesTests
         Assert.Equal("0", tblCommand1("select count(*) from tblRecycleDevice"))
     End Sub
 
-    ' Job 3: Дерево устройств: a depot's container with a component goes to a workplace, then to an employee, then
+    ' Дерево устройств: a depot's container with a component goes to a workplace, then to an employee, then
     ' back to the depot (frmShowPlace/frmShowPeople/frmSeleDepot, then frmPlacing); the component follows each time.
     <Fact>
     Public Sub TreeMovesAContainerWithItsComponentBetweenHolders()
@@ -194,7 +194,7 @@ Public Class DevicesTests
         f.Close()
     End Sub
 
-    ' Job 2: На рабочих местах / Выданные сотрудникам: frmShowSeleDevice offers the types and models of the devices at
+    ' На рабочих местах / Выданные сотрудникам: frmShowSeleDevice offers the types and models of the devices at
     ' workplaces (1) or with employees (2) only.
     <Fact>
     Public Sub DevicesByModelAtWorkplacesOrWithEmployees()
@@ -212,7 +212,7 @@ Public Class DevicesTests
         kod_ShowDevice = 0
     End Sub
 
-    ' Job 4: a move with automatic history (AutoHistoryForDevice) from the depot to a workplace in frmShowDevice: the
+    ' A move with automatic history (AutoHistoryForDevice) from the depot to a workplace in frmShowDevice: the
     ' record keeps the old place, the device (and its component) the new one; frmShowHistoryMove lists the record.
     <Fact>
     Public Sub MoveWritesHistoryOfTheOldPlaceAndTheListShowsIt()
@@ -243,7 +243,7 @@ Public Class DevicesTests
         h.Dispose()
     End Sub
 
-    ' Issue 20: a device added in На складах (frmShowDevice) is edited in the depot form (frmArrival) and saved: its
+    ' A device added in На складах (frmShowDevice) is edited in the depot form (frmArrival) and saved: its
     ' price and inventory number reach tblDevice.
     <Fact>
     Public Sub DepotFormSavesADeviceAddedInTheDepotList()
@@ -267,7 +267,7 @@ Public Class DevicesTests
         Assert.Equal("INV-8|900.0", Q("select fldInvNom || '|' || fldPrice from tblDevice"))
     End Sub
 
-    ' Issue 20: Устройства › Дерево устройств opens again after the depot's form (Склад) was opened and a device went from
+    ' Устройства › Дерево устройств opens again after the depot's form (Склад) was opened and a device went from
     ' the depot to a workplace through the tree's own menu (the other device stays in the depot).
     <Fact>
     Public Sub TreeOpensAgainAfterAMove()
@@ -292,7 +292,7 @@ Public Class DevicesTests
         m.Dispose()
     End Sub
 
-    ' Issue 20: a move through the tree of a device with movement history on, with a note; История перемещений lists
+    ' A move through the tree of a device with movement history on, with a note; История перемещений lists
     ' the move with its note and its user.
     <Fact>
     Public Sub TreeMoveWithHistoryIsListedWithItsNote()
@@ -322,7 +322,7 @@ Public Class DevicesTests
         h1.Dispose()
     End Sub
 
-    ' Job 8: the receipt order and the requisition of a depot's devices (frmShowDevice → frmYourSelect → frmArrivalOrder
+    ' The receipt order and the requisition of a depot's devices (frmShowDevice → frmYourSelect → frmArrivalOrder
     ' / frmArrivalDemand) list the devices checked, with inventory number and price, and name the depot.
     <Fact>
     Public Sub ReceiptOrderAndRequisitionListTheCheckedDevices()
@@ -357,7 +357,7 @@ Public Class DevicesTests
         fd.Close()
     End Sub
 
-    ' Job 5: the first service record of a device (frmShowDevice → "История обслуживания", asked to start one →
+    ' The first service record of a device (frmShowDevice → "История обслуживания", asked to start one →
     ' frmSprHistory) is kept with its price, and its technician gets a pay line.
     <Fact>
     Public Sub ServiceHistoryIsStartedWithTheTechnician()
@@ -398,7 +398,7 @@ Public Class DevicesTests
         Assert.Equal("sp1", Q("select fldKodServicePeople from tblHistoryServicePeople"))
     End Sub
 
-    ' Job 6: the OS-1 act for a device (repo_SeleCertificateInput, asked to load the device's data) is saved in
+    ' The OS-1 act for a device (repo_SeleCertificateInput, asked to load the device's data) is saved in
     ' tblCertificate and reaches the act's viewer (repo_CertificateInput).
     <Fact>
     Public Sub CertificateActTakesTheDeviceAndReachesItsViewer()
@@ -418,7 +418,7 @@ Public Class DevicesTests
         v.Close() : owner.Close()
     End Sub
 
-    ' Job 1: a depot's devices (frmArrival, as the device tree opens it): a device added with its bill, price,
+    ' A depot's devices (frmArrival, as the device tree opens it): a device added with its bill, price,
     ' warranty and inventory number is kept in that depot.
     <Fact>
     Public Sub DepotFormAddsADeviceWithBillPriceAndWarranty()
@@ -438,7 +438,7 @@ Public Class DevicesTests
         Assert.Equal("2500", Q("select fldPrice from tblDevice"))
     End Sub
 
-    ' Issue 31: with no supplier in the list the supplier box stays empty, and a device is still added to the depot.
+    ' With no supplier in the list the supplier box stays empty, and a device is still added to the depot.
     <Fact>
     Public Sub DepotFormAddsADeviceWhenNoSupplierIsListed()
         Setup()

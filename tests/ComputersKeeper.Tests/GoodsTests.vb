@@ -222,7 +222,7 @@ Public Class GoodsTests
         fo.Close()
     End Sub
 
-    ' Issue 31: a whole batch moved to the depot it already sits in is not offered a merge with itself and keeps its quantity.
+    ' A whole batch moved to the depot it already sits in is not offered a merge with itself and keeps its quantity.
     <Fact>
     Public Sub StockMovedToItsOwnDepotIsKept()
         Seed()

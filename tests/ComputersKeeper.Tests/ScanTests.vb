@@ -165,7 +165,7 @@ Public Class ScanTests
         k.Close()
     End Sub
 
-    ' Issue 31: an event's icon changed (btn_Img) to a 48x48 picture from frmIcon is kept whole in tblEvent.
+    ' An event's icon changed (btn_Img) to a 48x48 picture from frmIcon is kept whole in tblEvent.
     <Fact>
     Public Sub EventIconIsChanged()
         Fresh()

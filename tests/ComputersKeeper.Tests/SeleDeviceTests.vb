@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Issue 13, job 2 (На рабочих местах / Выданные сотрудникам, as main's People(place, kod) opens them).
+' The device choice of На рабочих местах / Выданные сотрудникам, as main's People(place, kod) opens it.
 <Collection("db")>
 Public Class SeleDeviceTests
 
@@ -10,7 +10,7 @@ Public Class SeleDeviceTests
         Dev("d1", "M1", "xxx", "p1", "xxx") : Dev("d2", "M2", "xxx", "xxx", "e1")
     End Sub
 
-    ' Job 2: the dialog (modal, owned by the main window) offers only the model held at workplaces (1) or by
+    ' The dialog (modal, owned by the main window) offers only the model held at workplaces (1) or by
     ' employees (2); the model picked goes to the card (frmSprPeopleNew) as its filter.
     ' This copy is unregistered: count_Place = count_People = m_place = m_people = 0, and a card that would list
     ' one workplace or employee says "Максимальное количество для данной версии = 0" / "Число пользователей для

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Issue 13, job 5: a device's service history (frmShowHistoryService from the device tree) and its planned service
+' A device's service history (frmShowHistoryService from the device tree) and its planned service
 ' (frmShowDevice → "Плановое обслуживание" → frmSprPlan → "Фактически выполненные работы" → frmSprHistory →
 ' "Плановые задания" → frmShowPlan), driven through the forms as the program opens them.
 <Collection("db")>
@@ -50,7 +50,7 @@ Public Class ServiceTests
         If Failure IsNot Nothing Then Throw Failure
     End Sub
 
-    ' Job 5 (1): Дерево устройств → "История обслуживания" (frmShowHistoryService): the first device's history gets
+    ' Дерево устройств → "История обслуживания" (frmShowHistoryService): the first device's history gets
     ' two records, one edited and one deleted; on the second device a delete pressed by mistake is answered Cancel
     ' and keeps its record. Reopened, each list shows what was kept.
     <Fact>
@@ -115,7 +115,7 @@ Public Class ServiceTests
         If Failure IsNot Nothing Then Throw Failure
     End Sub
 
-    ' Job 5 (2): frmShowDevice → "Плановое обслуживание" (frmSprPlan): a plan for the first device with dates, kind,
+    ' frmShowDevice → "Плановое обслуживание" (frmSprPlan): a plan for the first device with dates, kind,
     ' price and planned pay gives its technician a line whose pay is set in the list; the work done on it
     ' ("Фактически выполненные работы", frmSprHistory, with the technician's pay for it) is tied to the plan, and its
     ' "Плановые задания" shows the plan (frmShowPlan). On the second device a pay typed as text is reported and not

@@ -229,7 +229,7 @@ Public Class StartAdmTests
         Assert.Equal("1", tblCommand1("select count(*) from tblSprCorp where fldKodCorp='1' and fldNote is not null"))
     End Sub
 
-    ' Issue 33: a database without one of the checked tables (tblDomain, the first) is still checked to the end.
+    ' A database without one of the checked tables (tblDomain, the first) is still checked to the end.
     <Fact>
     Public Sub DatabaseCheckGoesOnPastAMissingTable()
         TestDb.Fresh()
