@@ -14,7 +14,7 @@ Public Class SeleDeviceTests
     ' employees (2); the model picked goes to the card (frmSprPeopleNew) as its filter.
     ' This copy is unregistered: count_Place = count_People = m_place = m_people = 0, and a card that would list
     ' one workplace or employee says "Максимальное количество для данной версии = 0" / "Число пользователей для
-    ' данной версии = 0" and ends the program (`End`, frmSprPeopleNew.4.vb). So the test stops short of that: the
+    ' данной версии = 0" and ends the program (`End`, frmSprPeopleNew.InitComp.vb). So the test stops short of that: the
     ' device is back in the depot (as another user on the network may do) before "Выбрать", and the card opens
     ' with nothing in it.
     <Fact>
