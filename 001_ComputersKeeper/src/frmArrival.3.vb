@@ -1,5 +1,0 @@
-Option Strict Off
-Option Explicit On 
-Partial Public Class frmArrival
-	Inherits parent
-End Class
