@@ -1,4 +1,0 @@
-Partial Class frmSetup
-    Inherits Computers_Keeper.parent
-
-End Class
