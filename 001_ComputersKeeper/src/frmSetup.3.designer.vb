@@ -1,4 +1,0 @@
-Partial Class frmSetup
-    Inherits parent
-
-End Class
