@@ -1,4 +1,0 @@
-Partial Class frmIcon
-    Inherits parent
-
-End Class
