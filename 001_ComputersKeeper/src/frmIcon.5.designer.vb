@@ -1,4 +1,0 @@
-Partial Public Class frmIcon
-    Inherits Computers_Keeper.parent
-
-End Class
