@@ -14,7 +14,7 @@ Public Class main
     ' Captions that start a group of reference lists, given a separator before them.
     Private Const Seps As String = "|Национальности|Картотека единиц измерения|Картотека причин установки|"
     Private M As New Dictionary(Of String, Action)
-    Private wl As MW
+    Private windowListSeparator As MW
 
     Public Sub New()
         MyBase.New()
@@ -165,7 +165,7 @@ Public Class main
             End If
             n = n + 1
         End While
-        wl = add_item(WItem, "-")
+        windowListSeparator = add_item(WItem, "-")
     End Sub
 
     ''' <summary>
@@ -204,7 +204,7 @@ Public Class main
     End Sub
 
     Private Sub main_MdiChildActivate(ByVal sender As Object, ByVal e As EventArgs) Handles Me.MdiChildActivate
-        wl.refrCheck()
+        windowListSeparator.refrCheck()
     End Sub
 
     ''' <summary>
