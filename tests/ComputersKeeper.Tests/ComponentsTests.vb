@@ -57,12 +57,12 @@ Public Class ComponentsTests
             CType(Ctl(f, "ckbKompl"), CheckBox).Checked = (m = "Корпус A")
             Run(f, "btnAdd_Click")
         Next
-        Dim unit As String = Q("select fldKodDevice from tblDevice where fldKodModel='M1'")
-        Dim mon As String = Q("select fldKodDevice from tblDevice where fldKodModel='M2'")
+        Dim unit As String = Scalar("select fldKodDevice from tblDevice where fldKodModel='M1'")
+        Dim mon As String = Scalar("select fldKodDevice from tblDevice where fldKodModel='M2'")
         PutInto(f, "trv1", "MenuItem2_Click", mon, unit)
         f.Close()
         Assert.Null(Failure)
-        Assert.Equal(unit, Q("select fldKodDevice1 from tblDevice where fldKodDevice='" & mon & "'"))
+        Assert.Equal(unit, Scalar("select fldKodDevice1 from tblDevice where fldKodDevice='" & mon & "'"))
         f = New frmArrival
         f.Show()
         Dim trv1 As TreeView = Ctl(f, "trv1")
@@ -91,7 +91,7 @@ Public Class ComponentsTests
         PutInto(f, "trv2", "item_move_Click", "d2", "d1")
         f.Close()
         Assert.Null(Failure)
-        Assert.Equal("d1", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d2'"))
+        Assert.Equal("d1", Scalar("select fldKodDevice1 from tblDevice where fldKodDevice='d2'"))
         f = Tree(Function(n) n.KodDepot = "1")
         Dim trv2 As TreeView = Ctl(f, "trv2")
         Assert.Equal("d2", CStr(Node(trv2, "d1").Nodes(0).Tag))
@@ -150,7 +150,7 @@ Public Class ComponentsTests
         trv2.SelectedNode = Node(trv2, "d1") : Run(f, "MenuItem1_Click")
         trv2.SelectedNode = Node(trv2, "d2") : Run(f, "item_move_Click")
         trv2.SelectedNode = Node(trv2, "d3") : ClosingPlacing(f, "item_move_Click") ' nor into its own component
-        Assert.Equal("xxx", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d1'"))
+        Assert.Equal("xxx", Scalar("select fldKodDevice1 from tblDevice where fldKodDevice='d1'"))
         trv2.SelectedNode = Node(trv2, "d3")
         Dim seen As List(Of String) = Said()
         Run(f, "item_Place_Click")
@@ -159,7 +159,7 @@ Public Class ComponentsTests
         Run(f, "item_remove_Click")
         f.Close()
         Assert.Null(Failure)
-        Assert.Equal("xxx", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d3'"))
+        Assert.Equal("xxx", Scalar("select fldKodDevice1 from tblDevice where fldKodDevice='d3'"))
         Assert.Equal("xxx|xxx|1", Holder("d3"))
     End Sub
 
@@ -178,7 +178,7 @@ Public Class ComponentsTests
         Assert.Null(trv2.SelectedNode)
         Run(f, "item_move_Click")
         f.Close()
-        Assert.Equal("0", Q("select count(*) from tblDevice"))
+        Assert.Equal("0", Scalar("select count(*) from tblDevice"))
     End Sub
 
     ' Runs the item with a timer that closes any placing dialog it opens (none should), then closes the timer.
@@ -221,7 +221,7 @@ Public Class ComponentsTests
         Run(f, "MenuItem6_Click")
         f.Close()
         Assert.Null(Failure)
-        Assert.Equal("xxx|d1", Q("select fldKodDevice1 from tblDevice where fldKodDevice='d1'") & "|" & Q("select fldKodDevice1 from tblDevice where fldKodDevice='d3'"))
+        Assert.Equal("xxx|d1", Scalar("select fldKodDevice1 from tblDevice where fldKodDevice='d1'") & "|" & Scalar("select fldKodDevice1 from tblDevice where fldKodDevice='d3'"))
     End Sub
 
 End Class

@@ -66,13 +66,13 @@ Module DeviceDb
         Return seen
     End Function
 
-    Function Q(ByVal sql As String) As String
+    Function Scalar(ByVal sql As String) As String
         Return tblCommand1(sql)
     End Function
 
     ' Where a device is: workplace|employee|depot.
     Function Holder(ByVal kod As String) As String
-        Return String.Join("|", {"Place", "People", "Depot"}.Select(Function(c) Q("select fldKod" & c & " from tblDevice where fldKodDevice='" & kod & "'")))
+        Return String.Join("|", {"Place", "People", "Depot"}.Select(Function(c) Scalar("select fldKod" & c & " from tblDevice where fldKodDevice='" & kod & "'")))
     End Function
 
     Function Nodes(ByVal nc As TreeNodeCollection) As IEnumerable(Of TreeNode)

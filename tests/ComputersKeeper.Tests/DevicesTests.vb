@@ -43,8 +43,8 @@ Public Class DevicesTests
         OnOpen(Of frmSprModelNew)(Sub(f) PickModel(f, "Корпус A"))
         Run(fd, "MenuItem1_Click")
         Assert.Equal(2, trv1.Nodes.Count)
-        Dim kod As String = Q("select fldKodDevice from tblDevice where fldKodModel='M1'")
-        Assert.Equal("1", Q("select fldKodDepot from tblDevice where fldKodDevice='" & kod & "'"))
+        Dim kod As String = Scalar("select fldKodDevice from tblDevice where fldKodModel='M1'")
+        Assert.Equal("1", Scalar("select fldKodDepot from tblDevice where fldKodDevice='" & kod & "'"))
         OnOpen(Of frmDetailsDevice)(Sub(f)
                                          CType(Ctl(f, "txtSerNom"), TextBox).Text = "SN-1"
                                          CType(Ctl(f, "txtInvNom"), TextBox).Text = "INV-1"
@@ -54,21 +54,21 @@ Public Class DevicesTests
                                          Run(f, "btnSave_Click")
                                      End Sub)
         Run(fd, "item_Details_Click")
-        Assert.Equal("INV-1", Q("select fldInvNom from tblDevice where fldKodDevice='" & kod & "'"))
-        Assert.Equal("1500", Q("select fldPrice from tblDevice where fldKodDevice='" & kod & "'"))
+        Assert.Equal("INV-1", Scalar("select fldInvNom from tblDevice where fldKodDevice='" & kod & "'"))
+        Assert.Equal("1500", Scalar("select fldPrice from tblDevice where fldKodDevice='" & kod & "'"))
         OnOpen(Of frmCopysOfClone)(Sub(f)
                                        CType(Ctl(f, "txt"), TextBox).Text = "2"
                                        Run(f, "btn_Click")
                                    End Sub)
         Run(fd, "MenuItem8_Click")
-        Assert.Equal("3", Q("select count(*) from tblDevice where fldKodModel='M1'"))
+        Assert.Equal("3", Scalar("select count(*) from tblDevice where fldKodModel='M1'"))
         Assert.Equal(4, trv1.Nodes.Count)
         trv1.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = "d0").Checked = True
         Answer(DialogResult.OK)
         Run(fd, "Button5_Click")
         Assert.Equal(3, trv1.Nodes.Count)
-        Assert.Equal("0", Q("select count(*) from tblDevice where fldKodDevice='d0'"))
-        Assert.Equal("1", Q("select count(*) from tblRecycleDevice where fldKodDevice='d0'"))
+        Assert.Equal("0", Scalar("select count(*) from tblDevice where fldKodDevice='d0'"))
+        Assert.Equal("1", Scalar("select count(*) from tblRecycleDevice where fldKodDevice='d0'"))
         fd.Close()
         sel.Close()
     End Sub
@@ -87,13 +87,13 @@ Public Class DevicesTests
             fd.Show()
             OnOpen(Of frmSprModelNew)(Sub(f) PickModel(f, "Корпус A"))
             Run(fd, "MenuItem1_Click")
-            Assert.Equal("000042", Q("select fldInvNom from tblDevice where fldKodModel='M1'"))
+            Assert.Equal("000042", Scalar("select fldInvNom from tblDevice where fldKodModel='M1'"))
             OnOpen(Of frmCopysOfClone)(Sub(f)
                                            CType(Ctl(f, "txt"), TextBox).Text = "1"
                                            Run(f, "btn_Click")
                                        End Sub)
             Run(fd, "MenuItem8_Click")
-            Assert.Equal("000042|000043", String.Join("|", Enumerable.Range(0, 2).Select(Function(i) Q("select fldInvNom from tblDevice where fldKodModel='M1' order by fldInvNom limit 1 offset " & i))))
+            Assert.Equal("000042|000043", String.Join("|", Enumerable.Range(0, 2).Select(Function(i) Scalar("select fldInvNom from tblDevice where fldKodModel='M1' order by fldInvNom limit 1 offset " & i))))
             fd.Close()
         Finally
             P_InvNom = False : P_InvNumber = False : P_TNumber = 0
@@ -120,9 +120,9 @@ Public Class DevicesTests
         Run(f, "Button9_Click")
         Assert.Equal(0, lsv.Items.Count)
         f.Close()
-        Assert.Equal("1", Q("select fldKodDepot from tblDevice where fldKodDevice='d1'"))
-        Assert.Equal("0", Q("select count(*) from tblDevice where fldKodDevice='d2'"))
-        Assert.Equal("0", Q("select count(*) from tblRecycleDevice"))
+        Assert.Equal("1", Scalar("select fldKodDepot from tblDevice where fldKodDevice='d1'"))
+        Assert.Equal("0", Scalar("select count(*) from tblDevice where fldKodDevice='d2'"))
+        Assert.Equal("0", Scalar("select count(*) from tblRecycleDevice"))
     End Sub
 
     ' Корзина устройств with two devices at once: the workplace's and the employee's devices, deleted to the bin, are restored
@@ -235,7 +235,7 @@ Public Class DevicesTests
         Assert.Equal(0, trv1.Nodes.Count)
         Assert.Equal("p1|xxx|xxx", Holder("d1"))
         Assert.Equal("p1|xxx|xxx", Holder("d2"))
-        Assert.Equal("1", Q("select fldKodDepot from tblHistoryMove where fldKodDevice='d1' and fldKodPlace='xxx' and fldNote='в кабинет'"))
+        Assert.Equal("1", Scalar("select fldKodDepot from tblHistoryMove where fldKodDevice='d1' and fldKodPlace='xxx' and fldNote='в кабинет'"))
         fd.Close()
         strKodDevice = "d1"
         Dim h As New frmShowHistoryMove
@@ -264,7 +264,7 @@ Public Class DevicesTests
         Answer(DialogResult.OK)
         Run(f, "btnSave_Click")
         f.Close() : strWhere = ""
-        Assert.Equal("INV-8|900.0", Q("select fldInvNom || '|' || fldPrice from tblDevice"))
+        Assert.Equal("INV-8|900.0", Scalar("select fldInvNom || '|' || fldPrice from tblDevice"))
     End Sub
 
     ' Устройства › Дерево устройств opens again after the depot's form (Склад) was opened and a device went from
@@ -383,10 +383,10 @@ Public Class DevicesTests
                                      ' A press on the technician's text, beside his check box, leaves him not done.
                                      Dim r As Drawing.Rectangle = lsv2.Items(0).Bounds
                                      Run(h, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 1, r.X + 40, r.Y + 2, 0))
-                                     afterPress = Q("select count(*) from tblHistoryServicePeople where fldCheck<>0")
+                                     afterPress = Scalar("select count(*) from tblHistoryServicePeople where fldCheck<>0")
                                      ' The second press of a double-click there ticks the box, and so marks him done.
                                      Run(h, "lsv2_MouseDown", lsv2, New MouseEventArgs(MouseButtons.Left, 2, r.X + 40, r.Y + 2, 0))
-                                     afterDouble = Q("select count(*) from tblHistoryServicePeople where fldCheck<>0")
+                                     afterDouble = Scalar("select count(*) from tblHistoryServicePeople where fldCheck<>0")
                                      h.Close()
                                  End Sub)
         Run(fd, "item_history_Click")
@@ -394,8 +394,8 @@ Public Class DevicesTests
         Assert.Equal(1, people)
         Assert.Equal("0", afterPress)
         Assert.Equal("1", afterDouble)
-        Assert.Equal("500", Q("select fldPrice from tblHistoryService where fldKodDevice='d1' and fldHar='Замена вентилятора'"))
-        Assert.Equal("sp1", Q("select fldKodServicePeople from tblHistoryServicePeople"))
+        Assert.Equal("500", Scalar("select fldPrice from tblHistoryService where fldKodDevice='d1' and fldHar='Замена вентилятора'"))
+        Assert.Equal("sp1", Scalar("select fldKodServicePeople from tblHistoryServicePeople"))
     End Sub
 
     ' The OS-1 act for a device (repo_SeleCertificateInput, asked to load the device's data) is saved in
@@ -412,7 +412,7 @@ Public Class DevicesTests
         f.Show(owner)
         Assert.Equal("INV-d1", CType(Ctl(f, "inv"), TextBox).Text)
         Run(f, "Button1_Click")
-        Assert.Equal("INV-d1", Q("select fldIn from tblCertificate"))
+        Assert.Equal("INV-d1", Scalar("select fldIn from tblCertificate"))
         Dim v As repo_CertificateInput = Open(Of repo_CertificateInput)()
         Assert.Contains("INV-d1", v.Controls.Find("rv1", True)(0).Controls(0).Text)
         v.Close() : owner.Close()
@@ -434,8 +434,8 @@ Public Class DevicesTests
         CType(Ctl(f, "txtGarPeriod"), TextBox).Text = "24"
         Run(f, "btnAdd_Click")
         f.Close() : strWhere = ""
-        Assert.Equal("M2|1|INV-7|Б-9|24", Q("select fldKodModel || '|' || fldKodDepot || '|' || fldInvNom || '|' || fldBillNom || '|' || fldGarPeriod from tblDevice"))
-        Assert.Equal("2500", Q("select fldPrice from tblDevice"))
+        Assert.Equal("M2|1|INV-7|Б-9|24", Scalar("select fldKodModel || '|' || fldKodDepot || '|' || fldInvNom || '|' || fldBillNom || '|' || fldGarPeriod from tblDevice"))
+        Assert.Equal("2500", Scalar("select fldPrice from tblDevice"))
     End Sub
 
     ' With no supplier in the list the supplier box stays empty, and a device is still added to the depot.
@@ -450,7 +450,7 @@ Public Class DevicesTests
         Run(f, "btnType_Click")
         Run(f, "btnAdd_Click")
         f.Close() : strWhere = ""
-        Assert.Equal("M2|1", Q("select fldKodModel || '|' || fldKodDepot from tblDevice"))
+        Assert.Equal("M2|1", Scalar("select fldKodModel || '|' || fldKodDepot from tblDevice"))
     End Sub
 
 End Class

@@ -112,7 +112,7 @@ Public Class GoodsTests
         Return found
     End Function
 
-    Private Function Q(ByVal sql As String) As String
+    Private Function Scalar(ByVal sql As String) As String
         Return tblCommand1(sql)
     End Function
 
@@ -132,8 +132,8 @@ Public Class GoodsTests
             fa.txtBillNom.Text = g.Bill : fa.txtPayNom.Text = "П-" & g.Bill
             fa.btnAdd.PerformClick()
         Next
-        Assert.Equal("2", Q("select count(*) from tblArrivalOutlay where fldKodSupplier='S1'"))
-        Dim arr As String = Q("select fldKodArrivalOutlay from tblArrivalOutlay where fldBillNom='B-1'")
+        Assert.Equal("2", Scalar("select count(*) from tblArrivalOutlay where fldKodSupplier='S1'"))
+        Dim arr As String = Scalar("select fldKodArrivalOutlay from tblArrivalOutlay where fldBillNom='B-1'")
 
         ' 12 is above the rest of 10: the dialog says so and keeps the rest; then 4 go to the second depot.
         Dim msg As Func(Of String) = Nothing
@@ -150,8 +150,8 @@ Public Class GoodsTests
         fa.itemDepot.PerformClick()
         Assert.Null(failed)
         Assert.StartsWith("Количество не может превышать остаток", msg())
-        Assert.Equal("6", Q("select fldRest from tblArrivalOutlay where fldKodArrivalOutlay='" & arr & "'"))
-        Assert.Equal("4", Q("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='" & arr & "' and fldKodDepot='D2'"))
+        Assert.Equal("6", Scalar("select fldRest from tblArrivalOutlay where fldKodArrivalOutlay='" & arr & "'"))
+        Assert.Equal("4", Scalar("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='" & arr & "' and fldKodDepot='D2'"))
         fa.Close()
 
         strKodArrivalOutlay = arr
@@ -216,9 +216,9 @@ Public Class GoodsTests
         fo.ItemMove.PerformClick()
         Assert.Null(failed)
         Assert.Equal("5", fo.lsv1.Items(0).SubItems(4).Text)
-        Assert.Equal("5", Q("select fldQMotion from tblMotionOutlay where fldKodMotion='MO100000000000000000'"))
-        Assert.Equal("3", Q("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='AMO10000000000000000' and fldKodPeople='W1' and fldKodDepot='xxx'"))
-        Assert.Equal("2", Q("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='AMO10000000000000000' and fldKodDevice='DV' and fldKodDepot='xxx'"))
+        Assert.Equal("5", Scalar("select fldQMotion from tblMotionOutlay where fldKodMotion='MO100000000000000000'"))
+        Assert.Equal("3", Scalar("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='AMO10000000000000000' and fldKodPeople='W1' and fldKodDepot='xxx'"))
+        Assert.Equal("2", Scalar("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='AMO10000000000000000' and fldKodDevice='DV' and fldKodDepot='xxx'"))
         fo.Close()
     End Sub
 
@@ -242,7 +242,7 @@ Public Class GoodsTests
         fo.lsv1.Items(0).Selected = True
         fo.ItemMove.PerformClick()
         Assert.Null(failed)
-        Assert.Equal("10", Q("select fldQMotion from tblMotionOutlay where fldKodDepot='D1'"))
+        Assert.Equal("10", Scalar("select fldQMotion from tblMotionOutlay where fldKodDepot='D1'"))
         fo.Close()
     End Sub
 
@@ -294,8 +294,8 @@ Public Class GoodsTests
             Assert.Equal(If(motion = "MP", "4/400/1/1/Место 1", c.Q & "/" & c.Q & "00"), listed)
             fs.Close()
         Next
-        Assert.Equal("1", Q("select fldQMotion from tblMotionOutlay where fldKodMotion='MP000000000000000000'"))
-        Assert.Equal("3", Q("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='AMP00000000000000000' and fldKodDepot='D2'"))
+        Assert.Equal("1", Scalar("select fldQMotion from tblMotionOutlay where fldKodMotion='MP000000000000000000'"))
+        Assert.Equal("3", Scalar("select fldQMotion from tblMotionOutlay where fldKodArrivalOutlay='AMP00000000000000000' and fldKodDepot='D2'"))
 
         ' A period before anything was issued to the employee: the form says so and stays open.
         kod_show = 1 : strKodPlace = "xxx" : strKodPeople = "W1" : strKodDevice = "xxx"
@@ -333,8 +333,8 @@ Public Class GoodsTests
         fa.txtQuantity.Text = "8"
         fa.btnSave.PerformClick()
         Assert.Equal("Количество не может быть меньше 10", msg())
-        Assert.Equal("10/0", Q("select fldQuantity from tblArrivalOutlay") & "/" & Q("select fldRest from tblArrivalOutlay"))
-        Assert.Equal("1", Q("select count(*) from tblMotionOutlay"))
+        Assert.Equal("10/0", Scalar("select fldQuantity from tblArrivalOutlay") & "/" & Scalar("select fldRest from tblArrivalOutlay"))
+        Assert.Equal("1", Scalar("select count(*) from tblMotionOutlay"))
         Assert.Null(failed)
         fa.Close()
     End Sub
@@ -382,9 +382,9 @@ Public Class GoodsTests
             Assert.Null(failed)
             Assert.Equal(mv.Left, If(fo.lsv1.Items.Count > 0, fo.lsv1.Items(0).SubItems(4).Text, ""))
         Next
-        Assert.Equal("3", Q("select fldQMotion from tblMotionOutlay where fldKodPlace='P1'"))
-        Assert.Equal("2", Q("select fldQMotion from tblMotionOutlay where fldKodDevice='DW'"))
-        Assert.Equal("5", Q("select fldQMotion from tblMotionOutlay where fldKodMotion='" & kod & "' and fldKodDevice='DP' and fldKodDepot='xxx'"))
+        Assert.Equal("3", Scalar("select fldQMotion from tblMotionOutlay where fldKodPlace='P1'"))
+        Assert.Equal("2", Scalar("select fldQMotion from tblMotionOutlay where fldKodDevice='DW'"))
+        Assert.Equal("5", Scalar("select fldQMotion from tblMotionOutlay where fldKodMotion='" & kod & "' and fldKodDevice='DP' and fldKodDepot='xxx'"))
         fo.Close()
     End Sub
 
@@ -402,7 +402,7 @@ Public Class GoodsTests
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fa.txtSum, {EventArgs.Empty})
         fa.btnAdd.PerformClick()
         fa.Close()
-        Assert.Equal("20/100/33,333", Q("select fldKONDS from tblArrivalOutlay") & "/" & Q("select fldSum from tblArrivalOutlay") & "/" & Q("select fldPrice from tblArrivalOutlay"))
+        Assert.Equal("20/100/33,333", Scalar("select fldKONDS from tblArrivalOutlay") & "/" & Scalar("select fldSum from tblArrivalOutlay") & "/" & Scalar("select fldPrice from tblArrivalOutlay"))
         tblCommand("insert into tblMotionOutlay (fldKodMotion, fldKodArrivalOutlay, fldDateMotion, fldKodDepot, fldKodPlace, fldKodPeople, fldKodDevice, fldQMotion) select 'X', fldKodArrivalOutlay, fldDate, 'xxx', 'P1', 'xxx', 'xxx', 3 from tblArrivalOutlay")
         d_x1 = CStr(Today.AddDays(-1)) : d_x2 = CStr(Today) : s_where = ""
         Dim fo As New frmShowOutlay

@@ -54,7 +54,7 @@ Public Class SearchTests
     End Function
 
     ' One shop and site under the first firm.
-    Private Shared Sub Org()
+    Private Shared Sub AddShopAndSite()
         tblCommand(Icon("tblSprShop", "fldKodShop, fldKodFirm, fldName", "'s1', '1', 'Бухгалтерия'", "fldIcoShop"))
         tblCommand(Icon("tblSite", "fldKodSite, fldKodShop, fldKodFirm, fldNameSite", "'t1', 's1', '1', 'Комната 5'", "fldIconSite"))
     End Sub
@@ -82,7 +82,7 @@ Public Class SearchTests
     <Fact>
     Public Sub EmployeeAndWorkplaceSearchListMatchesAndSayWhenNoneIs()
         TestDb.Fresh()
-        Org()
+        AddShopAndSite()
         Person("p1", "Иванов Иван")
         Person("p2", "Петров Пётр")
         Place("w1", "Касса")
@@ -116,7 +116,7 @@ Public Class SearchTests
     <Fact>
     Public Sub WorkplaceSearchLeavesOutTheFirmsTheUsersGroupMayNotSee()
         TestDb.Fresh()
-        Org()
+        AddShopAndSite()
         tblCommand(Icon("tblSprFirm", "fldKodFirm, fldName", "'f2', 'Филиал'", "fldIconFirm"))
         tblCommand(Icon("tblSprShop", "fldKodShop, fldKodFirm, fldName", "'s2', 'f2', 'Касса'", "fldIcoShop"))
         tblCommand(Icon("tblSite", "fldKodSite, fldKodShop, fldKodFirm, fldNameSite", "'t2', 's2', 'f2', 'Зал'", "fldIconSite"))
@@ -320,7 +320,7 @@ Public Class SearchTests
     <Fact>
     Public Sub ImportedDeviceOfANewKindTakesTheModelAlreadyListed()
         TestDb.Fresh()
-        Org()
+        AddShopAndSite()
         Person("e1", "Иванов И.И.")
         tblCommand(Icon("tblSprType", "fldKodType, fldNameType", "'t1', 'Принтер'", "fldIcoType"))
         Model("m1", "t1", "HP 1010", 0)

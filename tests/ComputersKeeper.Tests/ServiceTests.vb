@@ -95,7 +95,7 @@ Public Class ServiceTests
         Dim other As String() = Nothing
         DeviceItem(Of frmSprHistory)("d1", "item_history_Click", Sub(h) other = Texts(Ctl(h, "lsv1"), 3))
         Assert.Equal({"Чистка и смазка"}, other)
-        Assert.Equal("1|Чистка и смазка|раз в год|Петров", Q("select fldKodService || '|' || fldHar || '|' || fldNote || '|' || fldOperator from tblHistoryService where fldKodDevice='d1'"))
+        Assert.Equal("1|Чистка и смазка|раз в год|Петров", Scalar("select fldKodService || '|' || fldHar || '|' || fldNote || '|' || fldOperator from tblHistoryService where fldKodDevice='d1'"))
     End Sub
 
     ' Opens the devices of the depot (frmShowDevice), selects the device and calls the item; act works the dialog
@@ -169,10 +169,10 @@ Public Class ServiceTests
             DeviceItem(Of frmSprPlan)(k, "MenuItem6_Click", Sub(p) listed.Add(String.Join("/", Texts(Ctl(p, "lsv1"), 3)) & "/" & String.Join("/", Texts(Ctl(p, "lsv2"), 0))))
         Next
         Assert.Equal({"Замена диска/150", "?/0"}, listed)
-        Dim plan As String = Q("select fldKodPlan from tblPlanService where fldKodDevice='d1'")
-        Assert.Equal("Диск заменён", Q("select fldHar from tblHistoryService where fldKodDevice='d1' and fldKodPlan='" & plan & "'"))
-        Assert.Equal("150", Q("select fldPay from tblPlanServicePeople where fldKodPlan='" & plan & "'"))
-        Assert.Equal("120", Q("select fldPay from tblHistoryServicePeople where fldKodServicePeople='sp1'"))
+        Dim plan As String = Scalar("select fldKodPlan from tblPlanService where fldKodDevice='d1'")
+        Assert.Equal("Диск заменён", Scalar("select fldHar from tblHistoryService where fldKodDevice='d1' and fldKodPlan='" & plan & "'"))
+        Assert.Equal("150", Scalar("select fldPay from tblPlanServicePeople where fldKodPlan='" & plan & "'"))
+        Assert.Equal("120", Scalar("select fldPay from tblHistoryServicePeople where fldKodServicePeople='sp1'"))
     End Sub
 
     ' A plan of d1 (rows as frmSprPlan writes them) with its technician's line and, where work is given, a record of
@@ -207,9 +207,9 @@ Public Class ServiceTests
                        Assert.Equal(0, lsv1.Items.Count)
                    End Sub)
         Assert.Equal({2, 2}, said.Select(Function(x) x.Count))
-        Assert.Equal("0", Q("select count(*) from tblPlanService"))
-        Assert.Equal("0", Q("select count(*) from tblPlanServicePeople"))
-        Assert.Equal("h2|xxx", Q("select fldKodHistory || '|' || fldKodPlan from tblHistoryService"))
+        Assert.Equal("0", Scalar("select count(*) from tblPlanService"))
+        Assert.Equal("0", Scalar("select count(*) from tblPlanServicePeople"))
+        Assert.Equal("h2|xxx", Scalar("select fldKodHistory || '|' || fldKodPlan from tblHistoryService"))
     End Sub
 
     ' Opened from a plan ("Фактически выполненные работы"), frmSprHistory lists only that plan's work; opened from

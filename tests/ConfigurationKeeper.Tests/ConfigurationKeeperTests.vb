@@ -6,7 +6,7 @@ Public Class ConfigurationKeeperTests
 
     Private ReadOnly Data As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
 
-    Private Shared Function C(ByVal f As Form, ByVal name As String) As Control
+    Private Shared Function ControlNamed(ByVal f As Form, ByVal name As String) As Control
         Return f.Controls.Find(name, True)(0)
     End Function
 
@@ -28,14 +28,14 @@ Public Class ConfigurationKeeperTests
         Directory.SetCurrentDirectory(d)
         Using f As New Form1
             Directory.SetCurrentDirectory(old)
-            Assert.Equal("PCUSER", C(f, "g_name").Text)
-            Dim cpu = CType(C(f, "trv1"), TreeView).Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Процессор")
+            Assert.Equal("PCUSER", ControlNamed(f, "g_name").Text)
+            Dim cpu = CType(ControlNamed(f, "trv1"), TreeView).Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Процессор")
             Assert.Equal(2, cpu.Nodes.Count)
-            Assert.Equal("2", C(f, "g_c").Text)
-            Assert.Equal(2, CType(C(f, "l_Drive"), ListView).Items.Count)
-            Assert.Equal("150000", C(f, "g_t_hdd").Text)
-            Assert.Equal({"HP LaserJet 1020", "\\srv1\hp2"}, CType(C(f, "l_prin"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-            Dim rows = CType(C(f, "l_patch"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(6).Select(Function(s) s.Text)))
+            Assert.Equal("2", ControlNamed(f, "g_c").Text)
+            Assert.Equal(2, CType(ControlNamed(f, "l_Drive"), ListView).Items.Count)
+            Assert.Equal("150000", ControlNamed(f, "g_t_hdd").Text)
+            Assert.Equal({"HP LaserJet 1020", "\\srv1\hp2"}, CType(ControlNamed(f, "l_prin"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+            Dim rows = CType(ControlNamed(f, "l_patch"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(6).Select(Function(s) s.Text)))
             Assert.Equal({"Update KB1|kb1.msp|2|Office|{P-Office}|S-kb1.msp", "Update KB2|kb2.msp|2|Office|{P-Office}|S-kb2.msp", "Update KB3|kb3.msp|2|Visio|{P-Visio}|S-kb3.msp"}, rows)
         End Using
         Directory.Delete(d, True)
@@ -57,8 +57,8 @@ Public Class ConfigurationKeeperTests
             Dim walk As Action(Of TreeNodeCollection) = Sub(ns)
                                                             For Each n As TreeNode In ns : all.Add(n.FullPath) : walk(n.Nodes) : Next
                                                         End Sub
-            walk(CType(C(m, "tR"), TreeView).Nodes)
-            Assert.Equal("PCUSER", C(m, "t_comp").Text)
+            walk(CType(ControlNamed(m, "tR"), TreeView).Nodes)
+            Assert.Equal("PCUSER", ControlNamed(m, "t_comp").Text)
             For Each s In {"1-Компьютер\Операционная система - Microsoft Windows XP 5.1.2600", "1-Компьютер\Пользователь - ivanov",
                            "1-Система\536870912", "1-Система\268435456", "1-Система\Процессоров - 2", "1-Система\Video BIOS - NVIDIA VGA BIOS 01/01/06",
                            "2-Устройства\DVD/CD-ROM drives\HL-DT-ST DVD-RAM GSA-H22N", "2-Устройства\Network adapters\Intel(R) PRO/1000 MT",
@@ -76,19 +76,19 @@ Public Class ConfigurationKeeperTests
     Public Sub Form2Returns20PlusNAndCancelEndsTheCount()
         Using f As New Form2
             f.Show()
-            Dim b1 = CType(C(f, "b1"), Button), sw = Stopwatch.StartNew()
-            C(f, "t1").Text = "5"
+            Dim b1 = CType(ControlNamed(f, "b1"), Button), sw = Stopwatch.StartNew()
+            ControlNamed(f, "t1").Text = "5"
             b1.PerformClick()
             WaitFor(Function() b1.Enabled)
             Dim full = sw.ElapsedMilliseconds
-            Assert.Equal("25", C(f, "l1").Text)
+            Assert.Equal("25", ControlNamed(f, "l1").Text)
 
-            C(f, "t1").Text = "7"
+            ControlNamed(f, "t1").Text = "7"
             sw.Restart()
             b1.PerformClick()
-            CType(C(f, "b2"), Button).PerformClick()
+            CType(ControlNamed(f, "b2"), Button).PerformClick()
             WaitFor(Function() b1.Enabled)
-            Assert.Equal("27", C(f, "l1").Text)
+            Assert.Equal("27", ControlNamed(f, "l1").Text)
             Assert.True(sw.ElapsedMilliseconds < full / 2, sw.ElapsedMilliseconds & " ms after a cancel, " & full & " ms for a whole count")
         End Using
     End Sub
@@ -97,7 +97,7 @@ Public Class ConfigurationKeeperTests
     Public Sub Form2ClosedDuringTheCountLetsTheCountEnd()
         Dim f As New Form2
         f.Show()
-        C(f, "t1").Text = "5"
+        ControlNamed(f, "t1").Text = "5"
         f.Close()
         f.Otm = True
         f.job() ' what the count's thread runs last, after its window is gone
