@@ -300,8 +300,8 @@ Arr_TableInfo(KT, 0)
             Dim ib As Integer
             For ib = 0 To ds.Tables(0).Rows.Count - 1
                 ' The column is read by the alias table_field built in the query above. The two
-                ' spellings must stay the same.
-                cmb.Items.Add(ds.Tables(0).Rows(ib).Item(Arr_TableInfo(KT, 0) & "_" & Arr_TableInfo(KT, KF)))
+                ' spellings must stay the same. Rows holding NULL, grouped into one, get no entry.
+                If Not IsDBNull(ds.Tables(0).Rows(ib).Item(Arr_TableInfo(KT, 0) & "_" & Arr_TableInfo(KT, KF))) Then cmb.Items.Add(ds.Tables(0).Rows(ib).Item(Arr_TableInfo(KT, 0) & "_" & Arr_TableInfo(KT, KF)))
             Next
             If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
             f.Controls.Add(cmb)
@@ -455,7 +455,8 @@ Arr_TableInfo(KT, 0)
 
             Dim ib As Integer
             For ib = 0 To ds.Tables("Table").Rows.Count - 1
-                tr.Nodes.Add(ds.Tables("Table").Rows(ib).Item(Arr_TableInfo(KT, 0) & "_" & Arr_TableInfo(KT, KF)))
+                ' Rows holding NULL, grouped into one, get no node.
+                If Not IsDBNull(ds.Tables("Table").Rows(ib).Item(Arr_TableInfo(KT, 0) & "_" & Arr_TableInfo(KT, KF))) Then tr.Nodes.Add(ds.Tables("Table").Rows(ib).Item(Arr_TableInfo(KT, 0) & "_" & Arr_TableInfo(KT, KF)))
             Next
             f.Controls.Add(tr)
         End Sub

@@ -159,6 +159,40 @@ Public Class OfficeTests
         Assert.Contains("SN-2|INV-2", rows)
     End Sub
 
+    ' The wizard's query dialog asking for the serial number as a list, or as a checked list (Множественный выбор).
+    Private Function SerialNumberDialog(ByVal r As frmReports, ByVal checkedList As Boolean) As Form
+        Dim trv2 As TreeView = Ctl(r, "trv2"), td As TreeView = Ctl(r, "TD")
+        trv2.SelectedNode = trv2.Nodes(1)
+        Run(r, "MenuItem2_Click_1")
+        td.SelectedNode = td.Nodes(0)
+        If checkedList Then Run(r, "MenuItem21_Click")
+        td.Nodes(0).Checked = True
+        Run(r, "Button1_Click")
+        Return Application.OpenForms.Cast(Of Form).Single(Function(x) TypeOf x Is frmSeleDialog)
+    End Function
+
+    ' A device without a serial number (NULL) is left out of the dialog's choices; the other's number is found.
+    <Theory, InlineData(False), InlineData(True)>
+    Public Sub QueryDialogOffersTheValuesOfAFieldThatSomeRowsLeaveEmpty(ByVal checkedList As Boolean)
+        Prepare(True)
+        tblCommand("update tblDevice set fldSerNom = null where fldKodDevice = 'D1'")
+        PdsQ = Nothing
+        Using r As frmReports = Wizard()
+            Dim d As Form = SerialNumberDialog(r, checkedList)
+            If checkedList Then
+                Dim tr As TreeView = d.Controls.OfType(Of TreeView).Single
+                Assert.Equal({"SN-2"}, tr.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                tr.Nodes(0).Checked = True
+            Else
+                Assert.Equal({"SN-2"}, d.Controls.OfType(Of ComboBox).Single.Items.Cast(Of Object).Select(Function(o) o.ToString))
+            End If
+            Run(d, "btnNext_Click")
+            Application.OpenForms.Cast(Of Form).Single(Function(x) TypeOf x Is frmShowSele).Close()
+            d.Close()
+        End Using
+        Assert.Equal({"INV-2"}, PdsQ.Tables("Table").Rows.Cast(Of DataRow).Select(Function(x) x("tblDevice_fldInvNom").ToString))
+    End Sub
+
     <Theory, InlineData(True), InlineData(False)>
     Public Sub ReportTemplateIsSavedAndLoadedBack(ByVal excel As Boolean)
         StartAdmTests.FirstStart()
