@@ -763,12 +763,12 @@ Partial Public Class frmImportMag
 
         img.Save(fnishFileName)
 
-        ' The buffer holds 1501 bytes. A saved icon longer than that makes Read throw. A shorter
-        ' one leaves trailing zero bytes, which are stored as well.
+        ' The buffer is resized to the saved icon file's length, so the row gets exactly its bytes.
         Dim jpegImage() As Byte = New Byte(1500) {}
 
         Dim fs As New FileStream(fnishFileName, FileMode.OpenOrCreate, FileAccess.Read)
 
+        ReDim jpegImage(CInt(fs.Length) - 1)
         fs.Read(jpegImage, 0, fs.Length)
 
         dr1("fldIcoTypeI") = jpegImage

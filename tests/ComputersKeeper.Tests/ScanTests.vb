@@ -231,6 +231,15 @@ Public Class ScanTests
         m.Close()
     End Sub
 
+    ' The journal keeps each icon of what was not found as its saved picture, with nothing after it.
+    <Fact>
+    Public Sub ImportJournalKeepsTheIconsAsSaved()
+        ImportAddsScannedDevicesAndProgramsToAWorkplace()
+        Assert.NotEqual("0", tblCommand1("select count(*) from tblImportDevProg"))
+        ' A PNG file ends with its IEND chunk.
+        Assert.Equal("0", tblCommand1("select count(*) from tblImportDevProg where hex(substr(fldIcoTypeI, -8)) <> '49454E44AE426082'"))
+    End Sub
+
     ' A program named longer than the 150 characters stored keeps its record over the next imports.
     <Fact>
     Public Sub ProgramWithALongNameKeepsItsRecordOverImports()
