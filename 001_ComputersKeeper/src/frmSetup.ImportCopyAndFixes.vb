@@ -303,7 +303,8 @@ Partial Public Class frmSetup
                         dr("fldKodSite") = kSit
                     Else : dr("fldKodFirm") = "xxx" : dr("fldKodShop") = "xxx" : dr("fldKodSite") = "xxx"
                     End If
-                Else : dr("fldKodFirm") = "xxx" : dr("fldKodShop") = "xxx" : dr("fldKodSite") = "xxx"
+                    ' With no place code, the firm, shop and site found through the person stay.
+                ElseIf dr("fldKodPeople") = "xxx" Then : dr("fldKodFirm") = "xxx" : dr("fldKodShop") = "xxx" : dr("fldKodSite") = "xxx"
                 End If
 
                 ' A device with a depot code gets "xxx" for firm, shop and site, whatever the
