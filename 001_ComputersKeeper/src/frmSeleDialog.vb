@@ -730,8 +730,9 @@ Arr_TableInfo(KT, 0)
         Sqlbase = ""
         i = 0 : ik = 0 : iz = 0
         snall = ""
-        ' This assignment shares the array with Arr_Z1, so writes below also change Arr_Z1.
-        Arr_Z2 = Arr_Z1
+        ' Each run starts from a fresh copy of the empty Arr_Z1, so no entry of an earlier run is
+        ' left over.
+        Arr_Z2 = Arr_Z1.Clone
         Do Until Arr_Dialog1(i, 0) = ""
             ' Only rows ticked in the dialog have a non-empty column 2.
             If Arr_Dialog1(i, 2) <> "" Then

@@ -193,6 +193,37 @@ Public Class OfficeTests
         Assert.Equal({"INV-2"}, PdsQ.Tables("Table").Rows.Cast(Of DataRow).Select(Function(x) x("tblDevice_fldInvNom").ToString))
     End Sub
 
+    ' The query dialog sends its result to a template whose top cell names the checked serial numbers; a second
+    ' press of Далее names them once again, not twice.
+    <Fact>
+    Public Sub QueryDialogNamesTheCheckedValuesOnceOnEachExport()
+        StartAdmTests.FirstStart()
+        Prepare(True)
+        Directory.CreateDirectory(UserXLT_Dir)
+        Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
+        Dim sh As ISheet = wb.CreateSheet("List")
+        sh.CreateRow(0).CreateCell(0).SetCellValue("&D_tblDevice_fldSerNom")
+        sh.CreateRow(2).CreateCell(0).SetCellValue("tblDevice_fldInvNom")
+        Using s As New FileStream(Path.Combine(UserXLT_Dir, "sele.xlt"), FileMode.Create) : wb.Write(s) : End Using
+        Arr_Zag = New String(300, 4) {}
+        Using r As frmReports = Wizard()
+            Dim d As Form = SerialNumberDialog(r, True)
+            For Each n As TreeNode In d.Controls.OfType(Of TreeView).Single.Nodes : n.Checked = True : Next
+            ShowInExcel = True : NameInExcel = "sele.xlt"
+            PJob1 = 5 : PJob2 = 2 : PHead1 = 2 : PHead2 = 2
+            Try
+                For Each press As Integer In {1, 2}
+                    For Each f As String In Directory.GetFiles(Docs, "*.xls") : File.Delete(f) : Next
+                    Run(d, "btnNext_Click")
+                    Assert.Equal("SN-1, SN-2", Sheet("List")(0))
+                Next
+            Finally
+                ShowInExcel = False : NameInExcel = "" : Arr_Zag = Nothing
+                d.Close()
+            End Try
+        End Using
+    End Sub
+
     <Theory, InlineData(True), InlineData(False)>
     Public Sub ReportTemplateIsSavedAndLoadedBack(ByVal excel As Boolean)
         StartAdmTests.FirstStart()
