@@ -387,10 +387,10 @@ Public Class main1
             Dim objPDC As PropertyDataCollection = objMO.Properties
             Dim objPD As PropertyData
             For Each objPD In objPDC
-                ' ToString throws on properties whose Value is Nothing. The empty Catch skips
-                ' those properties.
+                ' Each property is listed in the second tree. ToString throws on properties whose
+                ' Value is Nothing. The empty Catch skips those properties.
                 Try
-                    MsgBox(objPD.Name & " - " & objPD.Value.ToString)
+                    TreeView1.Nodes.Add(objPD.Name & " - " & objPD.Value.ToString)
                 Catch e As Exception
                 End Try
             Next

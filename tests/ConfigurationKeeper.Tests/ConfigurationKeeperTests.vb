@@ -41,8 +41,8 @@ Public Class ConfigurationKeeperTests
         Directory.Delete(d, True)
     End Sub
 
-    <Fact>
-    Public Sub Main1BuildsTreeFromRegistryAndWmi()
+    ' The registry fixture and this machine's WMI file (pcuser.wmi plus the lines given) for main1; returns the WMI folder.
+    Private Function Main1Input(Optional ByVal moreWmi As String = "") As String
         Dim reg = Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".mono", "registry"), w = NewDir()
         Assert.Contains("ConfigurationKeeper.Tests", reg) ' HOME and MONO_REGISTRY_PATH come from the .vbproj's run settings
         If Directory.Exists(reg) Then Directory.Delete(reg, True)
@@ -50,8 +50,14 @@ Public Class ConfigurationKeeperTests
             Dim t = reg & s.Substring(Path.Combine(Data, "registry").Length)
             Directory.CreateDirectory(Path.GetDirectoryName(t)) : File.Copy(s, t)
         Next
-        File.Copy(Path.Combine(Data, "pcuser.wmi"), Path.Combine(w, Environment.MachineName & ".wmi"))
+        File.WriteAllText(Path.Combine(w, Environment.MachineName & ".wmi"), File.ReadAllText(Path.Combine(Data, "pcuser.wmi")) & moreWmi)
         Environment.SetEnvironmentVariable("CK_WMI_DIR", w)
+        Return w
+    End Function
+
+    <Fact>
+    Public Sub Main1BuildsTreeFromRegistryAndWmi()
+        Dim w = Main1Input()
         Using m As New main1
             Dim all As New List(Of String)
             Dim walk As Action(Of TreeNodeCollection) = Sub(ns)
@@ -69,6 +75,28 @@ Public Class ConfigurationKeeperTests
             Next
             Assert.Equal(28, all.Count) ' the device with no Control key and the update with no DisplayName are left out
         End Using
+        Directory.Delete(w, True)
+    End Sub
+
+    ' The settings of a network adapter are listed in main1's second tree as the window opens, with no message box for each.
+    <Fact>
+    Public Sub Main1ListsANetworkAdaptersSettingsWithoutAMessageBoxEach()
+        Dim w = Main1Input(vbLf & "[Win32_NetworkAdapterConfiguration]" & vbLf & "Description = Intel(R) PRO/1000 MT" & vbLf & "IPAddress = 192.168.0.5" & vbLf)
+        Dim boxes As New List(Of String), tm As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                    If f.GetType.Name.Contains("MessageBox") Then boxes.Add(f.Text) : f.DialogResult = DialogResult.OK
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            Using m As New main1
+                Assert.Empty(boxes)
+                Assert.Equal({"Description - Intel(R) PRO/1000 MT", "IPAddress - 192.168.0.5"}, CType(ControlNamed(m, "TreeView1"), TreeView).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+            End Using
+        Finally
+            tm.Stop()
+        End Try
         Directory.Delete(w, True)
     End Sub
 
