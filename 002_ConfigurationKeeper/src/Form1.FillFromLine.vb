@@ -105,7 +105,8 @@ Partial Public Class Form1
                 Select Case Name_Par
                     Case "DeviceLocator"
 
-                        ' Memory modules are added to l_Log, the same list as logical disks.
+                        ' add_item picks its list by Name_Section, so memory modules go to l_mem
+                        ' although l_Log is passed.
                         If k_NameOld <> k_Name Then
                             add_item(s_Item, l_Log)
                             k_NameOld = k_Name
