@@ -456,6 +456,7 @@ Public Class frmShowDevice
                                         OldKodShop = dr2("fldKodShop")
                                         OldKodSite = dr2("fldKodSite")
                                     End If
+                                    TypeMove = 2
                                 End If
                                 dr3 = ds.Tables("tblHistoryMove").NewRow()
                                 add_tmp(dr3, "fldKodMove")

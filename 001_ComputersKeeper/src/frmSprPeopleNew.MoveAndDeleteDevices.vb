@@ -281,9 +281,8 @@ Partial Public Class frmSprPeopleNew
                                     KPlacingPeople = n.KodDevice 'V1.0.0802
 
                                     If KDepot <> "xxx" Then
-                                        ' XRe is not reset per device. When only an employee is
-                                        ' set, it keeps the value from an earlier device, or 0 on
-                                        ' the first one.
+                                        ' XRe is not reset per device. Each of the depot,
+                                        ' workplace and employee blocks sets it.
                                         XRe = 1 'TMove_Dep
 
                                     End If
@@ -351,6 +350,8 @@ Partial Public Class frmSprPeopleNew
                                             KSite = dr2.Item("fldKodSite")
                                         End If
 
+                                        ' A move from an employee has type 2, as from a workplace.
+                                        XRe = 2
 
                                     End If 'V1.0.0315 (это не совсем правильно, но уже некуда)
 

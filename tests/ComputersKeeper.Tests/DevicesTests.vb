@@ -243,6 +243,28 @@ Public Class DevicesTests
         h.Dispose()
     End Sub
 
+    ' A device an employee holds, moved to a workplace with automatic history in frmShowDevice: the record has the
+    ' move type of a move from a workplace (2), not one left unset.
+    <Fact>
+    Public Sub MoveFromAnEmployeeWritesHistoryOfTheWorkplaceType()
+        Setup()
+        Dev("d1", "M1", "xxx", "xxx", "e1")
+        AutoHistoryForDevice = True
+        strKodPlace = "xxx" : strKodPeople = "e1" : strKodDepot = "xxx" : strKodFirm = "1" : strKodShop = "s1" : strKodSite = "t1" : strKodDevice = "xxx"
+        Dim fd As New frmShowDevice
+        fd.Show()
+        Dim trv1 As TreeView = Ctl(fd, "trv1")
+        trv1.Nodes(0).Checked = True
+        OnOpen(Of frmShowPlace)(Sub(p) Pick(p, "trv1", Function(n) TypeOf n Is MTr AndAlso CType(n, MTr).KodPlace = "p1"))
+        OnOpen(Of frmShowNoteHM)(Sub(n) Run(n, "Button1_Click"))
+        OnOpen(Of frmShowPlacing)(Sub(p) Run(p, "Button1_Click"))
+        Run(fd, "Button1_Click")
+        AutoHistoryForDevice = False
+        Assert.Equal("p1|xxx|xxx", Holder("d1"))
+        Assert.Equal("2", Scalar("select fldTypeMove from tblHistoryMove where fldKodDevice='d1' and fldKodPeople='e1'"))
+        fd.Close()
+    End Sub
+
     ' A device added in На складах (frmShowDevice) is edited in the depot form (frmArrival) and saved: its
     ' price and inventory number reach tblDevice.
     <Fact>
