@@ -290,10 +290,9 @@ Partial Public Class frmAdm
             fr.ShowDialog(Me)
         End If
     End Sub
-    Private Sub add_2tmp()
-        Dim t As TreeNode = Nothing
+    Private Sub add_2tmp(ByVal t As TreeNode, ByVal cod As String)
         Dim t2 As TreeNode
-        Dim cod As String = "", fl_add As Boolean = False
+        Dim fl_add As Boolean = False
         For Each t2 In trv5.Nodes
             ' A table whose text is already shown in trv5 is not added a second time.
             If t2.Text = t.Text Then

@@ -127,6 +127,26 @@ Public Class StartAdmTests
         j.Close()
     End Sub
 
+    ' Администрирование: a table added to a group through add_2tmp (the table's node and the group's code) is written with
+    ' full rights for that group and shown in the group's tables; the same table is not added twice.
+    <Fact>
+    Public Sub TableAddedThroughAdd2tmpIsWrittenForTheGroup()
+        FirstStart()
+        LogIn("Администратор", "").Dispose()
+        Dim f As New frmAdm
+        f.Show()
+        f.MenuItem1.PerformClick()
+        Dim g As TreeNode = f.trv1.Nodes(f.trv1.Nodes.Count - 1)
+        f.trv1.SelectedNode = g
+        Dim add As Reflection.MethodInfo = GetType(frmAdm).GetMethod("add_2tmp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        add.Invoke(f, {f.trv4.Nodes(0), g.Tag})
+        add.Invoke(f, {f.trv4.Nodes(0), g.Tag})
+        Assert.Equal(f.trv4.Nodes(0).Text, f.trv5.Nodes.Cast(Of TreeNode).Single.Text)
+        f.Close()
+        Assert.Equal("1", tblCommand1("select count(*) from tblGrTables where fldKodGr='" & g.Tag & "' and fldItemRead<>0 and fldItemDel<>0"))
+        Assert.Equal(f.trv4.Nodes(0).Text.Substring(f.trv4.Nodes(0).Text.IndexOf("-") + 1).Trim, tblCommand1("select fldItemName from tblGrTables where fldKodGr='" & g.Tag & "'"))
+    End Sub
+
     ' Помощь › Период по умолчанию: "period" chosen through frmPeriod's OK, then saved and kept.
     <Fact>
     Public Sub DefaultPeriodTakesThePeriodChosenInFrmPeriod()
