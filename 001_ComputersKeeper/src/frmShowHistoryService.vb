@@ -139,6 +139,8 @@ Partial Public Class frmShowHistoryService
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' With an empty service directory cmb has no selection, and there is no service to record.
+        If cmb.SelectedIndex < 0 Then Exit Sub
         ' Clears the single-record dataset so the new row is the only one in it.
         Ds_ShowSeleHistory1.Clear()
         Dim drw As DataRow

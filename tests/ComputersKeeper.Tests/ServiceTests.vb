@@ -98,6 +98,21 @@ Public Class ServiceTests
         Assert.Equal("1|Чистка и смазка|раз в год|Петров", Scalar("select fldKodService || '|' || fldHar || '|' || fldNote || '|' || fldOperator from tblHistoryService where fldKodDevice='d1'"))
     End Sub
 
+    ' With no kind of service in the directory the kind box is off, and Add writes nothing.
+    <Fact>
+    Public Sub AddWithNoKindOfServiceWritesNothing()
+        Setup()
+        tblCommand("delete from tblSprService")
+        Answer(DialogResult.OK)
+        TreeHistory("d1", Sub(h)
+                              Assert.False(CType(Ctl(h, "cmb"), ComboBox).Enabled)
+                              SetText(h, "txtHar", "Чистка")
+                              Run(h, "btnAdd_Click")
+                              Assert.Equal(0, CType(Ctl(h, "lsv1"), ListView).Items.Count)
+                          End Sub)
+        Assert.Equal("0", Scalar("select count(*) from tblHistoryService"))
+    End Sub
+
     ' Opens the devices of the depot (frmShowDevice), selects the device and calls the item; act works the dialog
     ' of type T that opens.
     Private Shared Sub DeviceItem(Of T As Form)(ByVal kod As String, ByVal item As String, ByVal act As Action(Of T))
