@@ -348,6 +348,10 @@ Public Class frmArrivalOutlay
             sdaOutlay.SelectCommand.CommandText = sd & str & s_where & " ORDER BY tblArrivalOutlay.fldDate , tblTypeOutlay.fldNameTypeOutlay, tblModelOutlay.fldNameModelOutlay"
             sdaOutlay.Fill(ds_ArrivalOutlay1, "tblArrivalOutlay")
             sdaOutlay.SelectCommand.CommandText = sd
+            ' Later reads go by key, so the period is widened to every date the date boxes allow: a
+            ' batch added or saved with a date outside the period is found too.
+            sdaOutlay.SelectCommand.Parameters("fldDate").Value = #1/1/1753#
+            sdaOutlay.SelectCommand.Parameters("fldDate1").Value = #12/31/9999#
         End If
 
         If TypeOfVersion = "1" Then
@@ -361,6 +365,8 @@ Public Class frmArrivalOutlay
             sdaSQLOutlay.SelectCommand.CommandText = sd & str & s_where & " ORDER BY tblArrivalOutlay.fldDate , tblTypeOutlay.fldNameTypeOutlay, tblModelOutlay.fldNameModelOutlay"
             sdaSQLOutlay.Fill(ds_ArrivalOutlay1, "tblArrivalOutlay")
             sdaSQLOutlay.SelectCommand.CommandText = sd
+            sdaSQLOutlay.SelectCommand.Parameters("@fldDate").Value = #1/1/1753#
+            sdaSQLOutlay.SelectCommand.Parameters("@fldDate1").Value = #12/31/9999#
         End If
 
         ' Rows are listed only when the view right ArrGlF1(0) is set.

@@ -339,6 +339,26 @@ Public Class GoodsTests
         fa.Close()
     End Sub
 
+    ' A batch added with a date after the list's period stays in the list with its data, and is kept.
+    <Fact>
+    Public Sub ABatchAddedOutsideTheListsPeriodStaysListed()
+        Seed()
+        d_x1 = CStr(Today.AddDays(-30)) : d_x2 = CStr(Today.AddDays(-10)) : s_where = ""
+        Dim fa As New frmArrivalOutlay
+        fa.Show()
+        fa.txtType.Tag = "T1" : fa.txtType.Text = "Картриджи" : fa.txtModel.Tag = "M1" : fa.txtModel.Text = "HP 12A"
+        fa.txtQuantity.Text = "2" : fa.txtSum.Text = "50" : fa.txtNote.Text = "новая"
+        fa.btnAdd.PerformClick()
+        Assert.Null(failed)
+        Assert.Equal(1, fa.lsv1.Items.Count)
+        fa.txtNote.Text = ""
+        fa.lsv1.Items(0).Selected = False : fa.lsv1.Items(0).Selected = True
+        Assert.Null(failed)
+        Assert.Equal("новая", fa.txtNote.Text)
+        Assert.Equal("1", Scalar("select count(*) from tblArrivalOutlay"))
+        fa.Close()
+    End Sub
+
     ' Each move from a depot writes a motion row for the place, the employee's device or the workplace's device and
     ' lowers the batch it came from; the last move takes the whole rest and rewrites the row. The key is 19
     ' characters long, as the keys the program makes often are.
