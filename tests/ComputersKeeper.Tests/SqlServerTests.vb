@@ -245,6 +245,32 @@ Public Class SqlServerTests
         Assert.Equal("на склад|" & UsName, tblCommand1("select fldNote + '|' + fldUser from tblHistoryMove where fldKodDevice='DV6'"))
     End Sub
 
+    ' Картотека поступлений in SQL Server mode: a batch added with a date after the list's period stays listed.
+    <Fact>
+    Public Sub ArrivalAddedOutsideThePeriodStaysListedOnTheServer()
+        Dim said As New List(Of String)
+        SetupFor("", said)
+        Const Ico As String = "X'89504e470d0a1a0a0000000d494844520000001000000010080200000090916836000000144944415478da63f84f226018d530aa61f86a0000afadfd1f6de8a0ca0000000049454e44ae426082'"
+        For Each s As String In {"delete from tblArrivalOutlay", "delete from tblTypeOutlay where fldKodTypeOutlay='T9'", "delete from tblModelOutlay where fldKodModelOutlay='M9'",
+                                 "insert into tblTypeOutlay (fldKodTypeOutlay, fldNameTypeOutlay, fldIcoTypeOutlay) values ('T9', 'Бумага', " & Ico & ")",
+                                 "insert into tblModelOutlay (fldKodModelOutlay, fldKodTypeOutlay, fldNameModelOutlay, fldIcoModelOutlay) values ('M9', 'T9', 'A4', " & Ico & ")"}
+            tblCommand(s)
+        Next
+        NameGr = Str_Name_Adm : d_x1 = CStr(Today.AddDays(-30)) : d_x2 = CStr(Today.AddDays(-10)) : s_where = ""
+        Dim tm As Timer = Answer(said), n As Integer = said.Count
+        Dim fa As New frmArrivalOutlay
+        fa.Show()
+        fa.txtType.Tag = "T9" : fa.txtType.Text = "Бумага" : fa.txtModel.Tag = "M9" : fa.txtModel.Text = "A4"
+        fa.txtQuantity.Text = "1" : fa.txtSum.Text = "10"
+        fa.btnAdd.PerformClick()
+        Application.DoEvents()
+        tm.Stop()
+        Assert.Equal(1, fa.lsv1.Items.Count)
+        fa.Close()
+        Assert.Empty(said.Skip(n))
+        Assert.Equal("1", tblCommand1("select count(*) from tblArrivalOutlay"))
+    End Sub
+
     <Fact>
     Public Sub ServerDownFallsBackToAccessWithItsMessage()
         Dim said As New List(Of String), mode As String = ""
