@@ -571,10 +571,10 @@ Public Class frmCompareDevice
                         End If
                         sc.ExecuteNonQuery()
                         If TypeOfVersion = "0" Then
-                            sc.CommandText = "DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodDevice='" + t.KodDevice + "' )"
+                            sc.CommandText = "DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice='" + t.KodDevice + "' )"
                         End If
                         If TypeOfVersion = "1" Then
-                            sc.CommandText = "DELETE FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodDevice='" + t.KodDevice + "' )"
+                            sc.CommandText = "DELETE FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice='" + t.KodDevice + "' )"
                         End If
                         If sc.Connection.State = ConnectionState.Closed Then
                             sc.Connection.Open()
@@ -589,10 +589,10 @@ Public Class frmCompareDevice
 
 
                         If TypeOfVersion = "0" Then
-                            sc.CommandText = "delete tblHistoryServicePeople.* from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodDevice='" + t.KodDevice + "' ) "
+                            sc.CommandText = "delete tblHistoryServicePeople.* from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice='" + t.KodDevice + "' ) "
                         End If
                         If TypeOfVersion = "1" Then
-                            sc.CommandText = "delete from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodDevice='" + t.KodDevice + "' ) "
+                            sc.CommandText = "delete from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice='" + t.KodDevice + "' ) "
 
                         End If
                         If sc.Connection.State = ConnectionState.Closed Then
@@ -1090,21 +1090,21 @@ Public Class frmCompareDevice
                             tblCommand("delete from tblDeviceMolPeople where fldKodDevice='" + tMDev.KodDevice + "' ")
                             tblCommand("delete from tblDeviceServicePeople where fldKodDevice='" + tMDev.KodDevice + "' ")
                             If TypeOfVersion = "0" Then
-                                tblCommand("DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodDevice='" + tMDev.KodDevice + "' )")
+                                tblCommand("DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice='" + tMDev.KodDevice + "' )")
                             End If
                             If TypeOfVersion = "1" Then
-                                tblCommand("DELETE  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodDevice='" + tMDev.KodDevice + "' )")
+                                tblCommand("DELETE  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice='" + tMDev.KodDevice + "' )")
                             End If
                             tblCommand("delete from tblPlanService where fldKodDevice='" + tMDev.KodDevice + "' ")
 
 
                             If TypeOfVersion = "0" Then
-                                tblCommand("delete tblHistoryServicePeople.* from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodDevice='" + tMDev.KodDevice + "' ) ")
+                                tblCommand("delete tblHistoryServicePeople.* from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice='" + tMDev.KodDevice + "' ) ")
                             End If
 
 
                             If TypeOfVersion = "1" Then
-                                tblCommand("delete from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodDevice='" + tMDev.KodDevice + "' ) ")
+                                tblCommand("delete from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice='" + tMDev.KodDevice + "' ) ")
                             End If
 
                             tblCommand("delete from tblHistoryService where fldKodDevice='" + tMDev.KodDevice + "' ")

@@ -391,15 +391,15 @@ Partial Public Class frmImportMag
                             tblCommand("delete from tblDeviceMolPeople where fldKodDevice='" & X.KodDevice & "' ")
                             tblCommand("delete from tblDeviceServicePeople where fldKodDevice='" & X.KodDevice & "' ")
                             If TypeOfVersion = "0" Then
-                                tblCommand("DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodDevice='" & X.KodDevice & "' )")
+                                tblCommand("DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice='" & X.KodDevice & "' )")
                             End If
-                            If TypeOfVersion = "1" Then tblCommand("DELETE  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodDevice='" & X.KodDevice & "' )")
+                            If TypeOfVersion = "1" Then tblCommand("DELETE  FROM  tblPlanServicePeople WHERE exists (select * from  tblPlanService where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice='" & X.KodDevice & "' )")
                             tblCommand("delete from tblPlanService where fldKodDevice='" & X.KodDevice & "' ")
                             If TypeOfVersion = "0" Then
-                                tblCommand("delete tblHistoryServicePeople.* from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodDevice='" & X.KodDevice & "' ) ")
+                                tblCommand("delete tblHistoryServicePeople.* from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice='" & X.KodDevice & "' ) ")
                             End If
                             If TypeOfVersion = "1" Then
-                                tblCommand("delete from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodDevice='" & X.KodDevice & "' ) ")
+                                tblCommand("delete from tblHistoryServicePeople where exists (select * from tblHistoryService where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice='" & X.KodDevice & "' ) ")
                             End If
                             tblCommand("delete from tblHistoryService where fldKodDevice='" & X.KodDevice & "' ")
                             X.SetDele = True

@@ -2123,14 +2123,14 @@ Public Class frmList
                                 cmd.CommandText = "DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople " & _
                                     "WHERE exists " & _
                                     "(select * from  tblPlanService " & _
-                                    "where  tblPlanService.fldKodDevice=" & pKod & " )"
+                                    "where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice=" & pKod & " )"
                             End If
 
                             If TypeOfVersion = "1" Then
                                 cmd.CommandText = "DELETE  FROM  tblPlanServicePeople " & _
                                     "WHERE exists " & _
                                     "(select * from  tblPlanService " & _
-                                    "where  tblPlanService.fldKodDevice=" & pKod & " )"
+                                    "where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice=" & pKod & " )"
                             End If
 
                             If cmd.Connection.State = ConnectionState.Closed Then
@@ -2148,14 +2148,14 @@ Public Class frmList
                                 cmd.CommandText = "delete tblHistoryServicePeople.* from tblHistoryServicePeople " & _
                                         "where exists " & _
                                         "(select * from tblHistoryService " & _
-                                        "where tblHistoryService.fldKodDevice=" & pKod & " ) "
+                                        "where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice=" & pKod & " ) "
 
                             End If
                             If TypeOfVersion = "1" Then
                                 cmd.CommandText = "delete from tblHistoryServicePeople " & _
                                         "where exists " & _
                                         "(select * from tblHistoryService " & _
-                                        "where tblHistoryService.fldKodDevice=" & pKod & " ) "
+                                        "where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice=" & pKod & " ) "
 
                             End If
                             If cmd.Connection.State = ConnectionState.Closed Then

@@ -1077,13 +1077,13 @@ Public Class frmShowDevice
                 If (TypeOfVersion = "0") Then
                     sc.CommandText = "DELETE  tblPlanServicePeople.*  FROM  tblPlanServicePeople WHERE exists (" & _
                                                 "select * from  tblPlanService " & _
-                                                "where  tblPlanService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " )"
+                                                "where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " )"
                 End If
 
                 If (TypeOfVersion = "1") Then
                     sc.CommandText = "DELETE  FROM  tblPlanServicePeople WHERE exists (" & _
                                                 "select * from  tblPlanService " & _
-                                                "where  tblPlanService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " )"
+                                                "where  tblPlanService.fldKodPlan=tblPlanServicePeople.fldKodPlan and tblPlanService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " )"
                 End If
 
                 If sc.Connection.State = ConnectionState.Closed Then
@@ -1100,13 +1100,13 @@ Public Class frmShowDevice
                 If (TypeOfVersion = "0") Then
                     sc.CommandText = "delete tblHistoryServicePeople.* from tblHistoryServicePeople where exists (" & _
                                           "select * from tblHistoryService " & _
-                                          "where tblHistoryService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " ) "
+                                          "where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " ) "
                 End If
 
                 If (TypeOfVersion = "1") Then
                     sc.CommandText = "delete from tblHistoryServicePeople where exists (" & _
                                           "select * from tblHistoryService " & _
-                                          "where tblHistoryService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " ) "
+                                          "where tblHistoryService.fldKodHistory=tblHistoryServicePeople.fldKodHistory and tblHistoryService.fldKodDevice=" & kodDeviceParam(sc, t.KodDevice) & " ) "
                 End If
 
                 If sc.Connection.State = ConnectionState.Closed Then

@@ -240,6 +240,32 @@ Public Class ScanTests
         Assert.Equal("0", tblCommand1("select count(*) from tblImportDevProg where hex(substr(fldIcoTypeI, -8)) <> '49454E44AE426082'"))
     End Sub
 
+    ' With "Удалять" set, the workplace's disk that the next scan no longer finds is deleted with its plan's and work's
+    ' technician lines; another device's lines stay.
+    <Fact>
+    Public Sub DeviceGoneFromTheImportTakesOnlyItsOwnTechnicianLines()
+        ImportAddsScannedDevicesAndProgramsToAWorkplace()
+        Dim disk As String = tblCommand1("select fldKodDevice from tblDevice where fldKodPlace='T1'")
+        For Each k As String In {disk, "other"}
+            tblCommand("insert into tblPlanService (fldKodPlan, fldKodDevice) values ('pl" & k & "', '" & k & "')")
+            tblCommand("insert into tblPlanServicePeople (fldKodPlanServicePeople, fldKodPlan, fldKodServicePeople) values ('ps" & k & "', 'pl" & k & "', 'sp1')")
+            tblCommand("insert into tblHistoryService (fldKodHistory, fldKodDevice) values ('h" & k & "', '" & k & "')")
+            tblCommand("insert into tblHistoryServicePeople (fldKodHistoryServicePeople, fldKodHistory, fldKodServicePeople) values ('hs" & k & "', 'h" & k & "', 'sp1')")
+        Next
+        File.WriteAllText(Path.Combine(wmi, "PC1.wmi"), File.ReadAllText(Path.Combine(wmi, "PC1.wmi")).Replace("[Win32_DiskDrive]" & vbLf & "Model = Acme HDD", "[Win32_DiskDrive]" & vbLf & "Model = Other HDD"))
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        f.Close()
+        Dim m As New frmImportMag
+        m.Show()
+        m.CheckBox4.Checked = False : m.CheckBox5.Checked = True
+        m.Button1.PerformClick()
+        WaitFor(Function() m.Button1.Enabled)
+        m.Close()
+        Assert.Equal("0", tblCommand1("select count(*) from tblDevice where fldKodDevice='" & disk & "'"))
+        Assert.Equal("psother|hsother", tblCommand1("select ifnull(group_concat(fldKodPlanServicePeople), '') from tblPlanServicePeople") & "|" & tblCommand1("select ifnull(group_concat(fldKodHistoryServicePeople), '') from tblHistoryServicePeople"))
+    End Sub
+
     ' A program named longer than the 150 characters stored keeps its record over the next imports.
     <Fact>
     Public Sub ProgramWithALongNameKeepsItsRecordOverImports()

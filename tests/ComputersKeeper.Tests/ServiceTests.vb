@@ -227,6 +227,69 @@ Public Class ServiceTests
         Assert.Equal("h2|xxx", Scalar("select fldKodHistory || '|' || fldKodPlan from tblHistoryService"))
     End Sub
 
+    ' A plan and a record of work for the device, each with its technician's line.
+    Private Shared Sub Serviced(ByVal kod As String)
+        Plan("pl" & kod, "план", "h" & kod)
+        tblCommand("update tblPlanService set fldKodDevice='" & kod & "' where fldKodPlan='pl" & kod & "'")
+        tblCommand("update tblHistoryService set fldKodDevice='" & kod & "' where fldKodHistory='h" & kod & "'")
+        tblCommand("insert into tblHistoryServicePeople (fldKodHistoryServicePeople, fldKodHistory, fldKodServicePeople) values ('hs" & kod & "', 'h" & kod & "', 'sp1')")
+    End Sub
+
+    ' The technician lines left: of plans | of work done.
+    Private Shared Function Lines() As String
+        Return Scalar("select ifnull(group_concat(fldKodPlan), '') from (select fldKodPlan from tblPlanServicePeople order by 1)") & "|" &
+               Scalar("select ifnull(group_concat(fldKodHistory), '') from (select fldKodHistory from tblHistoryServicePeople order by 1)")
+    End Function
+
+    ' A device deleted in the depot's list (frmShowDevice, marked, "Удалить") or in the device list (frmList) takes its
+    ' plans' and work's technician lines with it; the other devices keep theirs.
+    <Fact>
+    Public Sub DeletingADeviceTakesOnlyItsOwnTechnicianLines()
+        Setup()
+        Dev("d3", "M1", "1", "xxx", "xxx")
+        For Each k As String In {"d1", "d2", "d3"} : Serviced(k) : Next
+        Dim fd As New frmShowDevice
+        fd.Show()
+        CType(Ctl(fd, "trv1"), TreeView).Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = "d1").Checked = True
+        Answer(DialogResult.OK)
+        Run(fd, "Button5_Click")
+        fd.Close()
+        Assert.Equal("pld2,pld3|hd2,hd3", Lines())
+        d_x1 = d_Def : d_x2 = Today : d_x1_r = d_Def : d_x2_r = Today
+        s_where1 = " and tbldevice.fldkoddevice='d2' " : s_where2 = s_where1 : s_where3 = s_where1
+        Dim l As New frmList
+        l.Show()
+        l.lsv.Items(0).Selected = True
+        Answer(DialogResult.OK)
+        Run(l, "MenuItem9_Click")
+        l.Close()
+        s_where1 = "" : s_where2 = "" : s_where3 = ""
+        Assert.Equal("pld3|hd3", Lines())
+    End Sub
+
+    ' Сравнение устройств (frmCompareDevice) with an empty import: the employee's devices are missing; those deleted
+    ' from that list ("Удалить") or from the employee's list take only their own technician lines.
+    <Fact>
+    Public Sub DevicesDeletedOnComparingTakeOnlyTheirOwnTechnicianLines()
+        Setup()
+        Dev("d3", "M1", "xxx", "xxx", "e1") : Dev("d4", "M2", "xxx", "xxx", "e1")
+        For Each k As String In {"d1", "d3", "d4"} : Serviced(k) : Next
+        strKodPeople = "e1" : strKodDepot = "xxx"
+        ProgTree = New TreeView : ImgProg = New ImageList
+        Dim f As New frmCompareDevice
+        f.Show()
+        f.trv3.Nodes.Cast(Of MDev).First(Function(n) n.KodDevice = "d4").Checked = False
+        Answer(DialogResult.OK)
+        Run(f, "MenuItem4_Click")
+        Assert.Equal("pld1,pld4|hd1,hd4", Lines())
+        f.trv.Nodes.Cast(Of MDev).First(Function(n) n.KodDevice = "d4").Checked = True
+        Answer(DialogResult.OK)
+        Run(f, "MenuItem1_Click")
+        f.Close()
+        ProgTree = Nothing : ImgProg = Nothing
+        Assert.Equal("pld1|hd1", Lines())
+    End Sub
+
     ' Opened from a plan ("Фактически выполненные работы"), frmSprHistory lists only that plan's work; opened from
     ' the device it lists all of the device's work, and "Плановые задания" opens the plan of a planned record only.
     <Fact>
