@@ -285,9 +285,8 @@ Public Class frmRemove
                 test_fieldStrNew1(S_Con1, "tblSprProgramms", "fldKodProgramm", "fldNameL", EmptyString)
                 test_field1(S_Con1, "tblSprProgramms", "fldKodProgramm", "fldKodTypeProgram", "tblTypeProgram", "fldKodTypeProgram")
 
-                ' The 0 reaches the String parameter as "0". If any state row is filled,
-                ' test_fieldStrNew1 also runs add_Doc, as it does for every table except
-                ' tblSprProgramms and tblProgramms.
+                ' The 0 reaches the String parameter as "0". Only the tblSprPeople call above
+                ' runs add_Doc, so filled state rows add no second set of passports.
                 test_fieldStrNew1(S_Con1, "tblSprState", "fldKodState", "fldR", 0)
 
                 Cursor = Cursors.Default
@@ -580,13 +579,14 @@ Public Class frmRemove
         Catch ex As Exception
             failure = ex
         End Try
-        ' fl records that at least one row was filled. The follow-up step is chosen by table name.
+        ' fl records that at least one row was filled. The follow-up step is chosen by table name:
+        ' passports are built from the people rows only.
         If fl Then
             If n_T = "tblSprProgramms" Then
                 RemoveSprProgCorp()
             Else
                 If n_T = "tblProgramms" Then
-                Else
+                ElseIf n_T = "tblSprPeople" Then
                     add_Doc(sc1)
                 End If
             End If

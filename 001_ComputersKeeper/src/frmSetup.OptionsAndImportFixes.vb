@@ -423,14 +423,15 @@ Partial Public Class frmSetup
             failure = ex
         End Try
         ' The follow-up runs only if at least one field was empty or null. Program references
-        ' relink makers, tblProgramms gets nothing, and any other table goes to add_Doc.
+        ' relink makers, tblProgramms gets nothing, and tblSprPeople goes to add_Doc; other tables
+        ' such as tblSprState get nothing, as their rows hold no passports.
         If flag Then
 
             If n_T = "tblSprProgramms" Then
                 RemoveSprProgCorp()
             ElseIf n_T = "tblProgramms" Then
 
-            Else
+            ElseIf n_T = "tblSprPeople" Then
                 add_Doc(sc1)
             End If
 

@@ -307,4 +307,68 @@ Public Class SqlServerTests
         Assert.Equal(tblCommand1("select count(*) from tblSprDepot"), "2")
     End Sub
 
+    ' Перенос данных from ck2 into ck, after the statements qs have run on ck2; returns the messages shown.
+    Private Function Transfer(ByVal ParamArray qs As String()) As List(Of String)
+        Dim said As New List(Of String)
+        SetupFor("", said)
+        Setup("ck2", said)
+        For Each q As String In qs
+            tblCommand(q)
+        Next
+        Setup("ck", said)
+        Dim tm As Timer = Answer(said), n As Integer = said.Count
+        Dim f As New frmRemove
+        f.Show()
+        f.rbtNt.Checked = True
+        f.cmbServer.Text = "127.0.0.1," & SqlServerFixture.Port
+        f.r_database.PerformClick()
+        f.cmbDatabase.SelectedItem = "ck2"
+        f.btnCheck.PerformClick()
+        tm.Stop()
+        f.Dispose()
+        Return said.Skip(n).ToList
+    End Function
+
+    ' A source with a person with no birth date and a state with no colour: the passports are built once.
+    <Fact>
+    Public Sub TransferBuildsPassportDocumentsOnce()
+        Dim said As List(Of String) = Transfer("delete from tblSprPeople", "delete from tblSprDocuments", "delete from tblDocuments", "delete from tblSprState where fldKodState='S9'",
+                                               "insert into tblSprPeople (fldKodPeople, fldFio, fldSerP, fldNP, fldChange) values ('P9', 'Иванов', '45 01', '123456', '2015-11-24 00:00:00')",
+                                               "insert into tblSprState (fldKodState, fldName, fldR, fldUser, fldChange) values ('S9', 'Старое', null, 'Администратор', '2015-11-24 00:00:00')")
+        Assert.Equal({"Перенос данных завершён."}, said)
+        Assert.Equal("1", tblCommand1("select count(*) from tblSprDocuments where fldName='Паспорт'"))
+        Assert.Equal("1", tblCommand1("select count(*) from tblDocuments where fldKodPeople='P9' and fldNDoc='123456'"))
+    End Sub
+
+    ' Импорт из Access into ck, after the statements qs have run on the Access file; returns the messages shown.
+    Private Function Import(ByVal ParamArray qs As String()) As List(Of String)
+        Dim said As New List(Of String)
+        SetupFor("", said)
+        TypeOfVersion = "0"
+        For Each q As String In qs
+            tblCommand(q)
+        Next
+        TypeOfVersion = "1"
+        Dim n As Integer = said.Count
+        AsUser(Sub()
+                   Dim f As New frmSetup
+                   f.Show()
+                   Dim tm As Timer = Answer(said, Path.Combine(Cur_Dir, name_Data))
+                   f.Button4.PerformClick()
+                   tm.Stop()
+                   f.Dispose()
+               End Sub)
+        Return said.Skip(n).ToList
+    End Function
+
+    ' An Access file with a person with no birth date and a state with no colour: the passports are built once.
+    <Fact>
+    Public Sub ImportBuildsPassportDocumentsOnce()
+        Dim said As List(Of String) = Import("insert into tblSprPeople (fldKodPeople, fldFio, fldSerP, fldNP, fldUser, fldChange) values ('P9', 'Иванов', '45 01', '123456', 'Администратор', '2015-11-24 00:00:00')",
+                                             "insert into tblSprState (fldKodState, fldName, fldR, fldUser, fldChange) values ('S9', 'Старое', null, 'Администратор', '2015-11-24 00:00:00')")
+        Assert.Equal({"Импорт данных завершён."}, said)
+        Assert.Equal("1", tblCommand1("select count(*) from tblSprDocuments where fldName='Паспорт'"))
+        Assert.Equal("1", tblCommand1("select count(*) from tblDocuments where fldKodPeople='P9' and fldNDoc='123456'"))
+    End Sub
+
 End Class
