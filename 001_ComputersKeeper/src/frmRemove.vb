@@ -456,8 +456,8 @@ Public Class frmRemove
     ''' Copies one table. Every working row is marked deleted, the source rows are added, and both
     ''' go out in one update_table call. Values are copied by position, so the source columns must
     ''' be in the same order as the working table's. ItemArray rejects an array with more values
-    ''' than there are columns. Every exception is swallowed, so one failing table does not stop the
-    ''' list.
+    ''' than there are columns. An exception is shown in a message and leaves the working table as
+    ''' it was, and the list goes on with the next table.
     ''' </summary>
     Private Sub rnm(ByVal sc1 As String, ByVal sc2 As String, ByVal n_T As String, ByVal itm As String)
         Dim daConn1 As New SqlDataAdapter("select * from " & n_T & " ", New SqlConnection(sc1))
@@ -483,6 +483,7 @@ Public Class frmRemove
             Next
             update_table(dt1, daConn1, n_T, itm)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -518,8 +519,8 @@ Public Class frmRemove
             For i = 0 To dt1.Tables(0).Rows.Count - 1
                 dt1.Tables(0).Rows(i).Delete()
             Next
-            ' If a row fails to copy, the update below still runs. It sends the deletions with
-            ' only the rows added so far.
+            ' If a row fails to copy, the error goes on to the message below and the update is not
+            ' run, so the working rows stay.
             Try
                 For i = 0 To dt2.Tables(0).Rows.Count - 1
                     dr = dt1.Tables(0).NewRow
@@ -527,6 +528,7 @@ Public Class frmRemove
                     dt1.Tables(0).Rows.Add(dr)
                 Next
             Catch ex As Exception
+                Throw
             End Try
             update_table(dt1, daConn1, n_T, itm)
         Catch ex As Exception

@@ -137,7 +137,7 @@ Partial Public Class frmSetup
 
     ''' <summary>
     ''' Replaces all rows of n_T on the SQL connection sc1 with the rows of n_T read through OLE DB
-    ''' from sc2. Every error is swallowed.
+    ''' from sc2. An error in the copy is shown in a message and leaves the target as it was.
     ''' </summary>
     Private Sub rnmNew(ByVal sc1 As String, ByVal sc2 As String, ByVal n_T As String, ByVal itm As String)
         Dim myConnection As New SqlClient.SqlConnection(sc1)
@@ -183,19 +183,19 @@ Partial Public Class frmSetup
                     dr = ds.Tables(0).NewRow
                     ' Values are copied by position, so both tables need the same column order. If
                     ' the source row has more values than the target has columns, this throws and
-                    ' the copy stops; update_table below still runs with only the rows added so
-                    ' far.
+                    ' the copy stops; the error goes on to the message below and update_table is
+                    ' not run, so the target rows marked deleted above stay.
                     dr.ItemArray = ds1.Tables(0).Rows(k).ItemArray
                     ds.Tables(0).Rows.Add(dr)
                 Next
             Catch ex As Exception
-
+                Throw
             End Try
-            ' This runs even after a partial copy, so the target rows marked deleted above are
-            ' sent together with whatever rows were added.
+            ' This runs only after a full copy, and sends the target rows marked deleted above
+            ' together with the rows added.
             update_table(ds, dataAdapt, n_T, itm)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -460,7 +460,7 @@ Partial Public Class frmSetup
 
     ''' <summary>
     ''' Same copy as rnmNew without its fallbacks: any failure before update_table leaves the target
-    ''' unchanged.
+    ''' unchanged and is shown in a message.
     ''' </summary>
     Private Sub rnm(ByVal sc1 As String, ByVal sc2 As String, ByVal n_T As String, ByVal itm As String)
         Dim myConnection As New SqlClient.SqlConnection(sc1)
@@ -486,7 +486,7 @@ Partial Public Class frmSetup
             Next
             update_table(ds, dataAdapt, n_T, itm)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -340,6 +340,34 @@ Public Class SqlServerTests
         Assert.Equal("1", tblCommand1("select count(*) from tblDocuments where fldKodPeople='P9' and fldNDoc='123456'"))
     End Sub
 
+    ' A source table with a column more than the working one is not copied, and the user is told so.
+    <Fact>
+    Public Sub TransferTellsOfATableItCannotCopy()
+        Try
+            Dim said As List(Of String) = Transfer("alter table tblSprDriver add fldExtra varchar(10)")
+            Assert.Equal(2, said.Count)
+            Assert.Equal("Перенос данных завершён.", said.Last)
+        Finally
+            Setup("ck2", New List(Of String))
+            tblCommand("alter table tblSprDriver drop column fldExtra")
+        End Try
+    End Sub
+
+    ' A source row that does not fit the working table's columns leaves that table's rows in place.
+    <Fact>
+    Public Sub TransferKeepsTheRowsOfATableItCannotCopy()
+        Try
+            SetupFor("", New List(Of String))
+            tblCommand("delete from tblHoliday")
+            tblCommand("insert into tblHoliday (fldKodHoliday, fldKodPeople) values ('H1', 'P1')")
+            Transfer("alter table tblHoliday add fldExtra varchar(10)", "delete from tblHoliday", "insert into tblHoliday (fldKodHoliday, fldKodPeople) values ('H2', 'P2')")
+            Assert.Equal("H1", tblCommand1("select fldKodHoliday from tblHoliday"))
+        Finally
+            Setup("ck2", New List(Of String))
+            tblCommand("alter table tblHoliday drop column fldExtra")
+        End Try
+    End Sub
+
     ' Импорт из Access into ck, after the statements qs have run on the Access file; returns the messages shown.
     Private Function Import(ByVal ParamArray qs As String()) As List(Of String)
         Dim said As New List(Of String)
@@ -360,6 +388,16 @@ Public Class SqlServerTests
                End Sub)
         Return said.Skip(n).ToList
     End Function
+
+    ' A row of the Access file that does not fit the server's table leaves the server's rows in place.
+    <Fact>
+    Public Sub ImportKeepsTheRowsOfATableItCannotCopy()
+        SetupFor("", New List(Of String))
+        tblCommand("delete from tblHoliday")
+        tblCommand("insert into tblHoliday (fldKodHoliday, fldKodPeople) values ('H1', 'P1')")
+        Import("alter table tblHoliday add fldExtra varchar(10)", "insert into tblHoliday (fldKodHoliday, fldKodPeople) values ('H2', 'P2')")
+        Assert.Equal("H1", tblCommand1("select fldKodHoliday from tblHoliday"))
+    End Sub
 
     ' An Access file with a person with no birth date and a state with no colour: the passports are built once.
     <Fact>
