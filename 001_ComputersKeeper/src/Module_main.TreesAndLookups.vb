@@ -80,9 +80,9 @@ Module Module_main
         End If
 
         ' The current item's code is read before the list is cleared and refilled below, so the
-        ' old choice can be found again by code rather than by position. The combo must have a
-        ' selection here, because an index of -1 is outside arr.
-        Dim s As String = arr(cmb.SelectedIndex)
+        ' old choice can be found again by code rather than by position. A combo with no
+        ' selection (an empty list) had no choice: "xxx".
+        Dim s As String = If(cmb.SelectedIndex < 0, "xxx", arr(cmb.SelectedIndex))
 
         Dim ds As DataSet = New DataSet
         Dim adp As OleDb.OleDbDataAdapter

@@ -394,7 +394,7 @@ Partial Public Class frmSprPeopleNew
 
     ''' <summary>
     ''' Selects the combo entry whose position in m_s matches kod. When no match is found, the combo
-    ''' falls back to index 0.
+    ''' falls back to index 0, or to no selection when its list is empty.
     ''' </summary>
     Private Sub set_index(ByVal m_s() As String, ByVal kod As String, ByRef cmb As ComboBox)
         Dim I As Integer = 0
@@ -405,7 +405,7 @@ Partial Public Class frmSprPeopleNew
             End If
             I = I + 1
         End While
-        cmb.SelectedIndex = 0
+        If cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
 

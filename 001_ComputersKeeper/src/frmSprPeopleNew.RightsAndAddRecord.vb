@@ -410,13 +410,13 @@ Partial Public Class frmSprPeopleNew
                     drM.Item("fldNFile") = EmptyString
                     ' A new employee starts with no workplace.
                     drM.Item("fldKodPlace") = "xxx"
-                    ' Each lookup array is indexed in step with its combo's items, so every combo
-                    ' needs a selected item.
-                    drM.Item("fldKodDomain") = arrDomain(cmbDomain.SelectedIndex)
-                    drM.Item("fldKodNation") = arrNation(cmbNation.SelectedIndex)
-                    drM.Item("fldKodEducation") = arrEducation(cmbEducation.SelectedIndex)
-                    drM.Item("fldKodNationality") = arrNationality(cmbNationality.SelectedIndex)
-                    drM.Item("fldKodFamilyStatus") = arrFamilyStatus(cmbFamilyStatus.SelectedIndex)
+                    ' Each lookup array is indexed in step with its combo's items. A combo with
+                    ' nothing selected (its list is empty) stores "xxx", no entry.
+                    drM.Item("fldKodDomain") = If(cmbDomain.SelectedIndex < 0, "xxx", arrDomain(cmbDomain.SelectedIndex))
+                    drM.Item("fldKodNation") = If(cmbNation.SelectedIndex < 0, "xxx", arrNation(cmbNation.SelectedIndex))
+                    drM.Item("fldKodEducation") = If(cmbEducation.SelectedIndex < 0, "xxx", arrEducation(cmbEducation.SelectedIndex))
+                    drM.Item("fldKodNationality") = If(cmbNationality.SelectedIndex < 0, "xxx", arrNationality(cmbNationality.SelectedIndex))
+                    drM.Item("fldKodFamilyStatus") = If(cmbFamilyStatus.SelectedIndex < 0, "xxx", arrFamilyStatus(cmbFamilyStatus.SelectedIndex))
                     drM.Item("fldNFileI") = EmptyString
                     Dim tmpFile As String = System.IO.Path.GetTempFileName
                     pct4.Image.Save(tmpFile)
@@ -475,7 +475,7 @@ Partial Public Class frmSprPeopleNew
                     drM.Item("fldNFile") = EmptyString
                     ' A new workplace starts with no employee.
                     drM.Item("fldKodPeople") = "xxx"
-                    drM.Item("fldKodDomain") = arrDomainP(cmbDomainP.SelectedIndex)
+                    drM.Item("fldKodDomain") = If(cmbDomainP.SelectedIndex < 0, "xxx", arrDomainP(cmbDomainP.SelectedIndex))
                     drM.Item("fldNFileI") = EmptyString
 
                     Dim tmpFile As String = System.IO.Path.GetTempFileName

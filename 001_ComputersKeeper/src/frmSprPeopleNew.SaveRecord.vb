@@ -163,12 +163,12 @@ Partial Public Class frmSprPeopleNew
                     dr = ds.Tables("tblSprPeople").Rows(0)
                     setInfoPeople1(dr)
                     ' Each lookup array must stay index-aligned with the items of its combo box.
-                    ' SelectedIndex -1, when nothing is selected, is outside every array.
-                    dr("fldKodDomain") = arrDomain(cmbDomain.SelectedIndex)
-                    dr("fldKodNation") = arrNation(cmbNation.SelectedIndex)
-                    dr("fldKodEducation") = arrEducation(cmbEducation.SelectedIndex)
-                    dr("fldKodNationality") = arrNationality(cmbNationality.SelectedIndex)
-                    dr("fldKodFamilyStatus") = arrFamilyStatus(cmbFamilyStatus.SelectedIndex)
+                    ' A combo with nothing selected (its list is empty) stores "xxx", no entry.
+                    dr("fldKodDomain") = If(cmbDomain.SelectedIndex < 0, "xxx", arrDomain(cmbDomain.SelectedIndex))
+                    dr("fldKodNation") = If(cmbNation.SelectedIndex < 0, "xxx", arrNation(cmbNation.SelectedIndex))
+                    dr("fldKodEducation") = If(cmbEducation.SelectedIndex < 0, "xxx", arrEducation(cmbEducation.SelectedIndex))
+                    dr("fldKodNationality") = If(cmbNationality.SelectedIndex < 0, "xxx", arrNationality(cmbNationality.SelectedIndex))
+                    dr("fldKodFamilyStatus") = If(cmbFamilyStatus.SelectedIndex < 0, "xxx", arrFamilyStatus(cmbFamilyStatus.SelectedIndex))
                     If TypeOfVersion = "0" Then
                         update_table(ds, da4, "tblSprPeople", "fldKodPeople", dr, True, 1)
                     End If
@@ -202,7 +202,7 @@ Partial Public Class frmSprPeopleNew
                     setInfoPlace1(dr)
                     ' Workplaces use their own domain list, arrDomainP with cmbDomainP, not the
                     ' one used for employees.
-                    dr("fldKodDomain") = arrDomainP(cmbDomainP.SelectedIndex)
+                    dr("fldKodDomain") = If(cmbDomainP.SelectedIndex < 0, "xxx", arrDomainP(cmbDomainP.SelectedIndex))
                     If TypeOfVersion = "0" Then
                         update_table(ds, da5, "tblSprPlace", "fldKodPlace", dr, True, 1)
                     End If
