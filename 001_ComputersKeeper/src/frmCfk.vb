@@ -562,7 +562,7 @@ Public Class frmCfk
                     selected_image.Save(ss, System.Drawing.Imaging.ImageFormat.Icon)
                     fileIcon = New FileStream(ss, FileMode.OpenOrCreate, FileAccess.Read)
                     Try
-                        ReDim bufIcon(Math.Max(1500, CInt(fileIcon.Length) - 1))
+                        ReDim bufIcon(CInt(fileIcon.Length) - 1)
                         fileIcon.Read(bufIcon, 0, fileIcon.Length)
                         r("fldIcoGr") = bufIcon
                     Finally

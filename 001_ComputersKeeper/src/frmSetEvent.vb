@@ -554,7 +554,7 @@ Public Class frmSetEvent
                     selected_image.Save(FN, System.Drawing.Imaging.ImageFormat.Icon)
                     Dim fs As New IO.FileStream(FN, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
                     Try
-                        ReDim b(Math.Max(1500, CInt(fs.Length) - 1))
+                        ReDim b(CInt(fs.Length) - 1)
                         fs.Read(b, 0, fs.Length)
                         ds3.Tables(0).Rows(0)("fldImage") = b
                     Finally

@@ -602,14 +602,13 @@ Class frmSprModel
                     intInd = trvType.SelectedNode.Parent.ImageIndex
                 End If
                 Dim tmp_fn As String = System.IO.Path.GetTempFileName
-                ' Saved in icon format, so the stored bytes are an icon file (padded to at least
-                ' 1501 bytes as in subAdd).
+                ' Saved in icon format, so the stored bytes are the icon file, at its own length.
                 selected_image.Save(tmp_fn, System.Drawing.Imaging.ImageFormat.Icon)
 
                 Dim fs1 As System.IO.FileStream
                 Dim byte_ico As Byte()
                 fs1 = New System.IO.FileStream(tmp_fn, IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
-                ReDim byte_ico(Math.Max(1500, CInt(fs1.Length) - 1))
+                ReDim byte_ico(CInt(fs1.Length) - 1)
                 fs1.Read(byte_ico, 0, fs1.Length)
                 Ds_SprModel1.tblSprType(Me.BindingContext.Item(Ds_SprModel1, "tblSprType").Position).fldIcoType = byte_ico
                 fs1.Close()
@@ -640,7 +639,7 @@ Class frmSprModel
                 Dim fs1 As System.IO.FileStream
                 Dim byte_ico As Byte()
                 fs1 = New System.IO.FileStream(tmp_fn, IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
-                ReDim byte_ico(Math.Max(1500, CInt(fs1.Length) - 1))
+                ReDim byte_ico(CInt(fs1.Length) - 1)
                 fs1.Read(byte_ico, 0, fs1.Length)
                 Ds_SprModel1.tblSprmodel(Me.BindingContext.Item(Ds_SprModel1, "tblSprModel").Position).fldIcoModel = byte_ico
                 fs1.Close()

@@ -560,7 +560,7 @@ Partial Public Class frmSprModelNew
                         End If
                         Dim ss As New System.IO.FileStream(ssttrr, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
                         Try
-                            If ss.Length > m_byte.Length Then : ReDim m_byte(CInt(ss.Length) - 1) : End If
+                            ReDim m_byte(CInt(ss.Length) - 1)
                             ss.Read(m_byte, 0, CInt(ss.Length))
                         Catch
                             ss.Close() : If f_Name = "" Then : System.IO.File.Delete(ssttrr) : End If
@@ -604,7 +604,7 @@ Partial Public Class frmSprModelNew
                         End If
                         Dim ss As New System.IO.FileStream(ssttrr, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
                         Try
-                            If ss.Length > m_byte.Length Then : ReDim m_byte(CInt(ss.Length) - 1) : End If
+                            ReDim m_byte(CInt(ss.Length) - 1)
                             ss.Read(m_byte, 0, CInt(ss.Length))
                         Catch
                             ss.Close() : If f_Name = "" Then : System.IO.File.Delete(ssttrr) : End If

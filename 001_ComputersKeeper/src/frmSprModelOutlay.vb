@@ -409,8 +409,8 @@ Public Class frmSprModelOutlay
             Dim fstr1 As FileStream
             fstr1 = New FileStream(path1, FileMode.Open, FileAccess.Read)
             Dim ms1() As Byte
-            ' At least 1501 bytes as in subAdd, and the whole file when the saved icon is larger.
-            ReDim ms1(Math.Max(1500, CType(fstr1.Length, Integer) - 1))
+            ' The buffer is sized to the saved icon file, so the row gets exactly its bytes.
+            ReDim ms1(CType(fstr1.Length, Integer) - 1)
             Try
                 fstr1.Read(ms1, 0, CType(fstr1.Length, Integer))
             Finally
@@ -541,8 +541,8 @@ Public Class frmSprModelOutlay
             Dim fstr1 As FileStream
             fstr1 = New FileStream(path1, FileMode.Open, FileAccess.Read)
             Dim ms1() As Byte
-            ' At least 1501 bytes as in subAdd, and the whole file when the saved icon is larger.
-            ReDim ms1(Math.Max(1500, CType(fstr1.Length, Integer) - 1))
+            ' The buffer is sized to the saved icon file, so the row gets exactly its bytes.
+            ReDim ms1(CType(fstr1.Length, Integer) - 1)
             Try
                 fstr1.Read(ms1, 0, CType(fstr1.Length, Integer))
             Finally

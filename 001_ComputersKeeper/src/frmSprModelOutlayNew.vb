@@ -807,7 +807,7 @@ Public Class frmSprModelOutlayNew
                             s = f_Name
                         End If
                         Dim F2 As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
-                        If F2.Length > barr.Length Then ReDim barr(CType(F2.Length(), System.Int32) - 1)
+                        ReDim barr(CType(F2.Length(), System.Int32) - 1)
                         F2.Read(barr, 0, CType(F2.Length(), System.Int32))
 
                         dr("fldIcoTypeOutlay") = barr
@@ -870,7 +870,7 @@ Public Class frmSprModelOutlayNew
                             s = f_Name
                         End If
                         Dim F2 As New FileStream(s, FileMode.OpenOrCreate, FileAccess.Read)
-                        If F2.Length > barr.Length Then ReDim barr(CType(F2.Length(), System.Int32) - 1)
+                        ReDim barr(CType(F2.Length(), System.Int32) - 1)
                         Try
                             F2.Read(barr, 0, CType(F2.Length(), System.Int32))
 

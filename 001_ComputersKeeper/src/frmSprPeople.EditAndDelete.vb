@@ -256,9 +256,8 @@ Partial Public Class frmSprPeople
             selected_image.Save(tempfile, System.Drawing.Imaging.ImageFormat.Icon)
             fls = New FileStream(tempfile, FileMode.OpenOrCreate, FileAccess.Read)
             Try
-                ' ReDim (1500) gives 1501 bytes (0..1500). The icon file must be no longer than that,
-                ' and a shorter file leaves the rest as zeros in fldIco.
-                ReDim filebyte(1500)
+                ' The buffer is sized to the saved icon file, so fldIco gets exactly its bytes.
+                ReDim filebyte(CInt(fls.Length) - 1)
                 fls.Read(filebyte, 0, fls.Length)
                 Ds_selectPeople11.tblSprPeople(Me.BindingContext(Ds_selectPeople11, "tblSprPeople").Position).fldoperator = user_fio
                 Ds_selectPeople11.tblSprPeople(Me.BindingContext(Ds_selectPeople11, "tblSprPeople").Position).fldIco = filebyte

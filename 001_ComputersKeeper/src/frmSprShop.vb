@@ -166,9 +166,8 @@ Public Class frmSprShop
                 Module_main.selected_image.Save(fls, Imaging.ImageFormat.Icon)
                 Dim fs As New IO.FileStream(fls, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
                 Try
-                    ' The whole array, at least 1501 bytes with zero padding, is stored in
-                    ' fldIcoShop.
-                    Dim arrFoto(Math.Max(1500, CInt(fs.Length) - 1)) As Byte
+                    ' The array is sized to the saved icon file and stored whole in fldIcoShop.
+                    Dim arrFoto(CInt(fs.Length) - 1) As Byte
                     fs.Read(arrFoto, 0, CInt(fs.Length))
                     ' The row at the binding position is the one bound to the text boxes.
                     Ds_SprShopSelect1.tblSprShop.Item(BindingContext(Ds_SprShopSelect1, "tblSprShop").Position).fldIcoShop = arrFoto

@@ -376,9 +376,8 @@ Public Class frmSprSite
 
                 Dim fs As New FileStream(tf, FileMode.OpenOrCreate, FileAccess.Read)
                 Try
-                    ' The buffer holds at least 1501 bytes; a smaller icon file leaves trailing
-                    ' zeros in the stored bytes.
-                    ReDim pict_bytes(Math.Max(1500, CInt(fs.Length) - 1))
+                    ' The buffer is sized to the saved icon file, so the row gets exactly its bytes.
+                    ReDim pict_bytes(CInt(fs.Length) - 1)
                     fs.Read(pict_bytes, 0, fs.Length)
                     Ds_SiteSelect1.tblSite(Me.BindingContext(Ds_SiteSelect1, "tblSite").Position).fldIconSite = pict_bytes
                 Finally
