@@ -145,8 +145,12 @@ Partial Public Class frmAdm
                 End If
             End If
             ' The node is removed even when no row matched its key, so the tree never keeps a user
-            ' the table lacks.
+            ' the table lacks. Its fields are cleared first, so the selection that moves on saves
+            ' nothing back into the deleted user and Add waits for another user. With no node
+            ' left selected the group's fields are cleared as well.
+            clear_users()
             trv1.SelectedNode.Remove()
+            If trv1.SelectedNode Is Nothing Then clear_txtGr()
         End If
     End Sub
 
@@ -192,6 +196,8 @@ Partial Public Class frmAdm
             zzz.Dispose()
 
             trv1.SelectedNode.Remove()
+            ' With no node left selected the deleted group's fields are cleared.
+            If trv1.SelectedNode Is Nothing Then clear_txtGr()
         End If
     End Sub
 
