@@ -150,6 +150,43 @@ Public Class CardsTests
         Assert.Equal(CStr(New FileInfo(file).Length), tblCommand1("select length(fldIconFirm) from tblSprFirm where fldKodFirm='1'"))
     End Sub
 
+    ' Список моделей › a type's icon (frmIcon) from a picture file smaller than 1501 bytes is stored at its own length.
+    <Fact>
+    Public Sub TypeIconFromASmallerFileIsStoredAtItsLength()
+        SignIn()
+        Dim file As String = Path.GetTempFileName
+        Using b As New Drawing.Bitmap(16, 16) : b.Save(file, Drawing.Imaging.ImageFormat.Png) : End Using
+        Dim f As frmSprModelNew = Kid(New frmSprModelNew)
+        f.MenuItem2.PerformClick()
+        Dim type As String = CType(f.trvType.SelectedNode, frmSprModelNew.Tout).KodType
+        InDialog(Of frmIcon)(Sub() f.btnImg1.PerformClick(), Sub(d)
+                                                                 f_Name = file
+                                                                 d.btnSelect.PerformClick()
+                                                             End Sub)
+        f.Close()
+        Assert.True(New FileInfo(file).Length < 1501)
+        Assert.Equal(CStr(New FileInfo(file).Length), tblCommand1("select length(fldIcoType) from tblSprType where fldKodType='" & type & "'"))
+    End Sub
+
+    ' Картотека видов with an empty list of makers (its blank entry deleted): a maker added and picked through "..."
+    ' (ShowSprX, frmSpr) is chosen in the list.
+    <Fact>
+    Public Sub MakerPickedIntoAnEmptyListIsChosen()
+        SignIn()
+        tblCommand("delete from tblSprCorp")
+        Dim g As frmSprModelOutlayNew = Kid(New frmSprModelOutlayNew)
+        g.MenuItem2.PerformClick()
+        g.MenuItem3.PerformClick()
+        Assert.Equal(-1, g.cmbCorp.SelectedIndex)
+        InDialog(Of frmSpr)(Sub() g.Button3.PerformClick(),
+                            Sub(d)
+                                d.txtName.Text = "HP" : d.Button3.PerformClick()
+                                Raise(d, "lsv1_DoubleClick")
+                            End Sub)
+        Assert.Equal("HP", g.cmbCorp.Text)
+        g.Close()
+    End Sub
+
     Private Shared Sub Raise(ByVal f As Form, ByVal handler As String)
         f.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
     End Sub

@@ -366,6 +366,41 @@ Public Class StartAdmTests
         Assert.Empty(Asked)
     End Sub
 
+    ' Администрирование: once the chosen user is deleted no node is chosen, and Добавить (a person for a user) waits for
+    ' a user: nothing is linked, nothing fails, and the window closes.
+    <Fact>
+    Public Sub AddPersonAfterTheUserIsDeletedLinksNothing()
+        FirstStart()
+        LogIn("Администратор", "").Dispose()
+        Const icon As String = " fldIconFirm from tblSprFirm where fldKodFirm='1'"
+        tblCommand("insert into tblSprShop (fldKodShop, fldKodFirm, fldName, fldIcoShop) select 's1', '1', 'Бухгалтерия'," & icon)
+        tblCommand("insert into tblSite (fldKodSite, fldKodShop, fldKodFirm, fldNameSite, fldIconSite) select 't1', 's1', '1', 'Расчётный отдел'," & icon)
+        tblCommand("insert into tblSprPeople (fldKodPeople, fldKodSite, fldKodShop, fldKodFirm, fldKodPlace, fldFio, fldIco) select 'e1', 't1', 's1', '1', 'xxx', 'Петров П.П.'," & icon)
+        Dim f As New frmAdm
+        f.Show()
+        f.MenuItem1.PerformClick()
+        Dim g As TreeNode = f.trv1.Nodes(f.trv1.Nodes.Count - 1)
+        f.trv1.SelectedNode = g
+        f.MenuItem2.PerformClick()
+        f.trv1.SelectedNode = g.Nodes(0)
+        Dim ok As Timer = AnswerOk()
+        AddHandler ok.Tick, Sub()
+                                For Each d As frmShowPeople In Application.OpenForms.OfType(Of frmShowPeople).ToArray
+                                    d.trv1.SelectedNode = d.trv1.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
+                                    d.MenuItem1.PerformClick()
+                                Next
+                            End Sub
+        Try
+            f.MenuItem3.PerformClick()
+            Assert.Null(f.trv1.SelectedNode)
+            f.btnAdd.PerformClick()
+            f.Close()
+        Finally
+            ok.Stop()
+        End Try
+        Assert.Equal("0", tblCommand1("select count(*) from tblUsersPeople"))
+    End Sub
+
     ' Настройка программы › the database file (open_file): another "Computers Keeper.mdb" chosen in the dialog becomes the
     ' database and is kept for the next start.
     <Fact>
