@@ -556,27 +556,25 @@ Partial Public Class frmShowCfk
             Case "Device_Strimmer" : dev("Manufacturer", "Name")
             Case "Patch"
                 Select Case Name_Par
-                    Case "File"
-                        ' Patches open on File, which goes to column 1, while Description
-                        ' fills column 0.
+                    Case "Description"
+                        ' Patches open on Description, the first field written for a patch,
+                        ' which goes to column 0; the others follow in the columns' order.
                         If k_NameOld <> k_Name Then
                             add_item(s_Item, l_patch)
                             k_NameOld = k_Name
                         End If
-                        s_Item(1) = Value_Par
-                        k_Name += 1
-                    Case "Description"
                         s_Item(0) = Value_Par
+                        k_Name += 1
                     Case "File"
-                        s_Item(2) = Value_Par
+                        s_Item(1) = Value_Par
                     Case "PatchSize"
-                        s_Item(3) = Value_Par
+                        s_Item(2) = Value_Par
                     Case "Product"
-                        s_Item(4) = Value_Par
+                        s_Item(3) = Value_Par
                     Case "ProductCode"
-                        s_Item(5) = Value_Par
+                        s_Item(4) = Value_Par
                     Case "SettingID"
-                        s_Item(6) = Value_Par
+                        s_Item(5) = Value_Par
                 End Select
         End Select
     End Sub

@@ -114,6 +114,22 @@ Public Class ScanTests
         f.Close()
     End Sub
 
+    ' The viewer's patch list: each scanned patch on its own row, every field under its column's header.
+    <Fact>
+    Public Sub ViewerListsEachPatchUnderItsColumns()
+        Fresh()
+        File.AppendAllText(Path.Combine(wmi, "PC1.wmi"), String.Join(vbLf, {"", "[Win32_Patch]", "Description = Update KB1", "File = kb1.msp", "PatchSize = 1500000", "Product = Office", "ProductCode = {P-Office}", "SettingID = S1", "[Win32_Patch]", "Description = Update KB2", "File = kb2.msp", "PatchSize = 3000000", "Product = Visio", "ProductCode = {P-Visio}", "SettingID = S2", ""}))
+        Dim f As frmScan = OpenScan()
+        ScanAll(f)
+        f.viewPC.SelectedNode = f.viewPC.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "WORKGROUP").Nodes(0)
+        Dim v As frmShowCfk = Nothing
+        Modal(AddressOf f.Button4.PerformClick, Sub(o)
+                                                    If TypeOf o Is frmShowCfk Then v = o : o.Close()
+                                                End Sub)
+        Assert.Equal({"Update KB1|kb1.msp|2|Office|{P-Office}|S1", "Update KB2|kb2.msp|3|Visio|{P-Visio}|S2"}, v.l_patch.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(v.l_patch.Columns.Count).Select(Function(c) c.Text))).ToArray)
+        f.Close()
+    End Sub
+
     ' Изменения конфигурации: the change of a second scan, for all computers (menu) and for one (the viewer's button).
     <Fact>
     Public Sub ChangesListFindsTheChange()
