@@ -372,8 +372,8 @@ Public Class repo_Costs
         ' With no rows, the list keeps only its headers.
         If Ds_repo_SeleCosts1.Tables(0).Rows.Count > 0 Then
 
-            ' Any exception in a row ends the loop silently. Rows added before it stay in the
-            ' list.
+            ' Any exception in a row ends the loop and its message is shown. Rows added before it
+            ' stay in the list.
             Try
 
                 For i = 0 To Ds_repo_SeleCosts1.Tables(0).Rows.Count - 1
@@ -520,7 +520,7 @@ Public Class repo_Costs
 
 
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
 

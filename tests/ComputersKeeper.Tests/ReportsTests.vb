@@ -315,6 +315,20 @@ Public Class ReportsTests
         Assert.Contains("Принтер ( LaserJet ) | SN2 | ISN2 | 05.03.2024 |  | 1000", t)
     End Sub
 
+    ' A device whose currency rate and price were never filled in (NULL) stops the list: the report says so instead of
+    ' silently showing only the rows before it (repo_Costs).
+    <Fact>
+    Public Sub DeviceCostsSayWhyTheListStops()
+        Seed()
+        tblCommand("update tblDevice set fldCourseU=NULL, fldPriceU=NULL where fldKodDevice='DV1'")
+        Dim pick As Action(Of Form) = Sub(f)
+                                          Dim a As DateTimePicker = f.Controls.Find("d_x1", True)(0), b As DateTimePicker = f.Controls.Find("d_x2", True)(0)
+                                          a.Value = March1 : a.Checked = True : b.Value = March31
+                                      End Sub
+        Report(New repo_SeleCosts, "repo_Costs", Nothing, Nothing, Nothing, pick)
+        Assert.Single(Said)
+    End Sub
+
     <Fact>
     Public Sub GoodsCosts()
         Seed()
