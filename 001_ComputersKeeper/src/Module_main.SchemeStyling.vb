@@ -374,10 +374,9 @@ Partial Module Module_main
 
         End If
 
-        ' This is an equality test, not a flag test. The highlight is drawn only when State is
-        ' exactly Selected combined with NoAccelerator. Any other combination keeps the normal
-        ' look.
-        If e.State = (DrawItemState.Selected Or DrawItemState.NoAccelerator) Then
+        ' The highlight is drawn whenever State holds Selected, whatever other flags (such as
+        ' NoAccelerator) it holds.
+        If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
 
             backgroundmode = CInt(IIf(Context_TypeFillSeleBackColor = "1", Drawing2D.LinearGradientMode.Vertical, IIf(Context_TypeFillSeleBackColor = "2", Drawing2D.LinearGradientMode.Horizontal, IIf(Context_TypeFillSeleBackColor = "3", Drawing2D.LinearGradientMode.ForwardDiagonal, Drawing2D.LinearGradientMode.BackwardDiagonal))))
 
