@@ -106,18 +106,9 @@ Public Class SqlServerTests
 
     <Fact>
     Public Sub SetupChecksTheServerAndImportsTheAccessDatabase()
-        Dim said As New List(Of String)
-        SetupFor("", said)
+        Dim said As List(Of String) = Import()
         Assert.Equal("1", TypeOfVersion)
         Assert.Contains("initial catalog=ck;integrated security=SSPI", S_Con1)
-        AsUser(Sub()
-                   Dim f As New frmSetup
-                   f.Show()
-                   Dim tm As Timer = Answer(said, Path.Combine(Cur_Dir, name_Data))
-                   f.Button4.PerformClick()
-                   tm.Stop()
-                   f.Dispose()
-               End Sub)
         Assert.Contains("Импорт данных завершён.", said.Last)
         For Each t As String In {"tblSprState", "tblSprType", "tblSetting"}
             Dim n As String = tblCommand1("select count(*) from " & t)
@@ -286,23 +277,7 @@ Public Class SqlServerTests
     ' Перенос данных: with ck as the working database, the source ck2 is picked from the server's list and copied in.
     <Fact>
     Public Sub TransferCopiesAnotherDatabaseOfTheServer()
-        Dim said As New List(Of String)
-        SetupFor("", said)
-        Setup("ck2", said)
-        tblCommand("delete from tblSprDepot where fldKodDepot='R2'")
-        tblCommand("insert into tblSprDepot (fldKodDepot, fldName, fldAdr, fldFio) values ('R2', 'Склад из ck2', '', '')")
-        Setup("ck", said)
-        Dim tm As Timer = Answer(said), n As Integer = said.Count
-        Dim f As New frmRemove
-        f.Show()
-        f.rbtNt.Checked = True
-        f.cmbServer.Text = "127.0.0.1," & SqlServerFixture.Port
-        f.r_database.PerformClick()
-        f.cmbDatabase.SelectedItem = "ck2"
-        f.btnCheck.PerformClick()
-        tm.Stop()
-        f.Dispose()
-        Assert.Equal({"Перенос данных завершён."}, said.Skip(n))
+        Assert.Equal({"Перенос данных завершён."}, Transfer("delete from tblSprDepot where fldKodDepot='R2'", "insert into tblSprDepot (fldKodDepot, fldName, fldAdr, fldFio) values ('R2', 'Склад из ck2', '', '')"))
         Assert.Equal("Склад из ck2", tblCommand1("select fldName from tblSprDepot where fldKodDepot='R2'"))
         Assert.Equal(tblCommand1("select count(*) from tblSprDepot"), "2")
     End Sub
